@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no members, and the report helper never refers to it.
+''' </summary>
+Public Class Class1
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class MDImain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuResultFieldDiag As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphalt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltReg1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltBinder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltSieve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltTests As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltGeneric As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAsphaltReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltExceptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSetupTestComponents As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOther As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuOtherReg1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOtherReg2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOtherReg3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsReg2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsReg3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuOtherGeneric As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuOtherSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOtherReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltReg2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAsphaltReg3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpWhosOn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultColumnar2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsLabelPrinter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsLabelPrinterNone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuToolsLabelsSoilView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsLabelNrCopies As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDCP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultDCP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsClassify0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileSplitDatabase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsCompactRepair As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpEmailBug As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuFileImportDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileImportHelp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,50 @@
+Partial Class MDImain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuCubeReceive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeRegister As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeEnterResults As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeCuringBath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeCuringChamber As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeVerificationScale As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeVerificationPress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeDiaryToday As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeProgress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeExceptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeVar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportChartTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportScale As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportPress As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupSecurity As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupUsers As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupPrice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupLicense As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileCloseForm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuReportChartHumid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tssepSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEditSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCubeCubeBatches As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpMore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpDebug As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpLogLimit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuHelpLogView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpWhatsNew As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeVarByCubeID As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeVarWithDetail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSetupHolidays As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuReportCubeDiarySearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpUpdt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpUpdt0Now As System.Windows.Forms.ToolStripMenuItem
+End Class

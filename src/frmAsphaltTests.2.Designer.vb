@@ -1,0 +1,54 @@
+Partial Class frmAsphaltTests
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtMassA As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassB As System.Windows.Forms.TextBox
+    Friend WithEvents cboSampleGoTo As System.Windows.Forms.ComboBox
+    Friend WithEvents lblProject As System.Windows.Forms.Label
+    Friend WithEvents txtMassD As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassC As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassX As System.Windows.Forms.TextBox
+    Friend WithEvents txtVolY As System.Windows.Forms.TextBox
+    Friend WithEvents txtMTRD As System.Windows.Forms.TextBox
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents dtpTested As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents cboTesterBRD As System.Windows.Forms.ComboBox
+    Friend WithEvents LabbieDataSet2 As Labbie.LabbieDataSet2
+    Friend WithEvents txtSampleIX As System.Windows.Forms.TextBox
+    Friend WithEvents BindNav As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindNavSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmdCalcBRD As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtBRD As System.Windows.Forms.TextBox
+    Friend WithEvents txtBRD1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassSubm1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassWet1 As System.Windows.Forms.TextBox
+End Class

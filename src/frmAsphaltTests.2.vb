@@ -1,0 +1,9 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class frmAsphaltTests
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code "
+#End Region
+End Class

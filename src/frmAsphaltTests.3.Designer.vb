@@ -1,0 +1,57 @@
+Partial Class frmAsphaltTests
+	Inherits System.Windows.Forms.Form
+
+	Friend WithEvents txtMassDry1 As System.Windows.Forms.TextBox
+	Friend WithEvents Label16 As System.Windows.Forms.Label
+	Friend WithEvents Label17 As System.Windows.Forms.Label
+	Friend WithEvents Label19 As System.Windows.Forms.Label
+	Friend WithEvents Label20 As System.Windows.Forms.Label
+	Friend WithEvents Label21 As System.Windows.Forms.Label
+	Friend WithEvents Label22 As System.Windows.Forms.Label
+	Friend WithEvents Label23 As System.Windows.Forms.Label
+	Friend WithEvents Label24 As System.Windows.Forms.Label
+	Friend WithEvents Label25 As System.Windows.Forms.Label
+	Friend WithEvents Label26 As System.Windows.Forms.Label
+	Friend WithEvents txtHeight11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtCorr11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtSDial11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtLoadKN11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtStab11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtFlow11 As System.Windows.Forms.TextBox
+	Friend WithEvents txtStabS1 As System.Windows.Forms.TextBox
+	Friend WithEvents txtStabFlow1 As System.Windows.Forms.TextBox
+	Friend WithEvents txtVoids As System.Windows.Forms.TextBox
+	Friend WithEvents Label27 As System.Windows.Forms.Label
+	Friend WithEvents Label28 As System.Windows.Forms.Label
+	Friend WithEvents Label29 As System.Windows.Forms.Label
+	Friend WithEvents Label30 As System.Windows.Forms.Label
+	Friend WithEvents Label31 As System.Windows.Forms.Label
+	Friend WithEvents Label32 As System.Windows.Forms.Label
+	Friend WithEvents Label33 As System.Windows.Forms.Label
+	Friend WithEvents Label34 As System.Windows.Forms.Label
+	Friend WithEvents Label35 As System.Windows.Forms.Label
+	Friend WithEvents txtStabS2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtStabFlow2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtFlow21 As System.Windows.Forms.TextBox
+	Friend WithEvents txtStab21 As System.Windows.Forms.TextBox
+	Friend WithEvents txtLoadKN21 As System.Windows.Forms.TextBox
+	Friend WithEvents txtSDial21 As System.Windows.Forms.TextBox
+	Friend WithEvents txtCorr21 As System.Windows.Forms.TextBox
+	Friend WithEvents txtHeight21 As System.Windows.Forms.TextBox
+	Friend WithEvents Label36 As System.Windows.Forms.Label
+	Friend WithEvents txtImmIdxC5 As System.Windows.Forms.TextBox
+	Friend WithEvents txtITS As System.Windows.Forms.TextBox
+	Friend WithEvents txtLoadP As System.Windows.Forms.TextBox
+	Friend WithEvents Label37 As System.Windows.Forms.Label
+	Friend WithEvents Label38 As System.Windows.Forms.Label
+	Friend WithEvents Label39 As System.Windows.Forms.Label
+	Friend WithEvents Label40 As System.Windows.Forms.Label
+	Friend WithEvents Label41 As System.Windows.Forms.Label
+	Friend WithEvents txtLength As System.Windows.Forms.TextBox
+	Friend WithEvents txtBRD2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtMassSubm2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtMassWet2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtMassDry2 As System.Windows.Forms.TextBox
+	Friend WithEvents txtBRD3 As System.Windows.Forms.TextBox
+	Friend WithEvents txtMassSubm3 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmCubeReceive
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mtxTravelTime As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents CubesBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ProjectsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents txtYourRef As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtOurRef As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents SetupTableAdapter As Labbie.LabbieDataSet2TableAdapters.SetupTableAdapter
+    Friend WithEvents tabCubes As System.Windows.Forms.TabControl
+    Friend WithEvents tbCubes As System.Windows.Forms.TabPage
+    Friend WithEvents TbBilling As System.Windows.Forms.TabPage
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents dgvCubes As System.Windows.Forms.DataGridView
+    Friend WithEvents tbOther As System.Windows.Forms.TabPage
+    Friend WithEvents fraOther As System.Windows.Forms.GroupBox
+    Friend WithEvents lblConfidential As System.Windows.Forms.Label
+    Friend WithEvents lblResults As System.Windows.Forms.Label
+    Friend WithEvents lblSpecEngineer As System.Windows.Forms.Label
+    Friend WithEvents lblTestSub As System.Windows.Forms.Label
+    Friend WithEvents lblOtherTests As System.Windows.Forms.Label
+    Friend WithEvents OtherTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents EngSpecTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents SubcontTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents InvoiceItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceItemsTableAdapter As Labbie.LabbieDataSet2TableAdapters.InvoiceItemsTableAdapter
+    Friend WithEvents dgvBilling As System.Windows.Forms.DataGridView
+    Friend WithEvents chkEmailed As System.Windows.Forms.CheckBox
+    Friend WithEvents chkCollected As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFaxed As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPosted As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkSubConOk As System.Windows.Forms.CheckBox
+    Friend WithEvents SeeTest As System.Windows.Forms.CheckBox
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents cmdDuplicate As System.Windows.Forms.Button
+    Friend WithEvents txtSlumpSpec As System.Windows.Forms.TextBox
+    Friend WithEvents txtSlumpMeasd As System.Windows.Forms.TextBox
+    Friend WithEvents cmdClient As System.Windows.Forms.Button
+    Friend WithEvents cmdProjects As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents cmdResetCols As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cbokm As System.Windows.Forms.ComboBox
+    Friend WithEvents cboMadeBy As System.Windows.Forms.ComboBox
+    Friend WithEvents cboDelivBy As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSupplier As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbEditData As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+End Class

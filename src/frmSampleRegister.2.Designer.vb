@@ -1,0 +1,57 @@
+Partial Class frmSampleRegister
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblDelivered As System.Windows.Forms.Label
+    Friend WithEvents lblCMadeBy As System.Windows.Forms.Label
+    Friend WithEvents txtClientIX As System.Windows.Forms.TextBox
+    Friend WithEvents txtContactCell As System.Windows.Forms.TextBox
+    Friend WithEvents ProjectsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents txtContactName As System.Windows.Forms.TextBox
+    Friend WithEvents cboClient As System.Windows.Forms.ComboBox
+    Friend WithEvents ClientsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents cboProject As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCell As System.Windows.Forms.Label
+    Friend WithEvents lblClient As System.Windows.Forms.Label
+    Friend WithEvents lblProject As System.Windows.Forms.Label
+    Friend WithEvents lblComment As System.Windows.Forms.Label
+    Friend WithEvents lblWeather As System.Windows.Forms.Label
+    Friend WithEvents lblTemp As System.Windows.Forms.Label
+    Friend WithEvents txtPosition As System.Windows.Forms.TextBox
+    Friend WithEvents dtpDateGotSamples As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtTemp As System.Windows.Forms.TextBox
+    Friend WithEvents lblKmTrv As System.Windows.Forms.Label
+    Friend WithEvents lblCManager As System.Windows.Forms.Label
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents JobsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JobsTableAdapter As Labbie.LabbieDataSet2TableAdapters.JobsTableAdapter
+    Friend WithEvents txtKm As System.Windows.Forms.TextBox
+    Friend WithEvents SamplesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SamplesTableAdapter As Labbie.LabbieDataSet2TableAdapters.SamplesTableAdapter
+    Friend WithEvents dgvSamples As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClientRef As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents PricesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PricesTableAdapter As Labbie.LabbieDataSet2TableAdapters.PricesTableAdapter
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents cmdTestsPaste As System.Windows.Forms.Button
+    Friend WithEvents cmdTestsCopy As System.Windows.Forms.Button
+    Friend WithEvents DateDoneDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ConditionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TempDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CheckBoxListTests As System.Windows.Forms.CheckedListBox
+    Friend WithEvents cmdBilling As System.Windows.Forms.Button
+    Friend WithEvents cboSampleRef As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCostCentRef As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents SetupTableAdapter As Labbie.LabbieDataSet2TableAdapters.SetupTableAdapter
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents cmdMoreTests As System.Windows.Forms.Button
+    Friend WithEvents ProjectPricesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProjectPricesTableAdapter As Labbie.LabbieDataSet2TableAdapters.ProjectPricesTableAdapter
+    Friend WithEvents cmdOurRefNext As System.Windows.Forms.Button
+    Friend WithEvents cmdOurRefBack As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmTestCBR
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabbieDataSet2 As Labbie.LabbieDataSet2
+    Friend WithEvents CBRBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CBRTableAdapter As Labbie.LabbieDataSet2TableAdapters.CBRTableAdapter
+    Friend WithEvents SamplesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SamplesTableAdapter As Labbie.LabbieDataSet2TableAdapters.SamplesTableAdapter
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents cmdOK As System.Windows.Forms.Button
+    Friend WithEvents txtSampleIX As System.Windows.Forms.TextBox
+    Friend WithEvents cboTester As System.Windows.Forms.ComboBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents dtpDateTested As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDate As System.Windows.Forms.Label
+    Friend WithEvents SampleIXLabel As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindNav As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindNavSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cboSampleGoTo As System.Windows.Forms.ComboBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents tabControl As System.Windows.Forms.TabControl
+    Friend WithEvents tabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents cboTin2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents cboTin1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txtMC2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassTin2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassTinDry2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassTinWet2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMC1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAMC As System.Windows.Forms.TextBox
+    Friend WithEvents txtTinNo2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassTinDry1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtTinNo1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMassTin1 As System.Windows.Forms.TextBox
+End Class

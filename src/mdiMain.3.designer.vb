@@ -1,0 +1,49 @@
+Partial Class MDImain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuTestsFieldData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsReg1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsGeneric As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupGenericTests As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTestsTins As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsMoulds As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResult As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuToolsSpellCheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsSpellAuto As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsDictionary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuResultApprove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultRejected As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultOutput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuResultIndicRoad As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultIndicFoundExt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileImportTins As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileImportMoulds As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tssepSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbInvoiceNow As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuTestsClassify As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultSummary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileReconnect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultIndicFound As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeSummary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsInvPrinterNone As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultMDD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeReceiveData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCubeReceiveBlank As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuReportCubeCrushingDiaryPast As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsHydroCorrec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuReportCubeCrushingDiaryMissedCubes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultColumnar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTestsFieldDiagram As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileCloseAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuResultFieldData As System.Windows.Forms.ToolStripMenuItem
+End Class
