@@ -2,7 +2,6 @@ Option Compare Text
 
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
-Imports ADODB = ADODB
 Imports System.Data.OleDb
 Imports VB = Microsoft.VisualBasic
 

@@ -138,7 +138,7 @@ LocalError:
         ' DateDiff in minutes counts minute boundaries crossed, so created 10:00:59 and now
         ' 10:03:00 gives 3 and stamps the edit. Changes made in the first minutes after creation
         ' leave Edited and EditedBy alone. txtCreated must hold text that converts to a date.
-        If DateDiff(DateInterval.Minute, txtCreated.Text, Now) > 2 Then
+        If DateDiff(DateInterval.Minute, CDate(txtCreated.Text), Now) > 2 Then
             txtEdited.Text = Now
             txtEditedBy.Text = gUser
         End If

@@ -259,7 +259,7 @@ ErrHandler:
             SQL = "SampleIX='" & SampleIX & "'"
 
             '   Make sure it doesn't already exist (keep incrementing it if it does)
-        Loop Until IsDBNull(LabbieDataSet2.Samples.Compute("MAX(SampleIX)", SQL))
+        Loop Until Information.IsDBNull(LabbieDataSet2.Samples.Compute("MAX(SampleIX)", SQL))
 ExitHere:
         Exit Sub
 ' Only error 13 is resumed here. Any other error falls through to ErrorHandler, which shows it and

@@ -81,7 +81,6 @@ Partial Public Class frmSampleRegister
     Dim Co As Integer
     Private ClientsPro As String
 
-    Private Size2 As Long
     ''' <summary>
     ''' Shared, so there is one value for every open copy of this form, and it outlives any single
     ''' form. Two registers open at once read and overwrite the same value.

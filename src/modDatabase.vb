@@ -113,7 +113,7 @@ outFunc:
         ' path. For example, "P:\Lab\Labbie.mdb" UpgradeComplete keeps only the quoted path, and
         ' the next line strips the quotes. A non-empty result overrides the BackEndDB setting and
         ' is not saved to it here.
-        DBShortcut = Trim(Replace(Command(), "UpgradeComplete", "", 1, -1, CompareMethod.Text))
+        DBShortcut = Trim(Replace(Interaction.Command(), "UpgradeComplete", "", 1, -1, CompareMethod.Text))
         If DBShortcut > "" Then : DBPathFile = Trim(Replace(DBShortcut, """", "", 1, -1, CompareMethod.Text))
         Else : DBPathFile = GetSetting("Labbie", DBPath, "BackEndDB", "P:\Labbie.mdb")
         End If
