@@ -72,6 +72,10 @@ L1:
         frmImport.ShowDialog()
     End Sub
 
+    Private Sub mnuFileImportDB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuFileImportDB.Click
+        Sorry("This feature is not available yet.")
+    End Sub
+
     Private Sub mnuReportCubeExceptions_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuReportCubeExceptions.Click
         Sorry("This feature is not available yet.")
     End Sub

@@ -120,6 +120,58 @@ Partial Public Class frmAsphaltTests
         End If
     End Sub
 
+    ''' <summary>
+    ''' Briquettes 1 to 5 of both groups move as the 16 and 26 handlers above: down the column,
+    ''' and on from the Flow box (or from a box whose briquette is in neither group) to the next checkbox.
+    ''' </summary>
+    Private Sub Marshall_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles _
+        chkGroup11.KeyDown, chkGroup12.KeyDown, chkGroup13.KeyDown, chkGroup14.KeyDown, chkGroup15.KeyDown, _
+        txtHeight11.KeyDown, txtHeight12.KeyDown, txtHeight13.KeyDown, txtHeight14.KeyDown, txtHeight15.KeyDown, _
+        txtSDial11.KeyDown, txtSDial12.KeyDown, txtSDial13.KeyDown, txtSDial14.KeyDown, txtSDial15.KeyDown, _
+        txtLoadKN11.KeyDown, txtLoadKN12.KeyDown, txtLoadKN13.KeyDown, txtLoadKN14.KeyDown, txtLoadKN15.KeyDown, _
+        txtFlow11.KeyDown, txtFlow12.KeyDown, txtFlow13.KeyDown, txtFlow14.KeyDown, txtFlow15.KeyDown, _
+        chkGroup21.KeyDown, chkGroup22.KeyDown, chkGroup23.KeyDown, chkGroup24.KeyDown, chkGroup25.KeyDown, _
+        txtHeight21.KeyDown, txtHeight22.KeyDown, txtHeight23.KeyDown, txtHeight24.KeyDown, txtHeight25.KeyDown, _
+        txtSDial21.KeyDown, txtSDial22.KeyDown, txtSDial23.KeyDown, txtSDial24.KeyDown, txtSDial25.KeyDown, _
+        txtLoadKN21.KeyDown, txtLoadKN22.KeyDown, txtLoadKN23.KeyDown, txtLoadKN24.KeyDown, txtLoadKN25.KeyDown, _
+        txtFlow21.KeyDown, txtFlow22.KeyDown, txtFlow23.KeyDown, txtFlow24.KeyDown, txtFlow25.KeyDown
+        Dim F = Function(n As String) CObj(Me.Controls.Find(n, True)(0))
+        Dim gk As String = Strings.Right(sender.Name, 2), g As Integer = Val(Strings.Left(gk, 1)), k As Integer = Val(Strings.Right(gk, 1))
+        Dim Rows() As String = {"chkGroup", "txtHeight", "txtSDial", "txtLoadKN", "txtFlow"}
+        Dim i As Integer = Array.IndexOf(Rows, Strings.Left(sender.Name, Len(sender.Name) - 2))
+        If e.KeyCode = Keys.Up Then
+            F(If(i = 0, If(g = 1, "txtMassSubm" & k, "chkGroup1" & k), If(i = 4, "txtStab" & gk, Rows(i - 1) & gk))).Focus()
+        End If
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Enter Then
+            If i = 4 Or (i = 0 And Not F("chkGroup1" & k).Checked And Not F("chkGroup2" & k).Checked) Then
+                F("chkGroup" & g & (k + 1)).Focus()
+            ElseIf i = 0 Then
+                F("txtHeight" & If(sender.Checked, g, 3 - g) & k).Focus()
+            Else
+                F(Rows(i + 1) & gk).Focus()
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The date and the mould and mass rows move in the form's tab order, from the tester list to
+    ''' the first checkbox.
+    ''' </summary>
+    Private Sub Masses_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpTested.KeyDown, _
+        txtSerialMould1.KeyDown, txtSerialMould2.KeyDown, txtSerialMould3.KeyDown, txtSerialMould4.KeyDown, txtSerialMould5.KeyDown, txtSerialMould6.KeyDown, _
+        txtMassDry1.KeyDown, txtMassDry2.KeyDown, txtMassDry3.KeyDown, txtMassDry4.KeyDown, TxtMassDry5.KeyDown, txtMassDry6.KeyDown, _
+        txtMassWet1.KeyDown, txtMassWet2.KeyDown, txtMassWet3.KeyDown, txtMassWet4.KeyDown, txtMassWet5.KeyDown, txtMassWet6.KeyDown, _
+        txtMassSubm1.KeyDown, txtMassSubm2.KeyDown, txtMassSubm3.KeyDown, txtMassSubm4.KeyDown, txtMassSubm5.KeyDown, txtMassSubm6.KeyDown
+        Dim Order() As Control = {cboTesterBRD, dtpTested, _
+            txtSerialMould1, txtSerialMould2, txtSerialMould3, txtSerialMould4, txtSerialMould5, txtSerialMould6, _
+            txtMassDry1, txtMassDry2, txtMassDry3, txtMassDry4, TxtMassDry5, txtMassDry6, _
+            txtMassWet1, txtMassWet2, txtMassWet3, txtMassWet4, txtMassWet5, txtMassWet6, _
+            txtMassSubm1, txtMassSubm2, txtMassSubm3, txtMassSubm4, txtMassSubm5, txtMassSubm6, chkGroup11}
+        Dim i As Integer = Array.IndexOf(Order, sender)
+        If e.KeyCode = Keys.Up Then Order(i - 1).Focus()
+        If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Enter Then Order(i + 1).Focus()
+    End Sub
+
     Private Sub cboTesterRice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboTesterRice.KeyDown
         ' The Rice tester list is the top of this chain and has no Up target.
         If e.KeyCode = Keys.Down Or e.KeyCode = Keys.Enter Then 'moves down to MassA

@@ -76,4 +76,24 @@ Partial Public Class frmAsphaltTests
     Dim Method, myFormNo As Integer
 #End Region
 
+    ''' <summary>
+    ''' Locks (or unlocks) the data entry controls of the form, at any depth: text boxes and grids
+    ''' become read-only, lists, check boxes and date pickers disabled. The "Go to Sample" list and
+    ''' the buttons stay usable.
+    ''' </summary>
+    Private Sub LockFormControls(ByVal frm As Control, ByVal fLocked As Boolean)
+        For Each Ctl As Control In frm.Controls
+            If TypeOf Ctl Is TextBoxBase Then
+                CType(Ctl, TextBoxBase).ReadOnly = fLocked
+            ElseIf TypeOf Ctl Is DataGridView Then
+                CType(Ctl, DataGridView).ReadOnly = fLocked
+            ElseIf (TypeOf Ctl Is ComboBox Or TypeOf Ctl Is CheckBox Or TypeOf Ctl Is RadioButton Or TypeOf Ctl Is DateTimePicker) _
+                    And Ctl IsNot cboSampleGoTo Then
+                Ctl.Enabled = Not fLocked
+            ElseIf Ctl.HasChildren Then
+                LockFormControls(Ctl, fLocked)
+            End If
+        Next
+    End Sub
+
 End Class

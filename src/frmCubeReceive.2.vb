@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Class frmCubeReceive
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmCubeReceive_Activated(sender As Object, e As System.EventArgs)
+    Private Sub frmCubeReceive_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         'sets the current form for the Search Button and its ToolTips.
         MDImain.tsbSearch.Visible = True
         MDImain.tsbSearch.Enabled = True
@@ -20,7 +20,7 @@ Partial Class frmCubeReceive
         Me.Text = Parse(Me.Text, ":") & ": " & myFormNo & "-" & txtBatchID.Text
     End Sub
 
-    Private Sub frmCbReceive_Load(sender As Object, e As EventArgs)
+    Private Sub frmCbReceive_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim frm As frmReferences
 
         Cursor.Current = Cursors.AppStarting
@@ -126,7 +126,7 @@ Partial Class frmCubeReceive
         Cursor.Current = Cursors.Default
     End Sub
 
-    Private Sub ClosingForm(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub ClosingForm(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         fLoading = True
         move1 = "move"
         If Me.BindNavSaveItem.Enabled Then

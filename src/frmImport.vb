@@ -702,4 +702,93 @@ ErrorHandler:
 		If chkHeadgRow2.Checked Then chkHeadgRow1.Checked = False
 		PopulateFromFields()
 	End Sub
+	''' <summary>
+	''' Imports the rows of the file into the table: each mapped column goes to its field (K the key,
+	''' T text, N number, B 1/0/Y/N, A also the key when no key column is mapped; a "&lt;add&gt;" field
+	''' is added to the field listed before it). A row whose key exists updates that record, any
+	''' other row is added.
+	''' </summary>
+	Private Sub cmdImport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+		Dim Added, Updated, N, F As Integer
+		Dim Key, Nm, V As String
+		Dim Values As Dictionary(Of String, Object)
+		On Error GoTo ErrorHandler
+		If Table = "" Or KeyFld = "" Or InPath = "" Then Exit Sub
+		Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
+		Using Conn As New OleDb.OleDbConnection(ConStr)
+			Conn.Open()
+			Using TextField As New Microsoft.VisualBasic.FileIO.TextFieldParser(InPath)
+				TextField.TextFieldType = FileIO.FieldType.Delimited
+				TextField.SetDelimiters(",")
+				For N = 1 To IIf(chkHeadgRow2.Checked, 2, 1)
+					If Not TextField.EndOfData Then TextField.ReadFields()
+				Next
+				While Not TextField.EndOfData
+					Dim Row() As String = TextField.ReadFields()
+					Values = New Dictionary(Of String, Object)
+					Key = ""
+					For N = 0 To Math.Min(Row.Length, lstFields1.Items.Count) - 1
+						F = VB6.GetItemData(lstFields1, N)
+						If F < 1 Then Continue For
+						V = Trim(Row(N))
+						Nm = Mid(Field(F), 3)
+						If InStr(Nm, "<add>") > 0 Then
+							' An extra address line is added to the line before it.
+							Nm = Mid(Field(F - 1), 3)
+							If V = "" Then Continue For
+							If Values.ContainsKey(Nm) AndAlso Values(Nm) > "" Then V = Values(Nm) & ", " & V
+						End If
+						Select Case Strings.Left(Field(F), 1)
+							Case "K"
+								Key = V
+							Case "A"
+								If Key = "" Then Key = V
+								Values(Nm) = V
+							Case "N"
+								Values(Nm) = If(V = "", DBNull.Value, CObj(Val(V)))
+							Case "B"
+								Values(Nm) = (V = "1" Or V = "Y" Or V = "Yes" Or V = "True")
+							Case Else
+								Values(Nm) = V
+						End Select
+					Next
+					If Key = "" Then Continue While
+					Dim Cmd As New OleDb.OleDbCommand("SELECT Count(*) FROM [" & Table & "] WHERE [" & KeyFld & "]=?", Conn)
+					Cmd.Parameters.AddWithValue("@Key", Key)
+					If CInt(Cmd.ExecuteScalar()) > 0 Then
+						If Values.Count = 0 Then Continue While
+						Cmd.CommandText = "UPDATE [" & Table & "] SET [" & String.Join("]=?, [", Values.Keys) & "]=? WHERE [" & KeyFld & "]=?"
+						Updated += 1
+					Else
+						Cmd.CommandText = "INSERT INTO [" & Table & "] ([" & String.Join("], [", Values.Keys) & IIf(Values.Count > 0, "], [", "") & KeyFld & "])"
+						Cmd.CommandText &= " VALUES (" & Replace(Space(Values.Count), " ", "?, ") & "?)"
+						Added += 1
+					End If
+					Cmd.Parameters.Clear()
+					For Each Value As Object In Values.Values
+						Cmd.Parameters.AddWithValue("@Value", Value)
+					Next
+					Cmd.Parameters.AddWithValue("@Key", Key)
+					Cmd.ExecuteNonQuery()
+				End While
+			End Using
+		End Using
+		Msg = "Imported into " & Table & ": " & Plural(Added, "record added", "records added") & ", " & Plural(Updated, "record updated", "records updated") & "."
+		LogSetStatus(1, Msg)
+		MsgBox(Msg, MsgBoxStyle.Information, "Import Complete")
+Cleanup:
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Exit Sub
+
+ErrorHandler:
+		Hed = "Error in Sub cmdImport_Click in " & Me.Name
+		Select Case MsgBox(ErrorToString() & vbLf & Key, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Question, Hed)
+			Case MsgBoxResult.Abort
+				Resume Cleanup
+			Case MsgBoxResult.Retry
+				Resume
+			Case MsgBoxResult.Ignore
+				Resume Next
+		End Select
+	End Sub
 End Class

@@ -942,4 +942,31 @@ Err_:
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 
     End Sub
+    ''' <summary>
+    ''' Writes the grid's edits and deletions of invoice items to InvoiceItems (through the command
+    ''' builder, as Split does) and recalculates the totals of the invoices shown.
+    ''' </summary>
+    Private Sub SaveChanges()
+        On Error GoTo Err_
+        Dim InvC As OleDbCommandBuilder
+
+        Me.Validate()
+        dgvInvItems.EndEdit()
+        InvoiceItemBindingSource.EndEdit()
+        If Not InvoicesData.HasChanges Then Exit Sub
+        ErrMsg = "Updating changes"
+        InvC = New OleDbCommandBuilder(InvoiceItemsAdapter)
+        InvoiceItemsAdapter.Update(InvoicesData, "InvoiceItems")
+        ErrMsg = "Doing Invoice Calculations"
+        For Each Inv As DataRow In InvoicesData.Tables("Invoices").Rows
+            SaveInvoiceCalculations(Inv("InvNo"))
+        Next
+
+Exit_:
+        Exit Sub
+Err_:
+        ErrMsg = Err.Description & vbLf & ErrMsg
+        MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub SaveChanges")
+        Resume Exit_
+    End Sub
 End Class

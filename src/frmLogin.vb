@@ -680,4 +680,45 @@ L1:
 
     End Sub
 
+
+    Dim gErrPoint As String
+    Private Const HWND_TOPMOST As Integer = -1
+
+    ''' <summary>
+    ''' Puts the window with the handle hWnd above all other windows when hWndInsertAfter is
+    ''' HWND_TOPMOST (else takes it off top), as the Windows call of this name does; the position
+    ''' and size stay as they are.
+    ''' </summary>
+    Private Sub SetWindowPos(ByVal hWnd As Integer, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer)
+        Dim frm As Form = TryCast(Control.FromHandle(New IntPtr(hWnd)), Form)
+        If frm IsNot Nothing Then frm.TopMost = (hWndInsertAfter = HWND_TOPMOST)
+    End Sub
+
+    Private Sub CentreForm(ByVal frm As Form)
+        Dim Area As System.Drawing.Rectangle = Screen.FromControl(frm).WorkingArea
+        frm.Left = Area.Left + (Area.Width - frm.Width) \ 2
+        frm.Top = Area.Top + (Area.Height - frm.Height) \ 2
+    End Sub
+
+    ''' <summary>True while the splash screen is still open.</summary>
+    Private ReadOnly Property SplashIsLoaded() As Boolean
+        Get
+            Return Application.OpenForms.OfType(Of frmSplash)().Any()
+        End Get
+    End Property
+
+    ''' <summary>Logs the step the login has reached (gErrPoint) when debugging at level 3 or more.</summary>
+    Private Sub ErrBreak()
+        If gDebug >= 3 Then LogMessage(3, "Login: " & gErrPoint)
+    End Sub
+
+    ''' <summary>The name in a list item, without any further columns after a tab.</summary>
+    Private Function GetListItem(ByVal Item As String, ByVal IfEmpty As String) As String
+        If Item = "" Then Return IfEmpty
+        Return Split(Item, vbTab)(0)
+    End Function
+
+    Private Sub CheckForUpdates()
+        MDImain.CheckForUpdate()
+    End Sub
 End Class

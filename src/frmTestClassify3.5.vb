@@ -378,7 +378,7 @@ ErrHand:
         MsgBox(COLTOReason, MsgBoxStyle.Information, "Reason for COLTO Classification")
     End Sub
 
-    Private Sub txtSampleIX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSampleIX_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSampleIX.TextChanged
         ' The title is rebuilt on every change from the Parse result, the form number and the
         ' sample index. For example, form 3 and sample A12 end in ": 3 - A12".
         Me.Text = Parse(Me.Text, ":") & ": " & myFormNo & " - " & txtSampleIX.Text

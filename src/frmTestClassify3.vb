@@ -64,4 +64,22 @@ Partial Public Class frmTestClassify3
         End Try
     End Sub
 
+    ''' <summary>Adds the classification of the sample(s) in gWhere to the form's data.</summary>
+    Public Sub LoadDataExt()
+        On Error GoTo Err_Handler
+        fLoading = True
+        SQL = "SELECT * FROM Classifications"
+        If gWhere > "" Then SQL = SQL & " WHERE " & gWhere
+        Dim da As New OleDb.OleDbDataAdapter(SQL, ConStr)
+        da.Fill(LabbieDataSet2.Classifications)
+        fLoading = False
+L0:
+        Exit Sub
+Err_Handler:
+        ErrMsg = ErrorToString() & ControlChars.Lf & ErrMsg
+        GetDataSetErrors(LabbieDataSet2)
+        MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadDataExt in " & Me.Name)
+        Resume L0
+    End Sub
+
 End Class

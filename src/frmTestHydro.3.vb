@@ -266,6 +266,19 @@ DbError:
         Resume
     End Sub
 
+    Private Sub cmdAddTimes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddTimes.Click
+        ' Adds a row, with the default temperature, for each typical time not in the grid yet.
+        For Each Tm As Single In New Single() {2, 5, 15, 30, 60, 250, 1440}
+            If HydroTimesBindingSource2.Find("TimeRead", Tm) = -1 Then
+                Dim r As DataRowView = HydroTimesBindingSource2.AddNew()
+                r("TimeRead") = Tm
+                If DfltTemp <> 0.0 Then r("TempRead") = DfltTemp
+                HydroTimesBindingSource2.EndEdit()
+            End If
+        Next
+        MaxTime = 1440
+    End Sub
+
     'Function to get D422 Table 3
     Public Function D422Table3(ByVal TempRead As Integer, ByVal SpecGrav As Double) As Double
 

@@ -1,0 +1,150 @@
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' Helpers shared by all forms: text parsing, window and grid layout kept in the settings, key
+''' numbers and small calculations.
+''' </summary>
+Module modCommon
+
+    ''' <summary>Gravel definition for the Unified classification: 0 not asked yet, 1 or 2 (setting Unified).</summary>
+    Public DefGravel As Integer
+
+    ''' <summary>
+    ''' Returns the text before the first Delimiter and removes it, with the delimiter, from Text.
+    ''' Without a delimiter the whole text is returned and Text becomes "".
+    ''' E.g. with Text "12,Soil,3": Parse(Text, ",") gives "12" and leaves "Soil,3".
+    ''' </summary>
+    Public Function Parse(ByRef Text As String, ByVal Delimiter As String) As String
+        Dim P As Integer = InStr(Text, Delimiter)
+        If P = 0 Or Delimiter = "" Then
+            Parse = Text
+            Text = ""
+        Else
+            Parse = Left(Text, P - 1)
+            Text = Mid(Text, P + Len(Delimiter))
+        End If
+    End Function
+
+    ''' <summary>
+    ''' The count with the singular or plural: Plural(1, "item") = "1 item", Plural(3, "item") =
+    ''' "3 items", Plural(2, "item was", "items were") = "2 items were".
+    ''' </summary>
+    Public Function Plural(ByVal Count As Double, ByVal Singular As String, Optional ByVal PluralText As String = "") As String
+        If Count = 1 Then Return Count & " " & Trim(Singular)
+        If PluralText = "" Then PluralText = Trim(Singular) & "s"
+        Return Count & " " & Trim(PluralText)
+    End Function
+
+    ''' <summary>The settings value names of a window: the form's name, Key and its number (if above 1).</summary>
+    Private Function WindowKey(ByVal Key As String, ByVal FormNo As Integer) As String
+        Return Key & IIf(FormNo > 1, CStr(FormNo), "")
+    End Function
+
+    ''' <summary>
+    ''' Keeps the window's position and size ("Top,Left,Height,Width", as MDImain reads it) and its
+    ''' state in the settings under the form's name.
+    ''' </summary>
+    Public Sub SaveWindowState(ByVal frm As Form, Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
+        Dim R As Rectangle = frm.Bounds
+        If frm.WindowState <> FormWindowState.Normal Then R = frm.RestoreBounds
+        Dim K As String = WindowKey(Key, FormNo)
+        SaveSetting("Labbie", frm.Name, "WindowSize" & K, R.Top & "," & R.Left & "," & R.Height & "," & R.Width)
+        If frm.WindowState <> FormWindowState.Minimized Then
+            SaveSetting("Labbie", frm.Name, "WindowState" & K, CStr(CInt(frm.WindowState)))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Puts the window back where SaveWindowState left it: position, size and state. Without a
+    ''' saved state the window takes State.
+    ''' </summary>
+    Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
+                              Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
+        Dim K As String = WindowKey(Key, FormNo)
+        Dim Size As String = GetSetting("Labbie", frm.Name, "WindowSize" & K, "")
+        Dim Saved As Integer = Val(GetSetting("Labbie", frm.Name, "WindowState" & K, CStr(CInt(State))))
+        If Saved = FormWindowState.Minimized Then Saved = FormWindowState.Normal
+        If Size > "" And Saved = FormWindowState.Normal Then
+            If frm.WindowState <> FormWindowState.Normal Then frm.WindowState = FormWindowState.Normal
+            Dim T As Integer = Val(Parse(Size, ",")), L As Integer = Val(Parse(Size, ","))
+            Dim H As Integer = Val(Parse(Size, ",")), W As Integer = Val(Size)
+            If H > 0 And W > 0 Then frm.SetBounds(L, T, W, H)
+        ElseIf frm.WindowState <> Saved Then
+            frm.WindowState = Saved
+        End If
+    End Sub
+
+    ''' <summary>Keeps the grid's column widths ("w0,w1,...") in the settings of the form.</summary>
+    Public Sub SaveColumnWidths(ByVal FormName As String, ByVal dgv As DataGridView)
+        Dim W As New List(Of String)
+        For Each Col As DataGridViewColumn In dgv.Columns
+            W.Add(CStr(Col.Width))
+        Next
+        SaveSetting("Labbie", FormName, dgv.Name & " Widths", String.Join(",", W))
+    End Sub
+
+    ''' <summary>
+    ''' Sets the grid's column widths from the form's settings, else from Defaults ("w0,w1,...").
+    ''' FormName "RESET" sets the Defaults.
+    ''' </summary>
+    Public Sub SetColumnWidths(ByVal FormName As String, ByVal dgv As DataGridView, ByVal Defaults As String)
+        Dim W As String = Defaults
+        If FormName <> "RESET" Then W = GetSetting("Labbie", FormName, dgv.Name & " Widths", Defaults)
+        Dim Widths() As String = Split(W, ",")
+        For n As Integer = 0 To Math.Min(Widths.Length, dgv.Columns.Count) - 1
+            If Val(Widths(n)) > 0 Then dgv.Columns(n).Width = Val(Widths(n))
+        Next
+    End Sub
+
+    ''' <summary>The highest key of the table (within Where, if given) plus one; 1 for none.</summary>
+    Public Function NextKeyID(ByVal Table As String, ByVal KeyField As String, Optional ByVal Where As String = "") As Integer
+        Dim S As String = "SELECT Max([" & KeyField & "]) FROM [" & Table & "]"
+        If Where > "" Then S &= " WHERE " & Where
+        Return LookupInt(S, 0) + 1
+    End Function
+
+    ''' <summary>
+    ''' Turns an SQL condition on cube batches (gWhere, or "BatchID IN (...)") into a Crystal
+    ''' selection formula: fields in braces, the batch ID as {Cubes.BatchID}, IN lists in [ ].
+    ''' </summary>
+    Public Function FixCrystalBatchSQL(ByVal Whe As String) As String
+        Dim S As String = Trim(Whe)
+        If UCase(Left(S, 4)) = "AND " Then S = Trim(Mid(S, 5))
+        S = Regex.Replace(S, "\[?\b(CubeBatches\.)?BatchID\b\]?", "{Cubes.BatchID}", RegexOptions.IgnoreCase)
+        S = Regex.Replace(S, "\[(\w+)\.([\w?]+)\]", "{$1.$2}")
+        S = Regex.Replace(S, "(?<![{\w.])(CubeBatches|Cubes)\.(\w+\??)", "{$1.$2}", RegexOptions.IgnoreCase)
+        S = Regex.Replace(S, "\[([\w?]+)\]", "{CubeBatches.$1}")
+        S = Regex.Replace(S, "\bIN\s*\(([^)]*)\)", "in [$1]", RegexOptions.IgnoreCase)
+        S = Regex.Replace(S, "\bLIKE\s+'([^']*)'", Function(M) "like '" & M.Groups(1).Value.Replace("%", "*") & "'", RegexOptions.IgnoreCase)
+        Return S
+    End Function
+
+    ''' <summary>The name of this computer (the user's name where it has none), as kept in Updates.PC.</summary>
+    Public Function GetPCName(ByVal UserName As String) As String
+        GetPCName = Environment.MachineName
+        If GetPCName = "" Then GetPCName = UserName
+    End Function
+
+    ''' <summary>True for an address like name@domain.tld.</summary>
+    Public Function IsValidEmail(ByVal Address As String) As Boolean
+        Return Regex.IsMatch(Trim(Address), "^[^@\s;,]+@[^@\s;,]+\.[^@\s;,.]+$")
+    End Function
+
+    ''' <summary>
+    ''' Adds to Msg the row errors of every table of the data set (table, row error and the
+    ''' columns in error), so that the caller's message tells what data is at fault.
+    ''' </summary>
+    Public Sub GetDataSetErrors(ByVal ds As DataSet)
+        If ds Is Nothing OrElse Not ds.HasErrors Then Exit Sub
+        For Each Tbl As DataTable In ds.Tables
+            For Each Row As DataRow In Tbl.GetErrors()
+                Msg &= vbLf & Tbl.TableName & ": " & Row.RowError
+                For Each Col As DataColumn In Row.GetColumnsInError()
+                    Msg &= vbLf & "  " & Col.ColumnName & ": " & Row.GetColumnError(Col)
+                Next
+            Next
+        Next
+        LogMessage(0, "DataSet errors:" & Replace(Msg, vbLf, " | "))
+    End Sub
+
+End Module
