@@ -115,7 +115,7 @@ Module DCregister
     Friend Function CounterValue(ByVal Text As String, ByVal Letters As Integer, ByVal Digits As Integer) As Long
         Text = UCase(Trim(Text & ""))
         If Letters = 0 Then Return CLng(Val(Text))
-        If Len(Text) <> Letters + Digits OrElse Not Text Like StrDup(Letters, "[A-Z]") & StrDup(Digits, "#") Then Return 0
+        If Len(Text) <> Letters + Digits OrElse Not Text Like Replace(Space(Letters), " ", "[A-Z]") & StrDup(Digits, "#") Then Return 0
         Dim L As Long = 0
         For n As Integer = 1 To Letters
             L = L * 26 + (Asc(Mid(Text, n, 1)) - Asc("A"))

@@ -40,7 +40,7 @@ Module Globals
 
     ' Version and build date come from this program's own assembly: its version number and the
     ' time its file was written by the build. The version expires one year after that date.
-    Public gProgVer As String = "Version " & My.Application.Info.Version.ToString(3)
+    Public gProgVer As String = Reflection.Assembly.GetExecutingAssembly().GetName().Version.ToString(3)
     Public gProgDate As Date = IO.File.GetLastWriteTime(Reflection.Assembly.GetExecutingAssembly().Location).Date
     Public gExpiryDt As Date = DateAdd(DateInterval.Year, 1, gProgDate)
     ' Number of ordinary (non-administrator) users licensed; none without a licence.

@@ -432,6 +432,9 @@ REM ''''''Cube Reports
     Public Sub LoadData()
         Cursor.Current = Cursors.WaitCursor
         StatusBarSet("Loading Report " & Me.Text)
+        ' This window's search, as activating it sets the globals (it may not be active yet).
+        form_Activated(Me, EventArgs.Empty)
+        If Me.IsDisposed Then Exit Sub
         Select Case gSearchType
             Case "CubeStrength", "View/Print", "Approve"
                 ' The print buttons of the search send the reports; Preview shows them.
@@ -632,19 +635,19 @@ ErrorL1:
             gWhere = "BatchID IN (" & tmp & ")"
         End If
         DisplayCubeStrengthLetterHead()
+        ' Without grouping one report holds all the batches.
+        Dim Reports As Integer = IIf(gGrouping = 0, 1, NaviBindingSource.Count)
         lblMsg = New Label
-        lblMsg.Text = "Print " & Plural(NaviBindingSource.Count, "Report", "Reports") & " " & Why & " on:"
+        lblMsg.Text = "Print " & Plural(Reports, "Report", "Reports") & " " & Why & " on:"
         If Not ChoosePrinter() Then Exit Sub
-        For Counter = 1 To NaviBindingSource.Count
+        For Counter = 1 To Reports
             If Counter > 1 Then
                 NaviBindingSource.MoveNext()
                 DisplayCubeStrengthLetterHead()
             End If
-            StatusBarSet("Printing Report " & Counter & " of " & NaviBindingSource.Count & " " & Why)
+            StatusBarSet("Printing Report " & Counter & " of " & Reports & " " & Why)
             CType(myCrystalReportViewer.ReportSource, ReportDocument).PrintOptions.PrinterName = PrinterNme
             myCrystalReportViewer.PrintReport()
-            ' Without grouping one report holds all the batches.
-            If gGrouping = 0 Then Exit For
         Next
         If MarkSQL > "" Then OperationSuccess("Print", MarkSQL)
 L0:

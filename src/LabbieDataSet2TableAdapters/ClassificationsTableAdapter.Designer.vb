@@ -8,7 +8,7 @@ Namespace LabbieDataSet2TableAdapters
         
         Public Sub New()
             ' Notes was dropped from the table (database version 27); the DataTable still has it.
-            MyBase.New(false, "Notes")
+            MyBase.New("Notes")
         End Sub
     End Class
     

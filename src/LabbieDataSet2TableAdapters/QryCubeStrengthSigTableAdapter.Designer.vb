@@ -5,10 +5,6 @@ Namespace LabbieDataSet2TableAdapters
     '''</summary>
     Public Class QryCubeStrengthSigTableAdapter
         Inherits TableAdapterBase(Of LabbieDataSet2.QryCubeStrengthSigDataTable)
-        
-        Public Sub New()
-            MyBase.New(true)
-        End Sub
     End Class
     
 End Namespace

@@ -109,13 +109,10 @@ Namespace LabbieDataSet2TableAdapters
         
         Private _clearBeforeFill As Boolean = true
         
-        Private ReadOnly _isQuery As Boolean
-        
         Private ReadOnly _except() As String
         
-        Protected Sub New(Optional ByVal isQuery As Boolean = false, Optional ByVal except As String = "")
+        Protected Sub New(Optional ByVal except As String = "")
             MyBase.New
-            Me._isQuery = isQuery
             Me._except = except.Split(","c)
         End Sub
         
@@ -129,7 +126,6 @@ Namespace LabbieDataSet2TableAdapters
                         If (Array.IndexOf(Me._except, col.ColumnName) < 0) Then columns.Add(col.ColumnName)
                     Next
                     BuildCommands(Me._adapter, table, columns.ToArray, false)
-                    If Me._isQuery Then Me._adapter.SelectCommand.CommandText = "SELECT * FROM [" & table.TableName & "]"
                 End If
                 For Each cmd As OleDbCommand In New OleDbCommand() {Me._adapter.SelectCommand, Me._adapter.InsertCommand, Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
                     If (Not (cmd) Is Nothing) Then cmd.Connection = Me.Connection

@@ -5,10 +5,6 @@ Namespace LabbieDataSet2TableAdapters
     '''</summary>
     Public Class qryCubeMonthStatsTableAdapter
         Inherits TableAdapterBase(Of LabbieDataSet2.qryCubeMonthStatsDataTable)
-        
-        Public Sub New()
-            MyBase.New(true)
-        End Sub
     End Class
     
 End Namespace

@@ -1,0 +1,92 @@
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test bodies on one UI thread, answers the program's message boxes and makes new
+''' databases from the shipped schema.
+''' </summary>
+Public Module TestSupport
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private UiThread As Thread
+    ''' <summary>Every message box the program showed: caption, a line feed, then the text.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The answers to give the next message boxes, in order; when empty, the default button.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+
+    ''' <summary>Runs the body on the UI thread, with message boxes answered, and rethrows its failure.</summary>
+    Public Sub RunUi(ByVal body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each a In Work.GetConsumingEnumerable()
+                                          a()
+                                      Next
+                                  End Sub)
+            UiThread.IsBackground = True
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                     Dim answerer As New System.Windows.Forms.Timer With {.Interval = 100}
+                     AddHandler answerer.Tick, AddressOf AnswerMessageBoxes
+                     answerer.Start()
+                     Try
+                         Messages.Clear()
+                         body()
+                     Catch ex As Exception
+                         failure = ExceptionDispatchInfo.Capture(ex)
+                     Finally
+                         answerer.Dispose()
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI work did not finish")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+                Messages.Add(f.Text & vbLf & CStr(text))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DefaultAnswer(f))
+            End If
+        Next
+    End Sub
+
+    Private Function DefaultAnswer(ByVal f As Form) As DialogResult
+        Select Case CType(f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), MessageBoxButtons)
+            Case MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel : Return DialogResult.Yes
+            Case MessageBoxButtons.AbortRetryIgnore : Return DialogResult.Ignore
+            Case MessageBoxButtons.RetryCancel : Return DialogResult.Cancel
+            Case Else : Return DialogResult.OK
+        End Select
+    End Function
+
+    ''' <summary>True when a message box whose caption or text holds the words was shown.</summary>
+    Public Function Shown(ByVal words As String) As Boolean
+        Return Messages.Any(Function(m) m.IndexOf(words, StringComparison.OrdinalIgnoreCase) >= 0)
+    End Function
+
+    ''' <summary>
+    ''' Makes a new database file from the shipped schema and opens it as the program does
+    ''' (OpenDatabase), with the path in the program's own backslash form.
+    ''' </summary>
+    Public Function NewDatabase() As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-test-" & Guid.NewGuid().ToString("N") & ".mdb")
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "Labbie.sql"))
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Labbie.modDatabase.DBPathFile = file.Replace("/", "\")
+        Assert.True(Labbie.modDatabase.OpenDatabase())
+        Return file
+    End Function
+End Module
