@@ -20,7 +20,7 @@ Module GetSampleInfo
         For n As Integer = 0 To 10
             Try
                 Dim F As Object = Rs.Fields(n).Value
-                If Not IsDBNull(F) AndAlso F IsNot Nothing Then V(n) = Val(CStr(F))
+                V(n) = NoNull(F)
             Catch ex As Exception
                 Exit For    ' no more fields
             End Try

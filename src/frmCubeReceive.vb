@@ -222,10 +222,6 @@ Partial Public Class frmCubeReceive
             HiddenCol.Visible = False
             dgvBilling.Columns.Add(HiddenCol)
         Next
-        ' The line total follows the quantity and the rate.
-        If Not LabbieDataSet2.InvoiceItems.Columns.Contains("Total") Then
-            LabbieDataSet2.InvoiceItems.Columns.Add("Total", GetType(Double), "Qty*Rate")
-        End If
         dgvBilling.DataSource = InvoiceItemsBindingSource
     End Sub
 

@@ -35,8 +35,7 @@ Module modDB
     Public Function LookupValue(ByVal SQL As String, Optional ByVal [Default] As Double = 0) As Double
         Dim V As Object = FirstValue(SQL)
         If V Is Nothing OrElse IsDBNull(V) Then Return [Default]
-        If TypeOf V Is Boolean Then Return IIf(V, -1, 0)
-        Return Val(CStr(V))
+        Return NoNull(V)
     End Function
 
     ''' <summary>The first value as a date; Nothing (1 Jan 0001) for no row or Null.</summary>
@@ -86,7 +85,7 @@ Module modDB
     ''' <summary>A date as a Jet literal: #yyyy-mm-dd# (with time: hh:nn:ss); Hashes 0 quotes it instead.</summary>
     Public Function EngDate(ByVal Dt As Date, ByVal WithTime As Integer, ByVal Hashes As Integer) As String
         Dim Delim As String = IIf(Hashes, "#", "'")
-        Return Delim & Format(Dt, IIf(WithTime, "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd")) & Delim
+        Return Delim & Dt.ToString(IIf(WithTime, "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd"), Globalization.CultureInfo.InvariantCulture) & Delim
     End Function
 
     ''' <summary>Doubles single quotes so that the text can stand inside '...' in SQL.</summary>
@@ -94,10 +93,11 @@ Module modDB
         Return Replace(Text & "", "'", "''")
     End Function
 
-    ''' <summary>Null (or Nothing) as 0, a number as itself.</summary>
+    ''' <summary>Null (or Nothing) as 0, a number (or Yes/No as -1/0) as itself, text by Val.</summary>
     Public Function NoNull(ByVal Value As Object) As Double
         If Value Is Nothing OrElse IsDBNull(Value) Then Return 0
-        Return Val(CStr(Value))
+        If TypeOf Value Is String Then Return Val(Value)
+        Return CDbl(Value)
     End Function
 
     ''' <summary>Null (or Nothing) as the given text, anything else as its text.</summary>

@@ -33,15 +33,12 @@ Module modMessage
     End Sub
 
     ''' <summary>
-    ''' Shows the message on the status bar and logs it at the given level; level 9 only clears
-    ''' the status bar.
+    ''' Shows the message on the status bar and logs it at the given level; level 9 only sets the
+    ''' status bar (LogSetStatus(9, "") clears it). Callers pass a third argument, always 0.
     ''' </summary>
-    Public Sub LogSetStatus(ByVal Level As Integer, ByVal Message As String, Optional ByVal Beeps As Integer = 0)
+    Public Sub LogSetStatus(ByVal Level As Integer, ByVal Message As String, Optional ByVal Unused As Integer = 0)
         StatusBarSet(Message)
         If Level < 9 Then LogMessage(Level, Message)
-        For n As Integer = 1 To Beeps
-            Beep()
-        Next
     End Sub
 
     ''' <summary>The main status text of MDImain; logged at debugging level 3.</summary>

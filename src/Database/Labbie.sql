@@ -581,8 +581,7 @@ FROM ((((Invoices INNER JOIN Clients ON Invoices.ClientIX = Clients.ClientIX)
 
 -- The one Setup row. DBVersion 30 is the shape above, so AddAnyNewFields runs no step. The reference
 -- formats and resets are those the version 2, 10 and 14 steps write (JobRef copies BatchRef; the asphalt
--- format is the program's own fallback YY/00000). VATRate is written as 0.15, the value that the Single
--- 0.15 binds as (stubs/Jet ToStoredValue), so that the adapters' original-value checks match it. Licence1-5 and NewDB stay Null.
+-- format is the program's own fallback YY/00000). Licence1-5 and NewDB stay Null.
 INSERT INTO Setup (Company, VATRate, DBVersion, CoID, ClientRefNoOfLetters, ClientRefNoOfNumbers,
     ProjectRef, BatchRef, CubeRef, SampleRef, ProjResetEvery, BatResetEvery, CubeResetEvery, SampleResetEvery,
     SetCubeRpt, JobRef, JobResetEvery, AsphaltRef, AsphaltReset)

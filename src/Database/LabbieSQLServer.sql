@@ -647,12 +647,11 @@ GO
 
 /* The one Setup row. DBVersion 30 is the shape above, so AddAnyNewFields runs no step. The reference */
 /* formats and resets are those the version 2, 10 and 14 steps write (JobRef copies BatchRef; the asphalt */
-/* format is the program's own fallback YY/00000). VATRate is written as the Single 0.15 reads back, so */
-/* that the adapters' original-value checks match it. Licence1-5 and NewDB stay Null. */
+/* format is the program's own fallback YY/00000). Licence1-5 and NewDB stay Null. */
 INSERT INTO Setup (Company, VATRate, DBVersion, CoID, ClientRefNoOfLetters, ClientRefNoOfNumbers,
     ProjectRef, BatchRef, CubeRef, SampleRef, ProjResetEvery, BatResetEvery, CubeResetEvery, SampleResetEvery,
     SetCubeRpt, JobRef, JobResetEvery, AsphaltRef, AsphaltReset)
-VALUES ('Labbie Laboratory', 0.15000000596046448, 30, 1, 3, 3,
+VALUES ('Labbie Laboratory', 0.15, 30, 1, 3, 3,
     'CCC-##', '9223/PPP/###/YY', 'YY/00000', 'YY/A001', 1, 1, 1, 3,
     1, '9223/PPP/###/YY', 1, 'YY/00000', 1)
 GO

@@ -7,11 +7,7 @@ Public Class LoginTests
     Public Sub AdministratorLogsInAndTheDataMenusComeOn()
         RunUi(Sub()
                   NewDatabase()
-                  Dim login = MyProject.Forms.frmLogin
-                  login.Show()
-                  login.cboUserName.SelectedIndex = login.cboUserName.FindStringExact("Administrator")
-                  login.txtPassword.Text = "labbie"
-                  login.cmdOK.PerformClick()
+                  LogIn()
                   Assert.Equal(5, gUsrLvl)
                   Assert.True(MyProject.Forms.MDImain.mnuCube.Enabled)
               End Sub)

@@ -89,4 +89,13 @@ Public Module TestSupport
         Assert.True(Labbie.modDatabase.OpenDatabase())
         Return file
     End Function
+
+    ''' <summary>Logs in as Administrator / labbie through frmLogin, as the start does.</summary>
+    Public Sub LogIn()
+        Dim login = Labbie.My.MyProject.Forms.frmLogin
+        login.Show()
+        login.cboUserName.SelectedIndex = login.cboUserName.FindStringExact("Administrator")
+        login.txtPassword.Text = "labbie"
+        login.cmdOK.PerformClick()
+    End Sub
 End Module
