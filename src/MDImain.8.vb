@@ -83,6 +83,8 @@ L1:
     Private Sub TellTaleToolStripLabel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tslblTellTale.Click
         On Error GoTo L1
 
+        ' The tell-tale tells of rejected batches: the diary opens on those.
+        gReportType = "Rejected"
         frmCubeDiary.ShowDialog()
 L0:
         Exit Sub

@@ -172,6 +172,8 @@ Public Class frmCubeDiary
     Private Sub frmCubeDiary_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error Resume Next
         DeleteSetting("Labbie", Me.Name & IIf(myFormNo > 1, myFormNo, ""), "InUse")
+        ' A dialog is only hidden when it closes: the next one starts afresh.
+        Me.Dispose()
     End Sub
 
     Private Function DefaultWidths() As String

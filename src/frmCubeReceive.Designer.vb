@@ -696,7 +696,6 @@ Partial Class frmCubeReceive
         '
         Me.ClientsBindingSource.DataMember = "Clients"
         Me.ClientsBindingSource.DataSource = Me.LabbieDataSet2
-        Me.ClientsBindingSource.Sort = "Client"
         '
         'cboProject
         '
@@ -1103,9 +1102,10 @@ Partial Class frmCubeReceive
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgvCubes.AutoGenerateColumns = False
-        Me.dgvCubes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.dgvCubes.ColumnHeadersHeight = 22
         Me.dgvCubes.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn7, Me.SizeSqre, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn5, Me.DateDone, Me.CubeDate, Me.DataGridViewTextBoxColumn9, Me.DayMPa, Me.Delete})
+        ' After the columns: Mono's grid sizes each added column over cells the new row lacks.
+        Me.dgvCubes.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
         Me.dgvCubes.DataSource = Me.CubesBindingSource1
         Me.dgvCubes.Location = New System.Drawing.Point(3, 3)
         Me.dgvCubes.MultiSelect = False
@@ -1495,6 +1495,8 @@ Partial Class frmCubeReceive
         CType(Me.LabbieDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProjectsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClientsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource refuses a Sort before EndInit.
+        Me.ClientsBindingSource.Sort = "Client"
         CType(Me.BindingNavigatorBatches, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BindingNavigatorBatches.ResumeLayout(False)
         Me.BindingNavigatorBatches.PerformLayout()

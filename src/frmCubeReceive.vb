@@ -175,6 +175,8 @@ Partial Public Class frmCubeReceive
             fAdding = False
             fClientProject = False
             gReportType = "ViewCube"
+            tsbEditData.Visible = True
+            LockAllControls(True)
         Catch ex As Exception
             Msg = ex.Message & vbLf & ErrMsg & vbLf & vbLf & "No Data can be Shown!"
             MsgBox(Msg, MsgBoxStyle.Critical, "Error in Sub LoadData in " & Me.Name)

@@ -1289,7 +1289,6 @@ Partial Class frmSampleRegister
         '
         Me.ClientsBindingSource.DataMember = "Clients"
         Me.ClientsBindingSource.DataSource = Me.LabbieDataSet2
-        Me.ClientsBindingSource.Sort = "Client"
         '
         'cboProject
         '
@@ -1540,6 +1539,7 @@ Partial Class frmSampleRegister
         Me.GroupBox1.PerformLayout()
         CType(Me.ProjectsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClientsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ClientsBindingSource.Sort = "Client"
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProjectPricesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PricesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

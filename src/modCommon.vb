@@ -61,6 +61,8 @@ Module modCommon
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
                               Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
         Dim K As String = WindowKey(Key, FormNo)
+        ' The form is open: its FormClosed handler deletes this "InUse" mark again.
+        SaveSetting("Labbie", WindowKey(IIf(Key > "", Key, frm.Name), FormNo), "InUse", "True")
         Dim Size As String = GetSetting("Labbie", frm.Name, "WindowSize" & K, "")
         Dim Saved As Integer = Val(GetSetting("Labbie", frm.Name, "WindowState" & K, CStr(CInt(State))))
         If Saved = FormWindowState.Minimized Then Saved = FormWindowState.Normal
