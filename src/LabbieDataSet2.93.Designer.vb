@@ -463,6 +463,16 @@ Partial Public Class LabbieDataSet2
             Me.columnLineNo.AllowDBNull = false
             Me.columnJobID.AllowDBNull = false
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New tblSoilColumnarRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(tblSoilColumnarRow)
+        End Function
     End Class
     
     '''<summary>

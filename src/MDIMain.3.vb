@@ -1862,7 +1862,8 @@ Partial Public Class MDImain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
+        ' Not AutoSize: Mono lays the MDI client area of an AutoSize form out at 1 x 1, hiding every child.
+        Me.AutoSize = False
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(736, 425)
         Me.Controls.Add(Me.ToolStrip)

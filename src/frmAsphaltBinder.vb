@@ -120,6 +120,7 @@ L1:
         Me.Validate()
 
         ErrMsg = "SieveBindingSource.EndEdit"
+        WriteBoundValues(AsphaltBinderBindingSource)
         AsphaltBinderBindingSource.EndEdit()
 
         ErrMsg = "SieveTableAdapter.Update"

@@ -131,6 +131,7 @@ L1:     Hed = "Error in Sub form_Closing in " & Me.Name
         ' before Update writes the table.
         Me.Validate()
         ErrMsg = "SieveBindingSource.EndEdit"
+        WriteBoundValues(Me.AsphaltSieveBindingSource)
         Me.AsphaltSieveBindingSource.EndEdit()
         ErrMsg = "SieveTableAdapter.Update"
         Me.AsphaltSieveTableAdapter.Update(Me.LabbieDataSet2.AsphaltSieve)

@@ -160,6 +160,7 @@ ErrHandler:
         ErrMsg = "AsphaltTestsBindingSource.EndEdit"
         ' EndEdit commits the current row into the table first. Update then writes every added,
         ' changed or deleted row in AsphaltTests, not only the current one.
+        WriteBoundValues(AsphaltTestsBindingSource)
         AsphaltTestsBindingSource.EndEdit()
         ErrMsg = "AsphaltTestsTableAdapter.Update"
         AsphaltTestsTableAdapter.Update(LabbieDataSet2.AsphaltTests)

@@ -94,6 +94,10 @@ Partial Public Class frmCubeReceive
     End Sub
 
     Private Sub cmdEnterCubes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnterCubes.Click
+        ' The batch is put on its list first, so that its cubes can be added.
+        Me.CubeBatchesBindingSource.EndEdit()
+        ' (Mono's BindingSource leaves a new row of a DataView uncommitted.)
+        If Me.CubeBatchesBindingSource.Current IsNot Nothing Then CType(Me.CubeBatchesBindingSource.Current, DataRowView).EndEdit()
         tabCubes.SelectedTab = tbCubes
         tabCubes.BringToFront()
         dgvCubes.Focus()
@@ -134,7 +138,7 @@ Partial Public Class frmCubeReceive
 #Region "Client, project and batch fields"
     Private Sub cboClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         ' Shows the client's projects; a client without projects is offered a new one.
-        If fLoading Or IsNothing(cboClient.SelectedValue) Then Exit Sub
+        If fLoading Or IsNothing(cboClient.SelectedValue) Or Cursor.Current = Cursors.AppStarting Then Exit Sub
         Me.txtClientIX.Text = Me.cboClient.SelectedValue
         Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
         If fMoving Then Exit Sub
@@ -276,6 +280,24 @@ Partial Public Class frmCubeReceive
         Return CubeYr & (Val(Mid(tmp1, Len(CubeYr) + 1)) + 1).ToString("00000")
     End Function
 
+    Private Function DueDate(ByVal DateCast As Date, ByVal Days As Long) As Date
+        ' The test day, or the first day after it that is not a holiday.
+        DueDate = DateCast.Date.AddDays(Days)
+        Do While QueryColumn("SELECT Holidate FROM Holidays WHERE [DayOff?]=True AND Holidate=?", DueDate).Count > 0
+            DueDate = DueDate.AddDays(1)
+        Loop
+    End Function
+
+    Private Sub CubesBindingSource1_AddingNew(ByVal sender As Object, ByVal e As System.ComponentModel.AddingNewEventArgs) Handles CubesBindingSource1.AddingNew
+        ' A new cube starts as dgvCubes_DefaultValuesNeeded fills it (Mono's grid never raises that event).
+        With Me.LabbieDataSet2.Cubes
+            .CubeIXColumn.DefaultValue = NextCubeIX()
+            .DateCastColumn.DefaultValue = dtpDateCast.Value
+            .DaysColumn.DefaultValue = NDays
+            .DateDueColumn.DefaultValue = DueDate(dtpDateCast.Value, NDays)
+        End With
+    End Sub
+
     Private Sub dgvCubes_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvCubes.DefaultValuesNeeded
         ' A new cube takes the next Our Ref, the batch's cast date, and the size and test day of the
         ' cube entered before it.
@@ -283,7 +305,7 @@ Partial Public Class frmCubeReceive
             .Cells("CubeIX").Value = NextCubeIX()
             .Cells("DateCast").Value = dtpDateCast.Value
             .Cells("Days").Value = NDays
-            .Cells("DateDue").Value = dtpDateCast.Value.Date.AddDays(NDays)
+            .Cells("DateDue").Value = DueDate(dtpDateCast.Value, NDays)
             If Size1 > 0 Then .Cells("Size").Value = Size1
             If Size2 > 0 Then .Cells("Size2").Value = Size2
         End With
@@ -295,7 +317,7 @@ Partial Public Class frmCubeReceive
             Select Case dgvCubes.Columns(e.ColumnIndex).Name
                 Case "Days"
                     NDays = Val(.Cells("Days").Value & "")
-                    If Not IsDBNull(.Cells("DateCast").Value) Then .Cells("DateDue").Value = CDate(.Cells("DateCast").Value).Date.AddDays(NDays)
+                    If Not IsDBNull(.Cells("DateCast").Value) Then .Cells("DateDue").Value = DueDate(CDate(.Cells("DateCast").Value), NDays)
                 Case "Size" : Size1 = Val(.Cells("Size").Value & "")
                 Case "Size2" : Size2 = Val(.Cells("Size2").Value & "")
             End Select

@@ -1510,6 +1510,9 @@ Partial Class frmCubeReceive
         Me.fraOther.ResumeLayout(False)
         Me.fraOther.PerformLayout()
         CType(Me.InvoiceItemsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono drops a relation DataMember given before the parent BindingSource is initialised.
+        Me.CubesBindingSource1.DataMember = "CubeBatchesCubes"
+        Me.InvoiceItemsBindingSource.DataMember = "FK_CubeBatchesInvoiceItems1"
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

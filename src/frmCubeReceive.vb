@@ -329,6 +329,8 @@ gridError:
         If txtClientIX.Text = "" Then Me.CubeBatchesBindingSource.CancelEdit()
         ErrMsg = "EndEdits"
         Me.CubeBatchesBindingSource.EndEdit()
+        ' (Mono's BindingSource leaves a new row of a DataView uncommitted.)
+        If Me.CubeBatchesBindingSource.Current IsNot Nothing Then CType(Me.CubeBatchesBindingSource.Current, DataRowView).EndEdit()
         Me.CubesBindingSource1.EndEdit()
         Me.InvoiceItemsBindingSource.EndEdit()
         ErrMsg = "Updating Cube Batches"

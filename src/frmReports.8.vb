@@ -297,7 +297,7 @@ Partial Public Class frmReports
                     rs2.Close()
                     rs2 = Nothing
 
-                ElseIf gReportType = "AsphaltColumnar" Then
+                ElseIf gReportType = "AsphaltColumnar" Or gReportType = "OtherColumnar" Then
 
                     TableHeading = "Sample Data for Job " & JobIX
                     TableCols = "Samples"

@@ -69,6 +69,10 @@ Partial Public Class frmSampleRegister
         ' carry the time. All of these are fixed when the form loads, not when a row is added.
         LabbieDataSet2.Jobs.DateGotSamplesColumn.DefaultValue = Today
         LabbieDataSet2.Jobs.DateOnSiteColumn.DefaultValue = Today
+        ' Yes/No fields are never Null (Mono's CheckState binding cannot show a Null): the others start No.
+        For Each col As DataColumn In LabbieDataSet2.Jobs.Columns
+            If col.DataType Is GetType(Boolean) Then col.DefaultValue = False
+        Next
         LabbieDataSet2.Jobs._Printed_Column.DefaultValue = True
         LabbieDataSet2.Jobs.JobDateColumn.DefaultValue = Date.Now
         LabbieDataSet2.Jobs.CreatedColumn.DefaultValue = Date.Now
@@ -107,6 +111,8 @@ Partial Public Class frmSampleRegister
 
         If InStr(gReportType, "Enter") Then
             JobsBindingSource.AddNew()
+            ' Mono raises no CurrentChanged for the first row of a list: the samples and billing lists follow the new job here.
+            JobsBindingSource.CurrencyManager.Refresh()
             cboClient.Text = Nothing
             cboProject.Text = Nothing
             cboProject.Enabled = False

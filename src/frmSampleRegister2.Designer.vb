@@ -512,8 +512,9 @@ Partial Class frmSampleRegister
         'SamplesBindingSource
         '
         Me.SamplesBindingSource.AllowNew = True
-        Me.SamplesBindingSource.DataMember = "FK_Jobs_Samples"
+        ' DataSource before DataMember: Mono drops a DataMember that the source (not yet initialised) lacks.
         Me.SamplesBindingSource.DataSource = Me.JobsBindingSource
+        Me.SamplesBindingSource.DataMember = "FK_Jobs_Samples"
         '
         'CheckBoxListTests
         '
@@ -607,7 +608,8 @@ Partial Class frmSampleRegister
         'ChkSubConOk
         '
         Me.ChkSubConOk.AutoSize = True
-        Me.ChkSubConOk.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "SubconOK?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.ChkSubConOk.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "SubconOK?", True))
         Me.ChkSubConOk.Location = New System.Drawing.Point(211, 98)
         Me.ChkSubConOk.Name = "ChkSubConOk"
         Me.ChkSubConOk.Size = New System.Drawing.Size(44, 17)
@@ -618,7 +620,7 @@ Partial Class frmSampleRegister
         'SeeTest
         '
         Me.SeeTest.AutoSize = True
-        Me.SeeTest.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "SeeTest?", True))
+        Me.SeeTest.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "SeeTest?", True))
         Me.SeeTest.Location = New System.Drawing.Point(197, 74)
         Me.SeeTest.Name = "SeeTest"
         Me.SeeTest.Size = New System.Drawing.Size(44, 17)
@@ -638,7 +640,7 @@ Partial Class frmSampleRegister
         'chkPosted
         '
         Me.chkPosted.AutoSize = True
-        Me.chkPosted.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "ResultByPost?", True))
+        Me.chkPosted.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "ResultByPost?", True))
         Me.chkPosted.Location = New System.Drawing.Point(316, 123)
         Me.chkPosted.Name = "chkPosted"
         Me.chkPosted.Size = New System.Drawing.Size(65, 17)
@@ -657,7 +659,7 @@ Partial Class frmSampleRegister
         'chkCollected
         '
         Me.chkCollected.AutoSize = True
-        Me.chkCollected.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "ResultPickup?", True))
+        Me.chkCollected.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "ResultPickup?", True))
         Me.chkCollected.Location = New System.Drawing.Point(410, 123)
         Me.chkCollected.Name = "chkCollected"
         Me.chkCollected.Size = New System.Drawing.Size(76, 17)
@@ -676,7 +678,7 @@ Partial Class frmSampleRegister
         'chkFaxed
         '
         Me.chkFaxed.AutoSize = True
-        Me.chkFaxed.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "ResultByFax?", True))
+        Me.chkFaxed.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "ResultByFax?", True))
         Me.chkFaxed.Location = New System.Drawing.Point(235, 123)
         Me.chkFaxed.Name = "chkFaxed"
         Me.chkFaxed.Size = New System.Drawing.Size(61, 17)
@@ -695,7 +697,7 @@ Partial Class frmSampleRegister
         'chkEmailed
         '
         Me.chkEmailed.AutoSize = True
-        Me.chkEmailed.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.JobsBindingSource, "ResultByEMail?", True))
+        Me.chkEmailed.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.JobsBindingSource, "ResultByEMail?", True))
         Me.chkEmailed.Location = New System.Drawing.Point(146, 123)
         Me.chkEmailed.Name = "chkEmailed"
         Me.chkEmailed.Size = New System.Drawing.Size(69, 17)
@@ -854,8 +856,8 @@ Partial Class frmSampleRegister
         '
         'InvoiceItemsBindingSource
         '
-        Me.InvoiceItemsBindingSource.DataMember = "FK_JobsInvoiceItems"
         Me.InvoiceItemsBindingSource.DataSource = Me.JobsBindingSource
+        Me.InvoiceItemsBindingSource.DataMember = "FK_JobsInvoiceItems"
         '
         'cmdProjects
         '
@@ -1465,8 +1467,8 @@ Partial Class frmSampleRegister
         '
         'ProjectPricesBindingSource
         '
-        Me.ProjectPricesBindingSource.DataMember = "ProjectsClientPrices"
         Me.ProjectPricesBindingSource.DataSource = Me.ProjectsBindingSource
+        Me.ProjectPricesBindingSource.DataMember = "ProjectsClientPrices"
         '
         'PricesBindingSource
         '
@@ -1539,6 +1541,7 @@ Partial Class frmSampleRegister
         Me.GroupBox1.PerformLayout()
         CType(Me.ProjectsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClientsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource refuses a Sort before EndInit.
         Me.ClientsBindingSource.Sort = "Client"
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ProjectPricesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

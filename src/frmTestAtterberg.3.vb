@@ -110,6 +110,7 @@ SaveError:
         ' Update.
         Me.Validate()
         ErrMsg = "AtterbergBindingSource.EndEdit"
+        WriteBoundValues(AtterbergBindingSource)
         AtterbergBindingSource.EndEdit()
         ErrMsg = "AtterbergTableAdapter.Update"
         ' Update sends all added, changed and deleted Atterberg rows in one call. If it fails,

@@ -31,6 +31,7 @@ Partial Public Class frmTestCBR
         ErrMsg = "CBRBindingSource.EndEdit"
         ' EndEdit commits the current row and gives it an Added or Modified state, so GetChanges
         ' below sees it.
+        WriteBoundValues(CBRBindingSource)
         CBRBindingSource.EndEdit()
         ErrMsg = "CBRTableAdapter.Update"
         ' Checked again after EndEdit. With no sample number nothing is written, and SaveAllOK

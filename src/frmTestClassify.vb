@@ -94,6 +94,7 @@ L1:
         ' Validate pushes a pending edit from the focused box into its binding before EndEdit.
         Me.Validate()
         ErrMsg = "ClassificationsBindingSource.EndEdit"
+        WriteBoundValues(ClassificationsBindingSource)
         Me.ClassificationsBindingSource.EndEdit()
         ErrMsg = "ClassificationsTableAdapter.Update"
         Me.ClassificationsTableAdapter.Update(Me.LabbieDataSet2.Classifications)

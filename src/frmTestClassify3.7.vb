@@ -70,6 +70,7 @@ L1:
         If Me.txtSampleIX.Text = "" Then Me.ClassificationsBindingSource.CancelEdit()
         Me.Validate()
         ErrMsg = "ClassificationsBindingSource.EndEdit"
+        WriteBoundValues(ClassificationsBindingSource)
         Me.ClassificationsBindingSource.EndEdit()
         ErrMsg = "ClassificationsTableAdapter.Update"
         Me.ClassificationsTableAdapter.Update(Me.LabbieDataSet2.Classifications)

@@ -449,6 +449,7 @@ Err_Handler:
         If txtSampleIX.Text > "" Then
             Validate()
             ErrMsg = "DCPTestsBindingSource.EndEdit"
+            WriteBoundValues(DCPTestsBindingSource)
             Me.DCPTestsBindingSource.EndEdit()
             ErrMsg = "DCPTestsTableAdapter.Update"
             Me.DCPTestsTableAdapter.Update(Me.LabbieDataSet2.DCPTests)
@@ -482,6 +483,7 @@ Err_Handler:
 
         Validate()
         ErrMsg = "DCPTestsBindingSource.EndEdit"
+        WriteBoundValues(DCPTestsBindingSource)
         DCPTestsBindingSource.EndEdit()
         ErrMsg = "DCPReadingsBindingSource.EndEdit"
         ' This commits any pending grid row into DCPReadings, so the loop below sees it.

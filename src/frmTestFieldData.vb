@@ -129,6 +129,7 @@ Error_Renamed:
         Me.Validate()
 
         ErrMsg = "FieldDataBindingSource.EndEdit"
+        WriteBoundValues(FieldDataBindingSource)
         FieldDataBindingSource.EndEdit()
 
         ErrMsg = "FieldDataTableAdapter.Update"

@@ -111,6 +111,7 @@ Err_Closing:
         Me.Validate()
 
         ErrMsg = "JobsBindingSource.EndEdit"
+        WriteBoundValues(JobsBindingSource)
         JobsBindingSource.EndEdit()
 
         ' EndEdit must come first; without it the row still holds only proposed values and Update

@@ -185,6 +185,7 @@ bye2:
         Me.Validate()
 
         ErrMsg = "GenResultsBindingSource.EndEdit"
+        WriteBoundValues(GenResultsBindingSource)
         GenResultsBindingSource.EndEdit()
 
         ErrMsg = "GenResultsTableAdapter.Update"

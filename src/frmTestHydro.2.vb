@@ -66,6 +66,7 @@ Partial Public Class frmTestHydro
         ErrMsg = "Adding Default Record"
         ' This blank record lets data entry start at once. It is cancelled later if no sample
         ' number is filled in.
+        FollowParent(HydroTimesBindingSource2)
         HydroBindingSource.AddNew()
 
         fLoading = True
@@ -162,6 +163,7 @@ Catch_Exception:
         ' commits the rows.
         Validate()
         ErrMsg = "HydroBindingSource.EndEdit"
+        WriteBoundValues(HydroBindingSource)
         HydroBindingSource.EndEdit()
         ErrMsg = "HydroTimesBindingSource.EndEdit"
         HydroTimesBindingSource2.EndEdit()

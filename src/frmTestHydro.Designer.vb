@@ -633,8 +633,8 @@ Partial Class frmTestHydro
         '
         'HydroTimesBindingSource2
         '
-        Me.HydroTimesBindingSource2.DataMember = "Rel_60C6125D_810B_45C3"
         Me.HydroTimesBindingSource2.DataSource = Me.HydroBindingSource
+        Me.HydroTimesBindingSource2.DataMember = "Rel_60C6125D_810B_45C3"
         '
         'HydroTimesTableAdapter
         '
@@ -813,7 +813,7 @@ Partial Class frmTestHydro
         Me.cmdAddTimes.TabIndex = 248
         Me.cmdAddTimes.Text = "&Add Default Times"
         Me.cmdAddTimes.UseVisualStyleBackColor = True
-        Me.cmdAddTimes.Visible = False
+        Me.cmdAddTimes.Visible = True
         '
         'txtPass00260
         '

@@ -476,8 +476,8 @@ Partial Class frmTestMDD
         '
         'MDDdataBindingSource1
         '
-        Me.MDDdataBindingSource1.DataMember = "MODs_MODdata"
         Me.MDDdataBindingSource1.DataSource = Me.MDDsBindingSource
+        Me.MDDdataBindingSource1.DataMember = "MODs_MODdata"
         '
         'txtGuessDD
         '

@@ -61,6 +61,7 @@ Public Class frmTestMDD
         SetComboDataList(cboTester, SQL)
 
         ErrMsg = "Adding Default Record"
+        FollowParent(MDDdataBindingSource1)
         MDDsBindingSource.AddNew()
         fLoading = True
 
@@ -186,6 +187,7 @@ L1:
             Else
                 Validate()
                 ErrMsg = "MODBindingSource.EndEdit"
+                WriteBoundValues(MDDsBindingSource)
                 MDDsBindingSource.EndEdit()
                 ErrMsg = "MODTableAdapter.Update"
                 MODsTableAdapter.Update(LabbieDataSet2.MODs)
@@ -422,6 +424,7 @@ L3:
         ' anything is written.
         Validate()
         ErrMsg = "MODsBindingSource.EndEdit"
+        WriteBoundValues(MDDsBindingSource)
         MDDsBindingSource.EndEdit()
         ErrMsg = "MODdataBindingSource1.EndEdit"
         MDDdataBindingSource1.EndEdit()

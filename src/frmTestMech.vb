@@ -120,6 +120,7 @@ L1:     Hed = "Error in Sub form_Closing in " & Me.Name.ToString
         Me.Validate()
 
         ErrMsg = "MechBindingSource.EndEdit"
+        WriteBoundValues(Me.MechBindingSource)
         Me.MechBindingSource.EndEdit()
 
 

@@ -167,6 +167,7 @@ Err_:
         ' Validate pushes the focused box's text into the bound row before EndEdit commits it.
         Me.Validate()
         ErrMsg = "SieveBindingSource.EndEdit"
+        WriteBoundValues(SieveBindingSource)
         SieveBindingSource.EndEdit()
         ErrMsg = "SieveTableAdapter.Update"
         SieveRowsAffected = SieveTableAdapter.Update(LabbieDataSet2.Sieve)

@@ -130,6 +130,7 @@ Err_Handler:
         Me.Validate()
 
         ErrMsg = "UCSBindingSource.EndEdit"
+        WriteBoundValues(UCSBindingSource)
         UCSBindingSource.EndEdit()
         ErrMsg = "UCSTableAdapter.Update"
         UCSTableAdapter.Update(LabbieDataSet2.UCS)

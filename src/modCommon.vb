@@ -149,4 +149,38 @@ Module modCommon
         LogMessage(0, "DataSet errors:" & Replace(Msg, vbLf, " | "))
     End Sub
 
+    ''' <summary>
+    ''' Writes the bound controls' values into the current row, as .NET's EndEdit does before it
+    ''' commits; Mono's EndEdit does not, so values set by code (sample numbers, results) would be lost.
+    ''' </summary>
+    Public Sub WriteBoundValues(ByVal bs As BindingSource)
+        Dim Row As DataRowView = TryCast(bs.Current, DataRowView)
+        If Row Is Nothing Then Exit Sub
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            Try
+                ' As in .NET, empty text is stored as Null, and a value that cannot be stored is left out.
+                If CStr(CallByName(b.Control, b.PropertyName, CallType.Get)) = "" Then
+                    If Not IsDBNull(Row(b.BindingMemberInfo.BindingField)) Then Row(b.BindingMemberInfo.BindingField) = DBNull.Value
+                Else
+                    b.WriteValue()
+                End If
+            Catch ex As Exception
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Makes a related list (DataSource a parent BindingSource, DataMember a relation) follow the
+    ''' parent's current row, as .NET does; Mono's BindingSource misses a new or re-keyed parent row.
+    ''' </summary>
+    Public Sub FollowParent(ByVal child As BindingSource)
+        Dim Member As String = child.DataMember
+        Dim Reset = Sub()
+                        child.DataMember = ""
+                        child.DataMember = Member
+                    End Sub
+        AddHandler CType(child.DataSource, BindingSource).CurrentChanged, Sub(s, e) Reset()
+        AddHandler CType(child.DataSource, BindingSource).CurrentItemChanged, Sub(s, e) Reset()
+    End Sub
+
 End Module

@@ -3,6 +3,9 @@
 /* the name given and the FILENAME lines rewritten; the file then becomes the connection file. */
 /* The tables, views and rows are those of Labbie.sql. */
 
+IF EXISTS (SELECT name FROM master.dbo.sysdatabases WHERE name = 'DatabaseName')
+DROP DATABASE DatabaseName
+GO
 CREATE DATABASE DatabaseName
 ON (NAME = DatabaseName_Data,
     FILENAME = 'DatabaseNameData.mdf',

@@ -32,10 +32,11 @@ Namespace LabbieDataSet2TableAdapters
                 Dim col As Global.System.Data.DataColumn = table.Columns(name)
                 Dim isKey As Boolean = (Array.IndexOf(table.PrimaryKey, col) >= 0)
                 If (Not isKey) AndAlso ((Not concurrency) OrElse (col.DataType Is GetType(Byte())) OrElse (col.MaxLength > 255)) Then Continue For
-                If (isKey OrElse (col.DataType Is GetType(Boolean))) Then
+                If isKey Then
                     where.Add("([" & name & "] = ?)")
                 Else
-                    where.Add("((? = 1 AND [" & name & "] IS NULL) OR ([" & name & "] = ?))")
+                    ' A Yes/No field is never Null in the table: a Null original (a new row's) matches either value.
+                    where.Add(If(col.DataType Is GetType(Boolean), "((? = 1) OR ([" & name & "] = ?))", "((? = 1 AND [" & name & "] IS NULL) OR ([" & name & "] = ?))"))
                     AddParameter(upd, col, "IsNull_", Global.System.Data.DataRowVersion.Original, True)
                     AddParameter(del, col, "IsNull_", Global.System.Data.DataRowVersion.Original, True)
                 End If

@@ -40,6 +40,8 @@ Namespace Global.ADODB
         ' Runs a statement; a row-returning one gives an open Recordset, as in ADO.
         Public Function Execute(ByVal CommandText As String, Optional ByRef RecordsAffected As Object = Nothing, Optional ByVal Options As Integer = -1) As Recordset
             Dim rs As New Recordset
+            ' CREATE DATABASE / DROP DATABASE / USE on a SQL Server connection act on the server (JetSql.ServerStatement).
+            If ConnectionString.IndexOf("SQLOLEDB", StringComparison.OrdinalIgnoreCase) >= 0 AndAlso JetSql.ServerStatement(Db.Db, CommandText) Then Return rs
             RecordsAffected = rs.Load(New OleDbCommand(CommandText, Db))
             Return rs
         End Function

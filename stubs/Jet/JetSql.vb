@@ -10,7 +10,7 @@
 '                           Dates (#...# and date-shaped '...' literals) become 'yyyy-MM-dd HH:mm:ss'; in LIKE, * and ?
 '                           work as % and _. SET DATEFORMAT / SET CONCAT_NULL_YIELDS_NULL become a no-op SELECT;
 '                           @@VERSION and master.dbo.sysdatabases (name, filename) are answered by the stand-in.
-'  ServerStatement(cn, sql) call before Translate on the SQLOLEDB path: CREATE DATABASE / DROP DATABASE / USE x are done
+'  ServerStatement(cn, sql) call before Translate on the SQLOLEDB path: CREATE DATABASE / [IF EXISTS (...)] DROP DATABASE / USE x are done
 '                           here (file made / deleted, cn reopened on x); True = handled, do not execute sql.
 '  ToStoredValue(v)         a parameter value as stored: Date -> "yyyy-MM-dd HH:mm:ss", Boolean -> 1/0, Nothing -> DBNull,
 '                           Decimal/Single -> Double.
@@ -98,9 +98,15 @@ Namespace JetStandIn
         End Function
 
         ' SQL Server statements that act on the server rather than inside one database (SQLOLEDB path):
-        ' CREATE DATABASE x ... makes the (empty) file of x, DROP DATABASE x deletes it, USE x reopens cn on x.
+        ' CREATE DATABASE x ... makes the (empty) file of x, DROP DATABASE x deletes it (nothing, behind IF EXISTS (...),
+        ' when there is no such file), USE x reopens cn on x.
         ' Wrappers call this before Translate; True means sql was one of these and is done.
         Public Function ServerStatement(ByRef cn As SqliteConnection, ByVal sql As String) As Boolean
+            Dim guard As Match = Regex.Match(sql, "^\s*IF\s+EXISTS\s*\([^)]*\)\s*(DROP\s+DATABASE\s+\[?([^\]\s;]+)[\s\S]*)", RegexOptions.IgnoreCase)
+            If guard.Success Then
+                If Not IO.File.Exists(SqlServerFile(guard.Groups(2).Value)) Then Return True
+                sql = guard.Groups(1).Value
+            End If
             Dim m As Match = Regex.Match(sql, "^\s*(?:(CREATE|DROP)\s+DATABASE|(USE))\s+\[?([^\]\s;]+)", RegexOptions.IgnoreCase)
             If Not m.Success Then Return False
             Dim name As String = m.Groups(3).Value, f As String = SqlServerFile(name)

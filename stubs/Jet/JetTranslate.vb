@@ -376,13 +376,14 @@ Namespace JetStandIn
         End Sub
 
         ' SQL Server's own statements (the SQLOLEDB path): Nothing when sql is none of them; else the statement with
-        ' @@VERSION as the stand-in's version and master.dbo.sysdatabases as the list of database files (name, filename).
+        ' @@VERSION as the stand-in's version (no "-" before the number, which SQLServerExists reads after the first "-")
+        ' and master.dbo.sysdatabases as the list of database files (name, filename).
         Private Function TSqlStatement(ByVal toks As List(Of Tok)) As String
             If toks(0).Is_("SET") AndAlso toks.Count > 1 AndAlso toks(1).Is_("DATEFORMAT", "CONCAT_NULL_YIELDS_NULL") Then Return "SELECT 0 WHERE 0"
             Dim found As Boolean = False
             For i As Integer = toks.Count - 1 To 0 Step -1
                 If toks(i).Is_("@@VERSION") Then
-                    toks(i).Text = "('Labbie SQL Server stand-in - 9.00 on SQLite ' || sqlite_version())" : found = True
+                    toks(i).Text = "('Labbie SQL Server stand in - 9.00 on SQLite ' || sqlite_version())" : found = True
                 ElseIf toks(i).Is_("sysdatabases") AndAlso i >= 2 AndAlso toks(i - 2).Is_("dbo") Then
                     Dim folder As String = IO.Path.GetDirectoryName(SqlServerFile("master"))
                     Dim rows As String = "SELECT 'master' COLLATE NOCASE AS name, '" & IO.Path.Combine(folder, "master.mdf").Replace("'", "''") & "' AS filename"

@@ -4,64 +4,204 @@ Imports Labbie.My
 ''' <summary>Issue 11, jobs 25-31: registering samples, and the soil tests.</summary>
 Public Class Issue11Tests
 
-    ' ---- Job 25: Soil Tests > Register <reference name> ----
+    ' ---- Job 27: Soil Tests > Sieve Analysis ----
     <Fact>
-    Public Sub RegisteringASoilSampleSavesTheJobSampleAndTest()
+    Public Sub SieveAnalysisGivesThePercentagesPassingAndPlotsTheCurve()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
-                  Exec("INSERT INTO Clients (ClientIX, Client) VALUES ('ABC001','Acme')")
-                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, ProjectRef) VALUES ('ABC001',1,'Road','ABC001-01')")
-                  Exec("INSERT INTO Prices (PrIX, Description, Rate, Unit) VALUES ('S1','Sieve analysis',100,'ea')")
-                  Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES ('ABC001',1,'S1',100,'Sieve')")
-                  MyProject.Forms.MDImain.CustomiseMenus()
-                  MyProject.Forms.MDImain.mnuTestsReg1.PerformClick()
-                  Dbg("MSG1: " & String.Join(" | ", Messages))
-                  Dim frm = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmSampleRegister)().Single()
-                  Dbg("vis=" & frm.Visible & " items=" & frm.cboClient.Items.Count & " cols=" & String.Join(",", frm.dgvSamples.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name)) & " jobs=" & frm.JobsBindingSource.Count & " text=" & frm.Text)
-                  frm.cboClient.SelectedValue = "ABC001"
-                  Dbg("MSG2: " & String.Join(" | ", Messages))
-                  Dbg("proj=" & CStr(frm.cboProject.SelectedValue) & " ourref=" & frm.txtOurRef.Text & " tests=" & frm.CheckBoxListTests.Items.Count)
-                  Dim g = frm.dgvSamples
-                  g.CurrentCell = g.Rows(0).Cells("Description")
-                  g.BeginEdit(True)
-                  g.EditingControl.Text = "Gravel"
-                  g.EndEdit()
-                  Dbg("MSG3: " & String.Join(" | ", Messages))
-                  Dbg("six=" & CStr(g.Rows(0).Cells("SampleIX").Value))
-                  frm.CheckBoxListTests.SetItemChecked(0, True)
-                  frm.BindNavSaveItem.PerformClick()
-                  Dbg("MSG4: " & String.Join(" | ", Messages))
-                  Dbg("jobs=" & Scalar("SELECT RefOur || '/' || JobID FROM Jobs"))
-                  Dbg("samples=" & Scalar("SELECT SampleIX FROM Samples"))
-                  Dbg("tests=" & Scalar("SELECT SampleIX || PrIX FROM SampleTests"))
+                  RegisterSample()
+                  Dim frm = Open(Of frmTestSieve)(MyProject.Forms.MDImain.mnuTestsSieveAnalysis)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.optMassRetained.Checked = True
+                  frm.txtTotMass.Text = "1000"
+                  frm.txtRet26500.Text = "0" : frm.txtRet19000.Text = "100" : frm.txtRet13200.Text = "250"
+                  frm.txtRet04750.Text = "400" : frm.txtRet02000.Text = "600" : frm.txtRet00425.Text = "800"
+                  frm.txtRetPan.Text = "1000"
+                  frm.cmdRecalc.PerformClick()
+                  ' Cumulative mass retained: passing = 100 (1 - retained / 1000).
+                  Assert.Equal("100", frm.txtPass26500.Text)
+                  Assert.Equal("90", frm.txtPass19000.Text)
+                  Assert.Equal("60", frm.txtPass04750.Text)
+                  Assert.Equal("20", frm.txtPass00425.Text)
+                  frm.cmdPlot.PerformClick()
+                  Assert.NotNull(frm.pbxGraph.Image)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(40, CInt(Labbie.LookupInt("SELECT Pass02000 FROM Sieve WHERE SampleIX='S1'")))
               End Sub)
     End Sub
 
-    Private Shared Sub Dbg(ByVal s As String)
-        IO.File.AppendAllText("/tmp/job11a/log.txt", s & vbLf)
+    ' ---- Job 28: Soil Tests > Mechanical Analysis ----
+    <Fact>
+    Public Sub MechanicalAnalysisTakesTheSieveResultsAndGivesFinesAndGradingModulus()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO Sieve (SampleIX, Pass02000, Pass00425) VALUES (?,?,?)", "S1", 80, 60)
+                  Dim frm = Open(Of frmTestMech)(MyProject.Forms.MDImain.mnuTestsMechAnalysis)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtRet00425.Text = "100" : frm.txtRet00250.Text = "20"
+                  frm.txtRet00150.Text = "45" : frm.txtRet00075.Text = "70"
+                  frm.cmdGetSieve.PerformClick()
+                  Assert.Equal("80", frm.txtPass02000.Text)
+                  ' 60 % passes 0.425 mm; 30 % of that passes 0.075 mm: 18 %; GM = 3 - 0.8 - 0.6 - 0.18.
+                  Assert.Equal("18", frm.txtPass00075.Text)
+                  Assert.Equal("15", frm.txtSM00250.Text)
+                  Assert.Equal("1.42", frm.txtGM.Text)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(1.42, CDbl(Labbie.LookupValue("SELECT GM FROM Mech WHERE SampleIX='S1'", 0)), 2)
+              End Sub)
     End Sub
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/"))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+    ' ---- Job 29: Soil Tests > Hydrometer Analysis ----
+    <Fact>
+    Public Sub HydrometerAnalysisGivesThePercentFinerAtTheStandardSizes()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = Open(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
+                  frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
+                  IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "HYD " & frm.HydroTimesBindingSource2.List.GetType().FullName & " " & frm.HydroTimesBindingSource2.Count & " dgvcols " & String.Join(",", frm.dgvHydroData.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name)) & " cur " & If(frm.HydroBindingSource.Current Is Nothing, "none", frm.HydroBindingSource.Current.GetType().Name))
+                  frm.cmdAddTimes.PerformClick()
+                  Assert.Equal({2.0, 5.0, 15.0, 30.0, 60.0, 250.0, 1440.0}, (From r As DataGridViewRow In frm.dgvHydroData.Rows Where Not r.IsNewRow Select CDbl(r.Cells("TimeRead").Value)).ToArray())
+                  ' Readings at 2, 5 and 15 min at 20 C: oven-dry mass 48 g, so 30 is 62.5 % finer.
+                  For Each rd In {New Object() {0, "30"}, New Object() {1, "24"}, New Object() {2, "12"}}
+                      TypeCell(frm.dgvHydroData, CInt(rd(0)), "HydRead", CStr(rd(1)))
+                      TypeCell(frm.dgvHydroData, CInt(rd(0)), "TempRead", "20")
+                  Next
+                  Assert.Equal(62.5, CDbl(frm.dgvHydroData.Rows(0).Cells("PercFiner").Value))
+                  Assert.Equal(0.03256, CDbl(frm.dgvHydroData.Rows(0).Cells("Diamm").Value))
+                  Answers.Enqueue(DialogResult.Cancel) ' linear interpolation only
+                  frm.cmdInterpolate.PerformClick()
+                  ' log-linear between 0.01334 mm (25 %) and 0.02147 mm (50 %).
+                  Assert.InRange(Val(frm.txtPass00020.Text), 46.2, 46.35)
+                  frm.cmdOK.PerformClick()
+                  Assert.InRange(CDbl(Labbie.LookupValue("SELECT Pass00020 FROM Hydro WHERE SampleIX='S1'", 0)), 46.2, 46.35)
+                  Assert.Equal(7, Labbie.LookupInt("SELECT Count(*) FROM HydroTimes WHERE SampleIX='S1'"))
+              End Sub)
     End Sub
 
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/"))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
+    ' ---- Job 30: Soil Tests > Atterberg Limits ----
+    <Fact>
+    Public Sub AtterbergLimitsGiveLiquidAndPlasticLimitsAndShrinkage()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = Open(Of frmTestAtterberg)(MyProject.Forms.MDImain.mnuTestsAtterberg)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  ' Three trials on one flow line: MC 35.1 at 15 taps, 30 at 25, 26.65 at 35.
+                  frm.txtLL1NoTaps.Text = "15" : frm.txtLL1MassWet.Text = "47.02" : frm.txtLL1MassDry.Text = "40" : frm.txtLL1MassTin.Text = "20"
+                  frm.txtLL2NoTaps.Text = "25" : frm.txtLL2MassWet.Text = "46" : frm.txtLL2MassDry.Text = "40" : frm.txtLL2MassTin.Text = "20"
+                  frm.txtLL3NoTaps.Text = "35" : frm.txtLL3MassWet.Text = "45.33" : frm.txtLL3MassDry.Text = "40" : frm.txtLL3MassTin.Text = "20"
+                  frm.txtPI1MassWet.Text = "30" : frm.txtPI1MassDry.Text = "28" : frm.txtPI1MassTin.Text = "18"
+                  frm.txtPI2MassWet.Text = "30.5" : frm.txtPI2MassDry.Text = "28.5" : frm.txtPI2MassTin.Text = "18.5"
+                  frm.txtLS3Shrink.Text = "6"
+                  frm.cmdRecalc.PerformClick()
+                  Assert.Equal("30", frm.txtLL.Text)
+                  Assert.Equal("20", frm.txtPL.Text)
+                  Assert.Equal("10", frm.txtPI.Text)
+                  ' 6 mm x 8 / 15 / (1 - 0.008 x 35) = 4.4
+                  Assert.Equal("4.4", frm.txtLS.Text)
+                  Assert.NotNull(frm.pbxGraph.Image)
+                  frm.txtPas00020.Text = "20"
+                  frm.cmdPotenExpan.PerformClick()
+                  Assert.NotNull(frm.pbxPotenExpan.Image)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("10", Labbie.LookupString("SELECT PI FROM Atterberg WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ' ---- Job 31: Soil Tests > Maximum Dry Density ----
+    <Fact>
+    Public Sub MaximumDryDensityGivesMddAndOmcFromTheTrialPoints()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = Open(Of frmTestMDD)(MyProject.Forms.MDImain.mnuTestsMod)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  ' Clicking into the trial grid saves the new MOD record first.
+                  Raise(frm.dgvMODtrial, "OnGotFocus")
+                  ' Dry densities 1900, 1975, 2000, 1975, 1900 at 6 to 14 % moisture (1 l mould, 100 g dry soil).
+                  Dim pts = {New Double() {6, 1900}, New Double() {8, 1975}, New Double() {10, 2000}, New Double() {12, 1975}, New Double() {14, 1900}}
+                  For i = 0 To pts.Length - 1
+                      IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "DBG " & i & " trial " & frm.dgvMODtrial.Rows.Count & " res " & frm.dgvResults.Rows.Count & " bs " & frm.MDDdataBindingSource1.Count & " tbl " & frm.LabbieDataSet2.MODdata.Rows.Count & " MODs " & frm.LabbieDataSet2.MODs.Rows.Count & " " & String.Join("|", Messages))
+                      TypeCell(frm.dgvMODtrial, i, "PercWater", CStr(pts(i)(0)))
+                      IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "DBG2 " & i & " trial " & frm.dgvMODtrial.Rows.Count & " res " & frm.dgvResults.Rows.Count & " bs " & frm.MDDdataBindingSource1.Count)
+                      TypeCell(frm.dgvMODtrial, i, "MassMould", "4000")
+                      TypeCell(frm.dgvMODtrial, i, "MouldVol", "1000")
+                      TypeCell(frm.dgvMODtrial, i, "MassMouldWet", CStr(4000 + pts(i)(1) * (100 + pts(i)(0)) / 100))
+                      TypeCell(frm.dgvResults, i, "MassTin", "40")
+                      TypeCell(frm.dgvResults, i, "MassTinDry", "140")
+                      TypeCell(frm.dgvResults, i, "MassTinWet", CStr(140 + pts(i)(0)))
+                      Assert.Equal(pts(i)(1), CDbl(frm.dgvResults.Rows(i).Cells("DryDens").Value))
+                  Next
+                  frm.tabControl1.SelectedIndex = 1
+                  frm.cmdGraphPlot.PerformClick()
+                  Assert.Equal("2000", frm.txtMDD.Text)
+                  Assert.Equal("10.0", frm.txtOMC.Text)
+                  Assert.NotNull(frm.pbxGraph.Image)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(2000, Labbie.LookupInt("SELECT MDD FROM MODs WHERE SampleIX='S1'"))
+                  Assert.Equal(5, Labbie.LookupInt("SELECT Count(*) FROM MODdata WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A soil job (type 2, reference Soil Tests) of a new client and project with sample S1 made
+    ''' today, as the Register form writes them.
+    ''' </summary>
+    Private Shared Sub RegisterSample()
+        Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST", "Test Client", True)
+        Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef) VALUES (?,?,?,?,?)", "TST", 1, "Test Road", True, "TST-01")
+        Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, RefOur, JobDate, DateGotSamples, RefID) VALUES (?,?,?,?,?,?,?)", _
+             "TST", 1, 2, "9223/TST-01/001/" & Format(Today, "yy"), Today, Today, 2)
+        Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", _
+             "S1", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Gravel", Today, 1)
+    End Sub
+
+    ''' <summary>Runs the SQL with its ? markers taking the values in order, as the program's ADODB commands do.</summary>
+    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Labbie.Ad
+        Cmd.CommandText = SQL
+        Cmd.Execute(, Args)
+    End Sub
+
+    ''' <summary>Types the value into the cell of the grid as a user does (the new row too).</summary>
+    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
+        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = Value
+        Grid.NotifyCurrentCellDirty(True)
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>Raises the control's event through its On... method, as focus moving does.</summary>
+    Private Shared Sub Raise(ByVal c As Control, ByVal OnEvent As String)
+        GetType(Control).GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Shows the main window (as the start does) and clicks the menu item; returns the form it opened.</summary>
+    Private Shared Function Open(Of T As Form)(ByVal Menu As ToolStripMenuItem) As T
+        ShowMain()
+        Menu.PerformClick()
+        Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
     End Function
+
+    ''' <summary>
+    ''' Shows the main window as the start does, but without its start-up (MDImain_Shown): the
+    ''' test has opened the database and logged in itself. Its MDI children load only when it shows.
+    ''' </summary>
+    Private Shared Sub ShowMain()
+        Dim main = MyProject.Forms.MDImain
+        If main.Visible Then Exit Sub
+        GetType(Form).GetEvent("Shown").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "MDImain_Shown"))
+        main.Show()
+    End Sub
 End Class

@@ -1,0 +1,331 @@
+Imports System.Windows.Forms
+Imports Labbie.My
+
+''' <summary>Issue 13, jobs 40-45: year-end split, invoicing, sending reports, spelling, housekeeping.</summary>
+Public Class Issue13Tests
+
+    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Labbie.Ad
+        Cmd.CommandText = SQL
+        Cmd.Execute(, Args)
+    End Sub
+
+    Private Shared Function Scalar(ByVal SQL As String) As Object
+        Return Labbie.Ad.Execute(SQL).Fields(0).Value
+    End Function
+
+    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
+    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Answers the modal forms of a job: an input box takes its default (OK), the login logs in as
+    ''' Administrator, and the file dialog (OpenBackEnd asks for the file here, because the test
+    ''' host's command line is no database path) gets the next of Files typed and opened.
+    ''' </summary>
+    Private Shared Function Dialogs(ByVal Files As Queue(Of String)) As Action(Of Form)
+        Return Sub(f)
+                   If TypeOf f Is frmLogin Then
+                       CType(f, frmLogin).cboUserName.SelectedIndex = CType(f, frmLogin).cboUserName.FindStringExact("Administrator")
+                       CType(f, frmLogin).txtPassword.Text = "labbie"
+                       CType(f, frmLogin).cmdOK.PerformClick()
+                   ElseIf f.GetType() Is GetType(Form) Then
+                       f.DialogResult = DialogResult.OK
+                   Else
+                       Dim Open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
+                       If Open Is Nothing Or Files.Count = 0 Then Exit Sub
+                       All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Files.Dequeue()
+                       Open.PerformClick()
+                   End If
+               End Sub
+    End Function
+
+    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    ''' <summary>Client TST with project 1 (work this year and last) and project 2 (no work), price C1.</summary>
+    Private Shared Sub AddClientProjects()
+        Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST", "Test Client", True)
+        Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef) VALUES (?,?,?,?,?)", "TST", 1, "Test Road", True, "TST-01")
+        Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef) VALUES (?,?,?,?,?)", "TST", 2, "Idle Site", True, "TST-02")
+        Exec("INSERT INTO Prices (PrIX, Description, Unit, Rate, JobType) VALUES (?,?,?,?,?)", "C1", "Cube crushing", "each", 50, 0)
+    End Sub
+
+    ''' <summary>A received cube batch on project 1 with its billing line, as frmCubeReceive saves them.</summary>
+    Private Shared Sub AddBatch(ByVal BatchID As Integer, ByVal Received As Date, ByVal Qty As Integer)
+        Dim InvNo = CInt(Val(Scalar("SELECT Max(InvNo) FROM Invoices WHERE DateSent Is Null AND ClientIX='TST' AND ProjectNo=1") & ""))
+        If InvNo = 0 Then
+            Exec("INSERT INTO Invoices (VATRate, ClientIX, ProjectNo, JobType, ModifiedBy, ModifiedOn) VALUES (?,?,?,?,?,?)", 0.15, "TST", 1, 0, gUser, Now)
+            InvNo = CInt(Scalar("SELECT Max(InvNo) FROM Invoices"))
+        End If
+        Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, BatchNo, RefOur, DateGotCubes, [Chargeable?]) VALUES (?,?,?,?,?,?,?)",
+             BatchID, "TST", 1, BatchID, "B" & BatchID, Received, True)
+        Exec("INSERT INTO InvoiceItems (InvNo, BatchID, Description, Unit, Qty, Rate, PrIX, ReceivedOn, OurRef) VALUES (?,?,?,?,?,?,?,?,?)",
+             InvNo, BatchID, "Cube crushing", "each", Qty, 50, "C1", Received, "B" & BatchID)
+        SaveInvoiceCalculations(InvNo)
+    End Sub
+
+    ' Job 40: File > Split Database
+    <Fact>
+    Public Sub SplittingMovesThisYearToANewDatabaseAndLocksTheOld()
+        RunUi(Sub()
+                  Dim file = NewDatabase()
+                  BackendOpen = True
+                  LogIn()
+                  AddClientProjects()
+                  Dim ThisYear = New Date(Today.Year, 1, 5), LastYear = New Date(Today.Year - 1, 6, 1)
+                  AddBatch(1, LastYear, 3)
+                  AddBatch(2, ThisYear, 3)
+                  Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, DateGotSamples) VALUES (?,?,?,?)", "TST", 1, 2, LastYear)
+                  Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, DateGotSamples) VALUES (?,?,?,?)", "TST", 1, 2, ThisYear)
+                  Exec("INSERT INTO Invoices (ClientIX, ProjectNo, DateSent) VALUES (?,?,?)", "TST", 1, New Date(Today.Year - 3, 3, 1))
+                  Dim NewFile = file.Replace(".mdb", Today.Year & ".MDB")
+                  Answering(Dialogs(New Queue(Of String)({NewFile})),
+                            Sub() MyProject.Forms.MDImain.mnuFileSplitDatabase.PerformClick())
+                  Assert.True(Shown("Database was Split!"), String.Join(" | ", Messages))
+                  Assert.Equal(NewFile, DBPathFile.Replace("\", "/"))
+                  ' The new database holds this year's work only, without the idle project and old invoices.
+                  Assert.Equal(2L, CLng(Scalar("SELECT Min(BatchID) FROM CubeBatches")))
+                  Assert.Equal(1L, CLng(Scalar("SELECT Count(*) FROM Jobs")))
+                  Assert.Equal(0L, CLng(Scalar("SELECT Count(*) FROM Projects WHERE ProjectNo=2")))
+                  Assert.Equal(0L, CLng(Scalar("SELECT Count(*) FROM Invoices WHERE DateSent Is Not Null")))
+                  Assert.Equal("", CStr(Scalar("SELECT NewDB FROM Setup") & ""))
+                  ' The old one keeps earlier years and names the new one; opening it offers the new.
+                  Answering(Dialogs(New Queue(Of String)({file, NewFile})), Sub() Assert.True(OpenAndCheckBackend()))
+                  Assert.True(Shown("This NOT the newest database"))
+                  Assert.Equal(NewFile, DBPathFile.Replace("\", "/"))
+                  Labbie.modDatabase.DBPathFile = file.Replace("/", "\")
+                  Assert.True(OpenDatabase())
+                  Assert.Equal(IO.Path.GetFileName(NewFile), CStr(Scalar("SELECT NewDB FROM Setup")))
+                  Assert.Equal(1L, CLng(Scalar("SELECT Max(BatchID) FROM CubeBatches")))
+              End Sub)
+    End Sub
+
+    ''' <summary>Tools > Invoicing with one batch billed: ticks it and previews it (Invoice Now), as a user does.</summary>
+    Private Shared Function PreviewInvoices() As frmInvoiceSummary
+        NewDatabase()
+        LogIn()
+        AddClientProjects()
+        Exec("UPDATE Clients SET PastelAcc=?, Postal1=? WHERE ClientIX=?", "TST001", "PO Box 1", "TST")
+        AddBatch(1, Today, 3)
+        MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+        Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
+        Summary.cmdSelectAll.PerformClick()
+        Summary.cmdInvoiceNow.PerformClick()
+        Application.DoEvents()
+        Return Summary
+    End Function
+
+    ' Job 41: Tools > Invoicing, then the toolbar Invoice Now
+    <Fact>
+    Public Sub InvoicingPreviewsWritesThePastelFilesAndClosesTheInvoice()
+        RunUi(Sub()
+                  Dim Folder = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-pastel-" & Guid.NewGuid().ToString("N")) & "/"
+                  IO.Directory.CreateDirectory(Folder)
+                  SaveSetting("Labbie", "Settings", "PasDataDir", Folder)
+                  SaveSetting("Labbie", "frmInvoiceSummary", "PasExport", "1")
+                  SaveSetting("Labbie", "frmInvoiceSummary", "PasExtras", "Batch No")
+                  ' No printer on this machine: Tools > No Invoice Printing.
+                  MyProject.Forms.MDImain.mnuToolsInvPrinterNone.PerformClick()
+                  PreviewInvoices()
+                  Assert.True(Shown("Previewing 1 Selected Invoice"), String.Join(" | ", Messages))
+                  Assert.True(MyProject.Forms.MDImain.tsbInvoiceNow.Visible)
+                  MyProject.Forms.MDImain.tsbInvoiceNow.PerformClick()
+                  Assert.True(Shown("Invoicing Process Complete!"), String.Join(" | ", Messages))
+                  Assert.Equal(1L, CLng(Scalar("SELECT Count(*) FROM Invoices WHERE DateSent Is Not Null")))
+                  Assert.Contains("""Header"",""1""", IO.File.ReadAllText(Folder & "LabbieInv001.csv"))
+                  Assert.Contains("Batch 1, Cube crushing", IO.File.ReadAllText(Folder & "LabbieInv001.csv"))
+                  Assert.Contains("""TST001"",""Test Client"",""PO Box 1""", IO.File.ReadAllText(Folder & "LabbieCus001.csv"))
+              End Sub)
+    End Sub
+
+    ' Job 41: frmInvoice (the summary's View Invoices) splits, deletes and recalculates
+    <Fact>
+    Public Sub AnInvoiceIsSplitItsItemDeletedAndRecalculated()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddClientProjects()
+                  AddBatch(1, Today, 3)
+                  AddBatch(2, Today, 2)
+                  MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+                  Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
+                  Summary.cmdSelectAll.PerformClick()
+                  ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
+                  Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True))
+                  Dim Inv As New frmInvoice
+                  Inv.Show()
+                  Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
+                  Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                  Inv.cmdSplit.PerformClick()
+                  Assert.True(Shown("Split Labbie Invoice?"), String.Join(" | ", Messages))
+                  Assert.Equal("150,100", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
+                  Inv.cmdDelete.PerformClick()
+                  Assert.Equal(1L, CLng(Scalar("SELECT Count(*) FROM InvoiceItems")))
+                  Exec("UPDATE InvoiceItems SET Rate=?", 60)
+                  Inv.BindingNavigator1.BindingSource.MoveLast()
+                  Inv.cmdRecalc.PerformClick()
+                  Assert.Equal("0,120", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
+                  Inv.Close()
+              End Sub)
+    End Sub
+
+    ' Job 42: the toolbar e-mail button sends the current report by SMTP (Setup.ServerAdd)
+    <Fact>
+    Public Sub TheCurrentReportIsEmailedBySmtp()
+        RunUi(Sub()
+                  SaveSetting("Labbie", "Comms", "e-mail", "")
+                  SaveSetting("Labbie", "frmInvoiceSummary", "PasExtras", "NO PRINT")
+                  Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Parse("127.0.0.13"), 25)
+                  Server.Start()
+                  Dim Mail As String = ""
+                  Dim Smtp = Threading.Tasks.Task.Run(Sub() Mail = Receive(Server))
+                  PreviewInvoices()
+                  Exec("UPDATE Setup SET ServerAdd=?", "127.0.0.13")
+                  Exec("UPDATE Users SET SenderADD=? WHERE UserID=?", "lab@example.com", gUserID)
+                  ' The button shows frmSendReports modally; the test shows it itself as the button sets it up.
+                  frmReports.AnyReport.SendCurrentEmail = True
+                  Dim Send = MyProject.Forms.frmSendReports
+                  Send.Text = "Send current report as email"
+                  Send.Show()
+                  Send.txtEmailAdd.Text = "client@example.com"
+                  Send.cmdOK.PerformClick()
+                  Assert.True(Smtp.Wait(20000))
+                  Server.Stop()
+                  Assert.True(Shown("Report Emailed successfully!"), String.Join(" | ", Messages))
+                  Assert.Contains("RCPT TO:<client@example.com>", Mail)
+                  Assert.Contains("Cube strength for Test Road", Mail)
+                  Send.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>A minimal SMTP server: takes one message and returns what the client said.</summary>
+    Private Shared Function Receive(ByVal Server As Net.Sockets.TcpListener) As String
+        Using Client = Server.AcceptTcpClient(), Stream = Client.GetStream(),
+              Reader As New IO.StreamReader(Stream), Writer As New IO.StreamWriter(Stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+            Dim Got As New Text.StringBuilder, Line As String, InData = False
+            Writer.WriteLine("220 test")
+            Do
+                Line = Reader.ReadLine()
+                If Line Is Nothing Then Exit Do
+                Got.AppendLine(Line)
+                If InData Then
+                    If Line = "." Then InData = False : Writer.WriteLine("250 OK")
+                ElseIf Line.StartsWith("DATA") Then
+                    InData = True : Writer.WriteLine("354 go on")
+                ElseIf Line.StartsWith("QUIT") Then
+                    Writer.WriteLine("221 bye") : Exit Do
+                Else
+                    Writer.WriteLine("250 OK")
+                End If
+            Loop
+            Return Got.ToString()
+        End Using
+    End Function
+
+    ' Job 43: Tools > Edit Dictionary, and Check Spelling Now on the cube receiving form
+    <Fact>
+    Public Sub TheDictionaryIsEditedAndTheSpellingFormOffersItsWord()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  MyProject.Forms.MDImain.mnuToolsDictionary.PerformClick()
+                  Dim Dict = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmDictionary)().Last()
+                  Dict.DictionaryBindingSource.AddNew()
+                  Dim Row = CType(Dict.DictionaryBindingSource.Current, DataRowView)
+                  Row("Right") = "weather"
+                  Row("Wrong") = "wether"
+                  Dict.BindNavSaveItem.PerformClick()
+                  Assert.Equal("weather", CStr(Scalar("SELECT [Right] FROM Dictionary WHERE Wrong='wether'")))
+                  Dict.Close()
+                  Dim Cubes = MyProject.Forms.frmCubeReceive
+                  Cubes.MdiParent = MyProject.Forms.MDImain
+                  Cubes.Show()
+                  Cubes.WeatherTextBox.Text = "wether"
+                  Cubes.WeatherTextBox.Focus()
+                  ' Check Spelling Now passes the form and control and shows frmSpelling modally.
+                  gTransfer = Cubes.Name
+                  gAction = Cubes.ActiveControl.Name
+                  Dim Spell = MyProject.Forms.frmSpelling
+                  Spell.Show()
+                  Assert.Equal("wether", Spell.txtNotDictionary.Text)
+                  Assert.Equal("weather", CStr(Spell.lstSuggestions.Items(0)))
+                  Spell.lstSuggestions.SelectedIndex = 0
+                  Spell.cmdChange.PerformClick()
+                  Assert.Equal("weather", Spell.txtEdit.Text.Trim())
+                  Spell.Close()
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
+    ' Job 44: Tools > Compact and Repair, File > Restore Connection, Help > Who's Logged On
+    <Fact>
+    Public Sub CompactRestoreAndWhosOn()
+        RunUi(Sub()
+                  Dim file = NewDatabase()
+                  LogIn()
+                  AddClientProjects()
+                  Answering(Dialogs(New Queue(Of String)({file})), Sub() MyProject.Forms.MDImain.mnuToolsCompactRepair.PerformClick())
+                  Assert.True(Shown("Finished Compacting Database!"), String.Join(" | ", Messages))
+                  Assert.True(IO.File.Exists(file & ".BAK") Or IO.File.Exists(file.Replace(".mdb", ".BAK")))
+                  Assert.Equal("Test Road", CStr(Scalar("SELECT Project FROM Projects WHERE ProjectNo=1")))
+                  Assert.Equal(5, gUsrLvl)
+                  MyProject.Forms.MDImain.mnuFileReconnect.PerformClick()
+                  Assert.Equal("Test Road", CStr(Scalar("SELECT Project FROM Projects WHERE ProjectNo=1")))
+                  Answers.Enqueue(DialogResult.Cancel)
+                  MyProject.Forms.MDImain.mnuHelpWhosOn.PerformClick()
+                  Assert.True(Shown("The following users are logged onto Labbie"))
+                  Assert.True(Shown("Administrator on "))
+              End Sub)
+    End Sub
+
+    ' Job 45: Help > Debug, Limit Log, About, More about, Check for Updates (not network-deployed)
+    <Fact>
+    Public Sub TheHelpMenuSetsDebugAndLogLimitAndTellsAboutTheProgram()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim Main = MyProject.Forms.MDImain
+                  Answering(Sub(f)
+                                If f.GetType() Is GetType(Form) Then
+                                    f.Controls.OfType(Of TextBox)().First().Text = If(f.Text = "Debugging Level", "2", "50")
+                                    f.DialogResult = DialogResult.OK
+                                ElseIf f.GetType().Name = "frmSplash" Then
+                                    f.Close()
+                                End If
+                            End Sub,
+                            Sub()
+                                Main.mnuHelpDebug.PerformClick()
+                                Main.mnuHelpLogLimit.PerformClick()
+                                Main.mnuHelpAbout.PerformClick()
+                            End Sub)
+                  Assert.Equal("2", GetSetting("Labbie", "Settings", "Debug", ""))
+                  Assert.Equal("Debug (Level 2)", Main.mnuHelpDebug.Text)
+                  Assert.Equal("50", GetSetting("Labbie", "Settings", "LogFileLimit", ""))
+                  Assert.True(Main.mnuHelpLogLimit.Checked)
+                  Main.mnuHelpMore.PerformClick()
+                  Assert.True(Shown("Application is not Network-Deployed."))
+                  Main.mnuHelpUpdt.ShowDropDown()
+                  Assert.Equal("(Not Network-Deployed)", Main.mnuHelpUpdt0Now.Text)
+                  Main.mnuHelpUpdt0Now.PerformClick()
+                  Assert.Equal(1, Messages.Count)
+                  SaveSetting("Labbie", "Settings", "Debug", "0")
+                  gDebug = 0
+              End Sub)
+    End Sub
+
+End Class
