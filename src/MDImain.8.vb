@@ -140,6 +140,10 @@ L1:
                     frmSendReports.ShowDialog()
                 End If
             End If
+        Else
+            frmReports.AnyReport.SendCurrentFax = True
+            frmSendReports.Text = "Send current report as fax"
+            frmSendReports.ShowDialog()
         End If
     End Sub
 

@@ -734,6 +734,8 @@ L1:
                 Lines.Add("")
             Next
         End If
+        ' Under Mono a backslash path is written through its path mapping: make that folder as well.
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(Replace(myFileName, "\", "/")))
         WritePDF(myFileName, Lines)
     End Sub
 

@@ -202,6 +202,8 @@ oops:
         Static ClientIX As String = ""
         Static ProjectNo As Int32 = -1
         ErrMsg = "Sub CheckBoxListSetupForProject"
+        ' Not while the form loads (the combos' first rows, before RefID is read): that list would be kept.
+        If fLoading Then Exit Sub
         If Force Then ProjectNo = -1
         If IsNothing(cboClient.SelectedValue) Then Exit Sub
         If IsNothing(cboProject.SelectedValue) Then Exit Sub

@@ -77,11 +77,11 @@ Partial Class frmTestCBR
     Dim fLoading As Boolean
 
     ''' <summary>
-    ''' conn, bDataSet and myDataAdapter are Nothing until assigned, and using any of them first
+    ''' conn and myDataAdapter are Nothing until assigned, and using either of them first
     ''' raises NullReferenceException.
     ''' </summary>
     Dim conn As OleDbConnection
-    Dim bDataSet As DataSet
+    Dim bDataSet As New DataSet
     Dim myDataAdapter As OleDbDataAdapter
     Dim myFormNo As Integer
     ''' <summary>

@@ -40,6 +40,7 @@ Public Class frmTestGenData
 
         Dim daSamples As New OleDb.OleDbDataAdapter(SQL, ConStr)
         daSamples.Fill(LabbieDataSet2.Samples)
+        cboSampleGoTo.DataSource = LabbieDataSet2.Samples
 
         SQL = "SELECT Prices.PrIX FROM Prices INNER JOIN GenFields ON GenFields.PrIX = Prices.PrIX"
         SQL += " WHERE Prices.Test='Generic'"
@@ -84,6 +85,7 @@ Public Class frmTestGenData
         BindNavSaveItem.Enabled = False
 
         PopulatePrIXComboBox()
+        cboSampleGoTo.SelectedIndex = -1
 
         Call SetWindowState(Me, FormWindowState.Normal, "", 1)
 

@@ -68,6 +68,8 @@ Partial Public Class frmTestHydro
         ' number is filled in.
         FollowParent(HydroTimesBindingSource2)
         HydroBindingSource.AddNew()
+        dgvHydroData.DataSource = Nothing
+        dgvHydroData.DataSource = HydroTimesBindingSource2
 
         fLoading = True
 

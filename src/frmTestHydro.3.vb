@@ -267,15 +267,24 @@ DbError:
     End Sub
 
     Private Sub cmdAddTimes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAddTimes.Click
-        ' Adds a row, with the default temperature, for each typical time not in the grid yet.
+        ' Adds a row, with the default temperature, for each typical time not in the grid yet. The
+        ' sample number goes into the test first, so the rows belong to it.
+        If txtSampleIX.Text = "" Then Exit Sub
+        WriteBoundValues(HydroBindingSource)
+        HydroBindingSource.EndEdit()
+        ' Mono's grid takes the first row added to its empty list for its new row and adds a blank
+        ' one to the data: it shows no new row while the rows are added.
+        dgvHydroData.AllowUserToAddRows = False
         For Each Tm As Single In New Single() {2, 5, 15, 30, 60, 250, 1440}
-            If HydroTimesBindingSource2.Find("TimeRead", Tm) = -1 Then
-                Dim r As DataRowView = HydroTimesBindingSource2.AddNew()
-                r("TimeRead") = Tm
-                If DfltTemp <> 0.0 Then r("TempRead") = DfltTemp
-                HydroTimesBindingSource2.EndEdit()
+            If LabbieDataSet2.HydroTimes.Select("SampleIX='" & SQLQuotes(txtSampleIX.Text) & "' AND TimeRead=" & Tm).Length = 0 Then
+                Dim r = LabbieDataSet2.HydroTimes.NewHydroTimesRow()
+                r.SampleIX = txtSampleIX.Text
+                r.TimeRead = Tm
+                If DfltTemp <> 0.0 Then r.TempRead = DfltTemp
+                LabbieDataSet2.HydroTimes.AddHydroTimesRow(r)
             End If
         Next
+        dgvHydroData.AllowUserToAddRows = True
         MaxTime = 1440
     End Sub
 

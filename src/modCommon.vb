@@ -171,16 +171,25 @@ Module modCommon
 
     ''' <summary>
     ''' Makes a related list (DataSource a parent BindingSource, DataMember a relation) follow the
-    ''' parent's current row, as .NET does; Mono's BindingSource misses a new or re-keyed parent row.
+    ''' parent's current row and its key, as .NET does; Mono's BindingSource misses a new or
+    ''' re-keyed parent row, so its grid shows no rows and cannot add any.
     ''' </summary>
     Public Sub FollowParent(ByVal child As BindingSource)
+        Dim Parent = CType(child.DataSource, BindingSource)
         Dim Member As String = child.DataMember
-        Dim Reset = Sub()
-                        child.DataMember = ""
-                        child.DataMember = Member
-                    End Sub
-        AddHandler CType(child.DataSource, BindingSource).CurrentChanged, Sub(s, e) Reset()
-        AddHandler CType(child.DataSource, BindingSource).CurrentItemChanged, Sub(s, e) Reset()
+        Dim Shown As String = Nothing
+        Dim Follow = Sub()
+                         Dim Row = TryCast(Parent.Current, DataRowView)
+                         If Row Is Nothing Then Exit Sub
+                         Dim Key = Runtime.CompilerServices.RuntimeHelpers.GetHashCode(Row.Row) & "|" & _
+                             String.Join("|", Row.Row.Table.DataSet.Relations(Member).ParentColumns.Select(Function(c) Row(c.ColumnName).ToString()))
+                         If Key = Shown Then Exit Sub
+                         Shown = Key
+                         Dim ResetList = GetType(BindingSource).GetMethod("ResetList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                         If ResetList IsNot Nothing Then ResetList.Invoke(child, Nothing)
+                     End Sub
+        AddHandler Parent.ListChanged, Sub(s, e) Follow()
+        AddHandler Parent.CurrentChanged, Sub(s, e) Follow()
     End Sub
 
 End Module

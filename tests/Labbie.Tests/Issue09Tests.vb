@@ -29,25 +29,75 @@ Public Class Issue09Tests
                End Sub
     End Function
 
+    Private Shared Sub Run(ByVal body As Action)
+        RunUi(Sub()
+                  Try
+                      body()
+                  Catch ex As Exception
+                      Throw New Exception(ex.Message & " MSGS: " & String.Join(" || ", Messages) & " AT " & ex.StackTrace, ex)
+                  End Try
+              End Sub)
+    End Sub
+
+    ''' <summary>The main window, shown as the start shows it but without its start-up (MDImain_Shown).</summary>
+    Private Shared Function Main() As MDImain
+        Dim m = MyProject.Forms.MDImain
+        If Not m.Visible Then
+            GetType(Form).GetEvent("Shown").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDImain_Shown"))
+            m.Show()
+        End If
+        Return m
+    End Function
+
     Private Shared Function Scalar(ByVal sql As String) As Object
         Return Labbie.modDatabase.Ad.Execute(sql).Fields(0).Value
     End Function
 
+    ''' <summary>Picks the file in the program's file dialog (Mono's form: file-name box, then the accept button).</summary>
+    Private Shared Sub PickFile(ByVal f As Form, ByVal file As String)
+        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        f.AcceptButton.PerformClick()
+    End Sub
+
     ' Job 1: File > Open
     <Fact>
-    Public Sub OpeningTheBackEndShowsTheCompanyInTheTitle()
-        RunUi(Sub()
+    Public Sub FileOpenTakesTheFilePickedInTheDialogAndShowsItsCompany()
+        Run(Sub()
+                  NewDatabase()
                   Dim file = NewDatabase()
-                  MyProject.Forms.MDImain.Text = ""
-                  SaveSetting("Labbie", "Settings", "BackEndDB", file.Replace("/", "\"))
-                  Assert.True(OpenAndCheckBackend())
-                  Assert.Equal("Labbie " & gProgVer & " - Labbie Laboratory", MyProject.Forms.MDImain.Text)
+                  Labbie.modDatabase.Ad.Execute("UPDATE Setup SET Company='Second Lab'")
+                  Labbie.modDatabase.Ad.Close()
+                  Answering(Sub(f)
+                                If TypeOf f Is frmLogin Then
+                                    Dim dlg = DirectCast(f, frmLogin)
+                                    dlg.cboUserName.SelectedIndex = dlg.cboUserName.FindStringExact("Administrator")
+                                    dlg.txtPassword.Text = "labbie"
+                                    dlg.cmdOK.PerformClick()
+                                ElseIf f.GetType() IsNot GetType(Form) Then
+                                    PickFile(f, file)
+                                End If
+                            End Sub,
+                            Sub() MyProject.Forms.MDImain.mnuFileOpen.PerformClick())
+                  ' The test host's own command line names no database, as a bad shortcut would.
+                  Assert.True(Shown("Can't find the Back-end database"))
+                  Assert.Equal("Labbie " & gProgVer & " - Second Lab", MyProject.Forms.MDImain.Text)
+                  Assert.Equal(file, GetSetting("Labbie", "Settings", "BackEndDB"))
+                  Assert.Equal(5, gUsrLvl)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancellingTheFileDialogLeavesNoBackEnd()
+        Run(Sub()
+                  Answering(Sub(f) f.DialogResult = DialogResult.Cancel, Sub() Assert.False(OpenAndCheckBackend()))
+                  Assert.True(Shown("Cancelled!"))
+                  Assert.True(Shown("Back-end not Located"))
               End Sub)
     End Sub
 
     <Fact>
     Public Sub AFileWithoutASetupTableIsNotALabbieDatabase()
-        RunUi(Sub()
+        Run(Sub()
                   Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-test-" & Guid.NewGuid().ToString("N") & ".mdb")
                   Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
                       cn.Open()
@@ -62,26 +112,10 @@ Public Class Issue09Tests
               End Sub)
     End Sub
 
-    <Fact>
-    Public Sub AMissingBackEndLeadsToTheFileDialog()
-        RunUi(Sub()
-                  SaveSetting("Labbie", "Settings", "BackEndDB", IO.Path.GetTempPath().Replace("/", "\") & "NoSuchLabbie.mdb")
-                  Dim dialogShown = False
-                  Answering(Sub(f)
-                                dialogShown = True
-                                f.DialogResult = DialogResult.Cancel
-                            End Sub,
-                            Sub() Assert.False(OpenBackEnd()))
-                  Assert.True(Shown("Database not found!"))
-                  Assert.True(dialogShown)
-                  Assert.True(Shown("Cancelled!"))
-              End Sub)
-    End Sub
-
     ' Job 2: File > Log in
     <Fact>
     Public Sub LoggingInShowsTheUserAndLevelAndCancelLogsOut()
-        RunUi(Sub()
+        Run(Sub()
                   NewDatabase()
                   LogIn()
                   Dim bar = MyProject.Forms.MDImain.StatusBar1
@@ -97,20 +131,20 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub AShortNewPasswordIsRefusedAndALongOneSaved()
-        RunUi(Sub()
+        Run(Sub()
                   NewDatabase()
-                  Dim login As New frmLogin()
-                  login.Show()
-                  login.cboUserName.SelectedIndex = login.cboUserName.FindStringExact("Administrator")
-                  login.txtPassword.Text = "labbie"
-                  login.cmdChangePwd.PerformClick()
-                  login.txtNewPwd.Text = "abcd"
-                  login.txtCfmPswd.Text = "abcd"
-                  login.cmdOK.PerformClick()
+                  Dim dlg As New frmLogin()
+                  dlg.Show()
+                  dlg.cboUserName.SelectedIndex = dlg.cboUserName.FindStringExact("Administrator")
+                  dlg.txtPassword.Text = "labbie"
+                  dlg.cmdChangePwd.PerformClick()
+                  dlg.txtNewPwd.Text = "abcd"
+                  dlg.txtCfmPswd.Text = "abcd"
+                  dlg.cmdOK.PerformClick()
                   Assert.True(Shown("at least 5 Characters"))
-                  login.txtNewPwd.Text = "abcde"
-                  login.txtCfmPswd.Text = "abcde"
-                  login.cmdOK.PerformClick()
+                  dlg.txtNewPwd.Text = "abcde"
+                  dlg.txtCfmPswd.Text = "abcde"
+                  dlg.cmdOK.PerformClick()
                   Assert.Equal("abcde", Scalar("SELECT [Password] FROM Users WHERE UserName='Administrator'"))
               End Sub)
     End Sub
@@ -118,16 +152,19 @@ Public Class Issue09Tests
     ' Job 3: Setup > Licensing
     <Fact>
     Public Sub TheLicenceFormShowsTheCountsAndBuildsTheRequest()
-        RunUi(Sub()
+        Run(Sub()
                   NewDatabase()
                   LogIn()
-                  Labbie.modDatabase.Ad.Execute("INSERT INTO Sieve (SampleIX) VALUES (1)")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Samples (SampleIX) VALUES ('S1')")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Sieve (SampleIX) VALUES ('S1')")
                   Dim frm As New frmLicence()
                   frm.Show()
                   Assert.Equal("0", frm.txtTestTot.Text)
                   Assert.Equal("1", frm.txtTestUsed.Text)
                   Assert.Equal("-1", frm.txtTestLeft.Text)
                   frm.cboTestAdd.Text = "1000"
+                  ' The drive-serial call of the licence code fails here with its own message first.
+                  Answers.Enqueue(DialogResult.OK)
                   Answers.Enqueue(DialogResult.No)
                   frm.cmdApply.PerformClick()
                   Dim request = Messages.Last()
@@ -140,7 +177,7 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub AKeyThatDoesNotDecodeIsRefused()
-        RunUi(Sub()
+        Run(Sub()
                   NewDatabase()
                   LogIn()
                   Dim frm As New frmLicence()
@@ -150,6 +187,124 @@ Public Class Issue09Tests
                   Assert.True(Shown("Invalid Key code"))
                   Assert.Equal(serial, Scalar("SELECT Licence1 FROM Setup"))
                   frm.Close()
+              End Sub)
+    End Sub
+    ' Job 4: Setup > Company
+    ''' <summary>A one-message SMTP server on 127.0.0.1:25 (the port SmtpClient uses); returns what it received.</summary>
+    Private Shared Function SmtpServer() As Threading.Tasks.Task(Of String)
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 25)
+        listener.Start()
+        Return Threading.Tasks.Task.Run(Function()
+                                            Dim got As New Text.StringBuilder
+                                            Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
+                                                  reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                                writer.WriteLine("220 test")
+                                                Dim inData = False
+                                                Do
+                                                    Dim line = reader.ReadLine()
+                                                    If line Is Nothing Then Exit Do
+                                                    got.AppendLine(line)
+                                                    If inData Then
+                                                        If line = "." Then inData = False : writer.WriteLine("250 queued")
+                                                    ElseIf line.StartsWith("DATA") Then
+                                                        inData = True : writer.WriteLine("354 go on")
+                                                    ElseIf line.StartsWith("QUIT") Then
+                                                        writer.WriteLine("221 bye") : Exit Do
+                                                    Else
+                                                        writer.WriteLine("250 ok")
+                                                    End If
+                                                Loop
+                                            End Using
+                                            listener.Stop()
+                                            Return got.ToString()
+                                        End Function)
+    End Function
+
+    <Fact>
+    Public Sub CompanySetupSavesAndSendsTheTestEmailThroughTheSmtpHost()
+        Run(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Labbie.modDatabase.Ad.Execute("UPDATE Setup SET ServerAdd='127.0.0.1'")
+                  Dim mail = SmtpServer()
+                  Dim frm As New frmSetup()
+                  frm.Show()
+                  frm.CompanyTextBox.Text = "Acme Testing"
+                  frm.ValidateChildren()
+                  frm.tabSetup.SelectTab(frm.tbEmailing)
+                  Answering(Typing("lab@acme.example"), Sub() frm.cmdTest.PerformClick())
+                  Assert.True(Shown("Test e-mail sent Successfully!"))
+                  Assert.True(mail.Wait(10000))
+                  Assert.Contains("Subject: Test Message from Labbie", mail.Result)
+                  Assert.Contains("RCPT TO:<lab@acme.example>", mail.Result)
+                  Assert.Equal("lab@acme.example", Scalar("SELECT SenderADD FROM Users WHERE UserName='Administrator'"))
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("Acme Testing", Scalar("SELECT Company FROM Setup"))
+                  Assert.Equal("Labbie " & gProgVer & " - Acme Testing", MyProject.Forms.MDImain.Text)
+              End Sub)
+    End Sub
+
+    ' Job 5: Setup > Users
+    <Fact>
+    Public Sub ANewUserIsSavedAndJoinsTheLoginListAsFarAsTheLicenceAllows()
+        Run(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim frm As New frmUsers()
+                  frm.Show()
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.UserNameTextBox.Text = "Tester"
+                  frm.PasswordTextBox.Text = "secret"
+                  frm.cboLevels.SelectedIndex = 1
+                  frm.ValidateChildren()
+                  frm.cmdOK.PerformClick()
+                  frm.btnEdit.PerformClick()
+                  frm.PasswordTextBox.Text = "secret2"
+                  frm.ValidateChildren()
+                  frm.cmdOK.PerformClick()
+                  frm.Close()
+                  Assert.Equal("secret2", Scalar("SELECT [Password] FROM Users WHERE UserName='Tester'"))
+                  Assert.Equal(1, CInt(Scalar("SELECT [Level] FROM Users WHERE UserName='Tester'")))
+                  ' No user licence: the user is left out, with a message.
+                  Dim dlg As New frmLogin()
+                  dlg.Show()
+                  Assert.Equal(-1, dlg.cboUserName.FindStringExact("Tester"))
+                  Assert.True(Shown("Not enough Licences"))
+                  dlg.Close()
+                  ' Behind the licence check: one user licensed.
+                  gLicencedUsers = 1
+                  Try
+                      dlg = New frmLogin()
+                      dlg.Show()
+                      Assert.NotEqual(-1, dlg.cboUserName.FindStringExact("Tester"))
+                      dlg.Close()
+                  Finally
+                      gLicencedUsers = 0
+                  End Try
+              End Sub)
+    End Sub
+
+    ' Job 6: Setup > Reference Numbers
+    <Fact>
+    Public Sub ReferenceFormatsAreSavedAndTheRegisterMenusFollowThem()
+        Run(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Main().mnuSetupRefs.PerformClick()
+                  Dim frm = MyProject.Forms.frmReferences
+                  frm.tabReferences.SelectTab(frm.tabProject)
+                  frm.txtProjectFormat.Text = "PR###"
+                  frm.ValidateChildren()
+                  frm.tabReferences.SelectTab(frm.tabSamples)
+                  Dim row = frm.dgvSamples.Rows(0)
+                  Assert.Equal("Soil Tests", row.Cells(1).Value)
+                  row.Cells(1).Value = "Gravel Tests"
+                  frm.ValidateChildren()
+                  ' OK saves, closes and rebuilds the menus, as the next login does (CustomiseMenus).
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("PR###", Scalar("SELECT ProjectRef FROM Setup"))
+                  Assert.Equal("Gravel Tests", Scalar("SELECT RefName FROM RefNumbers WHERE RefID=2"))
+                  Assert.Equal("Register Gravel Tests", Main().mnuTestsReg1.Text)
               End Sub)
     End Sub
 End Class

@@ -65,9 +65,8 @@ Public Class Issue11Tests
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
                   frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
-                  IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "HYD " & frm.HydroTimesBindingSource2.List.GetType().FullName & " " & frm.HydroTimesBindingSource2.Count & " dgvcols " & String.Join(",", frm.dgvHydroData.Columns.Cast(Of DataGridViewColumn).Select(Function(c) c.Name)) & " cur " & If(frm.HydroBindingSource.Current Is Nothing, "none", frm.HydroBindingSource.Current.GetType().Name))
                   frm.cmdAddTimes.PerformClick()
-                  Assert.Equal({2.0, 5.0, 15.0, 30.0, 60.0, 250.0, 1440.0}, (From r As DataGridViewRow In frm.dgvHydroData.Rows Where Not r.IsNewRow Select CDbl(r.Cells("TimeRead").Value)).ToArray())
+                  Assert.Equal({2.0, 5.0, 15.0, 30.0, 60.0, 250.0, 1440.0}, (From r As DataRowView In frm.HydroTimesBindingSource2.List Where Not IsDBNull(r("TimeRead")) Select CDbl(r("TimeRead"))).ToArray())
                   ' Readings at 2, 5 and 15 min at 20 C: oven-dry mass 48 g, so 30 is 62.5 % finer.
                   For Each rd In {New Object() {0, "30"}, New Object() {1, "24"}, New Object() {2, "12"}}
                       TypeCell(frm.dgvHydroData, CInt(rd(0)), "HydRead", CStr(rd(1)))
@@ -130,9 +129,7 @@ Public Class Issue11Tests
                   ' Dry densities 1900, 1975, 2000, 1975, 1900 at 6 to 14 % moisture (1 l mould, 100 g dry soil).
                   Dim pts = {New Double() {6, 1900}, New Double() {8, 1975}, New Double() {10, 2000}, New Double() {12, 1975}, New Double() {14, 1900}}
                   For i = 0 To pts.Length - 1
-                      IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "DBG " & i & " trial " & frm.dgvMODtrial.Rows.Count & " res " & frm.dgvResults.Rows.Count & " bs " & frm.MDDdataBindingSource1.Count & " tbl " & frm.LabbieDataSet2.MODdata.Rows.Count & " MODs " & frm.LabbieDataSet2.MODs.Rows.Count & " " & String.Join("|", Messages))
                       TypeCell(frm.dgvMODtrial, i, "PercWater", CStr(pts(i)(0)))
-                      IO.File.AppendAllText("/tmp/j11c/dbg.txt", vbLf & "DBG2 " & i & " trial " & frm.dgvMODtrial.Rows.Count & " res " & frm.dgvResults.Rows.Count & " bs " & frm.MDDdataBindingSource1.Count)
                       TypeCell(frm.dgvMODtrial, i, "MassMould", "4000")
                       TypeCell(frm.dgvMODtrial, i, "MouldVol", "1000")
                       TypeCell(frm.dgvMODtrial, i, "MassMouldWet", CStr(4000 + pts(i)(1) * (100 + pts(i)(0)) / 100))

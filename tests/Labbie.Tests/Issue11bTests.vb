@@ -15,7 +15,7 @@ Public Class Issue11bTests
              "TST", 1, 2, 1, "J1", Today, 2)
         Dim JobID = Labbie.LookupInt("SELECT Max(JobID) FROM Jobs")
         Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", _
-             "S1", JobID, "Gravel", Today, -1)
+             "S1", JobID, "Gravel", Today, 1)
         For Each PrIX In PrIXs
             Exec("INSERT INTO SampleTests (SampleIX, PrIX) VALUES (?,?)", "S1", PrIX)
         Next
@@ -53,6 +53,35 @@ Public Class Issue11bTests
         Grid.EndEdit()
     End Sub
 
+    ''' <summary>Presses Enter in the control, as a user does.</summary>
+    Private Shared Sub PressEnter(ByVal Ctl As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' Job 32: the CBR moulds' compaction against the MDD linked from the sample's MOD test.
+    <Fact>
+    Public Sub CbrCompactionUsesTheLinkedMdd()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO MODs (SampleIX, MDD, OMC) VALUES (?,?,?)", "S1", 2000, 8)
+                  Dim frm = Open(Of frmTestCBR)(MyProject.Forms.MDImain.mnuTestsCBR)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.cmdLinkMod.PerformClick()
+                  Assert.Equal("2000", frm.txtMDD.Text)
+                  frm.txtAMC.Text = "10"
+                  frm.txtMassMouldWet1.Text = "9000" : frm.txtMassMould1.Text = "4600" : frm.txtMouldVol1.Text = "2000"
+                  frm.cmdCalcComp.PerformClick()
+                  ' 4400 g in 2000 cm³ is 2200 kg/m³ wet, 2200 / 1.10 = 2000 dry: 100 % of the MDD.
+                  Assert.Equal("2200", frm.txtWetDens1.Text)
+                  Assert.Equal("2000", frm.txtDryDens1.Text)
+                  Assert.Equal("100", frm.txtPercComp1.Text)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(2000, Labbie.LookupValue("SELECT MDD FROM CBR WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
     ' Job 33: UCS at each compaction from the MOD and Proctor pairs, and its graph.
     <Fact>
     Public Sub UcsIsInterpolatedBetweenModAndProctor()
@@ -65,14 +94,12 @@ Public Class Issue11bTests
                   frm.txtUCS1.Text = "1000" : frm.txtUCS2.Text = "1000" : frm.txtComp1.Text = "100" : frm.txtComp2.Text = "100"
                   frm.txtUCS3.Text = "100" : frm.txtUCS4.Text = "100" : frm.txtComp3.Text = "90" : frm.txtComp4.Text = "90"
                   frm.cmdRecalc.PerformClick()
-                  Console.WriteLine("DBG " & frm.Visible & frm.IsHandleCreated & frm.LabbieDataSet2.Samples.Count & " " & frm.UCSBindingSource.Count & " " & frm.cboSampleGoTo.Items.Count & " [" & frm.txtSampleIX.Text & "] " & frm.txtUCSavg1.Text & " " & String.Join("||", Messages).Replace(vbLf, " / "))
                   ' log10 UCS rises 0.1 per % from 2 at 90 % to 3 at 100 %: 10^2.5 = 316 at 95 %.
                   Assert.Equal("316", frm.txtUCS95.Text)
                   Assert.Equal("631", frm.txtUCS98.Text)
                   frm.cmdGraphPlot.PerformClick()
                   Assert.NotNull(frm.pbxGraph.Image)
                   frm.cmdOK.PerformClick()
-                  Console.WriteLine("DBG2 " & frm.UCSBindingSource.Count & String.Join("||", Messages).Replace(vbLf, " / "))
                   Assert.Equal(316, Labbie.LookupInt("SELECT UCS95 FROM UCS WHERE SampleIX='S1'"))
               End Sub)
     End Sub
@@ -87,13 +114,11 @@ Public Class Issue11bTests
                   Dim frm = Open(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
                   frm.txtStartDepth.Text = "100"
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
-                  Console.WriteLine("DBG0 " & frm.dgvReadings.Rows.Count & " " & frm.DCPReadingsBindingSource1.Count & " cur=" & If(frm.dgvReadings.CurrentCell Is Nothing, "none", frm.dgvReadings.CurrentCell.RowIndex & "/" & frm.dgvReadings.CurrentCell.ColumnIndex) & " " & frm.dgvReadings.Columns("Reading").Index & " " & frm.dgvReadings.Visible & " " & String.Join("||", Messages).Replace(vbLf, " / "))
                   TypeCell(frm.dgvReadings, 0, "Reading", "150")
                   frm.DCPReadingsBindingSource1.EndEdit()
                   TypeCell(frm.dgvReadings, 1, "Reading", "200")
                   ' 50 mm over 5 blows: 10 mm/blow, CBR 410 x 10^-1.27 = 22.0, UCS 10^(3.04758 - 1.06166) = 97 kPa.
                   Dim Row = frm.dgvReadings.Rows(1)
-                  Console.WriteLine("DBG " & String.Join("||", Messages).Replace(vbLf, " / "))
                   Assert.Equal(10D, CDec(Row.Cells("mmPerBlow").Value))
                   Assert.Equal("22", CStr(Row.Cells("CBR").Value))
                   Assert.Equal(97D, CDec(Row.Cells("UCS").Value))
@@ -101,6 +126,71 @@ Public Class Issue11bTests
                   Assert.NotNull(frm.pbxGraph.Image)
                   frm.cmdOK.PerformClick()
                   Assert.Equal("22", Labbie.LookupString("SELECT CBR FROM DCPReadings WHERE SampleIX='S1' AND TotalBlows=10"))
+              End Sub)
+    End Sub
+
+    ' Job 35: Field Data saves the field density of a sample.
+    <Fact>
+    Public Sub FieldDataIsSavedForTheSample()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = Open(Of frmTestFieldData)(MyProject.Forms.MDImain.mnuTestsFieldData)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtWetDens.Text = "2150"
+                  frm.txtDryDensity.Text = "2000"
+                  frm.txtCompact.Text = "97.5"
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(97.5, Labbie.LookupValue("SELECT Compact FROM FieldData WHERE SampleIX='S1'"))
+                  Assert.Equal(2000, Labbie.LookupValue("SELECT DryDens FROM FieldData WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ' Job 35: Field Diagram shows a job's site picture and clears it. (Pasting and copying go
+    ' through the clipboard, which holds no bitmaps under Mono's X11 clipboard.)
+    <Fact>
+    Public Sub FieldDiagramShowsAndClearsTheJobPicture()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim Png As New IO.MemoryStream()
+                  Using Pic As New Drawing.Bitmap(40, 30)
+                      Pic.Save(Png, Drawing.Imaging.ImageFormat.Png)
+                  End Using
+                  Exec("UPDATE Jobs SET Diagram=?", Png.ToArray())
+                  Dim frm = Open(Of frmTestFieldDiag)(MyProject.Forms.MDImain.mnuTestsFieldDiagram)
+                  Assert.Equal(40, frm.pbxDiagram.Image.Width)
+                  frm.BindNavDelete.PerformClick()
+                  Assert.Null(frm.pbxDiagram.Image)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(0, Labbie.LookupInt("SELECT Count(*) FROM Jobs WHERE Diagram Is Not Null"))
+              End Sub)
+    End Sub
+
+    ' Job 36: generic results are entered under the field names set up for the price item.
+    <Fact>
+    Public Sub GenericResultsAreSavedUnderTheirFieldNames()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Rate, Unit, Test, JobType) VALUES (?,?,?,?,?,?)", "G1", "Moisture content", 80, "ea", "Generic", 2)
+                  Exec("INSERT INTO GenFields (PrIX, Num1Name, Text1Name) VALUES (?,?,?)", "G1", "Moisture %", "Method")
+                  RegisterSample("G1")
+                  Dim frm = Open(Of frmTestGenData)(MyProject.Forms.MDImain.mnuTestsGeneric)
+                  ' A new database has no results yet: the navigator's Add New gives the first row.
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.cboPrIXGoTo.SelectedValue = "G1"
+                  Assert.Equal("Moisture %", frm.lblNum1Name.Text)
+                  Assert.True(frm.txtNum1.Visible)
+                  Assert.False(frm.txtNum2.Visible)
+                  frm.txtNum1.Text = "12.5"
+                  frm.txtText1.Text = "Oven"
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(12.5, Labbie.LookupValue("SELECT Num1 FROM GenResults WHERE SampleIX='S1' AND PrIX='G1'"))
+                  Assert.Equal("Oven", Labbie.LookupString("SELECT Text1 FROM GenResults WHERE SampleIX='S1'"))
               End Sub)
     End Sub
 
@@ -118,7 +208,6 @@ Public Class Issue11bTests
                   Dim frm = Open(Of frmTestClassify)(MyProject.Forms.MDImain.mnuTestsClassify0)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.cmdCalc.PerformClick()
-                  Console.WriteLine("DBG " & frm.txtAASHTO.Text & "|" & frm.txtUnified.Text & "|" & frm.txtTRH14.Text & "|" & frm.txtCOLTO.Text & "|" & frm.txtTRH14Why.Text & "|" & frm.txtCOLTOWhy.Text & "|" & String.Join("||", Messages).Replace(vbLf, " / "))
                   ' 40 % passing 2 mm, 20 % 0.425 mm, 10 % 75 micron and non-plastic: A-1-a, group index 0.
                   Assert.Equal("A-1-a (0)", frm.txtAASHTO.Text)
                   ' Cu = D60/D10 = 7.7/0.075 > 4 and Cc = D30²/(D60 x D10) = 1.5, with 10 % non-plastic fines.
@@ -143,11 +232,12 @@ Public Class Issue11bTests
                   Dim frm = Open(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.cmdCalc.PerformClick()
-                  Console.WriteLine("DBG " & frm.txtAASHTO.Text & "|" & frm.txtUnified.Text & "|" & frm.txtTRH14.Text & "|" & frm.txtCOLTO.Text & "|" & frm.txtTRH14Why.Text & "|" & frm.txtCOLTOWhy.Text & "|" & String.Join("||", Messages).Replace(vbLf, " / "))
                   ' 40 % passing 2 mm, 20 % 0.425 mm, 10 % 75 micron and non-plastic: A-1-a, group index 0.
                   Assert.Equal("A-1-a (0)", frm.txtAASHTO.Text)
                   ' Cu = D60/D10 = 7.7/0.075 > 4 and Cc = D30²/(D60 x D10) = 1.5, with 10 % non-plastic fines.
                   Assert.Equal("GW-GM", frm.txtUnified.Text)
+                  ' CBR 20 at 93 % (under G6's 25) with 0.5 % swell and non-plastic fines: TRH14 G7.
+                  Assert.Equal("G7", frm.txtTRH14.Text)
                   frm.cmdOK.PerformClick()
                   Assert.Equal("A-1-a (0)", Labbie.LookupString("SELECT AASHTO FROM Classifications WHERE SampleIX='S1'"))
               End Sub)

@@ -9,7 +9,7 @@ Imports System.Windows.Forms
 ''' databases from the shipped schema.
 ''' </summary>
 Public Module TestSupport
-    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
+    Private Work As Concurrent.BlockingCollection(Of Action)
     Private UiThread As Thread
     ''' <summary>Every message box the program showed: caption, a line feed, then the text.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -19,8 +19,10 @@ Public Module TestSupport
     ''' <summary>Runs the body on the UI thread, with message boxes answered, and rethrows its failure.</summary>
     Public Sub RunUi(ByVal body As Action)
         If UiThread Is Nothing Then
+            Dim queue As New Concurrent.BlockingCollection(Of Action)
+            Work = queue
             UiThread = New Thread(Sub()
-                                      For Each a In Work.GetConsumingEnumerable()
+                                      For Each a In queue.GetConsumingEnumerable()
                                           a()
                                       Next
                                   End Sub)
@@ -44,7 +46,11 @@ Public Module TestSupport
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The UI work did not finish")
+        If Not done.Wait(TimeSpan.FromSeconds(90)) Then
+            ' The UI thread is stuck (a dialog nobody answers): the next test gets a new one.
+            UiThread = Nothing
+            Throw New TimeoutException("The UI work did not finish; messages: " & String.Join(" | ", Messages))
+        End If
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
@@ -98,4 +104,22 @@ Public Module TestSupport
         login.txtPassword.Text = "labbie"
         login.cmdOK.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' Shows the main window, so that its MDI children load, without running its start path
+    ''' (Shown opens the database and the login) a second time.
+    ''' </summary>
+    Public Sub ShowMain()
+        Dim main = Labbie.My.MyProject.Forms.MDImain
+        If main.Visible Then Exit Sub
+        GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, True)
+        main.Show()
+    End Sub
+
+    ''' <summary>Clicks the main window's menu item and returns the child form of type T that it opened.</summary>
+    Public Function OpenChild(Of T As Form)(ByVal item As ToolStripMenuItem) As T
+        ShowMain()
+        item.PerformClick()
+        Return Labbie.My.MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
+    End Function
 End Module
