@@ -180,7 +180,6 @@ Partial Class frmProjects
         '
         Me.ClientsBindingSource.DataMember = "Clients"
         Me.ClientsBindingSource.DataSource = Me.LabbieDataSet2
-        Me.ClientsBindingSource.Sort = "Client"
         '
         'BindNav
         '
@@ -807,6 +806,8 @@ Partial Class frmProjects
         CType(Me.ProjectsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LabbieDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ClientsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource refuses a Sort before EndInit.
+        Me.ClientsBindingSource.Sort = "Client"
         CType(Me.BindNav, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BindNav.ResumeLayout(False)
         Me.BindNav.PerformLayout()

@@ -216,6 +216,9 @@ Error_Handler:
         On Error GoTo Error_Handler
         If fLoading Then Exit Sub
         If Me.cboSampleGoTo.Text = "" Then Exit Sub
+        ' Mono's list picks its first sample while Load fills it, before the empty test row exists
+        ' (and its AddNew does not clear the boxes again): nothing to do then.
+        If Me.CBRBindingSource.Current Is Nothing Then Exit Sub
         Dim n As Integer = Me.CBRBindingSource.Find("SampleIX", Me.cboSampleGoTo.Text)
 
         If n = -1 Then
@@ -227,6 +230,8 @@ Error_Handler:
             ' row is reused instead.
             If Me.txtSampleIX.Text > "" Then Me.CBRBindingSource.AddNew()
             Me.txtSampleIX.Text = Me.cboSampleGoTo.Text
+            ' Mono's EndEdit does not copy bound boxes into the row: the sample number goes in now.
+            WriteBoundValues(CBRBindingSource)
             If tmp > "" Then Me.cboTester.Text = tmp
             MsgBox("Added New Test for Sample " & Me.txtSampleIX.Text, _
              vbInformation, "New CBR Test.")

@@ -68,6 +68,7 @@ Partial Public Class frmTestHydro
         ' number is filled in.
         FollowParent(HydroTimesBindingSource2)
         HydroBindingSource.AddNew()
+        ' Mono's grid bound its columns before the readings list knew its fields: bind it again.
         dgvHydroData.DataSource = Nothing
         dgvHydroData.DataSource = HydroTimesBindingSource2
 

@@ -29,16 +29,6 @@ Public Class Issue09Tests
                End Sub
     End Function
 
-    Private Shared Sub Run(ByVal body As Action)
-        RunUi(Sub()
-                  Try
-                      body()
-                  Catch ex As Exception
-                      Throw New Exception(ex.Message & " MSGS: " & String.Join(" || ", Messages) & " AT " & ex.StackTrace, ex)
-                  End Try
-              End Sub)
-    End Sub
-
     ''' <summary>The main window, shown as the start shows it but without its start-up (MDImain_Shown).</summary>
     Private Shared Function Main() As MDImain
         Dim m = MyProject.Forms.MDImain
@@ -48,6 +38,12 @@ Public Class Issue09Tests
         End If
         Return m
     End Function
+
+    ' The licence serial holds the database folder's date, which Mono reads from a time that changes
+    ' whenever the folder changes: a later check may then offer the licence form (closed here).
+    Private Shared Sub ClosingLicenceForm(ByVal body As Action)
+        Answering(Sub(f) If TypeOf f Is frmLicence Then f.Close(), body)
+    End Sub
 
     Private Shared Function Scalar(ByVal sql As String) As Object
         Return Labbie.modDatabase.Ad.Execute(sql).Fields(0).Value
@@ -62,8 +58,7 @@ Public Class Issue09Tests
     ' Job 1: File > Open
     <Fact>
     Public Sub FileOpenTakesTheFilePickedInTheDialogAndShowsItsCompany()
-        Run(Sub()
-                  NewDatabase()
+        RunUi(Sub()
                   Dim file = NewDatabase()
                   Labbie.modDatabase.Ad.Execute("UPDATE Setup SET Company='Second Lab'")
                   Labbie.modDatabase.Ad.Close()
@@ -88,7 +83,7 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub CancellingTheFileDialogLeavesNoBackEnd()
-        Run(Sub()
+        RunUi(Sub()
                   Answering(Sub(f) f.DialogResult = DialogResult.Cancel, Sub() Assert.False(OpenAndCheckBackend()))
                   Assert.True(Shown("Cancelled!"))
                   Assert.True(Shown("Back-end not Located"))
@@ -97,7 +92,7 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub AFileWithoutASetupTableIsNotALabbieDatabase()
-        Run(Sub()
+        RunUi(Sub()
                   Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-test-" & Guid.NewGuid().ToString("N") & ".mdb")
                   Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
                       cn.Open()
@@ -115,7 +110,7 @@ Public Class Issue09Tests
     ' Job 2: File > Log in
     <Fact>
     Public Sub LoggingInShowsTheUserAndLevelAndCancelLogsOut()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Dim bar = MyProject.Forms.MDImain.StatusBar1
@@ -131,7 +126,7 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub AShortNewPasswordIsRefusedAndALongOneSaved()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   Dim dlg As New frmLogin()
                   dlg.Show()
@@ -152,13 +147,13 @@ Public Class Issue09Tests
     ' Job 3: Setup > Licensing
     <Fact>
     Public Sub TheLicenceFormShowsTheCountsAndBuildsTheRequest()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Labbie.modDatabase.Ad.Execute("INSERT INTO Samples (SampleIX) VALUES ('S1')")
                   Labbie.modDatabase.Ad.Execute("INSERT INTO Sieve (SampleIX) VALUES ('S1')")
                   Dim frm As New frmLicence()
-                  frm.Show()
+                  ClosingLicenceForm(Sub() frm.Show())
                   Assert.Equal("0", frm.txtTestTot.Text)
                   Assert.Equal("1", frm.txtTestUsed.Text)
                   Assert.Equal("-1", frm.txtTestLeft.Text)
@@ -177,11 +172,11 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub AKeyThatDoesNotDecodeIsRefused()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Dim frm As New frmLicence()
-                  frm.Show()
+                  ClosingLicenceForm(Sub() frm.Show())
                   Dim serial = Scalar("SELECT Licence1 FROM Setup")
                   Answering(Typing(New String("7"c, 32)), Sub() frm.cmdEnterKey.PerformClick())
                   Assert.True(Shown("Invalid Key code"))
@@ -222,7 +217,7 @@ Public Class Issue09Tests
 
     <Fact>
     Public Sub CompanySetupSavesAndSendsTheTestEmailThroughTheSmtpHost()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Labbie.modDatabase.Ad.Execute("UPDATE Setup SET ServerAdd='127.0.0.1'")
@@ -247,7 +242,7 @@ Public Class Issue09Tests
     ' Job 5: Setup > Users
     <Fact>
     Public Sub ANewUserIsSavedAndJoinsTheLoginListAsFarAsTheLicenceAllows()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Dim frm As New frmUsers()
@@ -267,7 +262,7 @@ Public Class Issue09Tests
                   Assert.Equal(1, CInt(Scalar("SELECT [Level] FROM Users WHERE UserName='Tester'")))
                   ' No user licence: the user is left out, with a message.
                   Dim dlg As New frmLogin()
-                  dlg.Show()
+                  ClosingLicenceForm(Sub() dlg.Show())
                   Assert.Equal(-1, dlg.cboUserName.FindStringExact("Tester"))
                   Assert.True(Shown("Not enough Licences"))
                   dlg.Close()
@@ -275,7 +270,7 @@ Public Class Issue09Tests
                   gLicencedUsers = 1
                   Try
                       dlg = New frmLogin()
-                      dlg.Show()
+                      ClosingLicenceForm(Sub() dlg.Show())
                       Assert.NotEqual(-1, dlg.cboUserName.FindStringExact("Tester"))
                       dlg.Close()
                   Finally
@@ -287,7 +282,7 @@ Public Class Issue09Tests
     ' Job 6: Setup > Reference Numbers
     <Fact>
     Public Sub ReferenceFormatsAreSavedAndTheRegisterMenusFollowThem()
-        Run(Sub()
+        RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   Main().mnuSetupRefs.PerformClick()
@@ -305,6 +300,21 @@ Public Class Issue09Tests
                   Assert.Equal("PR###", Scalar("SELECT ProjectRef FROM Setup"))
                   Assert.Equal("Gravel Tests", Scalar("SELECT RefName FROM RefNumbers WHERE RefID=2"))
                   Assert.Equal("Register Gravel Tests", Main().mnuTestsReg1.Text)
+              End Sub)
+    End Sub
+    ' Job 7: Setup > Holidays
+    <Fact>
+    Public Sub HolidaysAreCopiedToTheNextYear()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  ' A holiday of this year (adding or deleting a row in Mono's grid fails on this table's key column).
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Holidays (Holidate, Holiday) VALUES (#12/25/" & Today.Year & "#, 'Christmas Day')")
+                  Main().mnuSetupHolidays.PerformClick()
+                  Dim frm = MyProject.Forms.frmHolidays
+                  frm.BindingNavigatorCopyHolidays.PerformClick()
+                  Assert.True(Shown("The form will CLOSE"))
+                  Assert.Equal(New Date(Today.Year + 1, 12, 25), CDate(Scalar("SELECT Max(Holidate) FROM Holidays WHERE Holiday='Christmas Day'")))
               End Sub)
     End Sub
 End Class

@@ -139,6 +139,209 @@ Public Class Issue10Tests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Does the work on the next modal window that Which picks, once it is up (a search, an input box),
+    ''' as the user would; a failure closes the window and is kept in DialogFailure.
+    ''' </summary>
+    Private Shared Sub OnDialog(ByVal Which As Func(Of Form, Boolean), ByVal Work As Action(Of Form))
+        Dim T As New Timer With {.Interval = 100}
+        DialogFailure = Nothing
+        AddHandler T.Tick, Sub()
+                               Dim F = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Which(x))
+                               If F Is Nothing Then Exit Sub
+                               T.Dispose()
+                               Try
+                                   Work(F)
+                               Catch ex As Exception
+                                   DialogFailure = ex
+                                   F.DialogResult = DialogResult.Cancel
+                               End Try
+                           End Sub
+        T.Start()
+    End Sub
+    Private Shared DialogFailure As Exception
+
+    ''' <summary>Clicks the menu item, answers its frmSearch with the batch IDs and the button, and returns the child shown.</summary>
+    Private Shared Function Searched(Of T As Form)(ByVal Menu As ToolStripMenuItem, ByVal BatchIDs As String, Optional ByVal Fill As Action(Of frmSearch) = Nothing, Optional ByVal ButtonName As String = "cmdOK") As T
+        OnDialog(Function(f) TypeOf f Is frmSearch, Sub(f)
+                                                        Dim S = CType(f, frmSearch)
+                                                        S.cmdReset.PerformClick()
+                                                        S.txtBatchID.Text = BatchIDs
+                                                        If Fill IsNot Nothing Then Fill(S)
+                                                        CType(S.Controls.Find(ButtonName, True)(0), Button).PerformClick()
+                                                    End Sub)
+        Dim Child = Open(Of T)(Menu)
+        If DialogFailure IsNot Nothing Then Throw DialogFailure
+        Return Child
+    End Function
+
+    ''' <summary>The rows the report viewer shows.</summary>
+    Private Shared Function ViewerRows(ByVal Report As frmReports) As DataView
+        Application.DoEvents()
+        Return CType(Report.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
+    End Function
+
+    Private Shared Function Column(ByVal Rows As DataView, ByVal Name As String) As String
+        Return String.Join(",", Rows.Cast(Of DataRowView)().Select(Function(r) Convert.ToString(r(Name))))
+    End Function
+
+    ''' <summary>A second batch (2, of the same project) with one cube C-2, cast on the day.</summary>
+    Private Shared Sub AddSecondBatch(ByVal Cast As Date)
+        Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, RefOur, DateGotCubes, DateCast, ReqdMPa) VALUES (?,?,?,?,?,?,?)", _
+             2, "TST", 1, "B2", Cast, Cast, 25)
+        Exec("INSERT INTO Cubes (CubeIX, BatchID, ClientRef, DateCast, Days, DateDue, [Size]) VALUES (?,?,?,?,?,?,?)", _
+             "C-2", 2, "Column B", Cast, 28, Cast.AddDays(28), 150)
+    End Sub
+
+    ' Job 15: Cubes > Search Received Cubes / Cube Batches / Cube Register list the batch searched for;
+    ' the register saves an edit and a failure pattern.
+    <Fact>
+    Public Sub TheSearchedBatchIsListedAndTheRegisterSavesItsEdits()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today.AddDays(-3))
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim Receive = Searched(Of frmCubeReceive)(Main.mnuCubeSearchCubes, "2")
+                  Assert.Equal(1, Receive.CubeBatchesBindingSource.Count)
+                  Assert.Equal(2, CInt(Receive.CubeBatchesBindingSource.Current("BatchID")))
+                  Receive.Close()
+                  Dim Batches = Searched(Of frmCubesBatches)(Main.mnuCubeCubeBatches, "2")
+                  Assert.Equal(1, CType(Batches.Controls.Find("masterGrid", True)(0), DataGridView).RowCount)
+                  Assert.Equal("C-2", CType(Batches.Controls.Find("detailsGrid", True)(0), DataGridView).Rows(0).Cells("CubeIX").Value)
+                  Batches.Close()
+                  Dim Reg = Searched(Of frmCubeReg)(Main.mnuCubeRegister, "2")
+                  Assert.Equal(1, Reg.CubesBindingSource.Count)
+                  Reg.dgvGrid.CurrentCell = Reg.dgvGrid.Rows(0).Cells("Load")
+                  Reg.dgvGrid.CurrentRow.Cells("Load").Value = 560
+                  Reg.mnuTFail5.PerformClick()
+                  Reg.CubesBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal(560, CInt(Labbie.LookupValue("SELECT Load FROM Cubes WHERE CubeIX='C-2'")))
+                  Assert.Equal(-2, CInt(Labbie.LookupValue("SELECT FailPattn FROM Cubes WHERE CubeIX='C-2'")))
+                  Reg.Close()
+              End Sub)
+    End Sub
+
+    ' Job 19: Cube Reports > Report to Client shows the strength report of the batch searched for;
+    ' Cubes > Preview and Print Results marks the approved batch to e-mail as e-mailed.
+    <Fact>
+    Public Sub TheStrengthReportShowsTheBatchAndTheBatchIsMarkedEmailed()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today)
+                  Exec("UPDATE CubeBatches SET [Approved?]=?, [Printed?]=?, [ResultByEmail?]=?, [EMailed?]=? WHERE BatchID=?", True, False, True, False, 1)
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim Report = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Assert.Equal("C-1", Column(ViewerRows(Report), "CubeIX"))
+                  Report.Close()
+                  Searched(Of frmReports)(Main.mnuCubeViewPrint, "1,2", Sub(S)
+                                                                          S.chkCreateEmails.Checked = True
+                                                                          S.chkFaxResults.Checked = False
+                                                                          S.chkPrintPosting.Checked = False
+                                                                          S.chkResultsCollection.Checked = False
+                                                                          S.chkPrintFileCopy.Checked = False
+                                                                      End Sub, "cmdPrintedMark")
+                  Assert.True(Shown("mark these 1 reports as e-mailed"), String.Join(" | ", Messages))
+                  Assert.Equal("1", Labbie.ListValues("SELECT BatchID FROM CubeBatches WHERE [EMailed?]=True"))
+              End Sub)
+    End Sub
+
+    ' Job 20: Cube Reports > Cube Progress, Statistics by Month and Cube Variation Graphs show the rows of their period.
+    <Fact>
+    Public Sub TheCubeReportsShowTheRowsOfTheirPeriod()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today.AddMonths(-2))
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim LastWeek As Action(Of frmSearch) = Sub(S)
+                                                              S.chkDatesAll.Checked = False
+                                                              S.cboWhichDate.Text = "Date Cast"
+                                                              S.dtpDateFrom.Value = Today.AddDays(-10)
+                                                              S.dtpDateTo.Value = Today
+                                                          End Sub
+                  Assert.Equal("C-1", Column(ViewerRows(Searched(Of frmReports)(Main.mnuReportCubeProgress, "", LastWeek)), "CubeIX"))
+                  Main.mnuReportCubeSummary.PerformClick()
+                  Dim Stats = ViewerRows(MyProject.Forms.frmReports.AnyReport)
+                  Stats.Sort = "Yr, Mth"
+                  Assert.Equal(Today.AddMonths(-2).Month & "," & Today.AddDays(-7).Month, Column(Stats, "Mth"))
+                  Assert.Equal("C-1", Column(ViewerRows(Searched(Of frmReports)(Main.mnuReportCubeVarWithDetail, "", LastWeek)), "CubeIX"))
+              End Sub)
+    End Sub
+
+    ' Job 21: Cubes > Cube Receiving form, with the data of the batch searched for, or blank.
+    <Fact>
+    Public Sub TheReceivingFormShowsTheBatchOrIsBlank()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim Rows = ViewerRows(Searched(Of frmReports)(Main.mnuCubeReceiveData, "2"))
+                  Assert.Equal("2", Column(Rows, "BatchID"))
+                  Assert.Equal("Test Client", Column(Rows, "Client"))
+                  Assert.Equal(0, ViewerRows(Open(Of frmReports)(Main.mnuCubeReceiveBlank)).Count)
+              End Sub)
+    End Sub
+
+    ' Job 22: Cube Reports > Cube List puts the year's cube numbers on the clipboard, a blank row per gap,
+    ' with their count and a warning of the orphans.
+    <Fact>
+    Public Sub TheCubeListShowsGapsAndOrphans()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddClientProject()
+                  Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, RefOur) VALUES (?,?,?,?)", 1, "TST", 1, "B1")
+                  For Each Cube In {"24/00001:1", "24/00003:1", "24/00004:9", "23/00002:1"}
+                      Exec("INSERT INTO Cubes (CubeIX, BatchID) VALUES (?,?)", Cube.Split(":"c)(0), CInt(Cube.Split(":"c)(1)))
+                  Next
+                  ' The year prefix is asked for in an input box.
+                  OnDialog(Function(f) f.Controls.OfType(Of TextBox)().Any(), Sub(f)
+                                                                                f.Controls.OfType(Of TextBox)().First().Text = "24"
+                                                                                f.AcceptButton.PerformClick()
+                                                                            End Sub)
+                  MyProject.Forms.MDImain.mnuReportCubeList.PerformClick()
+                  If DialogFailure IsNot Nothing Then Throw DialogFailure
+                  Assert.True(Shown("3 Cube numbers placed on Clipboard"), String.Join(" | ", Messages))
+                  Assert.True(Shown("WARNING: 1 cubes are orphaned"))
+                  Dim Lines = Clipboard.GetText().Split(ControlChars.Lf)
+                  Assert.Equal({"24/00001", "", "24/00003", "24/00004", "COUNT:"}, Lines.Skip(1).Select(Function(l) l.Split(ControlChars.Tab)(0)).ToArray())
+              End Sub)
+    End Sub
+
+    ' Job 23: Cubes > Verification of Scale / Press save a check; Cube Reports > Verification of Scale / Press Report list them.
+    <Fact>
+    Public Sub AScaleAndAPressCheckAreSavedAndReported()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim Scale = Open(Of frmCheckScale)(Main.mnuCubeVerificationScale)
+                  Scale.BindingNavigatorAddNewItem.PerformClick()
+                  Scale.dgvCheckScale.CurrentRow.Cells(2).Value = "S-100"
+                  Scale.dgvCheckScale.CurrentRow.Cells(5).Value = 5001
+                  Scale.ScaleChecksBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal(5001, CInt(Labbie.LookupValue("SELECT WeightA FROM ScaleChecks WHERE SerialNo='S-100'")))
+                  Scale.Close()
+                  Dim Press = Open(Of frmCheckPress)(Main.mnuCubeVerificationPress)
+                  Press.BindingNavigatorAddNewItem.PerformClick()
+                  Press.txt1.Text = "101"
+                  Leave(Press.txt1)
+                  Press.CubePressChecksBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal(101, CInt(Labbie.LookupValue("SELECT Press_100 FROM CubePressChecks")))
+                  Press.Close()
+                  Assert.Equal("S-100", Column(ViewerRows(Open(Of frmReports)(Main.mnuReportScale)), "SerialNo"))
+                  Assert.Equal("101", Column(ViewerRows(Open(Of frmReports)(Main.mnuReportPress)), "Press_100"))
+                  Assert.False(Shown("failed"), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
     ' Job 24: Cubes > Curing Bath Temperature saves a reading.
     <Fact>
     Public Sub ABathTemperatureReadingIsSaved()

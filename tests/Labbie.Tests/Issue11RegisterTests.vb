@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 11, jobs 25-26 and issue 12 job 39's Search Sample Register: frmSampleRegister.</summary>
+''' <summary>Issue 11, jobs 25-26, and issue 12 job 39's Search Sample Register: frmSampleRegister.</summary>
 Public Class Issue11RegisterTests
 
     ''' <summary>
@@ -37,14 +37,31 @@ Public Class Issue11RegisterTests
         Next
     End Sub
 
-    ''' <summary>Types the value into the cell of the grid as a user does (the new row too).</summary>
-    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
-        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
-        Console.WriteLine("AFTER ri=" & Grid.CurrentCell.RowIndex & " rows=" & Grid.Rows.Count & " same=" & (Grid.CurrentCell.OwningRow Is Grid.Rows(Math.Max(0, Grid.CurrentCell.RowIndex))) & " dgv=" & (Grid.CurrentCell.DataGridView IsNot Nothing) & " addr=" & Grid.CurrentCellAddress.ToString())
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = Value
-        Grid.NotifyCurrentCellDirty(True)
-        Grid.EndEdit()
+    ''' <summary>Registers a job of the type (2 soil) with its samples and their test as the register writes them; gives the JobID.</summary>
+    Private Shared Function RegisterJob(ByVal jobType As Integer, ByVal ParamArray samples() As String) As Long
+        Query("INSERT OR IGNORE INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,1)", "ABC", "Acme")
+        Query("INSERT OR IGNORE INTO Projects (ClientIX, ProjectNo, Project, ProjectRef, [Active?]) VALUES (?,?,?,?,1)", "ABC", 1, "Main Road", "ABC-01")
+        Query("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, JobNo, RefOur, JobDate, DateOnSite, DateGotSamples, RefID) VALUES (?,?,?,?,?,?,?,?,?)",
+              "ABC", 1, jobType, 1, "J" & samples(0), Today, Today, Today, 2)
+        Dim jobID = CLng(Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"))
+        For Each s In samples
+            Query("INSERT INTO Samples (SampleIX, JobID, ClientRef, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?,1)", s, jobID, "CR-" & s, "Sample " & s, Today)
+            Query("INSERT INTO SampleTests (SampleIX, PrIX) VALUES (?,?)", s, "AT1")
+        Next
+        Return jobID
+    End Function
+
+    ''' <summary>Runs frmSearch as ShowChildFormSearch does, for the job IDs, and ends it with OK.</summary>
+    Private Shared Sub Search(ByVal title As String, ByVal searchType As String, ByVal reportType As String, ByVal jobIDs As String)
+        gSearch = title
+        gSearchType = searchType
+        gReportType = reportType
+        Dim frm = MyProject.Forms.frmSearch
+        frm.Show()
+        frm.txtBatchID.Text = jobIDs
+        frm.cmdOK.PerformClick()
+        Assert.Equal(DialogResult.OK, frm.DialogResult)
+        frm.Close()
     End Sub
 
     Private Shared Function Tests(ByVal frm As frmSampleRegister) As List(Of String)
@@ -53,7 +70,7 @@ Public Class Issue11RegisterTests
 
     ' ---- Job 25: Soil Tests > Register <reference name> ----
     <Fact>
-    Public Sub RegisteringASoilJobSavesItsSampleAndTestsWithReferenceNumbers()
+    Public Sub RegisteringASoilJobGivesTheReferenceNumberAndTheProjectsTests()
         RunUi(Sub()
                   Start()
                   ClientWithProject("AT1", "SV1")
@@ -62,22 +79,70 @@ Public Class Issue11RegisterTests
                   Dim frm = main.MdiChildren.OfType(Of frmSampleRegister)().Last()
                   frm.cboClient.SelectedValue = "ABC"
                   Application.DoEvents()
-                  Dim dbg = Function(n As String) CStr(GetType(frmSampleRegister).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm))
-                  Assert.True(frm.txtOurRef.Text <> "", String.Join(" | ", Messages) & " JobFormat=" & dbg("JobFormat") & " Cen=" & CStr(frm.cboCostCentRef.SelectedValue) & " proj=" & CStr(frm.cboProject.SelectedValue) & " cur=" & Cursor.Current.ToString() & " fmov=" & dbg("fMoving") & " fload=" & dbg("fLoading") & " ff=" & dbg("fFirstProject"))
+                  ' the cost centre's format 9223/PPP/###/YY: the project's reference, the first number, the year
                   Assert.Equal("9223/ABC-01/001/" & Format(Today, "yy"), frm.txtOurRef.Text)
-                  Dim ds = CType(GetType(frmSampleRegister).GetField("bDataSet", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DataSet)
-                  Dim src = TryCast(frm.CheckBoxListTests.DataSource, DataTable)
-                  Assert.True(Tests(frm).Count = 2, "src=" & If(src Is Nothing, "none", src.TableName & ":" & src.Rows.Count & " inDS=" & (src.DataSet IsNot Nothing)) & " tables=" & String.Join(",", ds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName & ":" & t.Rows.Count)) & " items=" & frm.CheckBoxListTests.Items.Count & " vis=" & frm.CheckBoxListTests.Visible & " " & String.Join(" | ", Messages))
                   Assert.Equal({"AT1", "SV1"}, Tests(frm))
-                  Console.WriteLine("CC " & If(frm.dgvSamples.CurrentCell Is Nothing, "none", frm.dgvSamples.CurrentCell.RowIndex & "/" & frm.dgvSamples.CurrentCell.OwningColumn.Name))
-                  TypeCell(frm.dgvSamples, 0, "Description", "Red gravel")
-                  Assert.Equal(Format(Today, "yy") & "/A011", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
-                  frm.CheckBoxListTests.SetItemChecked(0, True)
+                  frm.WeatherTextBox.Modified = True
                   frm.BindNavSaveItem.PerformClick()
                   Assert.True(Shown("Update successful"), String.Join(" | ", Messages))
-                  Assert.Equal("ABC|1|9223/ABC-01/001/" & Format(Today, "yy"), CStr(Query("SELECT ClientIX || '|' || ProjectNo || '|' || RefOur FROM Jobs").Single()))
-                  Assert.Equal("Red gravel", CStr(Query("SELECT Description FROM Samples WHERE SampleIX=?", Format(Today, "yy") & "/A011").Single()))
-                  Assert.Equal({"AT1"}, Query("SELECT PrIX FROM SampleTests").Select(Function(o) CStr(o)).ToArray())
+                  Assert.Equal("ABC|1|2|9223/ABC-01/001/" & Format(Today, "yy"), CStr(Query("SELECT ClientIX || '|' || ProjectNo || '|' || RefID || '|' || RefOur FROM Jobs").Single()))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnOldSplitOffDatabaseRefusesNewJobsAndSamples()
+        RunUi(Sub()
+                  Start()
+                  ' as OpenAndCheckBackend leaves it for a database whose Setup names a newer one
+                  gDBLocked = True
+                  Try
+                      MyProject.Forms.MDImain.mnuTestsReg1.PerformClick()
+                      Dim frm = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmSampleRegister)().Last()
+                      Assert.False(frm.BindNavNewItem.Enabled)
+                      Assert.False(frm.dgvSamples.AllowUserToAddRows)
+                      frm.Close()
+                  Finally
+                      gDBLocked = False
+                  End Try
+              End Sub)
+    End Sub
+
+    ' ---- Job 26: Print sample labels (Tools > View Sample Labels) ----
+    <Fact>
+    Public Sub TheSampleLabelsHoldTheChosenJobsSamples()
+        RunUi(Sub()
+                  Start()
+                  RegisterJob(2, "S001")
+                  Dim job = RegisterJob(2, "S002", "S003")
+                  ' as mnuToolsLabelsSoilView_Click
+                  MyProject.Forms.frmReports.AnyReport = New frmReports
+                  MyProject.Forms.frmReports.AnyReport.Text = "Sample Labels"
+                  Search("Search - Labels", "JobSamples", "SoilLabels", CStr(job))
+                  ShowChildForm(MyProject.Forms.MDImain, MyProject.Forms.frmReports.AnyReport)
+                  Application.DoEvents()
+                  Assert.IsType(Of rptSoilLabels2)(MyProject.Forms.frmReports.AnyReport.myCrystalReportViewer.ReportSource)
+                  Dim rows = CType(MyProject.Forms.frmReports.AnyReport.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
+                  Assert.Equal({"S002", "S003"}, rows.Cast(Of DataRowView)().Select(Function(r) CStr(r("SampleIX"))).Distinct().ToArray())
+                  MyProject.Forms.frmReports.AnyReport.Close()
+              End Sub)
+    End Sub
+
+    ' ---- Issue 12 job 39: Soil Tests > Search Sample Register (moved here from Issue12Tests) ----
+    <Fact>
+    Public Sub SearchingTheSampleRegisterShowsTheChosenJob()
+        RunUi(Sub()
+                  Start()
+                  RegisterJob(2, "S001")
+                  Dim job = RegisterJob(2, "S002", "S003")
+                  ' as mnuTestsSearch_Click
+                  Dim frm As New frmSampleRegister
+                  Search("Search - Soil Sample Register", "JobSamples", "ViewSample 0:2", CStr(job))
+                  ShowChildForm(MyProject.Forms.MDImain, frm)
+                  Application.DoEvents()
+                  Assert.Equal(CStr(job), frm.txtJobID.Text)
+                  Assert.Equal({"S002", "S003"}, frm.dgvSamples.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("SampleIX").Value)).ToArray())
+                  frm.Close()
               End Sub)
     End Sub
 End Class

@@ -73,13 +73,16 @@ Public Class Issue11Tests
                       TypeCell(frm.dgvHydroData, CInt(rd(0)), "TempRead", "20")
                   Next
                   Assert.Equal(62.5, CDbl(frm.dgvHydroData.Rows(0).Cells("PercFiner").Value))
-                  Assert.Equal(0.03256, CDbl(frm.dgvHydroData.Rows(0).Cells("Diamm").Value))
+                  ' Diamm is a Single column: 5 decimals, as the form rounds it.
+                  Assert.Equal(0.03256, CDbl(frm.dgvHydroData.Rows(0).Cells("Diamm").Value), 5)
                   Answers.Enqueue(DialogResult.Cancel) ' linear interpolation only
                   frm.cmdInterpolate.PerformClick()
-                  ' log-linear between 0.01334 mm (25 %) and 0.02147 mm (50 %).
-                  Assert.InRange(Val(frm.txtPass00020.Text), 46.2, 46.35)
+                  ' log-linear at 0.015 mm (txtPass00150) between 0.01334 mm (25 %) and 0.02147 mm (50 %),
+                  ' and at 0.026 mm between 0.02147 mm (50 %) and 0.03256 mm (62.5 %).
+                  Assert.InRange(Val(frm.txtPass00150.Text), 31.1, 31.2)
+                  Assert.InRange(Val(frm.txtPass00260.Text), 55.7, 55.8)
                   frm.cmdOK.PerformClick()
-                  Assert.InRange(CDbl(Labbie.LookupValue("SELECT Pass00020 FROM Hydro WHERE SampleIX='S1'", 0)), 46.2, 46.35)
+                  Assert.InRange(CDbl(Labbie.LookupValue("SELECT Pass00150 FROM Hydro WHERE SampleIX='S1'", 0)), 31.1, 31.2)
                   Assert.Equal(7, Labbie.LookupInt("SELECT Count(*) FROM HydroTimes WHERE SampleIX='S1'"))
               End Sub)
     End Sub

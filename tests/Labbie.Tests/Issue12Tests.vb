@@ -346,20 +346,5 @@ Public Class Issue12Tests
               End Sub)
     End Sub
 
-    <Fact>
-    Public Sub SearchingTheSampleRegisterShowsTheChosenJob()
-        RunUi(Sub()
-                  Start()
-                  RegisterJob(2, "AT1", "S001")
-                  Dim job = RegisterJob(2, "AT1", "S002", "S003")
-                  ' as mnuTestsSearch_Click
-                  Dim frm As New frmSampleRegister
-                  Search("Search - Soil Sample Register", "JobSamples", "ViewSample 0:2", CStr(job))
-                  ShowChildForm(MyProject.Forms.MDImain, frm)
-                  Application.DoEvents()
-                  Assert.Equal(CStr(job), frm.txtJobID.Text)
-                  Assert.Equal({"S002", "S003"}, frm.dgvSamples.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("SampleIX").Value)).ToArray())
-                  frm.Close()
-              End Sub)
-    End Sub
+    ' Search Sample Register (job 39): see Issue11RegisterTests.SearchingTheSampleRegisterShowsTheChosenJob.
 End Class

@@ -83,7 +83,9 @@ Public Module TestSupport
     ''' (OpenDatabase), with the path in the program's own backslash form.
     ''' </summary>
     Public Function NewDatabase() As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-test-" & Guid.NewGuid().ToString("N") & ".mdb")
+        ' Beside the tests, not in /tmp: there the folder has no creation date, which the licence code reads.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases")).FullName
+        Dim file = IO.Path.Combine(folder, "labbie-test-" & Guid.NewGuid().ToString("N") & ".mdb")
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
             cn.Open()
             Using cmd = cn.CreateCommand()
