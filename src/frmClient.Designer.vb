@@ -648,7 +648,8 @@ Partial Class frmClient
         'chkVATable
         '
         Me.chkVATable.Cursor = System.Windows.Forms.Cursors.Default
-        Me.chkVATable.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ClientsBindingSource, "VATable?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkVATable.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ClientsBindingSource, "VATable?", True))
         Me.chkVATable.Location = New System.Drawing.Point(104, 14)
         Me.chkVATable.Name = "chkVATable"
         Me.chkVATable.Size = New System.Drawing.Size(18, 24)
@@ -660,7 +661,8 @@ Partial Class frmClient
         Me.chkActive.Checked = True
         Me.chkActive.CheckState = System.Windows.Forms.CheckState.Checked
         Me.chkActive.Cursor = System.Windows.Forms.Cursors.Default
-        Me.chkActive.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ClientsBindingSource, "Active?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkActive.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ClientsBindingSource, "Active?", True))
         Me.chkActive.Location = New System.Drawing.Point(368, 32)
         Me.chkActive.Name = "chkActive"
         Me.chkActive.Size = New System.Drawing.Size(72, 17)
@@ -816,7 +818,8 @@ Partial Class frmClient
         '
         Me.chkBlocked.AutoSize = True
         Me.chkBlocked.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.chkBlocked.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ClientsBindingSource, "Blocked?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkBlocked.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ClientsBindingSource, "Blocked?", True))
         Me.chkBlocked.Location = New System.Drawing.Point(480, 32)
         Me.chkBlocked.Name = "chkBlocked"
         Me.chkBlocked.Size = New System.Drawing.Size(71, 17)

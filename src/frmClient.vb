@@ -129,6 +129,8 @@ Public Class frmClient
 
     Private Sub ClientsBindingNavigatorSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClientsBindingNavigatorSaveItem.Click
         ' Pushes pending control edits into the row so HasChanges can see them.
+        ' (Mono's EndEdit does not copy the bound boxes into the row.)
+        WriteBoundValues(ClientsBindingSource)
         Me.ClientsBindingSource.EndEdit()
         If Me.LabbieDataSet2.HasChanges() Then
             SaveClientData()
@@ -345,6 +347,7 @@ L1:
         ' SaveClientData handles its own errors with On Error, so these catches only see
         ' exceptions from EndEdit or HasChanges.
         Try
+            WriteBoundValues(ClientsBindingSource)
             Me.ClientsBindingSource.EndEdit()
             If Me.LabbieDataSet2.HasChanges() Then
                 SaveClientData()
@@ -461,6 +464,11 @@ L1:
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         DisableAddNew()
         ActivateClientData()
+    End Sub
+
+    Private Sub ClientsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles ClientsBindingSource.ListChanged
+        ' Mono's BindingSource stays on the current row when Add New adds one: go to the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then ClientsBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub BindingNavigatorSearchItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorSearchItem.KeyDown

@@ -44,7 +44,7 @@ Partial Class frmComponents
         Me.cmdCancel = New System.Windows.Forms.Button
         Me.cmdHelp = New System.Windows.Forms.Button
         Me.ComponentsTableAdapter = New Labbie.LabbieDataSet2TableAdapters.ComponentsTableAdapter
-        Me.dgvComponents = New System.Windows.Forms.DataGridView
+        Me.dgvComponents = New BoundGrid ' Mono: see BoundGrid
         Me.PrIX = New System.Windows.Forms.DataGridViewComboBoxColumn
         Me.PrIX2 = New System.Windows.Forms.DataGridViewComboBoxColumn
         CType(Me.BindNav, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -18,6 +18,11 @@ Partial Public Class frmCubeReceive
         gReportType = "ViewCube"
     End Sub
 
+    Private Sub BindNavPosition_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindNavPosition.Click
+        ' The position is selected, so that the number of the batch wanted can be typed over it.
+        BindNavPosition.SelectAll()
+    End Sub
+
     Private Sub BindNavDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindNavDelete.Click
         If Me.CubeBatchesBindingSource.Current Is Nothing Then Exit Sub
         If MsgBoxResult.Yes = MsgBox("Do you really want to Delete this Batch and all its Cubes?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete current record?") Then
@@ -184,6 +189,11 @@ Partial Public Class frmCubeReceive
         cmdOurRefNext_Click(sender, e)
     End Sub
 
+    Private Sub cboProject_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProject.SelectionChangeCommitted
+        ' SelectedIndexChanged has already given the prices and Our Ref: the batch has changed.
+        BindNavSaveItem.Enabled = True
+    End Sub
+
     Private Sub cboProject_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProject.TextChanged
         ' Without a project the batch fields stay disabled, but a project can still be typed.
         If fLoading Or fMoving Then Exit Sub
@@ -330,6 +340,26 @@ Partial Public Class frmCubeReceive
         e.Cancel = True
     End Sub
 
+    Private Sub dgvCubes_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgvCubes.CellValidating
+        ' A typed value that can't be stored in the cube's field is refused, and the cell kept for another.
+        Dim Col As DataColumn = Me.LabbieDataSet2.Cubes.Columns(dgvCubes.Columns(e.ColumnIndex).DataPropertyName)
+        If Not dgvCubes.IsCurrentCellDirty Or Col Is Nothing Or e.FormattedValue & "" = "" Then Exit Sub
+        Try
+            Convert.ChangeType(e.FormattedValue, Col.DataType)
+        Catch
+            MsgBox("Please enter a valid " & dgvCubes.Columns(e.ColumnIndex).HeaderText, MsgBoxStyle.Critical)
+            e.Cancel = True
+        End Try
+    End Sub
+
+    Private Sub dgvCubes_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvCubes.CellValueChanged
+        BindNavSaveItem.Enabled = True
+    End Sub
+
+    Private Sub dgvCubes_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvCubes.UserDeletingRow
+        e.Cancel = MsgBoxResult.No = MsgBox("Do you really want to Delete this Cube?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Delete Selected Cube?")
+    End Sub
+
     Private Sub dgvBilling_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvBilling.DataError
         e.Cancel = True
     End Sub
@@ -358,6 +388,40 @@ Partial Public Class frmCubeReceive
         Exit Sub
 L1:
         MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "Error in Sub dgvBilling_CellEndEdit in " & Name)
+    End Sub
+
+    Private Sub dgvBilling_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgvBilling.CellBeginEdit
+        ' BillingGridUpdate fills a fresh table, so the item list is rebound to it before each edit.
+        If dgvBilling.Columns(e.ColumnIndex) Is dgvCombo Then dgvCombo.DataSource = bDataSet.Tables("ThisProjectPrices")
+    End Sub
+
+    Private Sub dgvBilling_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgvBilling.EditingControlShowing
+        ' The grid reuses its item list, so it is joined to ComboBox_SelectedIndexChanged once.
+        If Not TypeOf e.Control Is ComboBox Then Exit Sub
+        RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBox_SelectedIndexChanged
+        AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBox_SelectedIndexChanged
+    End Sub
+
+    Private Sub ComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+        ' The chosen price gives the line its description, unit and rate, and the quantity it bills
+        ' for (the batch's cubes or its km).
+        Dim Price() As DataRow = bDataSet.Tables("ThisProjectPrices").Select("PrIX = '" & Replace(sender.SelectedValue & "", "'", "''") & "'")
+        If Price.Length = 0 Then Exit Sub
+        With dgvBilling.CurrentRow
+            .Cells("Description").Value = Price(0)("Description")
+            .Cells("Unit").Value = Price(0)("Unit")
+            .Cells("Rate").Value = Price(0)("Rate")
+            .Cells("Qty").Value = IIf(Price(0)("BillFor") & "" = "Sample", Me.CubesBindingSource1.Count, IIf(Price(0)("BillFor") & "" = "Travel", Val(cbokm.Text), 0))
+            .Cells("Total").Value = Math.Round(Val(.Cells("Rate").Value & "") * Val(.Cells("Qty").Value & ""), 2)
+        End With
+    End Sub
+
+    Private Sub dgvBilling_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dgvBilling.Validating
+        ' The invoices of the batch's billing lines are gathered for the invoice calculation (InvCal).
+        If dgvBilling.Rows.Count <= 1 Then Exit Sub
+        If InvNo <> 0 Then BatchID = InvNo
+        If InStr(BatchIDs & ",", "," & BatchID & ",") = 0 Then BatchIDs &= "," & BatchID
+        InvCal = Mid(BatchIDs, 2)
     End Sub
 #End Region
 

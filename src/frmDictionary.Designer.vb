@@ -40,7 +40,7 @@ Partial Class frmDictionary
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.BindNavSaveItem = New System.Windows.Forms.ToolStripButton
-        Me.dgvDictionary = New System.Windows.Forms.DataGridView
+        Me.dgvDictionary = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -14,6 +14,9 @@ Public Class frmHolidays
         Try
             Me.HolidaysTableAdapter.Connection.ConnectionString = ConStr
             Me.HolidaysTableAdapter.Fill(Me.LabbieDataSet2.Holidays)
+            ' Mono's grid takes a row added to its list for its own new row and adds a blank one (a
+            ' null Holidate): it shows no new row, and rows come from Add New.
+            Me.dgvHolidays.AllowUserToAddRows = False
             GetGridColumns()
             ' CoHDate is only known after GetGridColumns, so the sort has to come after it.
             Me.dgvHolidays.Sort(dgvHolidays.Columns(CoHDate), System.ComponentModel.ListSortDirection.Ascending)
@@ -75,6 +78,10 @@ Public Class frmHolidays
         Dirty = True
         BindingNavigatorSaveItem.Enabled = True
     End Sub
+    Private Sub HolidateDateTimePicker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HolidateDateTimePicker.ValueChanged
+        ' Mono's date picker raises no TextChanged when a date is picked.
+        If HolidateDateTimePicker.Enabled Then HolidateDateTimePicker_TextChanged(sender, e)
+    End Sub
     ''' <summary>
     ''' This needs a current row in the grid.
     ''' </summary>
@@ -82,6 +89,8 @@ Public Class frmHolidays
         'Here we are finding the columns we want to 
         'populate with the same values by column name 
         'so no matter in what order they are in
+        ' Mono's grid gives a row added to its empty list no current cell.
+        If dgvHolidays.CurrentRow Is Nothing Then dgvHolidays.CurrentCell = dgvHolidays.Rows(HolidaysBindingSource.Position).Cells(CoHDate)
         CType(dgvHolidays.CurrentRow.Cells(CoHDate), DataGridViewCell).Value = HolidateDateTimePicker.Text
         CType(dgvHolidays.CurrentRow.Cells(CoModBy), DataGridViewCell).Value = gUser
         CType(dgvHolidays.CurrentRow.Cells(CoModOn), DataGridViewCell).Value = Now()

@@ -221,6 +221,9 @@ Err_:
     ''' </summary>
     Private Sub GetData()
         Dim connection As OleDbConnection
+        ' Mono: a grid still bound while the lists are reset moves to its old row, past the end of
+        ' the new list ("y" out of range). Unbound here; every caller binds it again.
+        dgvInvItems.DataSource = Nothing
         connection = New OleDbConnection(ConStr)
 
         ' Open the connection.

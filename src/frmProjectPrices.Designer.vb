@@ -71,8 +71,9 @@ Partial Class frmProjectPrices
         '
         'ProjectPricesBindingSource
         '
-        Me.ProjectPricesBindingSource.DataMember = "FK_ProjectPricesPrices"
+        ' DataSource before DataMember: Mono drops a DataMember that the source (not yet initialised) lacks.
         Me.ProjectPricesBindingSource.DataSource = Me.PricesBindingSource
+        Me.ProjectPricesBindingSource.DataMember = "FK_ProjectPricesPrices"
         '
         'PricesBindingSource
         '

@@ -254,6 +254,8 @@ eSub:   MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "Error in Sub BindingNa
             cboClient.Focus()
 
             ProjectsBindingSource.AddNew()
+            ' Mono's BindingSource stays on the current row when it adds one: go to the new row, as .NET does.
+            ProjectsBindingSource.Position = ProjectsBindingSource.Count - 1
         End If
 
 Ex:     Exit Sub

@@ -29,6 +29,9 @@ Partial Public Class frmProjects
         SQL = "SELECT PrIX, Test, Rate FROM Prices"
         SQL += " WHERE " & Wher & " ORDER BY PrIX"
         Dim rs As New Recordset
+        ' Mono's grid takes the first row added to its empty list for its new row and fails: it
+        ' shows no new row while the rows are added.
+        dgvProjectPrice.AllowUserToAddRows = False
         With rs
             .Open(SQL, ad)
             Do While .EOF = False
@@ -38,6 +41,8 @@ Partial Public Class frmProjects
                     DupNames = DupNames & "," & .Fields("PrIX").Value
                 Else
                     ProjectPricesBindingSource.AddNew()
+                    ' Mono's BindingSource stays on the current row when it adds one: go to the new row.
+                    ProjectPricesBindingSource.Position = ProjectPricesBindingSource.Count - 1
                     ProjectPricesBindingSource.Current("PrIX") = .Fields("PrIX").Value
                     ProjectPricesBindingSource.Current("ClientIX") = txtClientIX.Text
                     ProjectPricesBindingSource.Current("ProjectNo") = txtProjectNo.Text
@@ -60,6 +65,7 @@ Partial Public Class frmProjects
         ' The rows exist only in the binding source until saved, so this enables Save and OK.
         DataIsDirty(True)
 Fin:
+        dgvProjectPrice.AllowUserToAddRows = True
         ' ErrMsg changes before the summary step, so an error from here on resumes at Xit instead
         ' of looping back to Fin.
         ErrMsg = "Re-loading the data into the ProjectPrices table"

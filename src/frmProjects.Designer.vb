@@ -351,28 +351,32 @@ Partial Class frmProjects
         'chkCollected
         '
         resources.ApplyResources(Me.chkCollected, "chkCollected")
-        Me.chkCollected.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjectsBindingSource, "ResultByPickUp?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkCollected.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjectsBindingSource, "ResultByPickUp?", True))
         Me.chkCollected.Name = "chkCollected"
         Me.chkCollected.UseVisualStyleBackColor = True
         '
         'chkPrinted
         '
         resources.ApplyResources(Me.chkPrinted, "chkPrinted")
-        Me.chkPrinted.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjectsBindingSource, "ResultByPost?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkPrinted.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjectsBindingSource, "ResultByPost?", True))
         Me.chkPrinted.Name = "chkPrinted"
         Me.chkPrinted.UseVisualStyleBackColor = True
         '
         'chkFaxed
         '
         resources.ApplyResources(Me.chkFaxed, "chkFaxed")
-        Me.chkFaxed.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjectsBindingSource, "ResultByFax?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkFaxed.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjectsBindingSource, "ResultByFax?", True))
         Me.chkFaxed.Name = "chkFaxed"
         Me.chkFaxed.UseVisualStyleBackColor = True
         '
         'chkEmailed
         '
         resources.ApplyResources(Me.chkEmailed, "chkEmailed")
-        Me.chkEmailed.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjectsBindingSource, "ResultByEmail?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkEmailed.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjectsBindingSource, "ResultByEmail?", True))
         Me.chkEmailed.Name = "chkEmailed"
         Me.chkEmailed.UseVisualStyleBackColor = True
         '
@@ -742,8 +746,9 @@ Partial Class frmProjects
         '
         'ProjectPricesBindingSource
         '
-        Me.ProjectPricesBindingSource.DataMember = "ProjectsClientPrices"
+        ' DataSource before DataMember: Mono drops a DataMember that the source (not yet initialised) lacks.
         Me.ProjectPricesBindingSource.DataSource = Me.ProjectsBindingSource
+        Me.ProjectPricesBindingSource.DataMember = "ProjectsClientPrices"
         '
         'ProjectPricesTableAdapter
         '
@@ -760,7 +765,8 @@ Partial Class frmProjects
         '
         resources.ApplyResources(Me.chkActive, "chkActive")
         Me.chkActive.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.chkActive.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ProjectsBindingSource, "Active?", True))
+        ' Checked, not CheckState: Mono's Binding cannot turn a Yes/No field into a CheckState.
+        Me.chkActive.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ProjectsBindingSource, "Active?", True))
         Me.chkActive.Name = "chkActive"
         '
         'cmdStats

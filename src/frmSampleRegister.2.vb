@@ -310,6 +310,8 @@ Err_Handler:
         List = ListValues(SQL)
 
         SetComboListInt(cboCostCentRef, List, True)
+        ' The filled list chose its first centre while loading: none, so that choosing it reads its job format.
+        cboCostCentRef.SelectedIndex = -1
 
         ' Stores the type just loaded, so a later call without fForce skips reloading while the
         ' type is unchanged.

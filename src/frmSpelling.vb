@@ -174,7 +174,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
     Private Sub frmSpelling_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Me.current = My.Application.OpenForms
-        For I = 0 To current(0).Controls.Count
+        For I = 0 To current(gTransfer).Controls.Count - 1 ' the calling form's controls (current(0), the main window, was a slip)
             ' gTransfer names the calling form. OpenForms is indexed by that name, and only
             ' frmCubeReceive is checked field by field.
             If current(gTransfer).ContainsFocus Then
@@ -184,6 +184,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
                         If action = "fraMain" Then
                             action = ""
                             Contro()
+                            Exit For ' later controls would leave their names in action, which BeginProcess reads
                         End If
                 End Select
             End If
@@ -202,7 +203,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
         txtNotDictionary.Text = txtEdit.Text
         L = ""
         L = txtNotDictionary.Text
-        For I = 0 To current(0).Controls.Count
+        For I = 0 To current(gTransfer).Controls.Count - 1 ' the calling form's controls (current(0), the main window, was a slip)
             action = current(gTransfer).Controls(I).Name
             Select Case gTransfer
                 Case "frmCubeReceive"

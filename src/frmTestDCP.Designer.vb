@@ -62,7 +62,7 @@ Partial Class frmTestDCP
         Me.BindNavSaveItem = New System.Windows.Forms.ToolStripButton
         Me.BindNav = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.Label = New System.Windows.Forms.Label
-        Me.dgvReadings = New System.Windows.Forms.DataGridView
+        Me.dgvReadings = New BoundGrid ' Mono: see BoundGrid
         Me.SampleIXDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ReadingDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TotalBlowsDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn

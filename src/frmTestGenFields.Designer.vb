@@ -40,7 +40,7 @@ Partial Class frmTestGenFields
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.BindNavSaveItem = New System.Windows.Forms.ToolStripButton
-        Me.dgvGenFields = New System.Windows.Forms.DataGridView
+        Me.dgvGenFields = New BoundGrid ' Mono: see BoundGrid
         Me.PricesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.PricesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.PricesTableAdapter
         Me.dcbPrIX = New System.Windows.Forms.DataGridViewComboBoxColumn

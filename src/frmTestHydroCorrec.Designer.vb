@@ -50,7 +50,7 @@ Partial Class frmTestHydroCorrec
         Me.txtCorrection = New System.Windows.Forms.TextBox
         Me.HydroCurvesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.HydroCurvesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.HydroCurvesTableAdapter
-        Me.dgvHydroData = New System.Windows.Forms.DataGridView
+        Me.dgvHydroData = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -284,8 +284,8 @@ Partial Class frmTestHydroCorrec
         '
         'HydroCurvesBindingSource
         '
-        Me.HydroCurvesBindingSource.DataMember = "HydroCorrections_HydroCurves"
         Me.HydroCurvesBindingSource.DataSource = Me.HydroCorrectionsBindingSource
+        Me.HydroCurvesBindingSource.DataMember = "HydroCorrections_HydroCurves"
         '
         'HydroCurvesTableAdapter
         '

@@ -37,8 +37,15 @@ Public Class frmTestHydroCorrec
 
 
         ErrMsg = "Adding Default Record"
+        ' Msg is program-wide: dgvHydroData_GotFocus would take another form's last message for an error here.
+        Msg = ""
         ' The form opens on a new blank record.
+        FollowParent(HydroCurvesBindingSource)
+        FormatBindings(Me)
         Me.HydroCorrectionsBindingSource.AddNew()
+        ' Mono's grid bound its columns before the readings list knew its fields: bind it again.
+        dgvHydroData.DataSource = Nothing
+        dgvHydroData.DataSource = HydroCurvesBindingSource
         fLoading = True
         ' fLoading is still True here, so clearing the go-to combos does not trigger a search.
         cboGoToHydro.SelectedIndex = -1
@@ -123,15 +130,19 @@ ErrLabel:
         If txtHydrometer.Text = "" Then Me.HydroCorrectionsBindingSource.CancelEdit()
         Me.Validate()
         ErrMsg = "HydroCorrectionsBindingSource.EndEdit"
+        WriteBoundValues(HydroCorrectionsBindingSource) ' Mono's EndEdit leaves the boxes' values out
         Me.HydroCorrectionsBindingSource.EndEdit()
         ErrMsg = "HydroTimesBindingSource.EndEdit"
         Me.HydroCurvesBindingSource.EndEdit()
         ' Corrections are written before curves, matching the parent-child relation the curve
         ' binding source follows.
+        ' The curves' changes are taken first: saving a new correction accepts its curves as well
+        ' (the relation's AcceptRejectRule is Cascade), and they would never be written.
+        Dim Curves = CType(Me.LabbieDataSet2.HydroCurves.GetChanges(), LabbieDataSet2.HydroCurvesDataTable)
         ErrMsg = "HydroCorrectionsTableAdapter.Update"
         Me.HydroCorrectionsTableAdapter.Update(Me.LabbieDataSet2.HydroCorrections)
         ErrMsg = "HydroCurvesTableAdapter.Update"
-        Me.HydroCurvesTableAdapter.Update(Me.LabbieDataSet2.HydroCurves)
+        If Curves IsNot Nothing Then Me.HydroCurvesTableAdapter.Update(Curves)
         ErrMsg = "LabbieDataSet2.AcceptChanges"
         Me.LabbieDataSet2.AcceptChanges()
         BindNavSaveItem.Enabled = False
@@ -249,6 +260,7 @@ ErrInvalid:
                 Me.HydroCorrectionsBindingSource.CancelEdit()
             Else
                 ErrMsg = "HydroCorrectionsBindingSource.EndEdit"
+                WriteBoundValues(HydroCorrectionsBindingSource) ' Mono's EndEdit leaves the boxes' values out
                 Me.HydroCorrectionsBindingSource.EndEdit()
             End If
         End If

@@ -42,7 +42,7 @@ Partial Class frmTestLookupMoulds
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.BindNavSaveItem = New System.Windows.Forms.ToolStripButton
-        Me.dgvMoulds = New System.Windows.Forms.DataGridView
+        Me.dgvMoulds = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn

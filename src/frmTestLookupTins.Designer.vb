@@ -42,7 +42,7 @@ Partial Class frmTestLookupTins
         Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton
         Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.BindNavSaveItem = New System.Windows.Forms.ToolStripButton
-        Me.dgvTins = New System.Windows.Forms.DataGridView
+        Me.dgvTins = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.cmdImport = New System.Windows.Forms.Button

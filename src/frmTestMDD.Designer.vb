@@ -52,7 +52,7 @@ Partial Class frmTestMDD
         Me.LookupMouldsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.tabControl1 = New System.Windows.Forms.TabControl()
         Me.tbpTab1 = New System.Windows.Forms.TabPage()
-        Me.dgvMODtrial = New System.Windows.Forms.DataGridView()
+        Me.dgvMODtrial = New BoundGrid() ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewCheckBoxColumn1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()

@@ -62,7 +62,13 @@ Public Class frmTestMDD
 
         ErrMsg = "Adding Default Record"
         FollowParent(MDDdataBindingSource1)
+        FormatBindings(Me)
         MDDsBindingSource.AddNew()
+        ' Mono's grids bound their columns before the trial list knew its fields: bind them again.
+        dgvMODtrial.DataSource = Nothing
+        dgvMODtrial.DataSource = MDDdataBindingSource1
+        dgvResults.DataSource = Nothing
+        dgvResults.DataSource = MDDdataBindingSource1
         fLoading = True
 
         ' fLoading is True here, so clearing the selection does not start a new test through

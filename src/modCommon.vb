@@ -170,6 +170,20 @@ Module modCommon
     End Sub
 
     ''' <summary>
+    ''' Turns on formatting in the control's bindings and its children's, as their designer lines
+    ''' ask: Mono's Binding drops it, and then a Null chart or a date that the control cannot take
+    ''' throws on every move, which stops the list's later events (related lists never follow).
+    ''' </summary>
+    Public Sub FormatBindings(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            For Each b As Binding In c.DataBindings
+                b.FormattingEnabled = True
+            Next
+            FormatBindings(c)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Makes a related list (DataSource a parent BindingSource, DataMember a relation) follow the
     ''' parent's current row and its key, as .NET does; Mono's BindingSource misses a new or
     ''' re-keyed parent row, so its grid shows no rows and cannot add any.

@@ -27,9 +27,6 @@ Module modSetCombo
         cbo.DisplayMember = "Text"
         cbo.ValueMember = "Value"
         cbo.DataSource = Tbl
-        ' A list filled anew has nothing chosen (the callers test SelectedValue = Nothing, then choose,
-        ' and their SelectedIndexChanged must see that choice); a bound combo shows its field instead.
-        If cbo.DataBindings.Count = 0 Then cbo.SelectedIndex = -1
     End Sub
 
     ''' <summary>Integer values: "value,text,..." pairs when Pairs, else texts numbered from 0.</summary>

@@ -308,13 +308,208 @@ Public Class Issue09Tests
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
-                  ' A holiday of this year (adding or deleting a row in Mono's grid fails on this table's key column).
+                  ' A holiday of this year.
                   Labbie.modDatabase.Ad.Execute("INSERT INTO Holidays (Holidate, Holiday) VALUES (#12/25/" & Today.Year & "#, 'Christmas Day')")
                   Main().mnuSetupHolidays.PerformClick()
                   Dim frm = MyProject.Forms.frmHolidays
                   frm.BindingNavigatorCopyHolidays.PerformClick()
                   Assert.True(Shown("The form will CLOSE"))
                   Assert.Equal(New Date(Today.Year + 1, 12, 25), CDate(Scalar("SELECT Max(Holidate) FROM Holidays WHERE Holiday='Christmas Day'")))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AHolidayIsAddedSavedAndDeleted()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Main().mnuSetupHolidays.PerformClick()
+                  Dim frm = MyProject.Forms.frmHolidays
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.HolidateDateTimePicker.Value = New Date(Today.Year, 1, 1)
+                  TypeInto(frm.dgvHolidays.CurrentRow.Cells("Holiday"), "New Year's Day")
+                  frm.BindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal("New Year's Day", Scalar("SELECT Holiday FROM Holidays WHERE Holidate=#1/1/" & Today.Year & "#"))
+                  frm.BindingNavigatorDeleteItem.PerformClick()
+                  frm.BindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal(0, CInt(Scalar("SELECT Count(*) FROM Holidays")))
+                  Assert.False(Shown("Save failed"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HolidaysAreNotCopiedWhenNextYearHasThem()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Holidays (Holidate, Holiday) VALUES (#1/1/" & (Today.Year + 1) & "#, 'New Year''s Day')")
+                  Main().mnuSetupHolidays.PerformClick()
+                  MyProject.Forms.frmHolidays.BindingNavigatorCopyHolidays.PerformClick()
+                  Assert.True(Shown("You already have holidays for next year!"))
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Holidays")))
+                  MyProject.Forms.frmHolidays.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>Shows frmImport for the table (as the File > Import items do) and picks the CSV file in its dialog.</summary>
+    Private Shared Function Importing(ByVal table As String, ByVal csv As String) As frmImport
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-import-" & Guid.NewGuid().ToString("N") & ".csv")
+        IO.File.WriteAllText(file, csv)
+        gWhere = table
+        Dim frm As New frmImport()
+        Answering(Sub(f) If f IsNot frm Then PickFile(f, file), Sub() frm.Show())
+        Return frm
+    End Function
+
+    ''' <summary>Types the text into the grid's cell as a user does (its editing control, then the end of the edit).</summary>
+    Private Shared Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String)
+        Dim grid = cell.DataGridView
+        grid.CurrentCell = cell
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
+    ' Job 8: Setup > Price List, File > Import > Price List
+    <Fact>
+    Public Sub PricesAreImportedSavedRepricedRenumberedAndDeleted()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim imp = Importing("Prices", "Item No,PrIXnew,Description,Rate,New Rate" & vbCrLf & "1.1,3.2,Cube test,50,55" & vbCrLf & "02.01,Delete,Sieve,100," & vbCrLf)
+                  imp.cmdImport.PerformClick()
+                  Assert.True(Shown("2 records added"))
+                  imp.Close()
+                  Assert.Equal(55D, CDec(Scalar("SELECT RateNew FROM Prices WHERE PrIX='1.1'")))
+                  Main().mnuSetupPrice.PerformClick()
+                  Dim frm = MyProject.Forms.frmPriceList
+                  Dim row = frm.dgvPrices.Rows(0)
+                  Assert.Equal("02.01", row.Cells("PrIX").Value)
+                  TypeInto(row.Cells("Description"), "Sieve analysis")
+                  frm.PricesBindingNavigatorSaveItem.PerformClick()
+                  Assert.True(Shown("Update Successful!"))
+                  Assert.Equal("Sieve analysis", Scalar("SELECT Description FROM Prices WHERE PrIX='02.01'"))
+                  frm.tsbApplyNewPrice.PerformClick()
+                  Assert.Equal(55D, CDec(Scalar("SELECT Rate FROM Prices WHERE PrIX='1.1'")))
+                  frm.tsbRenumber.PerformClick()
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Prices WHERE PrIX='03.02'")))
+                  frm.tsbApplyDelete.PerformClick()
+                  Assert.True(Shown("1 item was Deleted"))
+                  Assert.Equal(0, CInt(Scalar("SELECT Count(*) FROM Prices WHERE PrIX='02.01'")))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' Job 9: Setup > Clients, File > Import > Clients
+    <Fact>
+    Public Sub AClientIsAddedFoundSavedCountedAndDeleted()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim imp = Importing("Clients", "Client ID,Client Name,Telephone" & vbCrLf & "BUI001,Builders Ltd,011 555" & vbCrLf)
+                  imp.cmdImport.PerformClick()
+                  Assert.True(Shown("1 record added"))
+                  imp.Close()
+                  Assert.Equal("011 555", Scalar("SELECT Tel FROM Clients WHERE ClientIX='BUI001'"))
+                  Main().mnuSetupClients.PerformClick()
+                  Dim frm = MyProject.Forms.frmClient
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.txtClient.Text = "Acme Mining"
+                  frm.txtClientIX.Text = "ACM001"
+                  ' Typing marks the box modified, which turns Save on.
+                  frm.txtClient.Modified = True
+                  frm.ValidateChildren()
+                  frm.ClientsBindingNavigatorSaveItem.PerformClick()
+                  Assert.True(Shown("Update Successful!"))
+                  Assert.Equal("Acme Mining", Scalar("SELECT Client FROM Clients WHERE ClientIX='ACM001'"))
+                  frm.BindingNavigatorSearchItem.Text = "Builders Ltd"
+                  GetType(ToolStripControlHost).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.BindingNavigatorSearchItem, {New KeyEventArgs(Keys.Enter)})
+                  Assert.Equal("BUI001", frm.txtClientIX.Text)
+                  frm.cmdStats.PerformClick()
+                  Assert.True(Shown("Client 'BUI001' has" & vbLf & "0 Projects with"))
+                  frm.BindingNavigatorDeleteItem.PerformClick()
+                  Assert.Equal(0, CInt(Scalar("SELECT Count(*) FROM Clients WHERE ClientIX='BUI001'")))
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Clients")))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyAnOwnerDeletesAClient()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Clients (ClientIX, Client) VALUES ('ACM001', 'Acme Mining')")
+                  Main().mnuSetupClients.PerformClick()
+                  gUsrLvl = 2
+                  Try
+                      MyProject.Forms.frmClient.BindingNavigatorDeleteItem.PerformClick()
+                  Finally
+                      gUsrLvl = 5
+                  End Try
+                  Assert.True(Shown("Security Level of 'Owner' or higher to delete Clients"))
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Clients")))
+                  MyProject.Forms.frmClient.Close()
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects, Setup > Project Pricing
+    <Fact>
+    Public Sub AProjectIsAddedCheckedSavedPricedAndMerged()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Clients (ClientIX, Client) VALUES ('ACM001', 'Acme Mining')")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Projects (ClientIX, ProjectNo, Project) VALUES ('ACM001', 1, 'Main Road')")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Prices (PrIX, Test, Description, Rate) VALUES ('01.01', 'Cube', 'Cube test', 50)")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Prices (PrIX, Test, Description, Rate) VALUES ('01.02', 'Cube', 'Cube test, urgent', 80)")
+                  Main().mnuSetupProjects.PerformClick()
+                  Dim frm = MyProject.Forms.frmProjects
+                  ' A new project of the client picked in the list, with the name of its other project.
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.cboClient.SelectedValue = "ACM001"
+                  GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.cboClient, {EventArgs.Empty})
+                  frm.txtProject.Text = "Main Road"
+                  ' Leaving the name shows its duplicate; Cancel stops checking and keeps it.
+                  Answers.Enqueue(DialogResult.Cancel)
+                  frm.ValidateChildren()
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.True(Shown("1 Project 'Main Road' already exists," & vbLf & "for this Client!"))
+                  Assert.True(Shown("Update Successful!"))
+                  Assert.Equal("Main Road", Scalar("SELECT Project FROM Projects WHERE ClientIX='ACM001' AND ProjectNo=2"))
+                  frm.tbProjects.SelectTab(frm.tbPgeBilling)
+                  frm.cmdAddPrices.PerformClick()
+                  Assert.True(Shown("2 Items were added from the Price List."))
+                  Assert.True(Shown("The duplicates are: " & vbLf & "Cube"))
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.Equal(80D, CDec(Scalar("SELECT Rate FROM ProjectPrices WHERE ClientIX='ACM001' AND ProjectNo=2 AND PrIX='01.02'")))
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Invoices (InvNo, ClientIX, ProjectNo) VALUES (7, 'ACM001', 2)")
+                  Answering(Typing("1"), Sub() frm.BindingNavigatorMerge.PerformClick())
+                  Assert.True(Shown("Is this OK?"))
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Projects")))
+                  Assert.Equal(1, CInt(Scalar("SELECT ProjectNo FROM Invoices WHERE InvNo=7")))
+                  Assert.Equal(0, CInt(Scalar("SELECT Count(*) FROM ProjectPrices")))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AProjectPriceIsEditedAndSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Clients (ClientIX, Client) VALUES ('ACM001', 'Acme Mining')")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Projects (ClientIX, ProjectNo, Project) VALUES ('ACM001', 1, 'Main Road')")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO Prices (PrIX, Test, Rate) VALUES ('01.01', 'Cube', 50)")
+                  Labbie.modDatabase.Ad.Execute("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES ('ACM001', 1, '01.01', 50, 'Cube')")
+                  Main().mnuSetupPricing.PerformClick()
+                  Dim frm = MyProject.Forms.frmProjectPrices
+                  Assert.Equal("ACM001", frm.dgvProjectPrices.Rows(0).Cells(0).Value)
+                  TypeInto(frm.dgvProjectPrices.Rows(0).Cells(2), "65")
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(65D, CDec(Scalar("SELECT Rate FROM ProjectPrices WHERE PrIX='01.01'")))
+                  Assert.Equal(gUser, Scalar("SELECT ModifiedBy FROM ProjectPrices WHERE PrIX='01.01'"))
               End Sub)
     End Sub
 End Class

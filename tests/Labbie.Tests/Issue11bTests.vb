@@ -59,7 +59,7 @@ Public Class Issue11bTests
     End Sub
 
     ' Job 32: the CBR moulds' compaction against the MDD linked from the sample's MOD test.
-    <Fact(Skip:="Under Mono Link MOD leaves txtMDD empty (the sample and its test row are now taken; the cause past that is not found yet)")>
+    <Fact>
     Public Sub CbrCompactionUsesTheLinkedMdd()
         RunUi(Sub()
                   NewDatabase()
@@ -68,6 +68,8 @@ Public Class Issue11bTests
                   Exec("INSERT INTO MODs (SampleIX, MDD, OMC) VALUES (?,?,?)", "S1", 2000, 8)
                   Dim frm = Open(Of frmTestCBR)(MyProject.Forms.MDImain.mnuTestsCBR)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  ' Link MOD and Calculate are on the Compaction Data tab: a button on a hidden tab takes no click.
+                  frm.tabControl.SelectedIndex = 1
                   frm.cmdLinkMod.PerformClick()
                   Assert.Equal("2000", frm.txtMDD.Text)
                   frm.txtAMC.Text = "10"
@@ -105,7 +107,7 @@ Public Class Issue11bTests
     End Sub
 
     ' Job 34: DCP readings give mm per blow, CBR and UCS, plotted and saved.
-    <Fact(Skip:="Mono's DataGridView throws (ArgumentOutOfRange y) when the readings grid, bound through the test-readings relation, adds its second row")>
+    <Fact>
     Public Sub DcpReadingsGiveMmPerBlowCbrAndUcs()
         RunUi(Sub()
                   NewDatabase()

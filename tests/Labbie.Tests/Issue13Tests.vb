@@ -141,7 +141,7 @@ Public Class Issue13Tests
         AddBatch(1, Today, 3)
         MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
         Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
-        Summary.cmdGetData.PerformClick()
+                  Summary.cmdGetData.PerformClick()
         Summary.cmdSelectAll.PerformClick()
         Summary.cmdInvoiceNow.PerformClick()
         Application.DoEvents()
@@ -181,10 +181,10 @@ Public Class Issue13Tests
                   AddBatch(2, Today, 2)
                   MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
                   Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
-        Summary.cmdGetData.PerformClick()
+                  Summary.cmdGetData.PerformClick()
                   Summary.cmdSelectAll.PerformClick()
                   ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
-                  Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), Summary.dgvInvoices.Rows.Count & " " & CStr(Scalar("SELECT Count(*) FROM Invoices WHERE DateSent IS NULL AND TotalExcl>0")) & " " & String.Join(" | ", Messages))
+                  Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), String.Join(" | ", Messages))
                   Dim Inv As New frmInvoice
                   Inv.Show()
                   Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
@@ -221,7 +221,8 @@ Public Class Issue13Tests
                   Send.Text = "Send current report as email"
                   Send.Show()
                   Send.txtEmailAdd.Text = "client@example.com"
-                  Send.cmdOK.PerformClick()
+                  ' The sender's address is asked for (an input box) with the saved one given: OK.
+                  Answering(Dialogs(New Queue(Of String)), Sub() Send.cmdOK.PerformClick())
                   Assert.True(Smtp.Wait(20000))
                   Server.Stop()
                   Assert.True(Shown("Report Emailed successfully!"), String.Join(" | ", Messages))
@@ -268,7 +269,7 @@ Public Class Issue13Tests
                   Row("Wrong") = "wether"
                   Dict.LabbieDataSet2.Dictionary.Rows.Add(Row)
                   Dict.BindNavSaveItem.PerformClick()
-                  Assert.False(Shown("Error in Sub SaveDataChanges"), Dict.DictionaryTableAdapter.Connection.ConnectionString & " / " & ConStr & " " & String.Join(" | ", Messages))
+                  Assert.False(Shown("Error in Sub SaveDataChanges"), String.Join(" | ", Messages))
                   Assert.Equal("weather", CStr(Scalar("SELECT [Right] FROM Dictionary WHERE Wrong='wether'")))
                   Dict.Close()
                   Dim Cubes = MyProject.Forms.frmCubeReceive

@@ -1,0 +1,167 @@
+Imports System.Windows.Forms
+Imports Labbie.My
+
+''' <summary>Issue 9, jobs 11-13: test components and generic fields, tin and mould lookups, hydrometer corrections.</summary>
+Public Class Issue09bTests
+
+    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
+    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Scalar(ByVal sql As String) As Object
+        Return Labbie.modDatabase.Ad.Execute(sql).Fields(0).Value
+    End Function
+
+    ''' <summary>Runs the SQL with its ? markers taking the values in order, as the program's ADODB commands do.</summary>
+    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Labbie.Ad
+        Cmd.CommandText = SQL
+        Cmd.Execute(, Args)
+    End Sub
+
+    ''' <summary>Types the value into the cell of the grid as a user does (the new row too); in a combo cell, picks the item of that value.</summary>
+    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
+        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
+        Grid.BeginEdit(True)
+        If TypeOf Grid.EditingControl Is ComboBox Then
+            CType(Grid.EditingControl, ComboBox).SelectedValue = Value
+        Else
+            Grid.EditingControl.Text = Value
+        End If
+        Grid.NotifyCurrentCellDirty(True)
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>Shows frmImport for the table (as the File > Import items do) and picks the CSV file in its dialog.</summary>
+    Private Shared Function Importing(ByVal table As String, ByVal csv As String) As frmImport
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-import-" & Guid.NewGuid().ToString("N") & ".csv")
+        IO.File.WriteAllText(file, csv)
+        gWhere = table
+        Dim frm As New frmImport()
+        Answering(Sub(f)
+                      If f IsNot frm Then
+                          ' Mono's file dialog: the file-name box, then the accept button.
+                          f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                          f.AcceptButton.PerformClick()
+                      End If
+                  End Sub, Sub() frm.Show())
+        Return frm
+    End Function
+
+    ' Job 11: Setup > Test Components and Generic Tests
+    <Fact>
+    Public Sub ComponentsAndGenericFieldsAreSavedAndTheResultsFormShowsTheCaptions()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "RI", "Road indicator", "Soil")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "SV", "Sieve analysis", "Soil")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G1", "Sand equivalent", "Generic")
+                  Dim main = MyProject.Forms.MDImain
+                  Dim comp = OpenChild(Of frmComponents)(main.mnuSetupTestComponents)
+                  TypeCell(comp.dgvComponents, 0, "PrIX", "RI")
+                  TypeCell(comp.dgvComponents, 0, "PrIX2", "SV")
+                  comp.BindNavSaveItem.PerformClick()
+                  Assert.True(Shown("Update Successful!"), String.Join(" | ", Messages))
+                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Components WHERE PrIX='RI' AND PrIX2='SV'")))
+                  comp.Close()
+
+                  Dim gen = OpenChild(Of frmTestGenFields)(main.mnuSetupGenericTests)
+                  TypeCell(gen.dgvGenFields, 0, "PrIX", "G1")
+                  TypeCell(gen.dgvGenFields, 0, "DataGridViewTextBoxColumn2", "SE value")
+                  TypeCell(gen.dgvGenFields, 0, "DataGridViewTextBoxColumn10", "Colour")
+                  gen.BindNavSaveItem.PerformClick()
+                  Assert.Equal("SE value", Scalar("SELECT Num1Name FROM GenFields WHERE PrIX='G1'"))
+                  gen.Close()
+
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST", "Test Client", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "TST", 1, "Test Road", True)
+                  Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, JobNo, RefOur, JobDate, RefID) VALUES (?,?,?,?,?,?,?)", "TST", 1, 2, 1, "J1", Today, 2)
+                  Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", "S1", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Sand", Today, 1)
+                  Dim res = OpenChild(Of frmTestGenData)(main.mnuTestsGeneric)
+                  res.cboSampleGoTo.SelectedValue = "S1"
+                  res.cboPrIXGoTo.SelectedValue = "G1"
+                  Assert.True(Shown("Added New Test G1 for Sample S1"), String.Join(" | ", Messages))
+                  Assert.Equal("SE value", res.lblNum1Name.Text)
+                  Assert.Equal("Colour", res.lblText1Name.Text)
+                  Assert.True(res.txtNum1.Visible)
+                  Assert.False(res.txtNum2.Visible)
+                  res.Close()
+              End Sub)
+    End Sub
+
+    ' Job 12: Soil Tests > Lookup Tins / Lookup Moulds, File > Import > Tins / Moulds
+    <Fact>
+    Public Sub TinsAndMouldsAreImportedAndSavedAndTheCbrCombosFillTheirMasses()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim imp = Importing("LookupTins", "Tin Number,Mass" & vbCrLf & "T1,12.345" & vbCrLf)
+                  imp.cmdImport.PerformClick()
+                  imp.Close()
+                  imp = Importing("LookupMoulds", "Mould Number,Mass,Volume" & vbCrLf & "M1,4100,2320" & vbCrLf)
+                  imp.cmdImport.PerformClick()
+                  imp.Close()
+                  Assert.True(Shown("Imported into LookupMoulds: 1 record added"), String.Join(" | ", Messages))
+                  Dim main = MyProject.Forms.MDImain
+                  Dim tins = OpenChild(Of frmTestLookupTins)(main.mnuTestsTins)
+                  Assert.Equal("T1", tins.dgvTins.Rows(0).Cells(0).Value)
+                  TypeCell(tins.dgvTins, 1, "DataGridViewTextBoxColumn1", "T2")
+                  TypeCell(tins.dgvTins, 1, "DataGridViewTextBoxColumn2", "20.5")
+                  tins.cmdOK.PerformClick()
+                  Assert.Equal(20.5, CDbl(Scalar("SELECT Mass FROM LookupTins WHERE TinNo='T2'")))
+                  Dim moulds = OpenChild(Of frmTestLookupMoulds)(main.mnuTestsMoulds)
+                  TypeCell(moulds.dgvMoulds, 0, "DataGridViewTextBoxColumn2", "4150")
+                  moulds.cmdOK.PerformClick()
+                  Assert.Equal(4150, CInt(Scalar("SELECT Mass FROM LookupMoulds WHERE MouldNo='M1'")))
+
+                  Dim cbr = OpenChild(Of frmTestCBR)(main.mnuTestsCBR)
+                  cbr.cboTin1.SelectedIndex = cbr.cboTin1.FindStringExact("T1")
+                  cbr.cboMouldNo1.SelectedIndex = cbr.cboMouldNo1.FindStringExact("M1")
+                  Assert.Equal("12.345", cbr.txtMassTin1.Text)
+                  Assert.Equal("4150", cbr.txtMassMould1.Text)
+                  Assert.Equal("2320", cbr.txtMouldVol1.Text)
+                  cbr.Close()
+              End Sub)
+    End Sub
+
+    ' Job 13: Soil Tests > Hydrometer Corrections
+    <Fact>
+    Public Sub HydrometerCorrectionIsRecalculatedPlottedAndSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim frm = OpenChild(Of frmTestHydroCorrec)(MyProject.Forms.MDImain.mnuTestsHydroCorrec)
+                  frm.txtHydrometer.Text = "H1"
+                  frm.txtCylinder.Text = "C1"
+                  frm.ValidateChildren()
+                  ' Clicking into the grid commits the new hydrometer and cylinder (dgvHydroData_GotFocus).
+                  GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgvHydroData, {EventArgs.Empty})
+                  For Each p In {({"10", "1.0"}), ({"20", "2.0"}), ({"30", "3.1"})}
+                      Dim r = frm.dgvHydroData.NewRowIndex
+                      TypeCell(frm.dgvHydroData, r, "Temper", p(0))
+                      TypeCell(frm.dgvHydroData, r, "HydReading", p(1))
+                  Next
+                  frm.cmdRecalc.PerformClick()
+                  Assert.Equal("0.105", frm.txtCorrection.Text)
+                  Assert.NotNull(frm.pbxGraph.Image)
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("Failed to Save"), String.Join(" | ", Messages))
+                  Assert.Equal(0.105, CDbl(Scalar("SELECT Correction FROM HydroCorrections WHERE Hydrometer='H1' AND Cylinder='C1'")))
+                  Assert.Equal(3, CInt(Scalar("SELECT Count(*) FROM HydroCurves WHERE Hydrometer='H1' AND Cylinder='C1'")))
+              End Sub)
+    End Sub
+End Class
