@@ -5,8 +5,14 @@ Module CommonTasks
 
     ''' <summary>Shows the form as a child of the main window and brings it to the front.</summary>
     Public Sub ShowChildForm(ByVal Parent As Form, ByVal Child As Form)
+        ' Mono deactivates the former child before the new one loads (.NET loads it first), and the
+        ' former's Deactivate clears the search and report types that the new one's Load reads.
+        Dim Former = Parent.ActiveMdiChild, Kept() As String = {gSearchType, gReportType}
+        Dim Keep As EventHandler = Sub() If Not Child.Created Then gSearchType = Kept(0) : gReportType = Kept(1)
+        If Former IsNot Nothing AndAlso Former IsNot Child Then AddHandler Former.Deactivate, Keep
         If Child.MdiParent IsNot Parent Then Child.MdiParent = Parent
         Child.Show()
+        If Former IsNot Nothing Then RemoveHandler Former.Deactivate, Keep
         If Child.WindowState = FormWindowState.Minimized Then Child.WindowState = FormWindowState.Normal
         Child.BringToFront()
         Child.Activate()

@@ -31,6 +31,9 @@ Public Class frmCheckScale
         ScaleChecksBindingNavigatorSaveItem.Enabled = False
 
         dgvCheckScale.RowTemplate.Height = 18
+        ' Rows are added with the navigator: Mono's grid takes a row the navigator adds while its current
+        ' cell is on the grid's new-row line for one the user typed, removes it and fails in CancelEdit.
+        dgvCheckScale.AllowUserToAddRows = False
 
         ' Ten widths for the ten grid columns; keep this list in step with ResetColumnWidths.
         SetColumnWidths(Me.Name, dgvCheckScale, "100,132,143,78,82,72,75,45,37,78")

@@ -25,6 +25,7 @@ Partial Class frmCubeReceive
 
         Cursor.Current = Cursors.AppStarting
         ErrMsg = "Starting Sub frmCbReceive_Load"
+        CheckStateBindings(Me)
         Me.cboClient.Focus()
         Try
             ' Two-digit year followed by the date separator, using VB6 format rules.

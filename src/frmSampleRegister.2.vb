@@ -100,6 +100,8 @@ Partial Public Class frmSampleRegister
         List = "2,Soil,3,Aggregate,4,Asphalt,5,Bitumen,6,Rubber," & _
                 "7,Cores,8,Other"
         SetComboListInt(cboJobType, List, True)
+        ' Filling the list chose its first type (cboJobType_SelectedIndexChanged): this register's stands.
+        JobType = Val(tmp)
 
         ' These defaults must be set before AddNew below, so the new job row takes the RefID and
         ' JobType parsed from gReportType.
@@ -127,6 +129,9 @@ Partial Public Class frmSampleRegister
         On Error Resume Next
         LabbieDataSet2.Samples.Clear()
         SamplesTableAdapter.Fill(LabbieDataSet2.Samples)
+        ' Mono maps the grid's columns to the list's fields only as it is bound: bound before any job
+        ' was current it found none, and its cells kept their values to themselves. Bound again here.
+        dgvSamples.DataSource = Nothing : dgvSamples.DataSource = SamplesBindingSource
 
         On Error GoTo Err_Handler
 

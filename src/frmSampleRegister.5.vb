@@ -26,6 +26,8 @@ Partial Public Class frmSampleRegister
         Me.Validate()
         Call PushOurRef()
         ErrMsg = "EndEdits"
+        ' Mono reloads the samples list as the job row changes, dropping a new sample not yet ended.
+        SamplesBindingSource.EndEdit()
         ' Mono's EndEdit does not copy the bound boxes into the row (the job reference set by code).
         WriteBoundValues(JobsBindingSource)
         JobsBindingSource.EndEdit()

@@ -27,7 +27,7 @@ Partial Class frmSampleRegister
         Me.cmdTestsPaste = New System.Windows.Forms.Button
         Me.cmdTestsCopy = New System.Windows.Forms.Button
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
-        Me.dgvSamples = New System.Windows.Forms.DataGridView
+        Me.dgvSamples = New BoundGrid ' Mono: see BoundGrid
         Me.JobIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.ClientRefDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.SampleIXDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn

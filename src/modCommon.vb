@@ -184,6 +184,21 @@ Module modCommon
     End Sub
 
     ''' <summary>
+    ''' Converts a Yes/No column to the CheckState of the check boxes bound to it and back, as .NET's
+    ''' Binding does; Mono's throws "Invalid cast from 'System.Boolean' to 'System.Windows.Forms.CheckState'".
+    ''' </summary>
+    Public Sub CheckStateBindings(ByVal Parent As Control)
+        For Each c As Control In Parent.Controls
+            For Each b As Binding In c.DataBindings
+                If b.PropertyName <> "CheckState" Then Continue For
+                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
+                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is CheckState Then e.Value = (CType(e.Value, CheckState) <> CheckState.Unchecked)
+            Next
+            CheckStateBindings(c)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Makes a related list (DataSource a parent BindingSource, DataMember a relation) follow the
     ''' parent's current row and its key, as .NET does; Mono's BindingSource misses a new or
     ''' re-keyed parent row, so its grid shows no rows and cannot add any.

@@ -4,55 +4,16 @@ Imports Labbie.My
 ''' <summary>Issue 9: open the database, log in, licence, and the setup forms.</summary>
 Public Class Issue09Tests
 
-    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
-    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
-    ''' <summary>Types the text into an input box (a plain Form with a TextBox) and presses OK.</summary>
-    Private Shared Function Typing(ByVal text As String) As Action(Of Form)
-        Return Sub(f)
-                   If f.GetType() IsNot GetType(Form) Then Exit Sub
-                   f.Controls.OfType(Of TextBox)().First().Text = text
-                   f.DialogResult = DialogResult.OK
-               End Sub
-    End Function
-
     ''' <summary>The main window, shown as the start shows it but without its start-up (MDImain_Shown).</summary>
     Private Shared Function Main() As MDImain
-        Dim m = MyProject.Forms.MDImain
-        If Not m.Visible Then
-            GetType(Form).GetEvent("Shown").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDImain_Shown"))
-            m.Show()
-        End If
-        Return m
+        ShowMain()
+        Return MyProject.Forms.MDImain
     End Function
 
     ' The licence serial holds the database folder's date, which Mono reads from a time that changes
     ' whenever the folder changes: a later check may then offer the licence form (closed here).
     Private Shared Sub ClosingLicenceForm(ByVal body As Action)
         Answering(Sub(f) If TypeOf f Is frmLicence Then f.Close(), body)
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Return Labbie.modDatabase.Ad.Execute(sql).Fields(0).Value
-    End Function
-
-    ''' <summary>Picks the file in the program's file dialog (Mono's form: file-name box, then the accept button).</summary>
-    Private Shared Sub PickFile(ByVal f As Form, ByVal file As String)
-        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-        f.AcceptButton.PerformClick()
     End Sub
 
     ' Job 1: File > Open
@@ -185,36 +146,6 @@ Public Class Issue09Tests
               End Sub)
     End Sub
     ' Job 4: Setup > Company
-    ''' <summary>A one-message SMTP server on 127.0.0.1:25 (the port SmtpClient uses); returns what it received.</summary>
-    Private Shared Function SmtpServer() As Threading.Tasks.Task(Of String)
-        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 25)
-        listener.Start()
-        Return Threading.Tasks.Task.Run(Function()
-                                            Dim got As New Text.StringBuilder
-                                            Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
-                                                  reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
-                                                writer.WriteLine("220 test")
-                                                Dim inData = False
-                                                Do
-                                                    Dim line = reader.ReadLine()
-                                                    If line Is Nothing Then Exit Do
-                                                    got.AppendLine(line)
-                                                    If inData Then
-                                                        If line = "." Then inData = False : writer.WriteLine("250 queued")
-                                                    ElseIf line.StartsWith("DATA") Then
-                                                        inData = True : writer.WriteLine("354 go on")
-                                                    ElseIf line.StartsWith("QUIT") Then
-                                                        writer.WriteLine("221 bye") : Exit Do
-                                                    Else
-                                                        writer.WriteLine("250 ok")
-                                                    End If
-                                                Loop
-                                            End Using
-                                            listener.Stop()
-                                            Return got.ToString()
-                                        End Function)
-    End Function
-
     <Fact>
     Public Sub CompanySetupSavesAndSendsTheTestEmailThroughTheSmtpHost()
         RunUi(Sub()
@@ -351,16 +282,6 @@ Public Class Issue09Tests
                   MyProject.Forms.frmHolidays.Close()
               End Sub)
     End Sub
-
-    ''' <summary>Shows frmImport for the table (as the File > Import items do) and picks the CSV file in its dialog.</summary>
-    Private Shared Function Importing(ByVal table As String, ByVal csv As String) As frmImport
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-import-" & Guid.NewGuid().ToString("N") & ".csv")
-        IO.File.WriteAllText(file, csv)
-        gWhere = table
-        Dim frm As New frmImport()
-        Answering(Sub(f) If f IsNot frm Then PickFile(f, file), Sub() frm.Show())
-        Return frm
-    End Function
 
     ''' <summary>Types the text into the grid's cell as a user does (its editing control, then the end of the edit).</summary>
     Private Shared Sub TypeInto(ByVal cell As DataGridViewCell, ByVal text As String)

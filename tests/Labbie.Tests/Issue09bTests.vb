@@ -4,63 +4,6 @@ Imports Labbie.My
 ''' <summary>Issue 9, jobs 11-13: test components and generic fields, tin and mould lookups, hydrometer corrections.</summary>
 Public Class Issue09bTests
 
-    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
-    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Return Labbie.modDatabase.Ad.Execute(sql).Fields(0).Value
-    End Function
-
-    ''' <summary>Runs the SQL with its ? markers taking the values in order, as the program's ADODB commands do.</summary>
-    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Labbie.Ad
-        Cmd.CommandText = SQL
-        Cmd.Execute(, Args)
-    End Sub
-
-    ''' <summary>Types the value into the cell of the grid as a user does (the new row too); in a combo cell, picks the item of that value.</summary>
-    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
-        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
-        Grid.BeginEdit(True)
-        If TypeOf Grid.EditingControl Is ComboBox Then
-            CType(Grid.EditingControl, ComboBox).SelectedValue = Value
-        Else
-            Grid.EditingControl.Text = Value
-        End If
-        Grid.NotifyCurrentCellDirty(True)
-        Grid.EndEdit()
-    End Sub
-
-    ''' <summary>Shows frmImport for the table (as the File > Import items do) and picks the CSV file in its dialog.</summary>
-    Private Shared Function Importing(ByVal table As String, ByVal csv As String) As frmImport
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-import-" & Guid.NewGuid().ToString("N") & ".csv")
-        IO.File.WriteAllText(file, csv)
-        gWhere = table
-        Dim frm As New frmImport()
-        Answering(Sub(f)
-                      If f IsNot frm Then
-                          ' Mono's file dialog: the file-name box, then the accept button.
-                          f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                          f.AcceptButton.PerformClick()
-                      End If
-                  End Sub, Sub() frm.Show())
-        Return frm
-    End Function
-
     ' Job 11: Setup > Test Components and Generic Tests
     <Fact>
     Public Sub ComponentsAndGenericFieldsAreSavedAndTheResultsFormShowsTheCaptions()

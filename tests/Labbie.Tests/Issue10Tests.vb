@@ -298,9 +298,15 @@ Public Class Issue10Tests
                   LogIn()
                   AddClientProject()
                   Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, RefOur) VALUES (?,?,?,?)", 1, "TST", 1, "B1")
-                  For Each Cube In {"24/00001:1", "24/00003:1", "24/00004:9", "23/00002:1"}
-                      Exec("INSERT INTO Cubes (CubeIX, BatchID) VALUES (?,?)", Cube.Split(":"c)(0), CInt(Cube.Split(":"c)(1)))
+                  For Each Cube In {"24/00001", "24/00003", "23/00002"}
+                      Exec("INSERT INTO Cubes (CubeIX, BatchID) VALUES (?,?)", Cube, 1)
                   Next
+                  ' An orphan, as an older file without the relation's check may hold.
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      Cmd.CommandText = "INSERT INTO Cubes (CubeIX, BatchID) VALUES ('24/00004', 9)"
+                      Cmd.ExecuteNonQuery()
+                  End Using
                   ' The year prefix is asked for in an input box.
                   OnDialog(Function(f) f.Controls.OfType(Of TextBox)().Any(), Sub(f)
                                                                                 f.Controls.OfType(Of TextBox)().First().Text = "24"
@@ -324,8 +330,10 @@ Public Class Issue10Tests
                   Dim Main = MyProject.Forms.MDImain
                   Dim Scale = Open(Of frmCheckScale)(Main.mnuCubeVerificationScale)
                   Scale.BindingNavigatorAddNewItem.PerformClick()
-                  Scale.dgvCheckScale.CurrentRow.Cells(2).Value = "S-100"
-                  Scale.dgvCheckScale.CurrentRow.Cells(5).Value = 5001
+                  Dim Row = Scale.dgvCheckScale.Rows(Scale.dgvCheckScale.RowCount - 1)
+                  Scale.dgvCheckScale.CurrentCell = Row.Cells(2)
+                  Row.Cells(2).Value = "S-100"
+                  Row.Cells(5).Value = 5001
                   Scale.ScaleChecksBindingNavigatorSaveItem.PerformClick()
                   Assert.Equal(5001, CInt(Labbie.LookupValue("SELECT WeightA FROM ScaleChecks WHERE SerialNo='S-100'")))
                   Scale.Close()

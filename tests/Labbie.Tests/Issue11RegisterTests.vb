@@ -64,6 +64,50 @@ Public Class Issue11RegisterTests
         frm.Close()
     End Sub
 
+    ''' <summary>Answers the next input box with the text while the body runs (as a user types it and presses OK).</summary>
+    Private Shared Sub Typing(ByVal text As String, ByVal body As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Visible AndAlso f.Modal AndAlso f.GetType() Is GetType(Form) Then
+                                       f.Controls.OfType(Of TextBox)().First().Text = text
+                                       f.DialogResult = DialogResult.OK
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Types the text into the cell of the grid's row as a user does (enter the cell, edit, leave).</summary>
+    Private Shared Sub TypeCell(ByVal dgv As DataGridView, ByVal row As Integer, ByVal column As String, ByVal text As String)
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows(row).Cells(column)
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = text
+        dgv.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The register for a new job of client ABC's project 1, from the Register menu item.</summary>
+    Private Shared Function NewSoilJob(ByVal menu As ToolStripMenuItem) As frmSampleRegister
+        menu.PerformClick()
+        Dim frm = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmSampleRegister)().Last()
+        IO.File.AppendAllText("/tmp/j11g/dbg.txt", "CLICKED text=" & frm.Text & " jt=" & CStr(frm.cboJobType.SelectedValue) & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("JobType").ToString() & vbLf)
+        frm.cboClient.SelectedValue = "ABC"
+        Application.DoEvents()
+        Return frm
+    End Function
+
+    ''' <summary>The job's saved samples with their tests, as "SampleIX|ClientRef|PrIX".</summary>
+    Private Shared Function Saved(ByVal frm As frmSampleRegister) As String()
+        Return Query("SELECT s.SampleIX || '|' || ClientRef || '|' || PrIX FROM Samples s JOIN SampleTests t ON t.SampleIX=s.SampleIX WHERE s.JobID=? ORDER BY s.SampleIX", CLng(frm.txtJobID.Text)).Select(Function(o) CStr(o)).ToArray()
+    End Function
+
     Private Shared Function Tests(ByVal frm As frmSampleRegister) As List(Of String)
         Return frm.CheckBoxListTests.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r(0))).ToList()
     End Function
@@ -108,6 +152,60 @@ Public Class Issue11RegisterTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ASoilSampleTakesTheNextNumberAndIsSavedWithItsTickedTest()
+        RunUi(Sub()
+                  Start()
+                  ClientWithProject("AT1", "SV1")
+                  Dim frm = NewSoilJob(MyProject.Forms.MDImain.mnuTestsReg1)
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Pit 1")
+                  ' Soil Tests' format YY/A001 as the code reads it: the year, "/A", a running number
+                  Assert.Equal(Format(Today, "yy") & "/A011", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
+                  frm.CheckBoxListTests.SetItemChecked(1, True)
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.True(Shown("Update successful"), String.Join(" | ", Messages))
+                  Assert.Equal({Format(Today, "yy") & "/A011|Pit 1|SV1"}, Saved(frm))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ADuplicatedSampleGetsTheNextNumberAndTheTestsAndBillingFollow()
+        RunUi(Sub()
+                  Start()
+                  ClientWithProject()
+                  ' Other Tests (YY/00000) are asphalt samples: their list holds the project's Asphalt prices
+                  Query("INSERT INTO Prices (PrIX, TestCode, Description, Rate, Unit) VALUES ('AS1','AS1','Binder',100,'ea')")
+                  Query("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES ('ABC',1,'AS1',50,'Asphalt')")
+                  gReportType = "EnterSamples " & MyProject.Forms.MDImain.mnuAsphaltReg1.Tag
+                  Dim f0 As New frmSampleRegister
+                  AddHandler f0.LabbieDataSet2.Jobs.ColumnChanged, Sub(o, e) If e.Column.ColumnName = "JobType" Then IO.File.AppendAllText("/tmp/j11g/dbg.txt", "JOBTYPE=" & CStr(e.ProposedValue) & vbLf & Environment.StackTrace & vbLf)
+                  AddHandler f0.LabbieDataSet2.Jobs.TableNewRow, Sub(o, e) IO.File.AppendAllText("/tmp/j11g/dbg.txt", "NEWROW jt=" & e.Row("JobType").ToString() & vbLf)
+                  ShowChildFormNew(MyProject.Forms.MDImain, f0)
+                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "SHOWN text=" & f0.Text & vbLf)
+                  Dim frm = f0
+                  frm.cboClient.SelectedValue = "ABC"
+                  Application.DoEvents()
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Core 1")
+                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "TESTS " & String.Join(",", Tests(frm)) & " ref=" & frm.txtOurRef.Text & " proj=" & CStr(frm.cboProject.SelectedValue) & " msgs=" & String.Join(" | ", Messages) & " cells=" & CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value) & " refid=" & CStr(GetType(frmSampleRegister).GetField("RefID", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)) & " sref=" & CStr(frm.cboSampleRef.SelectedValue) & "/" & frm.cboSampleRef.Text & " text=" & frm.Text & " tag=" & CStr(MyProject.Forms.MDImain.mnuAsphaltReg1.Tag) & " jt=" & CStr(frm.cboJobType.SelectedValue) & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("JobType").ToString() & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("RefID").ToString() & " en=" & MyProject.Forms.MDImain.mnuAsphaltReg1.Enabled & " vis=" & MyProject.Forms.MDImain.mnuAsphaltReg1.Available & " owner=" & MyProject.Forms.MDImain.mnuAsphaltReg1.OwnerItem.Text & "/" & MyProject.Forms.MDImain.mnuAsphaltReg1.OwnerItem.Enabled & " n=" & MyProject.Forms.MDImain.MdiChildren.Length & vbLf)
+                  frm.CheckBoxListTests.SetItemChecked(0, True)
+                  frm.cmdTestsCopy.PerformClick()
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Core 2")
+                  frm.cmdTestsPaste.PerformClick()
+                  Dim bds = CType(GetType(frmSampleRegister).GetField("bDataSet", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DataSet)
+                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "PRE ds=" & (frm.dgvBilling.DataSource Is Nothing) & " cols=" & frm.dgvBilling.ColumnCount & " tables=" & String.Join(",", bds.Tables.Cast(Of DataTable)().Select(Function(t) t.TableName & ":" & t.Rows.Count)) & " addrows=" & frm.dgvBilling.AllowUserToAddRows & vbLf)
+                  frm.cmdBilling.PerformClick()
+                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "BILLED rows=" & frm.dgvBilling.Rows.Count & " bs=" & frm.InvoiceItemsBindingSource.Count & " tbl=" & frm.LabbieDataSet2.InvoiceItems.Rows.Count & " msgs=" & String.Join(" | ", Messages) & vbLf)
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.True(Shown("Update successful"), String.Join(" | ", Messages))
+                  Dim yy = Format(Today, "yy")
+                  Assert.Equal({yy & "/00001|Core 1|AS1", yy & "/00002|Core 2|AS1"}, Saved(frm))
+                  ' two samples with the test at the project's rate of 50
+                  Assert.Equal("AS1|2|50", CStr(Query("SELECT PrIX || '|' || Qty || '|' || Rate FROM InvoiceItems WHERE JobID=?", CLng(frm.txtJobID.Text)).Single()))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' ---- Job 26: Print sample labels (Tools > View Sample Labels) ----
     <Fact>
     Public Sub TheSampleLabelsHoldTheChosenJobsSamples()
@@ -125,6 +223,29 @@ Public Class Issue11RegisterTests
                   Dim rows = CType(MyProject.Forms.frmReports.AnyReport.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
                   Assert.Equal({"S002", "S003"}, rows.Cast(Of DataRowView)().Select(Function(r) CStr(r("SampleIX"))).Distinct().ToArray())
                   MyProject.Forms.frmReports.AnyReport.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheRegistersPrintOneLabelButtonReportsTheCurrentSampleOnly()
+        RunUi(Sub()
+                  Start()
+                  Dim job = RegisterJob(2, "S002", "S003")
+                  SaveSetting("Labbie", "Settings", "Label Printer", "No Such Label Printer")
+                  Search("Search - Soil Sample Register", "JobSamples", "ViewSample 0:2", CStr(job))
+                  Dim frm As New frmSampleRegister
+                  ShowChildForm(MyProject.Forms.MDImain, frm)
+                  Application.DoEvents()
+                  frm.SamplesBindingSource.Position = 1
+                  Typing("2", Sub() frm.cmdLabelsPrintOne.PerformClick())
+                  Application.DoEvents()
+                  ' two copies to a printer this machine lacks: the report's own error handling tells of it
+                  Assert.True(Shown("Labbie Error in Sub DisplaySoilLabels"), String.Join(" | ", Messages))
+                  Dim rpt = MyProject.Forms.frmReports.AnyReport
+                  Dim rows = CType(rpt.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
+                  Assert.Equal({"S003"}, rows.Cast(Of DataRowView)().Select(Function(r) CStr(r("SampleIX"))).ToArray())
+                  rpt.Close()
+                  frm.Close()
               End Sub)
     End Sub
 

@@ -128,6 +128,19 @@ Public Class Issue11bTests
                   Assert.NotNull(frm.pbxGraph.Image)
                   frm.cmdOK.PerformClick()
                   Assert.Equal("22", Labbie.LookupString("SELECT CBR FROM DCPReadings WHERE SampleIX='S1' AND TotalBlows=10"))
+                  ' Soil Results > Dynamic Cone Penetration as mnuResultDCP_Click: the job searched (its
+                  ' dialog shown here), then the report of its readings.
+                  MyProject.Forms.frmReports.AnyReport = New frmReports With {.Text = "Dynamic Cone Penetration"}
+                  gSearchType = "JobSamples" : gReportType = "DCPTest 0:2"
+                  Dim Search = MyProject.Forms.frmSearch
+                  Search.Show()
+                  Search.txtBatchID.Text = CStr(Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"))
+                  Search.cmdOK.PerformClick()
+                  Search.Close()
+                  ShowChildForm(MyProject.Forms.MDImain, MyProject.Forms.frmReports.AnyReport)
+                  Dim Report = CType(MyProject.Forms.frmReports.AnyReport.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
+                  Assert.Equal({"50", "100"}, Report.Cast(Of DataRowView)().Select(Function(r) CStr(r("mmDepth"))).ToArray())
+                  Assert.Equal({"22", "22"}, Report.Cast(Of DataRowView)().Select(Function(r) CStr(r("CBR"))).ToArray())
               End Sub)
     End Sub
 

@@ -33,33 +33,8 @@ Public Class Issue12Tests
         Next
         NewDatabase()
         LogIn()
-        If main.Visible Then Exit Sub
-        GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, True)
-        main.Show()
+        ShowMain()
     End Sub
-
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/"))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    Private Shared Function Scalar(ByVal sql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/"))
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = sql
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
 
     ''' <summary>The newest MDI child of the type, as the menu opened it.</summary>
     Private Shared Function Child(Of T As Form)() As T
@@ -77,43 +52,14 @@ Public Class Issue12Tests
         GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>
-    ''' Runs frmSearch as ShowChildFormSearch (or the handler's own ShowDialog) does, for the job IDs,
-    ''' and ends it with OK; the caller then shows the report as the handler does.
-    ''' </summary>
-    Private Shared Sub Search(ByVal title As String, ByVal searchType As String, ByVal reportType As String, ByVal jobIDs As String)
-        gSearch = title
-        gSearchType = searchType
-        gReportType = reportType
-        Dim frm = MyProject.Forms.frmSearch
-        frm.Show()
-        frm.txtBatchID.Text = jobIDs
-        frm.cmdOK.PerformClick()
-        Assert.Equal(DialogResult.OK, frm.DialogResult)
-        frm.Close()
-    End Sub
-
     ''' <summary>Shows the report window as the menu handlers do, with its InputBox (if any) accepted.</summary>
     Private Shared Function ShowReport(ByVal report As frmReports) As DataView
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType() Is GetType(Form) Then f.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            ShowChildForm(MyProject.Forms.MDImain, report)
-            Application.DoEvents()
-        Finally
-            t.Dispose()
-        End Try
+        Answering(Sub(f) If f.GetType() Is GetType(Form) Then f.DialogResult = DialogResult.OK,
+                  Sub()
+                      ShowChildForm(MyProject.Forms.MDImain, report)
+                      Application.DoEvents()
+                  End Sub)
         Return ViewerRows(report)
-    End Function
-
-    ''' <summary>The rows the report viewer shows.</summary>
-    Private Shared Function ViewerRows(ByVal report As frmReports) As DataView
-        Return CType(report.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
     End Function
 
     Private Shared Function Column(ByVal rows As DataView, ByVal name As String) As List(Of String)

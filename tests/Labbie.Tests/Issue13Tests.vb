@@ -4,33 +4,6 @@ Imports Labbie.My
 ''' <summary>Issue 13, jobs 40-45: year-end split, invoicing, sending reports, spelling, housekeeping.</summary>
 Public Class Issue13Tests
 
-    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Labbie.Ad
-        Cmd.CommandText = SQL
-        Cmd.Execute(, Args)
-    End Sub
-
-    Private Shared Function Scalar(ByVal SQL As String) As Object
-        Return Labbie.Ad.Execute(SQL).Fields(0).Value
-    End Function
-
-    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
-    Private Shared Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
     ''' <summary>
     ''' Answers the modal forms of a job: an input box takes its default (OK), the login logs in as
     ''' Administrator, and the file dialog (OpenBackEnd asks for the file here, because the test
@@ -47,27 +20,21 @@ Public Class Issue13Tests
                    ElseIf TypeOf f Is frmLicence Then
                        f.Close()
                    Else
-                       Dim Open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
+                       Dim Open = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
                        If Open Is Nothing Or Files.Count = 0 Then Exit Sub
-                       All(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Files.Dequeue()
+                       AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Files.Dequeue()
                        Open.PerformClick()
                    End If
                End Sub
     End Function
 
-    Private Shared Function All(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
-    End Function
-
     ''' <summary>A new database, logged in, with no form left open by an earlier test.</summary>
     Private Shared Function Fresh() As String
         Dim Main = MyProject.Forms.MDImain
-        If Not Main.Visible Then
-            ' The main window as the start shows it, without its start-up (the database is opened here).
-            GetType(Form).GetEvent("Shown").RemoveEventHandler(Main, [Delegate].CreateDelegate(GetType(EventHandler), Main, "MDImain_Shown"))
-            Main.Show()
-            Main.DisableToolBarButtons()
-        End If
+        ' The main window as the start shows it, without its start-up (the database is opened here),
+        ' and its toolbar as the start leaves it.
+        ShowMain()
+        Main.DisableToolBarButtons()
         For Each f In Main.MdiChildren
             f.Close()
         Next
@@ -208,10 +175,7 @@ Public Class Issue13Tests
         RunUi(Sub()
                   SaveSetting("Labbie", "Comms", "e-mail", "")
                   SaveSetting("Labbie", "frmInvoiceSummary", "PasExtras", "NO PRINT")
-                  Dim Server As New Net.Sockets.TcpListener(Net.IPAddress.Parse("127.0.0.13"), 25)
-                  Server.Start()
-                  Dim Mail As String = ""
-                  Dim Smtp = Threading.Tasks.Task.Run(Sub() Mail = Receive(Server))
+                  Dim Smtp = SmtpServer("127.0.0.13")
                   PreviewInvoices()
                   Exec("UPDATE Setup SET ServerAdd=?", "127.0.0.13")
                   Exec("UPDATE Users SET SenderADD=? WHERE UserID=?", "lab@example.com", gUserID)
@@ -224,37 +188,13 @@ Public Class Issue13Tests
                   ' The sender's address is asked for (an input box) with the saved one given: OK.
                   Answering(Dialogs(New Queue(Of String)), Sub() Send.cmdOK.PerformClick())
                   Assert.True(Smtp.Wait(20000))
-                  Server.Stop()
+                  Dim Mail = Smtp.Result
                   Assert.True(Shown("Report Emailed successfully!"), String.Join(" | ", Messages))
                   Assert.Contains("RCPT TO:<client@example.com>", Mail)
                   Assert.Contains("Cube strength for Test Road", Mail)
                   Send.Close()
               End Sub)
     End Sub
-
-    ''' <summary>A minimal SMTP server: takes one message and returns what the client said.</summary>
-    Private Shared Function Receive(ByVal Server As Net.Sockets.TcpListener) As String
-        Using Client = Server.AcceptTcpClient(), Stream = Client.GetStream(),
-              Reader As New IO.StreamReader(Stream), Writer As New IO.StreamWriter(Stream) With {.AutoFlush = True, .NewLine = vbCrLf}
-            Dim Got As New Text.StringBuilder, Line As String, InData = False
-            Writer.WriteLine("220 test")
-            Do
-                Line = Reader.ReadLine()
-                If Line Is Nothing Then Exit Do
-                Got.AppendLine(Line)
-                If InData Then
-                    If Line = "." Then InData = False : Writer.WriteLine("250 OK")
-                ElseIf Line.StartsWith("DATA") Then
-                    InData = True : Writer.WriteLine("354 go on")
-                ElseIf Line.StartsWith("QUIT") Then
-                    Writer.WriteLine("221 bye") : Exit Do
-                Else
-                    Writer.WriteLine("250 OK")
-                End If
-            Loop
-            Return Got.ToString()
-        End Using
-    End Function
 
     ' Job 43: Tools > Edit Dictionary, and Check Spelling Now on the cube receiving form
     <Fact>

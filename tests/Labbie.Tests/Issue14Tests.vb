@@ -37,30 +37,6 @@ Public Class Issue14Tests
         End Using
     End Sub
 
-    ''' <summary>Runs body while a timer types the answers, in order, into the InputBoxes it shows.</summary>
-    Private Shared Sub Typing(ByVal answers As Queue(Of String), ByVal body As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType() Is GetType(Form) AndAlso f.DialogResult = DialogResult.None Then
-                                       Dim box = AllControls(f).OfType(Of TextBox)().First()
-                                       box.Text = answers.Dequeue()
-                                       f.DialogResult = DialogResult.OK
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
-    Private Shared Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
-        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
-    End Function
-
     Private Shared Function Connection(ByVal server As String, ByVal database As String) As String
         Return "[Server]" & vbLf & server & vbLf & vbLf & "[Database]" & vbLf & database & vbLf
     End Function

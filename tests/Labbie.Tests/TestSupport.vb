@@ -124,4 +124,133 @@ Public Module TestSupport
         item.PerformClick()
         Return Labbie.My.MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
     End Function
+
+    ''' <summary>Runs the SQL with its ? markers taking the values in order, as the program's ADODB commands do.</summary>
+    Public Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
+        Dim Cmd As New ADODB.Command
+        Cmd.ActiveConnection = Labbie.Ad
+        Cmd.CommandText = SQL
+        Cmd.Execute(, Args)
+    End Sub
+
+    ''' <summary>The first field of the first row the SQL gives.</summary>
+    Public Function Scalar(ByVal SQL As String) As Object
+        Return Labbie.Ad.Execute(SQL).Fields(0).Value
+    End Function
+
+    ''' <summary>Runs body while a timer hands every modal form other than a message box to answer.</summary>
+    Public Sub Answering(ByVal answer As Action(Of Form), ByVal body As Action)
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.Visible AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" Then answer(f)
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            body()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>The control's controls and theirs, all the way down.</summary>
+    Public Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>For Answering: types the text into an input box (a plain Form with a TextBox) and presses OK.</summary>
+    Public Function Typing(ByVal text As String) As Action(Of Form)
+        Return Sub(f)
+                   If f.GetType() IsNot GetType(Form) Then Exit Sub
+                   AllControls(f).OfType(Of TextBox)().First().Text = text
+                   f.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
+    ''' <summary>Runs body while a timer types the answers, in order, into the InputBoxes it shows.</summary>
+    Public Sub Typing(ByVal answers As Queue(Of String), ByVal body As Action)
+        Answering(Sub(f) If f.GetType() Is GetType(Form) AndAlso f.DialogResult = DialogResult.None Then Typing(answers.Dequeue())(f), body)
+    End Sub
+
+    ''' <summary>Types the value into the cell of the grid as a user does (the new row too); in a combo cell, picks the item of that value.</summary>
+    Public Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
+        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
+        Grid.BeginEdit(True)
+        If TypeOf Grid.EditingControl Is ComboBox Then
+            CType(Grid.EditingControl, ComboBox).SelectedValue = Value
+        Else
+            Grid.EditingControl.Text = Value
+        End If
+        Grid.NotifyCurrentCellDirty(True)
+        Grid.EndEdit()
+    End Sub
+
+    ''' <summary>Picks the file in the program's file dialog (Mono's form: file-name box, then the accept button).</summary>
+    Public Sub PickFile(ByVal f As Form, ByVal file As String)
+        f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        f.AcceptButton.PerformClick()
+    End Sub
+
+    ''' <summary>Shows frmImport for the table (as the File > Import items do) and picks the CSV file in its dialog.</summary>
+    Friend Function Importing(ByVal table As String, ByVal csv As String) As frmImport
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-import-" & Guid.NewGuid().ToString("N") & ".csv")
+        IO.File.WriteAllText(file, csv)
+        gWhere = table
+        Dim frm As New frmImport()
+        Answering(Sub(f) If f IsNot frm Then PickFile(f, file), Sub() frm.Show())
+        Return frm
+    End Function
+
+    ''' <summary>The rows the report viewer shows.</summary>
+    Friend Function ViewerRows(ByVal Report As frmReports) As DataView
+        Application.DoEvents()
+        Return CType(Report.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
+    End Function
+
+    ''' <summary>
+    ''' Runs frmSearch as ShowChildFormSearch (or the handler's own ShowDialog) does, for the job IDs,
+    ''' and ends it with OK; the caller then shows the report as the handler does.
+    ''' </summary>
+    Public Sub Search(ByVal title As String, ByVal searchType As String, ByVal reportType As String, ByVal jobIDs As String)
+        gSearch = title
+        gSearchType = searchType
+        gReportType = reportType
+        Dim frm = Labbie.My.MyProject.Forms.frmSearch
+        frm.Show()
+        frm.txtBatchID.Text = jobIDs
+        frm.cmdOK.PerformClick()
+        Assert.Equal(DialogResult.OK, frm.DialogResult)
+        frm.Close()
+    End Sub
+
+    ''' <summary>A one-message SMTP server on port 25 of the address (the port SmtpClient uses); returns what it received.</summary>
+    Public Function SmtpServer(Optional ByVal address As String = "127.0.0.1") As Tasks.Task(Of String)
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Parse(address), 25)
+        listener.Start()
+        Return Tasks.Task.Run(Function()
+                                  Dim got As New Text.StringBuilder
+                                  Using client = listener.AcceptTcpClient(), stream = client.GetStream(),
+                                        reader As New IO.StreamReader(stream), writer As New IO.StreamWriter(stream) With {.AutoFlush = True, .NewLine = vbCrLf}
+                                      writer.WriteLine("220 test")
+                                      Dim inData = False
+                                      Do
+                                          Dim line = reader.ReadLine()
+                                          If line Is Nothing Then Exit Do
+                                          got.AppendLine(line)
+                                          If inData Then
+                                              If line = "." Then inData = False : writer.WriteLine("250 queued")
+                                          ElseIf line.StartsWith("DATA") Then
+                                              inData = True : writer.WriteLine("354 go on")
+                                          ElseIf line.StartsWith("QUIT") Then
+                                              writer.WriteLine("221 bye") : Exit Do
+                                          Else
+                                              writer.WriteLine("250 ok")
+                                          End If
+                                      Loop
+                                  End Using
+                                  listener.Stop()
+                                  Return got.ToString()
+                              End Function)
+    End Function
 End Module
