@@ -129,9 +129,10 @@ Partial Public Class frmSampleRegister
         On Error Resume Next
         LabbieDataSet2.Samples.Clear()
         SamplesTableAdapter.Fill(LabbieDataSet2.Samples)
-        ' Mono maps the grid's columns to the list's fields only as it is bound: bound before any job
+        ' Mono maps a grid's columns to the list's fields only as it is bound: bound before any job
         ' was current it found none, and its cells kept their values to themselves. Bound again here.
         dgvSamples.DataSource = Nothing : dgvSamples.DataSource = SamplesBindingSource
+        dgvBilling.DataSource = Nothing : dgvBilling.DataSource = InvoiceItemsBindingSource
 
         On Error GoTo Err_Handler
 

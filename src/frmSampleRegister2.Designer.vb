@@ -49,7 +49,7 @@ Partial Class frmSampleRegister
         Me.cmdDuplicate = New System.Windows.Forms.Button
         Me.tabSamples = New System.Windows.Forms.TabControl
         Me.TbBilling = New System.Windows.Forms.TabPage
-        Me.dgvBilling = New System.Windows.Forms.DataGridView
+        Me.dgvBilling = New BoundGrid ' Mono: see BoundGrid
         Me.tbOther = New System.Windows.Forms.TabPage
         Me.ChkSubConOk = New System.Windows.Forms.CheckBox
         Me.SeeTest = New System.Windows.Forms.CheckBox

@@ -184,15 +184,15 @@ Module modCommon
     End Sub
 
     ''' <summary>
-    ''' Converts a Yes/No column to the CheckState of the check boxes bound to it and back, as .NET's
-    ''' Binding does; Mono's throws "Invalid cast from 'System.Boolean' to 'System.Windows.Forms.CheckState'".
+    ''' Converts a Yes/No column (Null: Indeterminate) to the CheckState of the check boxes bound to it
+    ''' and back, as .NET's Binding does; Mono's throws "Invalid cast from 'System.Boolean' to 'System.Windows.Forms.CheckState'".
     ''' </summary>
     Public Sub CheckStateBindings(ByVal Parent As Control)
         For Each c As Control In Parent.Controls
             For Each b As Binding In c.DataBindings
                 If b.PropertyName <> "CheckState" Then Continue For
-                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
-                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is CheckState Then e.Value = (CType(e.Value, CheckState) <> CheckState.Unchecked)
+                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
+                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, DBNull.Value, CObj(CType(e.Value, CheckState) = CheckState.Checked))
             Next
             CheckStateBindings(c)
         Next

@@ -94,10 +94,9 @@ Public Class Issue11RegisterTests
     End Sub
 
     ''' <summary>The register for a new job of client ABC's project 1, from the Register menu item.</summary>
-    Private Shared Function NewSoilJob(ByVal menu As ToolStripMenuItem) As frmSampleRegister
+    Private Shared Function NewJob(ByVal menu As ToolStripMenuItem) As frmSampleRegister
         menu.PerformClick()
         Dim frm = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmSampleRegister)().Last()
-        IO.File.AppendAllText("/tmp/j11g/dbg.txt", "CLICKED text=" & frm.Text & " jt=" & CStr(frm.cboJobType.SelectedValue) & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("JobType").ToString() & vbLf)
         frm.cboClient.SelectedValue = "ABC"
         Application.DoEvents()
         Return frm
@@ -157,7 +156,7 @@ Public Class Issue11RegisterTests
         RunUi(Sub()
                   Start()
                   ClientWithProject("AT1", "SV1")
-                  Dim frm = NewSoilJob(MyProject.Forms.MDImain.mnuTestsReg1)
+                  Dim frm = NewJob(MyProject.Forms.MDImain.mnuTestsReg1)
                   TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Pit 1")
                   ' Soil Tests' format YY/A001 as the code reads it: the year, "/A", a running number
                   Assert.Equal(Format(Today, "yy") & "/A011", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
@@ -170,43 +169,33 @@ Public Class Issue11RegisterTests
     End Sub
 
     <Fact>
-    Public Sub ADuplicatedSampleGetsTheNextNumberAndTheTestsAndBillingFollow()
+    Public Sub TestsCopiedToTheNextSampleAreSavedAndBilledForBoth()
         RunUi(Sub()
                   Start()
                   ClientWithProject()
                   ' Other Tests (YY/00000) are asphalt samples: their list holds the project's Asphalt prices
                   Query("INSERT INTO Prices (PrIX, TestCode, Description, Rate, Unit) VALUES ('AS1','AS1','Binder',100,'ea')")
                   Query("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES ('ABC',1,'AS1',50,'Asphalt')")
-                  gReportType = "EnterSamples " & MyProject.Forms.MDImain.mnuAsphaltReg1.Tag
-                  Dim f0 As New frmSampleRegister
-                  AddHandler f0.LabbieDataSet2.Jobs.ColumnChanged, Sub(o, e) If e.Column.ColumnName = "JobType" Then IO.File.AppendAllText("/tmp/j11g/dbg.txt", "JOBTYPE=" & CStr(e.ProposedValue) & vbLf & Environment.StackTrace & vbLf)
-                  AddHandler f0.LabbieDataSet2.Jobs.TableNewRow, Sub(o, e) IO.File.AppendAllText("/tmp/j11g/dbg.txt", "NEWROW jt=" & e.Row("JobType").ToString() & vbLf)
-                  ShowChildFormNew(MyProject.Forms.MDImain, f0)
-                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "SHOWN text=" & f0.Text & vbLf)
-                  Dim frm = f0
-                  frm.cboClient.SelectedValue = "ABC"
-                  Application.DoEvents()
+                  Dim frm = NewJob(MyProject.Forms.MDImain.mnuAsphaltReg1)
                   TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Core 1")
-                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "TESTS " & String.Join(",", Tests(frm)) & " ref=" & frm.txtOurRef.Text & " proj=" & CStr(frm.cboProject.SelectedValue) & " msgs=" & String.Join(" | ", Messages) & " cells=" & CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value) & " refid=" & CStr(GetType(frmSampleRegister).GetField("RefID", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm)) & " sref=" & CStr(frm.cboSampleRef.SelectedValue) & "/" & frm.cboSampleRef.Text & " text=" & frm.Text & " tag=" & CStr(MyProject.Forms.MDImain.mnuAsphaltReg1.Tag) & " jt=" & CStr(frm.cboJobType.SelectedValue) & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("JobType").ToString() & "/" & CType(frm.JobsBindingSource.Current, DataRowView)("RefID").ToString() & " en=" & MyProject.Forms.MDImain.mnuAsphaltReg1.Enabled & " vis=" & MyProject.Forms.MDImain.mnuAsphaltReg1.Available & " owner=" & MyProject.Forms.MDImain.mnuAsphaltReg1.OwnerItem.Text & "/" & MyProject.Forms.MDImain.mnuAsphaltReg1.OwnerItem.Enabled & " n=" & MyProject.Forms.MDImain.MdiChildren.Length & vbLf)
                   frm.CheckBoxListTests.SetItemChecked(0, True)
                   frm.cmdTestsCopy.PerformClick()
                   TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Core 2")
                   frm.cmdTestsPaste.PerformClick()
-                  Dim bds = CType(GetType(frmSampleRegister).GetField("bDataSet", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), DataSet)
-                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "PRE ds=" & (frm.dgvBilling.DataSource Is Nothing) & " cols=" & frm.dgvBilling.ColumnCount & " tables=" & String.Join(",", bds.Tables.Cast(Of DataTable)().Select(Function(t) t.TableName & ":" & t.Rows.Count)) & " addrows=" & frm.dgvBilling.AllowUserToAddRows & vbLf)
+                  frm.tabSamples.SelectedTab = frm.TbBilling
+                  Application.DoEvents()
                   frm.cmdBilling.PerformClick()
-                  IO.File.AppendAllText("/tmp/j11g/dbg.txt", "BILLED rows=" & frm.dgvBilling.Rows.Count & " bs=" & frm.InvoiceItemsBindingSource.Count & " tbl=" & frm.LabbieDataSet2.InvoiceItems.Rows.Count & " msgs=" & String.Join(" | ", Messages) & vbLf)
                   frm.BindNavSaveItem.PerformClick()
                   Assert.True(Shown("Update successful"), String.Join(" | ", Messages))
                   Dim yy = Format(Today, "yy")
                   Assert.Equal({yy & "/00001|Core 1|AS1", yy & "/00002|Core 2|AS1"}, Saved(frm))
                   ' two samples with the test at the project's rate of 50
-                  Assert.Equal("AS1|2|50", CStr(Query("SELECT PrIX || '|' || Qty || '|' || Rate FROM InvoiceItems WHERE JobID=?", CLng(frm.txtJobID.Text)).Single()))
+                  Assert.Equal("AS1|2|50", CStr(Query("SELECT PrIX || '|' || CAST(Qty AS INTEGER) || '|' || Rate FROM InvoiceItems WHERE JobID=?", CLng(frm.txtJobID.Text)).Single()))
                   frm.Close()
               End Sub)
     End Sub
 
-    ' ---- Job 26: Print sample labels (Tools > View Sample Labels) ----
+    ' ---- Job 26: Print sample labels (Tools > View Sample Labels; the Register form's buttons) ----
     <Fact>
     Public Sub TheSampleLabelsHoldTheChosenJobsSamples()
         RunUi(Sub()

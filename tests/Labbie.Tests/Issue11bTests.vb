@@ -58,7 +58,7 @@ Public Class Issue11bTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
-    ' Job 32: the CBR moulds' compaction against the MDD linked from the sample's MOD test.
+    ' Job 32: the CBR moulds' compaction against the MDD linked from the MOD test, and the CBR at 90-100 %.
     <Fact>
     Public Sub CbrCompactionUsesTheLinkedMdd()
         RunUi(Sub()
@@ -79,8 +79,26 @@ Public Class Issue11bTests
                   Assert.Equal("2200", frm.txtWetDens1.Text)
                   Assert.Equal("2000", frm.txtDryDens1.Text)
                   Assert.Equal("100", frm.txtPercComp1.Text)
+                  ' Penetration: the load rises 1, 2 and 4 kN per mm in the Proctor, NRB and MOD moulds.
+                  frm.tabControl.SelectedIndex = 2
+                  For Each Pen In {New Object() {"Proc", 1}, New Object() {"NRB", 2}, New Object() {"Mod", 4}}
+                      For Each Depth In {"063", "127", "190", "254", "317", "381", "444", "508", "571", "635", "698", "762", "825", "889", "952"}
+                          frm.Controls.Find("txtPen" & CStr(Pen(0)) & Depth, True)(0).Text = CStr(CInt(Pen(1)) * CInt(Depth) / 100)
+                      Next
+                  Next
+                  frm.tabControl.SelectedIndex = 4
+                  frm.txtCompacProc.Text = "90" : frm.txtCompacNRB.Text = "95"
+                  frm.txtSwellProc.Text = "1" : frm.txtSwellNRB.Text = "0.5" : frm.txtSwellMOD.Text = "0.2"
+                  frm.cmdResults.PerformClick()
+                  ' CBR = load at 2.54 mm / 13.344 kN: 19.03, 38.07 and 76.14 at 90, 95 and 100 % (mould 1);
+                  ' 98 % lies 3/5 of the way from NRB to MOD.
+                  Assert.Equal("19", frm.txtCBR90.Text)
+                  Assert.Equal("61", frm.txtCBR98.Text)
+                  Assert.Equal("76", frm.txtCBR100.Text)
+                  Assert.NotNull(frm.pbxGraphResult.Image)
                   frm.cmdOK.PerformClick()
                   Assert.Equal(2000, Labbie.LookupValue("SELECT MDD FROM CBR WHERE SampleIX='S1'"))
+                  Assert.Equal(61, Labbie.LookupValue("SELECT CBR98 FROM CBR WHERE SampleIX='S1'"))
               End Sub)
     End Sub
 

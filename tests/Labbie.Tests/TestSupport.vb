@@ -19,6 +19,8 @@ Public Module TestSupport
     ''' <summary>Runs the body on the UI thread, with message boxes answered, and rethrows its failure.</summary>
     Public Sub RunUi(ByVal body As Action)
         If UiThread Is Nothing Then
+            ' Mono's file dialog opens in the desktop folder and stalls on a machine that has none.
+            IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
             Dim queue As New Concurrent.BlockingCollection(Of Action)
             Work = queue
             UiThread = New Thread(Sub()
