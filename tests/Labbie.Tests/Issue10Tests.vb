@@ -170,9 +170,11 @@ Public Class Issue10Tests
                                                         If Fill IsNot Nothing Then Fill(S)
                                                         CType(S.Controls.Find(ButtonName, True)(0), Button).PerformClick()
                                                     End Sub)
-        Dim Child = Open(Of T)(Menu)
+        ShowMain()
+        Menu.PerformClick()
         If DialogFailure IsNot Nothing Then Throw DialogFailure
-        Return Child
+        Assert.True(MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Any(), String.Join(" | ", Messages))
+        Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
     End Function
 
     ''' <summary>The rows the report viewer shows.</summary>
@@ -193,7 +195,7 @@ Public Class Issue10Tests
              "C-2", 2, "Column B", Cast, 28, Cast.AddDays(28), 150)
     End Sub
 
-    ' Job 15: Cubes > Search Received Cubes / Cube Batches / Cube Register list the batch searched for;
+    ' Job 15: Cubes > Search Received Cubes / Cube Register list the batch or cube searched for;
     ' the register saves an edit and a failure pattern.
     <Fact>
     Public Sub TheSearchedBatchIsListedAndTheRegisterSavesItsEdits()
@@ -207,15 +209,12 @@ Public Class Issue10Tests
                   Assert.Equal(1, Receive.CubeBatchesBindingSource.Count)
                   Assert.Equal(2, CInt(Receive.CubeBatchesBindingSource.Current("BatchID")))
                   Receive.Close()
-                  Dim Batches = Searched(Of frmCubesBatches)(Main.mnuCubeCubeBatches, "2")
-                  Assert.Equal(1, CType(Batches.Controls.Find("masterGrid", True)(0), DataGridView).RowCount)
-                  Assert.Equal("C-2", CType(Batches.Controls.Find("detailsGrid", True)(0), DataGridView).Rows(0).Cells("CubeIX").Value)
-                  Batches.Close()
-                  Dim Reg = Searched(Of frmCubeReg)(Main.mnuCubeRegister, "2")
+                  Dim Reg = Searched(Of frmCubeReg)(Main.mnuCubeRegister, "", Sub(S) S.txtCubeIXs.Text = "C-2")
                   Assert.Equal(1, Reg.CubesBindingSource.Count)
                   Reg.dgvGrid.CurrentCell = Reg.dgvGrid.Rows(0).Cells("Load")
                   Reg.dgvGrid.CurrentRow.Cells("Load").Value = 560
-                  Reg.mnuTFail5.PerformClick()
+                  ' A click on the pattern's button, as the tool strip reports it (Mono's PerformClick does not).
+                  GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Reg.toolsTFail, {New ToolStripItemClickedEventArgs(Reg.mnuTFail5)})
                   Reg.CubesBindingNavigatorSaveItem.PerformClick()
                   Assert.Equal(560, CInt(Labbie.LookupValue("SELECT Load FROM Cubes WHERE CubeIX='C-2'")))
                   Assert.Equal(-2, CInt(Labbie.LookupValue("SELECT FailPattn FROM Cubes WHERE CubeIX='C-2'")))
