@@ -319,7 +319,8 @@ oops:
         On Error GoTo oops
         Dim List As String
         If fLoading Then Exit Sub
-        If SamplesBindingSource.Current Is Nothing Then
+        ' Mono moves a list with rows to position -1 as it reloads, and its Current then throws.
+        If SamplesBindingSource.Position < 0 OrElse SamplesBindingSource.Current Is Nothing Then
             Sample = ""
             Exit Sub
         Else

@@ -113,6 +113,8 @@ ErrHandler:
             ' Add new sample to dataset of last sample;
             '
             SamplesBindingSource.AddNew()
+            ' Mono's BindingSource does not move to the row AddNew adds (.NET does).
+            SamplesBindingSource.Position = SamplesBindingSource.Count - 1
 
             ' Every value was followed by a tab, so Split yields one extra empty element. For
             ' example, 3 columns give 4 elements, and the loop stops at Length-2.

@@ -22,7 +22,6 @@ Public Class Issue09Tests
         RunUi(Sub()
                   Dim file = NewDatabase()
                   Labbie.modDatabase.Ad.Execute("UPDATE Setup SET Company='Second Lab'")
-                  Labbie.modDatabase.Ad.Close()
                   Answering(Sub(f)
                                 If TypeOf f Is frmLogin Then
                                     Dim dlg = DirectCast(f, frmLogin)

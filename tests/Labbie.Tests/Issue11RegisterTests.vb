@@ -195,6 +195,24 @@ Public Class Issue11RegisterTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub DuplicatingASampleCopiesItWithTheNextNumberAndItsTests()
+        RunUi(Sub()
+                  Start()
+                  ClientWithProject()
+                  Query("INSERT INTO Prices (PrIX, TestCode, Description, Rate, Unit) VALUES ('AS1','AS1','Binder',100,'ea')")
+                  Query("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES ('ABC',1,'AS1',50,'Asphalt')")
+                  Dim frm = NewJob(MyProject.Forms.MDImain.mnuAsphaltReg1)
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Core 1")
+                  frm.CheckBoxListTests.SetItemChecked(0, True)
+                  frm.cmdDuplicate.PerformClick()
+                  frm.BindNavSaveItem.PerformClick()
+                  Dim yy = Format(Today, "yy")
+                  Assert.Equal({yy & "/00001|Core 1|AS1", yy & "/00002|Core 1|AS1"}, Saved(frm))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' ---- Job 26: Print sample labels (Tools > View Sample Labels; the Register form's buttons) ----
     <Fact>
     Public Sub TheSampleLabelsHoldTheChosenJobsSamples()
@@ -248,8 +266,10 @@ Public Class Issue11RegisterTests
                   ' as mnuTestsSearch_Click
                   Dim frm As New frmSampleRegister
                   Search("Search - Soil Sample Register", "JobSamples", "ViewSample 0:2", CStr(job))
+                  Messages.Clear()
                   ShowChildForm(MyProject.Forms.MDImain, frm)
                   Application.DoEvents()
+                  Assert.Empty(Messages)
                   Assert.Equal(CStr(job), frm.txtJobID.Text)
                   Assert.Equal({"S002", "S003"}, frm.dgvSamples.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("SampleIX").Value)).ToArray())
                   frm.Close()

@@ -97,6 +97,7 @@ Public Module TestSupport
         End Using
         Labbie.modDatabase.DBPathFile = file.Replace("/", "\")
         Assert.True(Labbie.modDatabase.OpenDatabase())
+        Labbie.modDatabase.BackendOpen = True
         Return file
     End Function
 
