@@ -98,6 +98,8 @@ Public Module TestSupport
         Labbie.modDatabase.DBPathFile = file.Replace("/", "\")
         Assert.True(Labbie.modDatabase.OpenDatabase())
         Labbie.modDatabase.BackendOpen = True
+        ' The search and report state as a new start of the program has it.
+        gGrouping = 0 : gWhere = "" : gSearch = "" : gSearchType = "" : gReportType = ""
         Return file
     End Function
 
