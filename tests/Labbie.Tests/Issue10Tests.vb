@@ -12,25 +12,6 @@ Public Class Issue10Tests
         Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate) VALUES (?,?,?,?)", "TST", 1, "C1", 50)
     End Sub
 
-    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Labbie.Ad
-        Cmd.CommandText = SQL
-        Cmd.Execute(, Args)
-    End Sub
-
-    ''' <summary>Clicks the menu item and returns the form that it opened.</summary>
-    Private Shared Function Open(Of T As Form)(ByVal Menu As ToolStripMenuItem) As T
-        Dim Main = MyProject.Forms.MDImain
-        If Not Main.Visible Then
-            ' The main window as the start shows it, without its start-up (the database is open, we are logged in).
-            GetType(Form).GetEvent("Shown").RemoveEventHandler(Main, [Delegate].CreateDelegate(GetType(EventHandler), Main, "MDImain_Shown"))
-            Main.Show()
-        End If
-        Menu.PerformClick()
-        Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
-    End Function
-
     ''' <summary>What leaving the boxes does: their values go to the record.</summary>
     Private Shared Sub Leave(ByVal ParamArray Boxes() As Control)
         For Each Box In Boxes
@@ -48,7 +29,7 @@ Public Class Issue10Tests
                   LogIn()
                   AddClientProject()
                   Exec("INSERT INTO Holidays (Holidate, Holiday, [DayOff?]) VALUES (?,?,?)", New Date(2024, 3, 8), "Test Day Off", True)
-                  Dim frm = Open(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                  Dim frm = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
                   frm.dtpDateGotCubes.Value = Today
                   frm.cboClient.SelectedIndex = -1
                   frm.cboClient.SelectedValue = "TST"
@@ -93,7 +74,7 @@ Public Class Issue10Tests
                   MyProject.Forms.MDImain.mnuCubeCrushDiary.PerformClick()
                   Assert.True(Shown("There are no cubes to crush this week!"))
                   AddBatchWithCube(Today.AddDays(2))
-                  Dim Diary = Open(Of frmReports)(MyProject.Forms.MDImain.mnuCubeCrushDiary)
+                  Dim Diary = OpenChild(Of frmReports)(MyProject.Forms.MDImain.mnuCubeCrushDiary)
                   Assert.Same(MyProject.Forms.frmReports.AnyReport, Diary)
                   Assert.Equal(1, Diary.NaviBindingSource.Count)
               End Sub)
@@ -106,7 +87,7 @@ Public Class Issue10Tests
                   NewDatabase()
                   LogIn()
                   AddBatchWithCube(Today)
-                  Dim frm = Open(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeEnterResults)
+                  Dim frm = OpenChild(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeEnterResults)
                   Assert.Equal(1, frm.dgvCubes.RowCount - If(frm.dgvCubes.AllowUserToAddRows, 1, 0))
                   frm.dgvCubes.Rows(0).Cells("Mass").Value = 8.1
                   frm.dgvCubes.Rows(0).Cells("Load").Value = 675
@@ -131,7 +112,7 @@ Public Class Issue10Tests
                   Assert.True(Shown("There are currently no results to approve"))
                   AddBatchWithCube(Today)
                   Exec("UPDATE CubeBatches SET [Rejected?]=?, WhyRejected=? WHERE BatchID=?", True, "Load too low", 1)
-                  Dim frm = Open(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeViewRejected)
+                  Dim frm = OpenChild(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeViewRejected)
                   Assert.Equal("Load too low", frm.dgvCubes.Rows(0).Cells("WhyRejected").Value)
                   frm.dgvCubes.Rows(0).Cells("Load").Value = 675
                   frm.cmdSave.PerformClick()
@@ -175,12 +156,6 @@ Public Class Issue10Tests
         If DialogFailure IsNot Nothing Then Throw DialogFailure
         Assert.True(MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Any(), String.Join(" | ", Messages))
         Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
-    End Function
-
-    ''' <summary>The rows the report viewer shows.</summary>
-    Private Shared Function ViewerRows(ByVal Report As frmReports) As DataView
-        Application.DoEvents()
-        Return CType(Report.myCrystalReportViewer.Controls.OfType(Of DataGridView)().Single().DataSource, DataView)
     End Function
 
     Private Shared Function Column(ByVal Rows As DataView, ByVal Name As String) As String
@@ -284,7 +259,7 @@ Public Class Issue10Tests
                   Dim Rows = ViewerRows(Searched(Of frmReports)(Main.mnuCubeReceiveData, "2"))
                   Assert.Equal("2", Column(Rows, "BatchID"))
                   Assert.Equal("Test Client", Column(Rows, "Client"))
-                  Assert.Equal(0, ViewerRows(Open(Of frmReports)(Main.mnuCubeReceiveBlank)).Count)
+                  Assert.Equal(0, ViewerRows(OpenChild(Of frmReports)(Main.mnuCubeReceiveBlank)).Count)
               End Sub)
     End Sub
 
@@ -327,7 +302,7 @@ Public Class Issue10Tests
                   NewDatabase()
                   LogIn()
                   Dim Main = MyProject.Forms.MDImain
-                  Dim Scale = Open(Of frmCheckScale)(Main.mnuCubeVerificationScale)
+                  Dim Scale = OpenChild(Of frmCheckScale)(Main.mnuCubeVerificationScale)
                   Scale.BindingNavigatorAddNewItem.PerformClick()
                   Dim Row = Scale.dgvCheckScale.Rows(Scale.dgvCheckScale.RowCount - 1)
                   Scale.dgvCheckScale.CurrentCell = Row.Cells(2)
@@ -336,15 +311,15 @@ Public Class Issue10Tests
                   Scale.ScaleChecksBindingNavigatorSaveItem.PerformClick()
                   Assert.Equal(5001, CInt(Labbie.LookupValue("SELECT WeightA FROM ScaleChecks WHERE SerialNo='S-100'")))
                   Scale.Close()
-                  Dim Press = Open(Of frmCheckPress)(Main.mnuCubeVerificationPress)
+                  Dim Press = OpenChild(Of frmCheckPress)(Main.mnuCubeVerificationPress)
                   Press.BindingNavigatorAddNewItem.PerformClick()
                   Press.txt1.Text = "101"
                   Leave(Press.txt1)
                   Press.CubePressChecksBindingNavigatorSaveItem.PerformClick()
                   Assert.Equal(101, CInt(Labbie.LookupValue("SELECT Press_100 FROM CubePressChecks")))
                   Press.Close()
-                  Assert.Equal("S-100", Column(ViewerRows(Open(Of frmReports)(Main.mnuReportScale)), "SerialNo"))
-                  Assert.Equal("101", Column(ViewerRows(Open(Of frmReports)(Main.mnuReportPress)), "Press_100"))
+                  Assert.Equal("S-100", Column(ViewerRows(OpenChild(Of frmReports)(Main.mnuReportScale)), "SerialNo"))
+                  Assert.Equal("101", Column(ViewerRows(OpenChild(Of frmReports)(Main.mnuReportPress)), "Press_100"))
                   Assert.False(Shown("failed"), String.Join(" | ", Messages))
               End Sub)
     End Sub
@@ -355,7 +330,7 @@ Public Class Issue10Tests
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
-                  Dim frm = Open(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
+                  Dim frm = OpenChild(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
                   frm.BindingNavigatorAddNewItem.PerformClick()
                   frm.BathTextBox.Text = "2"
                   frm.TempTextBox.Text = "23.5"

@@ -11,7 +11,7 @@ Public Class Issue11Tests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestSieve)(MyProject.Forms.MDImain.mnuTestsSieveAnalysis)
+                  Dim frm = OpenChild(Of frmTestSieve)(MyProject.Forms.MDImain.mnuTestsSieveAnalysis)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.optMassRetained.Checked = True
                   frm.txtTotMass.Text = "1000"
@@ -39,7 +39,7 @@ Public Class Issue11Tests
                   LogIn()
                   RegisterSample()
                   Exec("INSERT INTO Sieve (SampleIX, Pass02000, Pass00425) VALUES (?,?,?)", "S1", 80, 60)
-                  Dim frm = Open(Of frmTestMech)(MyProject.Forms.MDImain.mnuTestsMechAnalysis)
+                  Dim frm = OpenChild(Of frmTestMech)(MyProject.Forms.MDImain.mnuTestsMechAnalysis)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtRet00425.Text = "100" : frm.txtRet00250.Text = "20"
                   frm.txtRet00150.Text = "45" : frm.txtRet00075.Text = "70"
@@ -61,7 +61,7 @@ Public Class Issue11Tests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
+                  Dim frm = OpenChild(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
                   frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
@@ -94,7 +94,7 @@ Public Class Issue11Tests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestAtterberg)(MyProject.Forms.MDImain.mnuTestsAtterberg)
+                  Dim frm = OpenChild(Of frmTestAtterberg)(MyProject.Forms.MDImain.mnuTestsAtterberg)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   ' Three trials on one flow line: MC 35.1 at 15 taps, 30 at 25, 26.65 at 35.
                   frm.txtLL1NoTaps.Text = "15" : frm.txtLL1MassWet.Text = "47.02" : frm.txtLL1MassDry.Text = "40" : frm.txtLL1MassTin.Text = "20"
@@ -125,7 +125,7 @@ Public Class Issue11Tests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestMDD)(MyProject.Forms.MDImain.mnuTestsMod)
+                  Dim frm = OpenChild(Of frmTestMDD)(MyProject.Forms.MDImain.mnuTestsMod)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   ' Clicking into the trial grid saves the new MOD record first.
                   Raise(frm.dgvMODtrial, "OnGotFocus")
@@ -165,43 +165,9 @@ Public Class Issue11Tests
              "S1", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Gravel", Today, 1)
     End Sub
 
-    ''' <summary>Runs the SQL with its ? markers taking the values in order, as the program's ADODB commands do.</summary>
-    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
-        Dim Cmd As New ADODB.Command
-        Cmd.ActiveConnection = Labbie.Ad
-        Cmd.CommandText = SQL
-        Cmd.Execute(, Args)
-    End Sub
-
-    ''' <summary>Types the value into the cell of the grid as a user does (the new row too).</summary>
-    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
-        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = Value
-        Grid.NotifyCurrentCellDirty(True)
-        Grid.EndEdit()
-    End Sub
-
     ''' <summary>Raises the control's event through its On... method, as focus moving does.</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal OnEvent As String)
         GetType(Control).GetMethod(OnEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ''' <summary>Shows the main window (as the start does) and clicks the menu item; returns the form it opened.</summary>
-    Private Shared Function Open(Of T As Form)(ByVal Menu As ToolStripMenuItem) As T
-        ShowMain()
-        Menu.PerformClick()
-        Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
-    End Function
-
-    ''' <summary>
-    ''' Shows the main window as the start does, but without its start-up (MDImain_Shown): the
-    ''' test has opened the database and logged in itself. Its MDI children load only when it shows.
-    ''' </summary>
-    Private Shared Sub ShowMain()
-        Dim main = MyProject.Forms.MDImain
-        If main.Visible Then Exit Sub
-        GetType(Form).GetEvent("Shown").RemoveEventHandler(main, [Delegate].CreateDelegate(GetType(EventHandler), main, "MDImain_Shown"))
-        main.Show()
-    End Sub
 End Class

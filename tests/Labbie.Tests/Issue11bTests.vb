@@ -21,38 +21,6 @@ Public Class Issue11bTests
         Next
     End Sub
 
-    ''' <summary>Runs the SQL, its ? markers taking Args in order, through the program's own query helper.</summary>
-    Private Shared Sub Exec(ByVal SQL As String, ByVal ParamArray Args() As Object)
-        Labbie.QueryColumn(SQL, Args)
-    End Sub
-
-    ''' <summary>
-    ''' Shows the main window, as the start does, without its Shown start path again (NewDatabase and
-    ''' LogIn took it): its MDI children only load inside a shown main window.
-    ''' </summary>
-    Private Shared Sub ShowMain()
-        Dim Main = MyProject.Forms.MDImain
-        If Main.Visible Then Exit Sub
-        GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, True)
-        Main.Show()
-    End Sub
-
-    ''' <summary>Clicks the menu item and returns the test form that it opened.</summary>
-    Private Shared Function Open(Of T As Form)(ByVal Menu As ToolStripMenuItem) As T
-        ShowMain()
-        Menu.PerformClick()
-        Return MyProject.Forms.MDImain.MdiChildren.OfType(Of T)().Last()
-    End Function
-
-    ''' <summary>Types the value into the cell of the grid as a user does (the new row too).</summary>
-    Private Shared Sub TypeCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String, ByVal Value As String)
-        If Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.RowIndex <> Row OrElse Grid.CurrentCell.OwningColumn.Name <> Col Then Grid.CurrentCell = Grid.Rows(Row).Cells(Col)
-        Grid.BeginEdit(True)
-        Grid.EditingControl.Text = Value
-        Grid.NotifyCurrentCellDirty(True)
-        Grid.EndEdit()
-    End Sub
-
     ''' <summary>Presses Enter in the control, as a user does.</summary>
     Private Shared Sub PressEnter(ByVal Ctl As Control)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(Keys.Enter)})
@@ -66,7 +34,7 @@ Public Class Issue11bTests
                   LogIn()
                   RegisterSample()
                   Exec("INSERT INTO MODs (SampleIX, MDD, OMC) VALUES (?,?,?)", "S1", 2000, 8)
-                  Dim frm = Open(Of frmTestCBR)(MyProject.Forms.MDImain.mnuTestsCBR)
+                  Dim frm = OpenChild(Of frmTestCBR)(MyProject.Forms.MDImain.mnuTestsCBR)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   ' Link MOD and Calculate are on the Compaction Data tab: a button on a hidden tab takes no click.
                   frm.tabControl.SelectedIndex = 1
@@ -109,7 +77,7 @@ Public Class Issue11bTests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestUCS)(MyProject.Forms.MDImain.mnuTestsUCS)
+                  Dim frm = OpenChild(Of frmTestUCS)(MyProject.Forms.MDImain.mnuTestsUCS)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtUCS1.Text = "1000" : frm.txtUCS2.Text = "1000" : frm.txtComp1.Text = "100" : frm.txtComp2.Text = "100"
                   frm.txtUCS3.Text = "100" : frm.txtUCS4.Text = "100" : frm.txtComp3.Text = "90" : frm.txtComp4.Text = "90"
@@ -131,7 +99,7 @@ Public Class Issue11bTests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
+                  Dim frm = OpenChild(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
                   frm.txtStartDepth.Text = "100"
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   TypeCell(frm.dgvReadings, 0, "Reading", "150")
@@ -169,7 +137,7 @@ Public Class Issue11bTests
                   NewDatabase()
                   LogIn()
                   RegisterSample()
-                  Dim frm = Open(Of frmTestFieldData)(MyProject.Forms.MDImain.mnuTestsFieldData)
+                  Dim frm = OpenChild(Of frmTestFieldData)(MyProject.Forms.MDImain.mnuTestsFieldData)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtWetDens.Text = "2150"
                   frm.txtDryDensity.Text = "2000"
@@ -193,7 +161,7 @@ Public Class Issue11bTests
                       Pic.Save(Png, Drawing.Imaging.ImageFormat.Png)
                   End Using
                   Exec("UPDATE Jobs SET Diagram=?", Png.ToArray())
-                  Dim frm = Open(Of frmTestFieldDiag)(MyProject.Forms.MDImain.mnuTestsFieldDiagram)
+                  Dim frm = OpenChild(Of frmTestFieldDiag)(MyProject.Forms.MDImain.mnuTestsFieldDiagram)
                   Assert.Equal(40, frm.pbxDiagram.Image.Width)
                   frm.BindNavDelete.PerformClick()
                   Assert.Null(frm.pbxDiagram.Image)
@@ -211,7 +179,7 @@ Public Class Issue11bTests
                   Exec("INSERT INTO Prices (PrIX, Description, Rate, Unit, Test, JobType) VALUES (?,?,?,?,?,?)", "G1", "Moisture content", 80, "ea", "Generic", 2)
                   Exec("INSERT INTO GenFields (PrIX, Num1Name, Text1Name) VALUES (?,?,?)", "G1", "Moisture %", "Method")
                   RegisterSample("G1")
-                  Dim frm = Open(Of frmTestGenData)(MyProject.Forms.MDImain.mnuTestsGeneric)
+                  Dim frm = OpenChild(Of frmTestGenData)(MyProject.Forms.MDImain.mnuTestsGeneric)
                   ' A new database has no results yet: the navigator's Add New gives the first row.
                   frm.BindingNavigatorAddNewItem.PerformClick()
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
@@ -238,7 +206,7 @@ Public Class Issue11bTests
                        "S1", 100, 100, 100, 95, 85, 70, 50, 40, 20)
                   Exec("INSERT INTO Mech (SampleIX, Pass00075, GM) VALUES (?,?,?)", "S1", 10, 2.3)
                   Exec("INSERT INTO Atterberg (SampleIX, LL, PI, LS) VALUES (?,?,?,?)", "S1", "0", "0", "0")
-                  Dim frm = Open(Of frmTestClassify)(MyProject.Forms.MDImain.mnuTestsClassify0)
+                  Dim frm = OpenChild(Of frmTestClassify)(MyProject.Forms.MDImain.mnuTestsClassify0)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.cmdCalc.PerformClick()
                   ' 40 % passing 2 mm, 20 % 0.425 mm, 10 % 75 micron and non-plastic: A-1-a, group index 0.
@@ -262,7 +230,7 @@ Public Class Issue11bTests
                   Exec("INSERT INTO Mech (SampleIX, Pass00075, GM) VALUES (?,?,?)", "S1", 10, 2.3)
                   Exec("INSERT INTO Atterberg (SampleIX, LL, PI, LS) VALUES (?,?,?,?)", "S1", "0", "0", "0")
                   Exec("INSERT INTO CBR (SampleIX, CBR90, CBR93, CBR95, CBR98, Swell, pH) VALUES (?,?,?,?,?,?,?)", "S1", 15, 20, 25, 30, 0.5, 7)
-                  Dim frm = Open(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
+                  Dim frm = OpenChild(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.cmdCalc.PerformClick()
                   ' 40 % passing 2 mm, 20 % 0.425 mm, 10 % 75 micron and non-plastic: A-1-a, group index 0.
