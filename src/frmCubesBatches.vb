@@ -77,10 +77,11 @@ ErrorHandler:
         detailsDataGridView.Focus()
 
         ' Initialize the DataGridView.
+        ' The data comes first: Mono's grids bound before their lists knew their fields got no columns.
+        GetData()
         masterDataGridView.DataSource = masterBindingSource
         detailsDataGridView.DataSource = detailsBindingSource
 
-        GetData()
         masterDataGridView.AutoResizeColumns()
         detailsDataGridView.AutoSizeColumnsMode = _
             DataGridViewAutoSizeColumnsMode.AllCells

@@ -197,6 +197,24 @@ Public Class Issue10Tests
               End Sub)
     End Sub
 
+    ' Job 15: Cubes > Cube Batches lists the batch searched for, with its cubes.
+    <Fact>
+    Public Sub CubeBatchesListsTheSearchedBatch()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today.AddDays(-3))
+                  Dim Form = Searched(Of frmCubesBatches)(MyProject.Forms.MDImain.mnuCubeCubeBatches, "2")
+                  Dim Master = CType(Form.Controls.Find("masterGrid", True)(0), DataGridView)
+                  Dim Details = CType(Form.Controls.Find("detailsGrid", True)(0), DataGridView)
+                  Assert.Equal(1, Master.Rows.Count)
+                  Assert.Equal(2, CInt(Master.Rows(0).Cells("BatchID").Value))
+                  Assert.Equal("C-2", CStr(Details.Rows(0).Cells("CubeIX").Value))
+                  Form.Close()
+              End Sub)
+    End Sub
+
     ' Job 19: Cube Reports > Report to Client shows the strength report of the batch searched for;
     ' Cubes > Preview and Print Results marks the approved batch to e-mail as e-mailed.
     <Fact>
