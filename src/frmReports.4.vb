@@ -150,6 +150,9 @@ myError:
     ''' the two cube strength report types do anything.
     ''' </summary>
     Public Sub ApproveReject()
+        ' Mono: the toolbar check boxes' bindings write on validation, and Mono's EndEdit never does,
+        ' so their ticks are written to the row here, before they are read.
+        WriteBoundValues(NaviBindingSource)
         Select Case gReportType
             Case "CubeStrengthReportsNoLetterHead"
                 SetReportSource()

@@ -196,7 +196,8 @@ ErrHandler:
             tmp = SampleFormat
             ' The LIKE pattern is built from SampleFormat: "\A0" becomes "A%", "A0" becomes "%%",
             ' every other "0" becomes "%", and spaces are removed. Single quotes become double
-            ' quotes so VB6.Format emits the quoted text literally.
+            ' quotes so VB6.Format emits the quoted text literally. DataTable's LIKE takes wildcards
+            ' only at the ends, so the pattern is cut after its first "%" (the length test keeps the shape).
             tmp = Replace(tmp, "\A0", "A%")
             tmp = Replace(tmp, "A0", "%%")
             tmp = Replace(tmp, "0", "%")
@@ -205,7 +206,7 @@ ErrHandler:
             ' The pattern is formatted with Today, not with dtpDateMade, so any date parts in it
             ' come from the current day.
             tmp = VB6.Format(Today, tmp)
-            SQL = SQL & " AND SampleIX LIKE '" & tmp & "'"
+            SQL = SQL & " AND SampleIX LIKE '" & Strings.Left(tmp, InStr(tmp & "%", "%")) & "'"
             ' The length must also match, so MAX only compares references of the same shape as the
             ' format. Longer ones with suffixes are skipped.
             SQL = SQL & " AND LEN(SampleIX)=" & Len(tmp)

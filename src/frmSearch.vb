@@ -505,15 +505,15 @@ L1:
                 End If
             Case "Cubes"
                 If gWhere > "" Then
-                    ' If the other CubeBatches conditions find no batches, gWhere keeps them
-                    ' unchanged.
-                    gWhere = Replace(gWhere, "CubeBatches.BatchID", "Cubes.BatchID")
+                    ' If the CubeBatches conditions find no batches, gWhere keeps them
+                    ' unchanged. The batch ID is renamed after the lookup, which reads CubeBatches.
                     If InStr(gWhere, "CubeBatches") Then
                         SQL = "SELECT DISTINCT BatchID FROM CubeBatches WHERE "
                         SQL = SQL & Mid(gWhere, 6) & " ORDER BY BatchID"
                         tmp = ListValues(SQL)
                         If tmp > "" Then gWhere = " AND BatchID IN (" & tmp & ")"
                     End If
+                    gWhere = Replace(gWhere, "CubeBatches.BatchID", "Cubes.BatchID")
                 End If
             Case "Approve"
                 ' With explicit batch IDs, those batches show whatever their state. Otherwise only

@@ -117,6 +117,17 @@ Public Class Issue10Tests
                   frm.dgvCubes.Rows(0).Cells("Load").Value = 675
                   frm.cmdSave.PerformClick()
                   Assert.Equal(0, Labbie.LookupInt("SELECT Count(*) FROM CubeBatches WHERE [Rejected?]=True"))
+                  ' The batch, now ready, approved with a click on the toolbar's Approved? (the start,
+                  ' MDImain_Shown, which the tests skip, puts it on the tool strip); it leaves the list.
+                  Dim Main = MyProject.Forms.MDImain
+                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
+                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
+                  Application.DoEvents()
+                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
+                  Approve.Close()
+                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
+                  Main.mnuCubeApprove.PerformClick()
+                  Assert.Equal(2, Messages.Where(Function(m) m.Contains("no results to approve")).Count())
               End Sub)
     End Sub
 
@@ -194,6 +205,7 @@ Public Class Issue10Tests
                   Assert.Equal(560, CInt(Labbie.LookupValue("SELECT Load FROM Cubes WHERE CubeIX='C-2'")))
                   Assert.Equal(-2, CInt(Labbie.LookupValue("SELECT FailPattn FROM Cubes WHERE CubeIX='C-2'")))
                   Reg.Close()
+                  Assert.Equal("C-2", Column(Searched(Of frmCubeReg)(Main.mnuCubeRegister, "2", Sub(S) S.cboClient.SelectedValue = "TST").CubesBindingSource.List, "CubeIX"))
               End Sub)
     End Sub
 

@@ -148,9 +148,13 @@ Public Class Issue11RegisterTests
                   ' Soil Tests' format YY/A001 as the code reads it: the year, "/A", a running number
                   Assert.Equal(Format(Today, "yy") & "/A011", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
                   frm.CheckBoxListTests.SetItemChecked(1, True)
+                  ' the second sample takes the next counter, A02, before the literal "1"
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Pit 2")
+                  Assert.Equal(Format(Today, "yy") & "/A021", CStr(frm.dgvSamples.Rows(1).Cells("SampleIX").Value))
+                  frm.CheckBoxListTests.SetItemChecked(0, True)
                   frm.BindNavSaveItem.PerformClick()
                   Assert.True(Shown("Update successful"), String.Join(" | ", Messages))
-                  Assert.Equal({Format(Today, "yy") & "/A011|Pit 1|SV1"}, Saved(frm))
+                  Assert.Equal({Format(Today, "yy") & "/A011|Pit 1|SV1", Format(Today, "yy") & "/A021|Pit 2|AT1"}, Saved(frm))
                   frm.Close()
               End Sub)
     End Sub
@@ -220,7 +224,7 @@ Public Class Issue11RegisterTests
               End Sub)
     End Sub
 
-    <Fact(Skip:="Printing to a printer this machine lacks can hang Mono's printing system in some test orders, and a stuck UI thread stops the tests after it")>
+    <Fact>
     Public Sub TheRegistersPrintOneLabelButtonReportsTheCurrentSampleOnly()
         RunUi(Sub()
                   Start()

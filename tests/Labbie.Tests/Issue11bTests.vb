@@ -148,8 +148,9 @@ Public Class Issue11bTests
               End Sub)
     End Sub
 
-    ' Job 35: Field Diagram shows a job's site picture and clears it. (Pasting and copying go
-    ' through the clipboard, which holds no bitmaps under Mono's X11 clipboard.)
+    ' Job 35: Field Diagram shows a job's site picture and clears it. (Copy Pic and Paste Pic go
+    ' through the clipboard: Mono's X11 driver converts no image either way, so Paste never finds
+    ' a Bitmap there.)
     <Fact>
     Public Sub FieldDiagramShowsAndClearsTheJobPicture()
         RunUi(Sub()

@@ -282,4 +282,39 @@ Public Class Issue13Tests
               End Sub)
     End Sub
 
+    ' Job 45: Help > View Log (Notepad) and e-mail Bug Report (the mailto link through xdg-open)
+    <Fact>
+    Public Sub ViewLogAndBugReportOpenTheLogAndTheMailLink()
+        Dim Folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "labbie-open-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim Got = IO.Path.Combine(Folder, "got.txt")
+        ' A Notepad and a browser (xdg-open's last resort with no desktop) that write down what they got.
+        For Each Name In {"Notepad", "browser"}
+            IO.File.WriteAllText(IO.Path.Combine(Folder, Name), "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> '" & Got & "'" & vbLf)
+            Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(Folder, Name)).WaitForExit()
+        Next
+        Dim OldPath = Environment.GetEnvironmentVariable("PATH"), OldBrowser = Environment.GetEnvironmentVariable("BROWSER")
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
+        Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Folder, "browser"))
+        Dim Arrived = Function(Words As String)
+                          For i = 1 To 100
+                              If IO.File.Exists(Got) AndAlso IO.File.ReadAllText(Got).Contains(Words) Then Return True
+                              Threading.Thread.Sleep(100)
+                          Next
+                          Return False
+                      End Function
+        Try
+            RunUi(Sub()
+                      Fresh()
+                      MyProject.Forms.MDImain.mnuHelpLogView.PerformClick()
+                      Assert.True(Arrived(gLogFile & vbLf), gLogFile)
+                      MyProject.Forms.MDImain.mnuHelpEmailBug.PerformClick()
+                      Assert.True(Shown("Created and Displayed Help Bug Report"), String.Join(" | ", Messages))
+                      Assert.True(Arrived("mailto:support@vendor.example?Subject=Bug Report from Labbie&Body=Note: "))
+                  End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+            Environment.SetEnvironmentVariable("BROWSER", OldBrowser)
+        End Try
+    End Sub
+
 End Class
