@@ -320,7 +320,7 @@ Public Class Issue10Tests
                   If DialogFailure IsNot Nothing Then Throw DialogFailure
                   Assert.True(Shown("3 Cube numbers placed on Clipboard"), String.Join(" | ", Messages))
                   Assert.True(Shown("WARNING: 1 cubes are orphaned"))
-                  Dim Lines = Clipboard.GetText().Split(ControlChars.Lf)
+                  Dim Lines = System.Windows.Forms.Clipboard.GetText().Split(ControlChars.Lf)
                   Assert.Equal({"24/00001", "", "24/00003", "24/00004", "COUNT:"}, Lines.Skip(1).Select(Function(l) l.Split(ControlChars.Tab)(0)).ToArray())
               End Sub)
     End Sub

@@ -148,9 +148,8 @@ Public Class Issue11bTests
               End Sub)
     End Sub
 
-    ' Job 35: Field Diagram shows a job's site picture and clears it. (Copy Pic and Paste Pic go
-    ' through the clipboard: Mono's X11 driver converts no image either way, so Paste never finds
-    ' a Bitmap there.)
+    ' Job 35: Field Diagram shows a job's site picture, copies it, clears it and pastes it back
+    ' (through xclip under Mono, stubs/Clipboard).
     <Fact>
     Public Sub FieldDiagramShowsAndClearsTheJobPicture()
         RunUi(Sub()
@@ -164,10 +163,15 @@ Public Class Issue11bTests
                   Exec("UPDATE Jobs SET Diagram=?", Png.ToArray())
                   Dim frm = OpenChild(Of frmTestFieldDiag)(MyProject.Forms.MDImain.mnuTestsFieldDiagram)
                   Assert.Equal(40, frm.pbxDiagram.Image.Width)
+                  frm.cmdCopyPic.PerformClick()
                   frm.BindNavDelete.PerformClick()
                   Assert.Null(frm.pbxDiagram.Image)
+                  frm.cmdPastePic.PerformClick()
+                  Assert.Equal(40, frm.pbxDiagram.Image.Width)
                   frm.cmdOK.PerformClick()
-                  Assert.Equal(0, Labbie.LookupInt("SELECT Count(*) FROM Jobs WHERE Diagram Is Not Null"))
+                  Using Saved As New Drawing.Bitmap(New IO.MemoryStream(CType(Scalar("SELECT Diagram FROM Jobs"), Byte())))
+                      Assert.Equal(30, Saved.Height)
+                  End Using
               End Sub)
     End Sub
 
