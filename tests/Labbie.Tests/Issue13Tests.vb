@@ -290,7 +290,7 @@ Public Class Issue13Tests
         ' A Notepad and a browser (xdg-open's last resort with no desktop) that write down what they got.
         For Each Name In {"Notepad", "browser"}
             IO.File.WriteAllText(IO.Path.Combine(Folder, Name), "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> '" & Got & "'" & vbLf)
-            Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(Folder, Name)).WaitForExit()
+            Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(Folder, Name)).WaitForExit(10000)
         Next
         Dim OldPath = Environment.GetEnvironmentVariable("PATH"), OldBrowser = Environment.GetEnvironmentVariable("BROWSER")
         Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
