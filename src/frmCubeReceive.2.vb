@@ -25,8 +25,6 @@ Partial Class frmCubeReceive
 
         Cursor.Current = Cursors.AppStarting
         ErrMsg = "Starting Sub frmCbReceive_Load"
-        CheckStateBindings(Me)
-        FormatBindings(Me)
         Me.cboClient.Focus()
         Try
             ' Two-digit year followed by the date separator, using VB6 format rules.

@@ -5,6 +5,8 @@ Public Class frmSetup
 
     Private Sub frmSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.AppStarting
+        ' Mono's bindings as .NET's (SetWindowState does this for the other forms).
+        FormatBindings(Me) : CheckStateBindings(Me)
 
         Try
             ' The connection string is set before Fill so the adapter reads the database in

@@ -17,6 +17,8 @@ Public Class frmUsers
         Dim Goto_Label As Long
 
         Cursor.Current = Cursors.AppStarting
+        ' Mono's bindings as .NET's (SetWindowState does this for the other forms).
+        FormatBindings(Me) : CheckStateBindings(Me)
 
         Call ReadOnlyAll()
 

@@ -61,6 +61,9 @@ Module modCommon
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
                               Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
         Dim K As String = WindowKey(Key, FormNo)
+        ' Every form passes through here: its bindings work under Mono as in .NET.
+        FormatBindings(frm)
+        CheckStateBindings(frm)
         ' The form is open: its FormClosed handler deletes this "InUse" mark again.
         SaveSetting("Labbie", WindowKey(IIf(Key > "", Key, frm.Name), FormNo), "InUse", "True")
         Dim Size As String = GetSetting("Labbie", frm.Name, "WindowSize" & K, "")
@@ -191,8 +194,9 @@ Module modCommon
         For Each c As Control In Parent.Controls
             For Each b As Binding In c.DataBindings
                 If b.PropertyName <> "CheckState" Then Continue For
-                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
-                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, DBNull.Value, CObj(CType(e.Value, CheckState) = CheckState.Checked))
+                ' Only a value not yet converted is converted: the form may pass through here again.
+                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) If Not TypeOf e.Value Is CheckState Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
+                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is CheckState Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, DBNull.Value, CObj(CType(e.Value, CheckState) = CheckState.Checked))
             Next
             CheckStateBindings(c)
         Next

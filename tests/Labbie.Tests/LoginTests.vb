@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 9, jobs 1-2: open a new database and log in as the program does.</summary>
+''' <summary>Open a new database and log in as the program does.</summary>
 Public Class LoginTests
     <Fact>
     Public Sub AdministratorLogsInAndTheDataMenusComeOn()

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 9: open the database, log in, licence, and the setup forms.</summary>
-Public Class Issue09Tests
+''' <summary>File > Open, log in, licence, and the Setup forms: company, users, references, holidays, prices, clients, projects.</summary>
+Public Class SetupTests
 
     ''' <summary>The main window, shown as the start shows it but without its start-up (MDImain_Shown).</summary>
     Private Shared Function Main() As MDImain

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 13, jobs 40-45: year-end split, invoicing, sending reports, spelling, housekeeping.</summary>
-Public Class Issue13Tests
+''' <summary>The Tools and Help menus: year-end split, invoicing, sending reports, spelling, housekeeping.</summary>
+Public Class ToolsTests
 
     ''' <summary>
     ''' Answers the modal forms of a job: an input box takes its default (OK), the login logs in as

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 11, jobs 32-37: the soil tests, each run from its menu on a registered sample.</summary>
-Public Class Issue11bTests
+''' <summary>The soil tests CBR, UCS and DCP, field data and diagram, generic results and classifications.</summary>
+Public Class SoilStrengthAndFieldTests
 
     ''' <summary>
     ''' Registers a soil job (type 2) of a new client and project with sample S1 made today and its

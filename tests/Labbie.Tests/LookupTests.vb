@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 9, jobs 11-13: test components and generic fields, tin and mould lookups, hydrometer corrections.</summary>
-Public Class Issue09bTests
+''' <summary>The lookup lists: test components and generic fields, tins and moulds, hydrometer corrections.</summary>
+Public Class LookupTests
 
     ' Job 11: Setup > Test Components and Generic Tests
     <Fact>

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 11, jobs 25-26, and issue 12 job 39's Search Sample Register: frmSampleRegister.</summary>
-Public Class Issue11RegisterTests
+''' <summary>The sample register (frmSampleRegister): registering, numbering, labels and its search.</summary>
+Public Class SampleRegisterTests
 
     ''' <summary>
     ''' A new database, logged in, and the main window shown as the start shows it, without its Shown
@@ -247,7 +247,7 @@ Public Class Issue11RegisterTests
               End Sub)
     End Sub
 
-    ' ---- Issue 12 job 39: Soil Tests > Search Sample Register (moved here from Issue12Tests) ----
+    ' ---- Job 39: Soil Tests > Search Sample Register ----
     <Fact>
     Public Sub SearchingTheSampleRegisterShowsTheChosenJob()
         RunUi(Sub()

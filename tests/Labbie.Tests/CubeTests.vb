@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 10, jobs 14-24: concrete cubes, from receiving to approval.</summary>
-Public Class Issue10Tests
+''' <summary>Concrete cubes, from receiving to approval, and the checks of scales, presses and curing.</summary>
+Public Class CubeTests
 
     ''' <summary>A client TST with project 1 "Test Road", and the price item C1 on that project.</summary>
     Private Shared Sub AddClientProject()

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 12, jobs 38-39: the asphalt tests and the result reports.</summary>
-Public Class Issue12Tests
+''' <summary>The asphalt tests and the result reports.</summary>
+Public Class AsphaltAndReportTests
 
     ''' <summary>
     ''' Registers a job of the type (2 soil, 4 asphalt, 8 other) with its samples and their tests as
@@ -292,5 +292,5 @@ Public Class Issue12Tests
               End Sub)
     End Sub
 
-    ' Search Sample Register (job 39): see Issue11RegisterTests.SearchingTheSampleRegisterShowsTheChosenJob.
+    ' Search Sample Register (job 39): see SampleRegisterTests.SearchingTheSampleRegisterShowsTheChosenJob.
 End Class

@@ -1,8 +1,8 @@
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 11, jobs 25-31: registering samples, and the soil tests.</summary>
-Public Class Issue11Tests
+''' <summary>The soil tests: sieve, mechanical and hydrometer analysis, Atterberg limits, maximum dry density.</summary>
+Public Class SoilTests
 
     ' ---- Job 27: Soil Tests > Sieve Analysis ----
     <Fact>

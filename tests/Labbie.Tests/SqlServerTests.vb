@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports Labbie.My
 
-''' <summary>Issue 14: the SQL Server back end, a '.sql' creation or connection file.</summary>
-Public Class Issue14Tests
+''' <summary>The SQL Server back end, a '.sql' creation or connection file.</summary>
+Public Class SqlServerTests
 
     ''' <summary>Points the server stand-in at a new temporary folder (the setting SQLServerFolder).</summary>
     Private Shared Function NewServer() As String
