@@ -59,7 +59,7 @@ Partial Class frmProjectPrices
         Me.ClientsTableAdapter = New Labbie.LabbieDataSet2TableAdapters.ClientsTableAdapter
         Me.PricesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.PricesTableAdapter
         Me.ProjectPricesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.ProjectPricesTableAdapter
-        Me.dgvProjectPrices = New System.Windows.Forms.DataGridView
+        Me.dgvProjectPrices = New BoundGrid ' Mono: see BoundGrid
         CType(Me.ProjectPricesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PricesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LabbieDataSet2, System.ComponentModel.ISupportInitialize).BeginInit()

@@ -471,6 +471,7 @@ ErrorHandler:
         On Error GoTo ErrorHandler
         ' Each step sets ErrMsg first so the error message names the step that failed.
         ErrMsg = "Validating before saving Projects" : Validate()
+        ErrMsg = "WriteBoundValues before saving Projects" : WriteBoundValues(ProjectsBindingSource)
         ErrMsg = "ProjectsBindingSource.EndEdit before saving Projects" : ProjectsBindingSource.EndEdit()
         ErrMsg = "ProjectPricesBindingSource.EndEdit before saving Projects" : ProjectPricesBindingSource.EndEdit()
         ' GetChanges returns Nothing when no row is in that state, hence the checks before each

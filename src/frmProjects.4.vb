@@ -136,6 +136,7 @@ eSub:   MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "Error in Sub BindingNa
         ' name and a client are present. An existing project number is never replaced.
         If (txtProject.Text > "") And (cboClient.SelectedValue > "") Then
             If txtProjectNo.Text = "" Then NextProjectNo()
+            WriteBoundValues(ProjectsBindingSource)
             ProjectsBindingSource.EndEdit()
             ProjectPricesBindingSource.EndEdit()
         End If
@@ -470,7 +471,9 @@ eSub:   MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "Error in Sub cboClient
         End If
 
         ' Edits are committed only once the name, client and number are all present.
+        ' (Mono's EndEdit does not copy the bound boxes, some filled here by code, into the row.)
         If (txtProject.Text > "") And (cboClient.SelectedValue > "") And (txtProjectNo.Text > "") Then
+            WriteBoundValues(ProjectsBindingSource)
             ProjectsBindingSource.EndEdit()
             ProjectPricesBindingSource.EndEdit()
             EnableControls(True)

@@ -1,0 +1,93 @@
+Imports System.Windows.Forms
+Imports Labbie.My
+
+''' <summary>Setup > Clients, Projects and Project Pricing, used as a user does under Mono.</summary>
+Public Class ClientTests
+
+    ' Job 9: Setup > Clients
+    <Fact>
+    Public Sub AddNewShowsAnEmptyClientAndTheSecondClientIsSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, Tel) VALUES (?,?,?)", "GRA001", "Granite Roads Ltd", "011 555")
+                  Dim frm = OpenChild(Of frmClient)(MyProject.Forms.MDImain.mnuSetupClients)
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  Assert.Equal("", frm.txtClient.Text)
+                  Assert.Equal("", frm.TelTextBox1.Text)
+                  frm.txtClient.Focus()
+                  frm.txtClient.Text = "Bluewater Civils"
+                  frm.txtClient.Modified = True
+                  ' Leaving the name gives the new client its code.
+                  frm.ContactTextBox1.Focus()
+                  frm.ContactTextBox1.Text = "Ben Dube"
+                  frm.ContactTextBox1.Modified = True
+                  frm.ClientsBindingNavigatorSaveItem.PerformClick()
+                  Assert.True(Shown("Update Successful!"), String.Join(" | ", Messages))
+                  Assert.Equal("Ben Dube", Scalar("SELECT Contact FROM Clients WHERE ClientIX='BLU001'"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects
+    <Fact>
+    Public Sub TwoProjectsAreSavedWithTheClientAndRefShown()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "GRA001", "Granite Roads Ltd", True)
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  Dim Commit = GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                  ' The first: the client picked, then the name typed and left.
+                  frm.cboClient.Focus()
+                  frm.cboClient.SelectedValue = "GRA001"
+                  Commit.Invoke(frm.cboClient, {EventArgs.Empty})
+                  Dim Refs = frm.txtProjectRef.Text
+                  frm.txtProject.Focus()
+                  frm.txtProject.Text = "Quarry Access Road"
+                  frm.SelectNextControl(frm.txtProject, True, True, True, True)
+                  frm.BindNavSaveItem.PerformClick()
+                  ' The second, Add new: the name typed, then another client picked.
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  frm.txtProject.Text = "Harbour Wall Repairs"
+                  frm.cboClient.SelectedValue = "BLU001"
+                  Commit.Invoke(frm.cboClient, {EventArgs.Empty})
+                  Refs &= "," & frm.txtProjectRef.Text
+                  frm.ContactNameTextBox.Text = "Sam Lee"
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.False(Shown("does not allow nulls"), String.Join(" | ", Messages))
+                  Assert.Equal("GRA001-01,BLU001-01", Refs)
+                  Assert.Equal(Refs, Labbie.ListValues("SELECT ProjectRef FROM Projects WHERE ProjectNo=1 AND Project IN ('Quarry Access Road','Harbour Wall Repairs') ORDER BY Project DESC"))
+                  Assert.Equal("Sam Lee", Scalar("SELECT ContactName FROM Projects WHERE ClientIX='BLU001'"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Project Pricing
+    <Fact>
+    Public Sub ARateChangedWithEnterIsSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client) VALUES (?,?)", "BLU001", "Bluewater Civils")
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project) VALUES (?,?,?)", "BLU001", 1, "Harbour Wall Repairs")
+                  Exec("INSERT INTO Prices (PrIX, Test, Rate) VALUES (?,?,?)", "01.01", "Sieve", 125.5)
+                  Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES (?,?,?,?,?)", "BLU001", 1, "01.01", 125.5, "Cube")
+                  Dim frm = OpenChild(Of frmProjectPrices)(MyProject.Forms.MDImain.mnuSetupPricing)
+                  Dim grid = frm.dgvProjectPrices
+                  grid.Focus()
+                  grid.CurrentCell = grid.Rows(0).Cells(2)
+                  grid.BeginEdit(True)
+                  grid.EditingControl.Text = "120"
+                  grid.NotifyCurrentCellDirty(True)
+                  ' Enter ends the edit and goes down to the grid's new row.
+                  GetType(DataGridView).GetMethod("ProcessDataGridViewKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New KeyEventArgs(Keys.Enter)})
+                  ' Clicking OK takes the focus from the grid.
+                  frm.cmdOK.Focus()
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal(120D, CDec(Scalar("SELECT Rate FROM ProjectPrices WHERE PrIX='01.01'")))
+                  Assert.False(Shown("Labbie Error"), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+End Class
