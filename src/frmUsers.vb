@@ -114,6 +114,7 @@ Public Class frmUsers
             ErrMsg = "Me.Validate"
             Me.Validate()
             ErrMsg = "Me.UsersBindingSource.EndEdit()"
+            WriteBoundValues(Me.UsersBindingSource)   ' Mono's EndEdit leaves the boxes' values out
             Me.UsersBindingSource.EndEdit()
             ErrMsg = "Me.UsersTableAdapter.Update(Me.LabbieDataSet2.Users)"
             Me.UsersTableAdapter.Update(Me.LabbieDataSet2.Users)
@@ -237,6 +238,13 @@ Public Class frmUsers
 
     End Sub
 
+    Private Sub Combo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboLevels.Validating, cboStartUpForm.Validating, cboDefReport.Validating, cboNotification.Validating, cboFaxPrinter.Validating, cboFileCopy.Validating, cboPrinted.Validating, cboElectronic.Validating
+        ' Mono's combo box drops its item when a key (Return too) is pressed in its text, which still names
+        ' the item: pick the item of the text again, as Windows does, before the binding stores it.
+        Dim cbo As ComboBox = sender, n As Integer = cbo.FindStringExact(cbo.Text)
+        If cbo.SelectedIndex = -1 And n >= 0 Then cbo.SelectedIndex = n
+    End Sub
+
     Private Sub Validatetxt()
 
 
@@ -277,6 +285,11 @@ Public Class frmUsers
 
     Private Sub UsersBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersBindingSource.CurrentChanged
 
+    End Sub
+
+    Private Sub UsersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles UsersBindingSource.ListChanged
+        ' Mono's BindingSource stays on the current row when Add New adds one: go to the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then UsersBindingSource.Position = e.NewIndex
     End Sub
 
 

@@ -209,6 +209,52 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    ''' <summary>Opens Setup > Users (a dialog) with a second user, Bob Lab, and runs the body in it.</summary>
+    Private Shared Sub InUsers(ByVal body As Action(Of frmUsers))
+        NewDatabase()
+        LogIn()
+        Exec("INSERT INTO Users (UserName, [Password], [Level]) VALUES (?, ?, ?)", "Bob Lab", "bob123", 1)
+        Dim done = False
+        Answering(Sub(f)
+                      If done OrElse TypeOf f IsNot frmUsers Then Exit Sub
+                      done = True
+                      body(DirectCast(f, frmUsers))
+                      f.Close()
+                  End Sub, Sub() Main().mnuSetupUsers.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub AUserAddedWithTheNavigatorIsSavedFromItsToolbarAsANewRow()
+        RunUi(Sub()
+                  InUsers(Sub(frm)
+                              frm.BindingNavigatorAddNewItem.PerformClick()
+                              frm.UserNameTextBox.Text = "Jane Tech"
+                              frm.PasswordTextBox.Text = "jane123"
+                              frm.cboLevels.SelectedIndex = 2
+                              ' The toolbar's Save takes no focus: the last box typed in is not validated.
+                              frm.UsersBindingNavigatorSaveItem.PerformClick()
+                          End Sub)
+                  Assert.Equal("Administrator:5,Bob Lab:1,Jane Tech:2", ListValues("SELECT UserName & ':' & [Level] FROM Users ORDER BY UserID"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ALevelPickedWithTheKeyboardIsSaved()
+        RunUi(Sub()
+                  InUsers(Sub(frm)
+                              frm.BindingNavigatorMoveLastItem.PerformClick()
+                              frm.btnEdit.PerformClick()
+                              frm.cboLevels.SelectedIndex = 2
+                              ' Return pressed in the box's text, as the user ends the pick.
+                              Dim box = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm.cboLevels)
+                              GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+                              frm.ValidateChildren()
+                              frm.cmdOK.PerformClick()
+                          End Sub)
+                  Assert.Equal(2, CInt(Scalar("SELECT [Level] FROM Users WHERE UserName='Bob Lab'")))
+              End Sub)
+    End Sub
+
     ' Job 6: Setup > Reference Numbers
     <Fact>
     Public Sub ReferenceFormatsAreSavedAndTheRegisterMenusFollowThem()
