@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Reference numbers as set up in frmReferences. A format is read from left to right:
-''' CCC = the client's ClientIX, PPP = the project's reference, YYYY / YY = the year,
+''' CCC = the client's ClientIX, PPP = the project's reference, YYYY / YY = the year, MM = the month,
 ''' a run of 0 or # = the counter (zero-filled to its width), a run of A before such a run = an
 ''' alphanumeric counter (A00, A01 ... A99, B00 ...), '...' or "..." = literal text,
 ''' \x = the literal character x, anything else = itself.
@@ -11,8 +11,8 @@
 Module DCregister
 
     ''' <summary>
-    ''' The parts of a format: "L" literal text, "C" client, "P" project, "Y" / "YYYY" year, "N"
-    ''' counter run. Only the last counter run counts, as in the forms' format parsing.
+    ''' The parts of a format: "L" literal text, "C" client, "P" project, "Y" / "YYYY" year, "M" month,
+    ''' "N" counter run. Only the last counter run counts, as in the forms' format parsing.
     ''' </summary>
     Private Function Tokens(ByVal Fmt As String) As List(Of KeyValuePair(Of String, String))
         Dim T As New List(Of KeyValuePair(Of String, String))
@@ -34,8 +34,8 @@ Module DCregister
             ElseIf Mid(U, n + 1, 4) = "YYYY" Then
                 T.Add(New KeyValuePair(Of String, String)("YYYY", ""))
                 n += 4
-            ElseIf Mid(U, n + 1, 2) = "YY" Then
-                T.Add(New KeyValuePair(Of String, String)("Y", ""))
+            ElseIf Mid(U, n + 1, 2) = "YY" Or Mid(U, n + 1, 2) = "MM" Then
+                T.Add(New KeyValuePair(Of String, String)(C, ""))
                 n += 2
             Else
                 j = n
@@ -70,6 +70,7 @@ Module DCregister
                 Case "P" : Part = ProjectRef & ""
                 Case "Y" : Part = Format(Dt, "yy")
                 Case "YYYY" : Part = Format(Dt, "yyyy")
+                Case "M" : Part = Format(Dt, "MM")
                 Case "N"
                     If n = Last Then
                         S &= Counter

@@ -67,7 +67,7 @@ Partial Class frmReferences
         Me.rdoCubeMonth = New System.Windows.Forms.RadioButton
         Me.rdoCubeYear = New System.Windows.Forms.RadioButton
         Me.tabCostCentres = New System.Windows.Forms.TabPage
-        Me.dgvCostCentres = New System.Windows.Forms.DataGridView
+        Me.dgvCostCentres = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -78,7 +78,7 @@ Partial Class frmReferences
         Me.Label11 = New System.Windows.Forms.Label
         Me.txtCentreExample = New System.Windows.Forms.TextBox
         Me.tabSamples = New System.Windows.Forms.TabPage
-        Me.dgvSamples = New System.Windows.Forms.DataGridView
+        Me.dgvSamples = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn

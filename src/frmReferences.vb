@@ -264,8 +264,8 @@ Err_SaveAll:
                     If I > 0 Then 'If no closing ' assume format argument
                         Pos = I + 1
                     End If
-                ' Only A, C, P and Y and non-letters pass. For example, "CCC/BB##" reports 'BB'.
-                Case "B", "E", "D" To "O", "Q" To "X", "Z" 'Letters that are not format arguments
+                ' Only A, C, M, P and Y and non-letters pass. For example, "CCC/BB##" reports 'BB'.
+                Case "B", "E", "D" To "L", "N", "O", "Q" To "X", "Z" 'Letters that are not format arguments
                     tmp = tmp & Mid(txtBatchFormat.Text, Pos, 1)
             End Select
         Next

@@ -278,6 +278,36 @@ Public Class SetupTests
                   Assert.Equal("Register Gravel Tests", Main().mnuTestsReg1.Text)
               End Sub)
     End Sub
+    <Fact>
+    Public Sub ASampleRegisterClickedInTheGridIsRenamed()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Main().mnuSetupRefs.PerformClick()
+                  Dim frm = MyProject.Forms.frmReferences
+                  frm.tabReferences.SelectTab(frm.tabSamples)
+                  ' A click in the grid, as the user picks the register to rename.
+                  TypeCell(frm.dgvSamples, 0, frm.dgvSamples.Columns(1).Name, "Soil Lab")
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("Soils Cost Centre,Soil Lab,Other Tests", ListValues("SELECT RefName FROM RefNumbers ORDER BY RefID"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MMInAReferenceFormatIsTheMonth()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Main().mnuSetupRefs.PerformClick()
+                  Dim frm = MyProject.Forms.frmReferences
+                  frm.tabReferences.SelectTab(frm.tabCube)
+                  frm.txtCubeFormat.Text = "YYMM-0000"
+                  Dim example = frm.txtCubeExample.Text
+                  frm.Close()
+                  Assert.Equal(Format(Now, "yyMM") & "-0001", example)
+              End Sub)
+    End Sub
+
     ' Job 7: Setup > Holidays
     <Fact>
     Public Sub HolidaysAreCopiedToTheNextYear()
