@@ -278,14 +278,20 @@ Public Class SetupTests
                   Assert.Equal("Register Gravel Tests", Main().mnuTestsReg1.Text)
               End Sub)
     End Sub
+
+    ''' <summary>A new database, logged in, and Setup > Reference Numbers open on the tab.</summary>
+    Private Shared Function References(ByVal Tab As String) As frmReferences
+        NewDatabase()
+        LogIn()
+        Main().mnuSetupRefs.PerformClick()
+        MyProject.Forms.frmReferences.tabReferences.SelectTab(Tab)
+        Return MyProject.Forms.frmReferences
+    End Function
+
     <Fact>
     Public Sub ASampleRegisterClickedInTheGridIsRenamed()
         RunUi(Sub()
-                  NewDatabase()
-                  LogIn()
-                  Main().mnuSetupRefs.PerformClick()
-                  Dim frm = MyProject.Forms.frmReferences
-                  frm.tabReferences.SelectTab(frm.tabSamples)
+                  Dim frm = References("tabSamples")
                   ' A click in the grid, as the user picks the register to rename.
                   TypeCell(frm.dgvSamples, 0, frm.dgvSamples.Columns(1).Name, "Soil Lab")
                   frm.cmdOK.PerformClick()
@@ -296,11 +302,7 @@ Public Class SetupTests
     <Fact>
     Public Sub MMInAReferenceFormatIsTheMonth()
         RunUi(Sub()
-                  NewDatabase()
-                  LogIn()
-                  Main().mnuSetupRefs.PerformClick()
-                  Dim frm = MyProject.Forms.frmReferences
-                  frm.tabReferences.SelectTab(frm.tabCube)
+                  Dim frm = References("tabCube")
                   frm.txtCubeFormat.Text = "YYMM-0000"
                   Dim example = frm.txtCubeExample.Text
                   frm.Close()
