@@ -13,10 +13,10 @@ Public Class frmHolidays
     Private Sub frmHolidays_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             Me.HolidaysTableAdapter.Connection.ConnectionString = ConStr
-            Me.HolidaysTableAdapter.Fill(Me.LabbieDataSet2.Holidays)
-            ' Mono's grid takes a row added to its list for its own new row and adds a blank one (a
-            ' null Holidate): it shows no new row, and rows come from Add New.
+            ' Mono's grid takes a row added to its list (the Fill's first one too) for its own new row
+            ' and adds a blank one (a null Holidate): it shows no new row, and rows come from Add New.
             Me.dgvHolidays.AllowUserToAddRows = False
+            Me.HolidaysTableAdapter.Fill(Me.LabbieDataSet2.Holidays)
             GetGridColumns()
             ' CoHDate is only known after GetGridColumns, so the sort has to come after it.
             Me.dgvHolidays.Sort(dgvHolidays.Columns(CoHDate), System.ComponentModel.ListSortDirection.Ascending)

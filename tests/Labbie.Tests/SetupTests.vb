@@ -327,6 +327,22 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub AllHolidaysAreListedWhenTheFormOpens()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  For Each d In {"#12/25/2026#", "#12/16/2026#", "#12/25/2027#", "#12/16/2027#"}
+                      Labbie.modDatabase.Ad.Execute("INSERT INTO Holidays (Holidate, Holiday) VALUES (" & d & ", 'H')")
+                  Next
+                  Main().mnuSetupHolidays.PerformClick()
+                  Dim frm = MyProject.Forms.frmHolidays
+                  Dim shown = frm.dgvHolidays.Rows.Count
+                  frm.Close()
+                  Assert.Equal(4, shown)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AHolidayIsAddedSavedAndDeleted()
         RunUi(Sub()
                   NewDatabase()
