@@ -395,19 +395,19 @@ ErrHandler:
     End Function
 
     Public Function FileOf(ByVal MyPath As String) As String
-        'Returns the File at the End of the Path, after the last \
+        'Returns the File at the End of the Path, after the last \ (or /, as Mono's file dialog gives)
         Dim i As Integer
 
         ' Example: "P:\Lab\Labbie.mdb" gives "Labbie.mdb". A string with no backslash is returned
         ' whole, and one ending in "\" gives "".
         i = Len(MyPath)
-        Do While i > 0 AndAlso Mid(MyPath, i, 1) <> "\"
+        Do While i > 0 AndAlso InStr("\/", Mid(MyPath, i, 1)) = 0
             i = i - 1
         Loop
         FileOf = Mid(MyPath, i + 1)
     End Function
     Public Function PathOf(ByVal MyPath As String) As String
-        'Returns the Path at the Beginning of the File, ending just BEFORE the last \
+        'Returns the Path at the Beginning of the File, ending just BEFORE the last \ (or /)
         Dim i As Integer, myFile As String
 
         ' The search starts one character before the end, so a trailing backslash is never the one
@@ -415,7 +415,7 @@ ErrHandler:
         ' gives "P:\". No backslash after the first character gives "", and so does an empty
         ' string.
         i = Len(MyPath) - 1
-        Do While i > 1 And Mid(MyPath, i, 1) <> "\"
+        Do While i > 1 And InStr("\/", Mid(MyPath, i, 1)) = 0
             i = i - 1
         Loop
         myFile = ""

@@ -35,6 +35,8 @@ Public Class SetupTests
                             Sub() MyProject.Forms.MDImain.mnuFileOpen.PerformClick())
                   ' The test host's own command line names no database, as a bad shortcut would.
                   Assert.True(Shown("Can't find the Back-end database"))
+                  ' The dialog's file has a "/" path: its folder is found for the licence serial.
+                  Assert.False(Shown("Unable to Get Create Date"))
                   Assert.Equal("Labbie " & gProgVer & " - Second Lab", MyProject.Forms.MDImain.Text)
                   Assert.Equal(file, GetSetting("Labbie", "Settings", "BackEndDB"))
                   Assert.Equal(5, gUsrLvl)
