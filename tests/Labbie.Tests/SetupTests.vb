@@ -171,6 +171,26 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AHeaderLogoIsImportedAndSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-logo-" & Guid.NewGuid().ToString("N") & ".png")
+                  Using bmp As New Drawing.Bitmap(12, 6)
+                      bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+                  End Using
+                  Dim frm As New frmSetup()
+                  frm.Show()
+                  ' No logo is stored yet: the tab shows an empty picture.
+                  frm.tabSetup.SelectTab(frm.tbHeaderLogo)
+                  Answering(Sub(f) PickFile(f, png), Sub() frm.cmdImportHeaderLogo.PerformClick())
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("problem loading the image"))
+                  Assert.Equal(New IO.FileInfo(png).Length, CLng(Scalar("SELECT Length(Logo) FROM Setup")))
+              End Sub)
+    End Sub
+
     ' Job 5: Setup > Users
     <Fact>
     Public Sub ANewUserIsSavedAndJoinsTheLoginListAsFarAsTheLicenceAllows()
