@@ -35,6 +35,8 @@ Public Class SetupTests
                             Sub() MyProject.Forms.MDImain.mnuFileOpen.PerformClick())
                   ' The test host's own command line names no database, as a bad shortcut would.
                   Assert.True(Shown("Can't find the Back-end database"))
+                  ' The dialog's file has a "/" path: its folder is found for the licence serial.
+                  Assert.False(Shown("Unable to Get Create Date"))
                   Assert.Equal("Labbie " & gProgVer & " - Second Lab", MyProject.Forms.MDImain.Text)
                   Assert.Equal(file, GetSetting("Labbie", "Settings", "BackEndDB"))
                   Assert.Equal(5, gUsrLvl)
@@ -169,6 +171,26 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AHeaderLogoIsImportedAndSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-logo-" & Guid.NewGuid().ToString("N") & ".png")
+                  Using bmp As New Drawing.Bitmap(12, 6)
+                      bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+                  End Using
+                  Dim frm As New frmSetup()
+                  frm.Show()
+                  ' No logo is stored yet: the tab shows an empty picture.
+                  frm.tabSetup.SelectTab(frm.tbHeaderLogo)
+                  Answering(Sub(f) PickFile(f, png), Sub() frm.cmdImportHeaderLogo.PerformClick())
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("problem loading the image"))
+                  Assert.Equal(New IO.FileInfo(png).Length, CLng(Scalar("SELECT Length(Logo) FROM Setup")))
+              End Sub)
+    End Sub
+
     ' Job 5: Setup > Users
     <Fact>
     Public Sub ANewUserIsSavedAndJoinsTheLoginListAsFarAsTheLicenceAllows()
@@ -209,6 +231,52 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    ''' <summary>Opens Setup > Users (a dialog) with a second user, Bob Lab, and runs the body in it.</summary>
+    Private Shared Sub InUsers(ByVal body As Action(Of frmUsers))
+        NewDatabase()
+        LogIn()
+        Exec("INSERT INTO Users (UserName, [Password], [Level]) VALUES (?, ?, ?)", "Bob Lab", "bob123", 1)
+        Dim done = False
+        Answering(Sub(f)
+                      If done OrElse TypeOf f IsNot frmUsers Then Exit Sub
+                      done = True
+                      body(DirectCast(f, frmUsers))
+                      f.Close()
+                  End Sub, Sub() Main().mnuSetupUsers.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub AUserAddedWithTheNavigatorIsSavedFromItsToolbarAsANewRow()
+        RunUi(Sub()
+                  InUsers(Sub(frm)
+                              frm.BindingNavigatorAddNewItem.PerformClick()
+                              frm.UserNameTextBox.Text = "Jane Tech"
+                              frm.PasswordTextBox.Text = "jane123"
+                              frm.cboLevels.SelectedIndex = 2
+                              ' The toolbar's Save takes no focus: the last box typed in is not validated.
+                              frm.UsersBindingNavigatorSaveItem.PerformClick()
+                          End Sub)
+                  Assert.Equal("Administrator:5,Bob Lab:1,Jane Tech:2", ListValues("SELECT UserName & ':' & [Level] FROM Users ORDER BY UserID"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ALevelPickedWithTheKeyboardIsSaved()
+        RunUi(Sub()
+                  InUsers(Sub(frm)
+                              frm.BindingNavigatorMoveLastItem.PerformClick()
+                              frm.btnEdit.PerformClick()
+                              frm.cboLevels.SelectedIndex = 2
+                              ' Return pressed in the box's text, as the user ends the pick.
+                              Dim box = GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm.cboLevels)
+                              GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+                              frm.ValidateChildren()
+                              frm.cmdOK.PerformClick()
+                          End Sub)
+                  Assert.Equal(2, CInt(Scalar("SELECT [Level] FROM Users WHERE UserName='Bob Lab'")))
+              End Sub)
+    End Sub
+
     ' Job 6: Setup > Reference Numbers
     <Fact>
     Public Sub ReferenceFormatsAreSavedAndTheRegisterMenusFollowThem()
@@ -232,6 +300,38 @@ Public Class SetupTests
                   Assert.Equal("Register Gravel Tests", Main().mnuTestsReg1.Text)
               End Sub)
     End Sub
+
+    ''' <summary>A new database, logged in, and Setup > Reference Numbers open on the tab.</summary>
+    Private Shared Function References(ByVal Tab As String) As frmReferences
+        NewDatabase()
+        LogIn()
+        Main().mnuSetupRefs.PerformClick()
+        MyProject.Forms.frmReferences.tabReferences.SelectTab(Tab)
+        Return MyProject.Forms.frmReferences
+    End Function
+
+    <Fact>
+    Public Sub ASampleRegisterClickedInTheGridIsRenamed()
+        RunUi(Sub()
+                  Dim frm = References("tabSamples")
+                  ' A click in the grid, as the user picks the register to rename.
+                  TypeCell(frm.dgvSamples, 0, frm.dgvSamples.Columns(1).Name, "Soil Lab")
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("Soils Cost Centre,Soil Lab,Other Tests", ListValues("SELECT RefName FROM RefNumbers ORDER BY RefID"))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MMInAReferenceFormatIsTheMonth()
+        RunUi(Sub()
+                  Dim frm = References("tabCube")
+                  frm.txtCubeFormat.Text = "YYMM-0000"
+                  Dim example = frm.txtCubeExample.Text
+                  frm.Close()
+                  Assert.Equal(Format(Now, "yyMM") & "-0001", example)
+              End Sub)
+    End Sub
+
     ' Job 7: Setup > Holidays
     <Fact>
     Public Sub HolidaysAreCopiedToTheNextYear()
@@ -245,6 +345,22 @@ Public Class SetupTests
                   frm.BindingNavigatorCopyHolidays.PerformClick()
                   Assert.True(Shown("The form will CLOSE"))
                   Assert.Equal(New Date(Today.Year + 1, 12, 25), CDate(Scalar("SELECT Max(Holidate) FROM Holidays WHERE Holiday='Christmas Day'")))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AllHolidaysAreListedWhenTheFormOpens()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  For Each d In {"#12/25/2026#", "#12/16/2026#", "#12/25/2027#", "#12/16/2027#"}
+                      Labbie.modDatabase.Ad.Execute("INSERT INTO Holidays (Holidate, Holiday) VALUES (" & d & ", 'H')")
+                  Next
+                  Main().mnuSetupHolidays.PerformClick()
+                  Dim frm = MyProject.Forms.frmHolidays
+                  Dim shown = frm.dgvHolidays.Rows.Count
+                  frm.Close()
+                  Assert.Equal(4, shown)
               End Sub)
     End Sub
 
