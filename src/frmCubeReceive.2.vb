@@ -75,6 +75,10 @@ Partial Class frmCubeReceive
             ' NextKeyID returns.
             LabbieDataSet2.CubeBatches.BatchIDColumn.AutoIncrementSeed = I
 
+            ' Mono: the bindings format the new batch's Nulls before it is shown (else the list's later
+            ' events stop), and the cubes follow the batch.
+            FormatBindings(Me)
+            FollowParent(Me.CubesBindingSource1)
             Select Case gReportType
                 Case "EnterCube"
                     Me.CubeBatchesBindingSource.AddNew()
@@ -89,6 +93,9 @@ Partial Class frmCubeReceive
                     Msg = Msg & vbLf & "(Press Ctrl+Insert to copy this message to the Clipboard)"
                     MsgBox(Msg, MsgBoxStyle.Exclamation, "Program Error in Sub frmCbReceive_Load in " & Me.Name)
             End Select
+            ' Mono's grid bound its columns before the cubes list knew its fields: bind it again.
+            dgvCubes.DataSource = Nothing
+            dgvCubes.DataSource = Me.CubesBindingSource1
             FillSupplierList()
 
             ErrMsg = "Getting Ref Formats"
@@ -114,6 +121,8 @@ Partial Class frmCubeReceive
         End Try
         ' These lines run even when loading failed, so the grids still get their names and widths.
         Me.BindNavSaveItem.Enabled = True
+        ' Enter Cube Data lies over the tabs until it is clicked.
+        Me.cmdEnterCubes.BringToFront()
         Me.dgvBilling.AutoGenerateColumns = False
         SetGridColNames()
         SetColumnWidths(Me.Name, Me.dgvCubes, "77,65,41,43,79,77,80,121,32")

@@ -100,6 +100,7 @@ Partial Public Class frmCubeReceive
 
     Private Sub cmdEnterCubes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnterCubes.Click
         ' The batch is put on its list first, so that its cubes can be added.
+        WriteBoundValues(Me.CubeBatchesBindingSource)
         Me.CubeBatchesBindingSource.EndEdit()
         ' (Mono's BindingSource leaves a new row of a DataView uncommitted.)
         If Me.CubeBatchesBindingSource.Current IsNot Nothing Then CType(Me.CubeBatchesBindingSource.Current, DataRowView).EndEdit()

@@ -103,7 +103,7 @@ Partial Class frmCubeReceive
         Me.SetupTableAdapter = New Labbie.LabbieDataSet2TableAdapters.SetupTableAdapter
         Me.tabCubes = New System.Windows.Forms.TabControl
         Me.tbCubes = New System.Windows.Forms.TabPage
-        Me.dgvCubes = New System.Windows.Forms.DataGridView
+        Me.dgvCubes = New BoundGrid ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -328,6 +328,7 @@ gridError:
         Me.Validate()
         If txtClientIX.Text = "" Then Me.CubeBatchesBindingSource.CancelEdit()
         ErrMsg = "EndEdits"
+        WriteBoundValues(Me.CubeBatchesBindingSource)
         Me.CubeBatchesBindingSource.EndEdit()
         ' (Mono's BindingSource leaves a new row of a DataView uncommitted.)
         If Me.CubeBatchesBindingSource.Current IsNot Nothing Then CType(Me.CubeBatchesBindingSource.Current, DataRowView).EndEdit()

@@ -371,4 +371,35 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+
+    ' Job 14: the batch keeps the project and Our Ref that the form fills in, and the cubes typed into
+    ' the grid (after Enter Cube Data) keep their Client Ref and sides, shown again when searched for.
+    <Fact>
+    Public Sub TheCubesTypedAndTheRefAndProjectFilledInAreSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddClientProject()
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim frm = OpenChild(Of frmCubeReceive)(Main.mnuCubeReceive)
+                  frm.cboClient.SelectedIndex = frm.cboClient.FindStringExact("Test Client")
+                  frm.txtReqdMPa.Text = "25"
+                  Leave(frm.cboClient, frm.txtReqdMPa)
+                  Assert.Same(frm.cmdEnterCubes, frm.GetChildAtPoint(frm.cmdEnterCubes.Location + New Drawing.Size(5, 5)))
+                  frm.cmdEnterCubes.PerformClick()
+                  TypeCell(frm.dgvCubes, 0, "ClientRef", "A1")
+                  TypeCell(frm.dgvCubes, 0, "Size", "150")
+                  TypeCell(frm.dgvCubes, 0, "Size2", "150")
+                  TypeCell(frm.dgvCubes, 1, "ClientRef", "A2")
+                  TypeCell(frm.dgvCubes, 1, "Size", "100")
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.Equal(3, frm.dgvCubes.RowCount)
+                  Assert.Equal("A1,A2", Labbie.ListValues("SELECT ClientRef FROM Cubes ORDER BY CubeIX"))
+                  Assert.Equal(250, CInt(Labbie.LookupValue("SELECT Sum([Size]) FROM Cubes")))
+                  Assert.Equal("9223/TST-01/001/" & Format(Today, "yy") & " 1", Labbie.LookupString("SELECT RefOur & ' ' & ProjectNo FROM CubeBatches"))
+                  frm.Close()
+                  Assert.Equal("A2", CStr(Searched(Of frmCubeReceive)(Main.mnuCubeSearchCubes, "1").dgvCubes.Rows(1).Cells("ClientRef").Value))
+              End Sub)
+    End Sub
+
 End Class
