@@ -110,8 +110,8 @@ Public Class frmCubeDiary
     End Sub
 
     ''' <summary>
-    ''' Writes the results of the changed cubes to Cubes. A cube that has a tester now leaves the
-    ''' diary when it is loaded again.
+    ''' Writes the results of the changed cubes to Cubes, and marks their batches not printed. A cube
+    ''' that has a tester now leaves the diary when it is loaded again.
     ''' </summary>
     Private Function SaveResults() As Boolean
         Dim Fields() As String = {"Size", "Size2", "Mass", "Load", "DayMPa", "DayMPa", "FailPattn", "DateDone", "LabTester", "Press", "Scale", "CubeIX"}
@@ -133,11 +133,10 @@ Public Class frmCubeDiary
                         Cmd.Parameters.AddWithValue("@" & F, Row(F))
                     Next
                     Cmd.ExecuteNonQuery()
-                    If fRejected Then
-                        Cmd = New OleDbCommand("UPDATE CubeBatches SET [Rejected?]=False WHERE BatchID=?", Conn)
-                        Cmd.Parameters.AddWithValue("@BatchID", Row("BatchID"))
-                        Cmd.ExecuteNonQuery()
-                    End If
+                    ' The batch's results are ready for approval and printing (a rejected batch is rejected no more).
+                    Cmd = New OleDbCommand("UPDATE CubeBatches SET [Printed?]=False" & IIf(fRejected, ", [Rejected?]=False", "") & " WHERE BatchID=?", Conn)
+                    Cmd.Parameters.AddWithValue("@BatchID", Row("BatchID"))
+                    Cmd.ExecuteNonQuery()
                 Next
             End Using
             StatusBarSet(Plural(Changed.Rows.Count, "Cube Result", "Cube Results") & " saved.")

@@ -80,13 +80,16 @@ Public Class CubeTests
               End Sub)
     End Sub
 
-    ' Job 17: Cubes > Enter Cube Crushing Results: the strength from the load, and the cube leaves the diary.
+    ' Job 17: Cubes > Enter Cube Crushing Results: the strength from the load, the cube leaves the diary and its
+    ' batch is ready to approve and print.
     <Fact>
     Public Sub EnteringTheLoadGivesTheStrengthAndTheCubeLeavesTheDiary()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   AddBatchWithCube(Today)
+                  ' Stored as receiving stores it.
+                  Exec("UPDATE CubeBatches SET [Printed?]=True")
                   Dim frm = OpenChild(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeEnterResults)
                   Assert.Equal(1, frm.dgvCubes.RowCount - If(frm.dgvCubes.AllowUserToAddRows, 1, 0))
                   frm.dgvCubes.Rows(0).Cells("Mass").Value = 8.1
@@ -96,6 +99,8 @@ Public Class CubeTests
                   Assert.Equal(30, Labbie.LookupValue("SELECT Strength FROM Cubes WHERE CubeIX='C-1'"))
                   Assert.Equal("Administrator", Labbie.LookupString("SELECT LabTester FROM Cubes WHERE CubeIX='C-1'"))
                   Assert.Equal(0, frm.dgvCubes.RowCount - If(frm.dgvCubes.AllowUserToAddRows, 1, 0))
+                  ' The batch is ready for approval and printing.
+                  Assert.False(CBool(Labbie.LookupValue("SELECT [Printed?] FROM CubeBatches WHERE BatchID=1")))
               End Sub)
     End Sub
 
