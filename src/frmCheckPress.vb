@@ -129,8 +129,8 @@ Public Class frmCheckPress
 
     Private Sub txt1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt1.TextChanged
         ' Flags the 100 kN step when the reading is outside 100 ± 10%. The limits are strict, so
-        ' 90 and 110 themselves are not flagged.
-        If txt1.Text < 90 Or txt1.Text > 110 Then
+        ' 90 and 110 themselves are not flagged; nor is a reading not yet entered.
+        If txt1.Text > "" AndAlso (txt1.Text < 90 Or txt1.Text > 110) Then
             PBox1.Visible = True
         Else
             PBox1.Visible = False
@@ -139,70 +139,70 @@ Public Class frmCheckPress
     Private Sub txt2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt2.TextChanged
         ' The same ±10% band at 200 kN: 200 × 0.9 = 180 and 200 × 1.1 = 220. Each later handler
         ' scales the band to its own step.
-        If txt2.Text < 180 Or txt2.Text > 220 Then
+        If txt2.Text > "" AndAlso (txt2.Text < 180 Or txt2.Text > 220) Then
             PBox2.Visible = True
         Else
             PBox2.Visible = False
         End If
     End Sub
     Private Sub txt3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt3.TextChanged
-        If txt3.Text < 270 Or txt3.Text > 330 Then
+        If txt3.Text > "" AndAlso (txt3.Text < 270 Or txt3.Text > 330) Then
             PBox3.Visible = True
         Else
             PBox3.Visible = False
         End If
     End Sub
     Private Sub txt4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt4.TextChanged
-        If txt4.Text < 360 Or txt4.Text > 440 Then
+        If txt4.Text > "" AndAlso (txt4.Text < 360 Or txt4.Text > 440) Then
             PBox4.Visible = True
         Else
             PBox4.Visible = False
         End If
     End Sub
     Private Sub txt5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt5.TextChanged
-        If txt5.Text < 450 Or txt5.Text > 550 Then
+        If txt5.Text > "" AndAlso (txt5.Text < 450 Or txt5.Text > 550) Then
             PBox5.Visible = True
         Else
             PBox5.Visible = False
         End If
     End Sub
     Private Sub txt6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt6.TextChanged
-        If txt6.Text < 540 Or txt6.Text > 660 Then
+        If txt6.Text > "" AndAlso (txt6.Text < 540 Or txt6.Text > 660) Then
             PBox6.Visible = True
         Else
             PBox6.Visible = False
         End If
     End Sub
     Private Sub txt7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt7.TextChanged
-        If txt7.Text < 630 Or txt7.Text > 770 Then
+        If txt7.Text > "" AndAlso (txt7.Text < 630 Or txt7.Text > 770) Then
             PBox7.Visible = True
         Else
             PBox7.Visible = False
         End If
     End Sub
     Private Sub txt8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt8.TextChanged
-        If txt8.Text < 720 Or txt8.Text > 880 Then
+        If txt8.Text > "" AndAlso (txt8.Text < 720 Or txt8.Text > 880) Then
             PBox8.Visible = True
         Else
             PBox8.Visible = False
         End If
     End Sub
     Private Sub txt9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt9.TextChanged
-        If txt9.Text < 810 Or txt9.Text > 990 Then
+        If txt9.Text > "" AndAlso (txt9.Text < 810 Or txt9.Text > 990) Then
             PBox9.Visible = True
         Else
             PBox9.Visible = False
         End If
     End Sub
     Private Sub txt10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt10.TextChanged
-        If txt10.Text < 900 Or txt10.Text > 1100 Then
+        If txt10.Text > "" AndAlso (txt10.Text < 900 Or txt10.Text > 1100) Then
             PBox10.Visible = True
         Else
             PBox10.Visible = False
         End If
     End Sub
     Private Sub txt11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt11.TextChanged
-        If txt11.Text < 990 Or txt11.Text > 1210 Then
+        If txt11.Text > "" AndAlso (txt11.Text < 990 Or txt11.Text > 1210) Then
             PBox11.Visible = True
         Else
             PBox11.Visible = False

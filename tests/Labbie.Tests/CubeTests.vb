@@ -407,4 +407,21 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 23: Cubes > Verification of Press: a second, new check clicked into is blank, and the first
+    ' check's reading out of tolerance no longer flagged.
+    <Fact>
+    Public Sub ABlankNewPressCheckIsNotFlagged()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim Press = OpenChild(Of frmCheckPress)(MyProject.Forms.MDImain.mnuCubeVerificationPress)
+                  Dim Grid = Press.dgvDataGrid
+                  Press.BindingNavigatorAddNewItem.PerformClick()
+                  TypeCell(Grid, 0, "DataGridViewTextBoxColumn4", "50")
+                  Press.BindingNavigatorAddNewItem.PerformClick()
+                  Grid.CurrentCell = Grid.Rows(1).Cells(3)
+                  Assert.False(Press.PBox1.Visible)
+              End Sub)
+    End Sub
+
 End Class
