@@ -89,6 +89,11 @@ Public Class frmCheckBTemp
     Dirty = True
   End Sub
 
+  Private Sub CubeBathTempsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CubeBathTempsBindingSource.ListChanged
+    ' Mono's BindingSource stays on the current record when Add new adds one: go to the new record, as .NET does.
+    If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(CubeBathTempsBindingSource(e.NewIndex), DataRowView).IsNew Then CubeBathTempsBindingSource.Position = e.NewIndex
+  End Sub
+
   Private Sub frmBathTemp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     e.Cancel = SaveAsk("Closing the Form")
   End Sub

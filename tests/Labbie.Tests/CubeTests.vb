@@ -359,20 +359,30 @@ Public Class CubeTests
               End Sub)
     End Sub
 
-    ' Job 24: Cubes > Curing Bath Temperature saves a reading.
+    ' Job 24: Cubes > Curing Bath Temperature and Chamber Humidity save two readings each, each added with the navigator.
     <Fact>
-    Public Sub ABathTemperatureReadingIsSaved()
+    Public Sub TwoBathAndTwoHumidityReadingsAreSaved()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
-                  Dim frm = OpenChild(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
-                  frm.BindingNavigatorAddNewItem.PerformClick()
-                  frm.BathTextBox.Text = "2"
-                  frm.TempTextBox.Text = "23.5"
-                  Leave(frm.BathTextBox, frm.TempTextBox)
-                  frm.BindingNavigatorSaveItem.PerformClick()
+                  Dim Bath = OpenChild(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
+                  Dim Humidity = OpenChild(Of frmCheckHumidity)(MyProject.Forms.MDImain.mnuCubeCuringChamber)
+                  For Each Reading In {"1 23.5 97", "2 26 93"}
+                      Dim R = Split(Reading)
+                      Bath.BindingNavigatorAddNewItem.PerformClick()
+                      Bath.BathTextBox.Text = R(0)
+                      Bath.TempTextBox.Text = R(1)
+                      Leave(Bath.BathTextBox, Bath.TempTextBox)
+                      Humidity.BindingNavigatorAddNewItem.PerformClick()
+                      Humidity.ChamberTextBox.Text = R(0)
+                      Humidity.HumidityTextBox.Text = R(2)
+                      Leave(Humidity.ChamberTextBox, Humidity.HumidityTextBox)
+                  Next
+                  Bath.BindingNavigatorSaveItem.PerformClick()
+                  Humidity.CubeHumidityBindingNavigatorSaveItem.PerformClick()
                   Assert.False(Shown("failed"), String.Join(" | ", Messages))
-                  Assert.Equal(23.5, Labbie.LookupValue("SELECT [Temp] FROM CubeBathTemps WHERE Bath=2"))
+                  Assert.Equal("23.5,26", Labbie.ListValues("SELECT [Temp] FROM CubeBathTemps ORDER BY Bath"))
+                  Assert.Equal("97,93", Labbie.ListValues("SELECT Humidity FROM CubeHumidity ORDER BY Chamber"))
               End Sub)
     End Sub
 
