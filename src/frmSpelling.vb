@@ -26,6 +26,13 @@ Public Class frmSpelling
     Dim action As String
     Dim current As FormCollection
 
+    ''' <summary>The receiving form being checked: the one open, as its menus open a new form each time.</summary>
+    Private ReadOnly Property frmCubeReceive() As frmCubeReceive
+        Get
+            Return current(gTransfer)
+        End Get
+    End Property
+
     Private Sub txtEdit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEdit.TextChanged
         no = lstSuggestions.Items.Count
         ' Add stays off while suggestions are listed, because the word already has a dictionary

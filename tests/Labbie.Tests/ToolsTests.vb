@@ -212,9 +212,10 @@ Public Class ToolsTests
                   Assert.False(Shown("Error in Sub SaveDataChanges"), String.Join(" | ", Messages))
                   Assert.Equal("weather", CStr(Scalar("SELECT [Right] FROM Dictionary WHERE Wrong='wether'")))
                   Dict.Close()
-                  Dim Cubes = MyProject.Forms.frmCubeReceive
-                  Cubes.MdiParent = MyProject.Forms.MDImain
-                  Cubes.Show()
+                  AddClientProjects()
+                  ' The receiving form as its menu opens it (a new form), for a client.
+                  Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                  Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
                   Cubes.WeatherTextBox.Text = "wether"
                   Cubes.WeatherTextBox.Focus()
                   ' Check Spelling Now passes the form and control and shows frmSpelling modally.
