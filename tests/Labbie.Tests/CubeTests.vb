@@ -80,13 +80,16 @@ Public Class CubeTests
               End Sub)
     End Sub
 
-    ' Job 17: Cubes > Enter Cube Crushing Results: the strength from the load, and the cube leaves the diary.
+    ' Job 17: Cubes > Enter Cube Crushing Results: the strength from the load, the cube leaves the diary and its
+    ' batch is ready to approve and print.
     <Fact>
     Public Sub EnteringTheLoadGivesTheStrengthAndTheCubeLeavesTheDiary()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
                   AddBatchWithCube(Today)
+                  ' Stored as receiving stores it.
+                  Exec("UPDATE CubeBatches SET [Printed?]=True")
                   Dim frm = OpenChild(Of frmCubeDiary)(MyProject.Forms.MDImain.mnuCubeEnterResults)
                   Assert.Equal(1, frm.dgvCubes.RowCount - If(frm.dgvCubes.AllowUserToAddRows, 1, 0))
                   frm.dgvCubes.Rows(0).Cells("Mass").Value = 8.1
@@ -96,6 +99,8 @@ Public Class CubeTests
                   Assert.Equal(30, Labbie.LookupValue("SELECT Strength FROM Cubes WHERE CubeIX='C-1'"))
                   Assert.Equal("Administrator", Labbie.LookupString("SELECT LabTester FROM Cubes WHERE CubeIX='C-1'"))
                   Assert.Equal(0, frm.dgvCubes.RowCount - If(frm.dgvCubes.AllowUserToAddRows, 1, 0))
+                  ' The batch is ready for approval and printing.
+                  Assert.False(CBool(Labbie.LookupValue("SELECT [Printed?] FROM CubeBatches WHERE BatchID=1")))
               End Sub)
     End Sub
 
@@ -354,20 +359,78 @@ Public Class CubeTests
               End Sub)
     End Sub
 
-    ' Job 24: Cubes > Curing Bath Temperature saves a reading.
+    ' Job 24: Cubes > Curing Bath Temperature and Chamber Humidity save two readings each, each added with the navigator.
     <Fact>
-    Public Sub ABathTemperatureReadingIsSaved()
+    Public Sub TwoBathAndTwoHumidityReadingsAreSaved()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
-                  Dim frm = OpenChild(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
-                  frm.BindingNavigatorAddNewItem.PerformClick()
-                  frm.BathTextBox.Text = "2"
-                  frm.TempTextBox.Text = "23.5"
-                  Leave(frm.BathTextBox, frm.TempTextBox)
-                  frm.BindingNavigatorSaveItem.PerformClick()
+                  Dim Bath = OpenChild(Of frmCheckBTemp)(MyProject.Forms.MDImain.mnuCubeCuringBath)
+                  Dim Humidity = OpenChild(Of frmCheckHumidity)(MyProject.Forms.MDImain.mnuCubeCuringChamber)
+                  For Each Reading In {"1 23.5 97", "2 26 93"}
+                      Dim R = Split(Reading)
+                      Bath.BindingNavigatorAddNewItem.PerformClick()
+                      Bath.BathTextBox.Text = R(0)
+                      Bath.TempTextBox.Text = R(1)
+                      Leave(Bath.BathTextBox, Bath.TempTextBox)
+                      Humidity.BindingNavigatorAddNewItem.PerformClick()
+                      Humidity.ChamberTextBox.Text = R(0)
+                      Humidity.HumidityTextBox.Text = R(2)
+                      Leave(Humidity.ChamberTextBox, Humidity.HumidityTextBox)
+                  Next
+                  Bath.BindingNavigatorSaveItem.PerformClick()
+                  Humidity.CubeHumidityBindingNavigatorSaveItem.PerformClick()
                   Assert.False(Shown("failed"), String.Join(" | ", Messages))
-                  Assert.Equal(23.5, Labbie.LookupValue("SELECT [Temp] FROM CubeBathTemps WHERE Bath=2"))
+                  Assert.Equal("23.5,26", Labbie.ListValues("SELECT [Temp] FROM CubeBathTemps ORDER BY Bath"))
+                  Assert.Equal("97,93", Labbie.ListValues("SELECT Humidity FROM CubeHumidity ORDER BY Chamber"))
+              End Sub)
+    End Sub
+
+
+    ' Job 14: the batch keeps the project and Our Ref that the form fills in, and the cubes typed into
+    ' the grid (after Enter Cube Data) keep their Client Ref and sides, shown again when searched for.
+    <Fact>
+    Public Sub TheCubesTypedAndTheRefAndProjectFilledInAreSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddClientProject()
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim frm = OpenChild(Of frmCubeReceive)(Main.mnuCubeReceive)
+                  frm.cboClient.SelectedIndex = frm.cboClient.FindStringExact("Test Client")
+                  frm.txtReqdMPa.Text = "25"
+                  Leave(frm.cboClient, frm.txtReqdMPa)
+                  Assert.Same(frm.cmdEnterCubes, frm.GetChildAtPoint(frm.cmdEnterCubes.Location + New Drawing.Size(5, 5)))
+                  frm.cmdEnterCubes.PerformClick()
+                  TypeCell(frm.dgvCubes, 0, "ClientRef", "A1")
+                  TypeCell(frm.dgvCubes, 0, "Size", "150")
+                  TypeCell(frm.dgvCubes, 0, "Size2", "150")
+                  TypeCell(frm.dgvCubes, 1, "ClientRef", "A2")
+                  TypeCell(frm.dgvCubes, 1, "Size", "100")
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.Equal(3, frm.dgvCubes.RowCount)
+                  Assert.Equal("A1,A2", Labbie.ListValues("SELECT ClientRef FROM Cubes ORDER BY CubeIX"))
+                  Assert.Equal(250, CInt(Labbie.LookupValue("SELECT Sum([Size]) FROM Cubes")))
+                  Assert.Equal("9223/TST-01/001/" & Format(Today, "yy") & " 1", Labbie.LookupString("SELECT RefOur & ' ' & ProjectNo FROM CubeBatches"))
+                  frm.Close()
+                  Assert.Equal("A2", CStr(Searched(Of frmCubeReceive)(Main.mnuCubeSearchCubes, "1").dgvCubes.Rows(1).Cells("ClientRef").Value))
+              End Sub)
+    End Sub
+
+    ' Job 23: Cubes > Verification of Press: a second, new check clicked into is blank, and the first
+    ' check's reading out of tolerance no longer flagged.
+    <Fact>
+    Public Sub ABlankNewPressCheckIsNotFlagged()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim Press = OpenChild(Of frmCheckPress)(MyProject.Forms.MDImain.mnuCubeVerificationPress)
+                  Dim Grid = Press.dgvDataGrid
+                  Press.BindingNavigatorAddNewItem.PerformClick()
+                  TypeCell(Grid, 0, "DataGridViewTextBoxColumn4", "50")
+                  Press.BindingNavigatorAddNewItem.PerformClick()
+                  Grid.CurrentCell = Grid.Rows(1).Cells(3)
+                  Assert.False(Press.PBox1.Visible)
               End Sub)
     End Sub
 
