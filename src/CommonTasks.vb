@@ -11,6 +11,8 @@ Module CommonTasks
         Dim Keep As EventHandler = Sub() If Not Child.Created Then gSearchType = Kept(0) : gReportType = Kept(1)
         If Former IsNot Nothing AndAlso Former IsNot Child Then AddHandler Former.Deactivate, Keep
         If Child.MdiParent IsNot Parent Then Child.MdiParent = Parent
+        ' Before Load fills the lists: a Null that an unformatted binding cannot show stops their later events.
+        FormatBindings(Child)
         Child.Show()
         If Former IsNot Nothing Then RemoveHandler Former.Deactivate, Keep
         If Child.WindowState = FormWindowState.Minimized Then Child.WindowState = FormWindowState.Normal

@@ -190,7 +190,7 @@ L2:
                         ' If the current row has no sample yet it is reused rather than adding a
                         ' second blank row.
                         If txtSampleIX.Text > "" Then
-                            AsphaltBinderBindingSource.AddNew()
+                            AddNewRow(AsphaltBinderBindingSource)
                         End If
                         txtSampleIX.Text = SampleNo
                         sResult = "Added New AsphaltBinder for Sample " & SampleNo
@@ -234,7 +234,7 @@ L1:
         If iPosition = -1 Then 'No match
             ' The tester text is kept across AddNew and put back if it was set.
             tmp = cboTester.Text
-            If txtSampleIX.Text > "" Then AsphaltBinderBindingSource.AddNew()
+            If txtSampleIX.Text > "" Then AddNewRow(AsphaltBinderBindingSource)
             txtSampleIX.Text = cboSampleGoTo.Text
             If tmp > "" Then cboTester.Text = tmp
             MsgBox("Added New Test for Sample " & txtSampleIX.Text, MsgBoxStyle.Information, _

@@ -118,9 +118,10 @@ Err_:
         If gWhere > "" Then SQL &= " WHERE " & gWhere
 
         ' Fill adds to the rows already held, so the table is cleared first to show only this
-        ' search's jobs.
-        Me.LabbieDataSet2.Jobs.Clear()
+        ' search's jobs. The adapter takes SQL first: Clear empties the Job Type list, whose
+        ' handler (SetJobTypeCombos) writes its own SQL.
         Dim daJobs As New System.Data.OleDb.OleDbDataAdapter(SQL, ConStr)
+        Me.LabbieDataSet2.Jobs.Clear()
         daJobs.Fill(Me.LabbieDataSet2.Jobs)
         daJobs = Nothing
         dtpDateGotSamples.Enabled = False

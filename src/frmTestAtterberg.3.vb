@@ -165,7 +165,7 @@ SaveError:
                     Msg = "No Atterberg Limits have been saved for Sample " & s & " as yet."
                     Msg = Msg & " Would You like to enter the Data now?"
                     If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Enter Test Results?") = vbYes Then
-                        If txtSampleIX.Text > "" Then AtterbergBindingSource.AddNew()
+                        If txtSampleIX.Text > "" Then AddNewRow(AtterbergBindingSource)
                         txtSampleIX.Text = s
                         StatusBarSet("Added New Atterberg for Sample " & s)
                     End If
@@ -206,7 +206,7 @@ SaveError:
                 tmp = cboTester.Text
                 ' Only add a row when the current one already holds a sample. An empty current row
                 ' is reused, so blank rows do not pile up.
-                If txtSampleIX.Text > "" Then AtterbergBindingSource.AddNew()
+                If txtSampleIX.Text > "" Then AddNewRow(AtterbergBindingSource)
                 txtSampleIX.Text = cboSampleGoTo.Text
                 If tmp > "" Then cboTester.Text = tmp
                 MsgBox("Added New Test for Sample " & txtSampleIX.Text, MsgBoxStyle.Information, "New Atterberg Test.")

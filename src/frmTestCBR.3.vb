@@ -181,7 +181,7 @@ Error_Handler:
                     Msg = Msg & " Would You like to enter the Data now?"
                     If MsgBox(Msg, vbQuestion + vbYesNo, "Enter Test Results?") = vbYes Then
                         ' Reuses the empty row when the current row has no sample yet.
-                        If Me.txtSampleIX.Text > "" Then Me.CBRBindingSource.AddNew()
+                        If Me.txtSampleIX.Text > "" Then AddNewRow(CBRBindingSource)
                         Me.txtSampleIX.Text = sample
                         StatusBarSet("Added New CBR for Sample " & sample)
                     End If
@@ -228,7 +228,7 @@ Error_Handler:
             tmp = Me.cboTester.Text
             ' A new row is added only when the current row already has a sample. An empty current
             ' row is reused instead.
-            If Me.txtSampleIX.Text > "" Then Me.CBRBindingSource.AddNew()
+            If Me.txtSampleIX.Text > "" Then AddNewRow(CBRBindingSource)
             Me.txtSampleIX.Text = Me.cboSampleGoTo.Text
             ' Mono's EndEdit does not copy bound boxes into the row: the sample number goes in now.
             WriteBoundValues(CBRBindingSource)

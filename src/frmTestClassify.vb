@@ -136,7 +136,7 @@ L1:
         If Row = -1 Then
             ' A blank default row is reused. A new row is added only when the current one already
             ' has a sample.
-            If Me.txtSampleIX.Text > "" Then Me.ClassificationsBindingSource.AddNew()
+            If Me.txtSampleIX.Text > "" Then AddNewRow(ClassificationsBindingSource)
             Me.txtSampleIX.Text = Me.cboSampleGoTo.Text
             MsgBox("Added New Classification for Sample " & Me.txtSampleIX.Text, MsgBoxStyle.Information, "New Classification.")
         Else

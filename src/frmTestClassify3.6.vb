@@ -151,7 +151,7 @@ Partial Public Class frmTestClassify3
                             ' The new row is given the natural sample's number, so the form now
                             ' edits that sample. Returning False stops the caller from finishing
                             ' the stabilised classification.
-                            ClassificationsBindingSource.AddNew()
+                            AddNewRow(ClassificationsBindingSource)
                             txtSampleIX.Text = SampleIX
                             MsgBox("Added New Classification for Sample " & SampleIX, MsgBoxStyle.Information, "New Classification.")
                             Exit Function

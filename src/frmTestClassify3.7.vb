@@ -103,7 +103,7 @@ L1:
         If fLoading Or Me.cboSampleGoTo.Text = "" Then Exit Sub
         Dim Row As Integer = Me.ClassificationsBindingSource.Find("SampleIX", Me.cboSampleGoTo.Text)
         If Row = -1 Then
-            If Me.txtSampleIX.Text > "" Then Me.ClassificationsBindingSource.AddNew()
+            If Me.txtSampleIX.Text > "" Then AddNewRow(ClassificationsBindingSource)
             Me.txtSampleIX.Text = Me.cboSampleGoTo.Text
             MsgBox("Added New Classification for Sample " & Me.txtSampleIX.Text, MsgBoxStyle.Information, "New Classification.")
         Else
@@ -130,7 +130,7 @@ L1:
             If LookupString("SELECT SampleIX FROM Samples WHERE SampleIX='" & Replace(smp, "'", "''") & "'") = "" Then
                 MsgBox("Sample " & smp & " is not Registered.  Please check your typing.", MsgBoxStyle.Exclamation, "Can't Go To Sample: It does not exist.")
             ElseIf LookupString("SELECT SampleIX FROM Classifications WHERE SampleIX='" & Replace(smp, "'", "''") & "'") = "" Then
-                If Me.txtSampleIX.Text > "" Then Me.ClassificationsBindingSource.AddNew()
+                If Me.txtSampleIX.Text > "" Then AddNewRow(ClassificationsBindingSource)
                 Me.txtSampleIX.Text = smp
                 StatusBarSet("Added New Classification for Sample " & smp)
             Else

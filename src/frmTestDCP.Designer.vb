@@ -175,7 +175,7 @@ Partial Class frmTestDCP
         Me.dtpDateTested.CalendarTitleBackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.dtpDateTested.Cursor = System.Windows.Forms.Cursors.Default
         Me.dtpDateTested.CustomFormat = "dd MMM yyyy"
-        Me.dtpDateTested.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DCPTestsBindingSource, "TestDate", True))
+        Me.dtpDateTested.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.DCPTestsBindingSource, "TestDate", True))
         Me.dtpDateTested.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDateTested.Location = New System.Drawing.Point(460, 30)
         Me.dtpDateTested.Name = "dtpDateTested"

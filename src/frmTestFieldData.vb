@@ -177,7 +177,7 @@ Error_Renamed:
             tmp = cboTester.Text
             ' A row that already holds a sample gets a new row, while the blank placeholder is
             ' reused.
-            If txtSampleIX.Text > "" Then FieldDataBindingSource.AddNew()    'add a blank line first
+            If txtSampleIX.Text > "" Then AddNewRow(FieldDataBindingSource)    'add a blank line first
             txtSampleIX.Text = cboSampleGoTo.Text
             If tmp > "" Then cboTester.Text = tmp
             MsgBox("Added New Test for Sample " & txtSampleIX.Text, vbInformation, "New FieldData Test.")

@@ -275,6 +275,8 @@ L1:
             ErrMsg = "Pasting"
             Dim MyBitMap As Bitmap = Clipboard.GetDataObject.GetData("Bitmap") 'IDataObject wants them... so convert!
             pbxDiagram.Image = MyBitMap
+            ' Into the row now: under Mono no save writes a picture (WriteBoundValues skips it).
+            pbxDiagram.DataBindings("Image").WriteValue()
             ' The new picture reaches the database only when Save or OK runs SaveAllOK.
             BindNavSaveItem.Enabled = True
         Else

@@ -75,6 +75,8 @@ Public Class frmTestGenData
         SetComboDataList(cboTester, SQL)
 
         ErrMsg = "Adding Default Record"
+        ' With no results yet there is no row for the boxes: a blank one is reused by the first test.
+        If GenResultsBindingSource.Count = 0 Then GenResultsBindingSource.AddNew()
         ' Setting the combo DataSource in PopulatePrIXComboBox raises SelectedIndexChanged. This
         ' flag stops that from being taken as a user's choice and adding a row.
         fLoading = True 'now you want the default values for this field!!!
@@ -263,7 +265,7 @@ bye2:
                     If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Enter Test Results?") = MsgBoxResult.Yes Then
 
                         ' The current row is reused when it is still blank.
-                        If txtSampleIX.Text > "" Then GenResultsBindingSource.AddNew()
+                        If txtSampleIX.Text > "" Then AddNewRow(GenResultsBindingSource)
                         txtSampleIX.Text = tst
                         txtPrIX.Text = cboPrIXGoTo.SelectedValue
                         StatusBarSet("Added New GenResults for Sample " & tst & " and Test " & txtPrIX.Text)
@@ -330,7 +332,7 @@ bye2:
 
             ' The current row is reused while it has no sample or item. Otherwise a new row is
             ' added for this pair.
-            If txtSampleIX.Text > "" And txtPrIX.Text > "" Then GenResultsBindingSource.AddNew()
+            If txtSampleIX.Text > "" And txtPrIX.Text > "" Then AddNewRow(GenResultsBindingSource)
             txtSampleIX.Text = cboSampleGoTo.Text
             txtPrIX.Text = cboPrIXGoTo.SelectedValue
             If tmp > "" Then cboTester.Text = tmp
@@ -354,7 +356,7 @@ bye2:
             ' No row matched both keys, so a new row is created. The current row is reused when
             ' SampleIX or PrIX is still empty, so repeated choices do not pile up blank rows.
             If txtSampleIX.Text <> cboSampleGoTo.Text Or txtPrIX.Text <> cboPrIXGoTo.SelectedValue Then
-                If txtSampleIX.Text > "" And txtPrIX.Text > "" Then GenResultsBindingSource.AddNew()
+                If txtSampleIX.Text > "" And txtPrIX.Text > "" Then AddNewRow(GenResultsBindingSource)
                 txtSampleIX.Text = cboSampleGoTo.Text
                 txtPrIX.Text = cboPrIXGoTo.SelectedValue
                 If tmp > "" Then cboTester.Text = tmp

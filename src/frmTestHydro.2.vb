@@ -242,7 +242,7 @@ Catch_Exception:
                     If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Enter Test Results?") <> MsgBoxResult.Yes Then Exit Sub
                     ' The current row is reused when it has no sample yet. A new row is added only
                     ' if the current one is already taken.
-                    If txtSampleIX.Text > "" Then HydroBindingSource.AddNew()
+                    If txtSampleIX.Text > "" Then AddNewRow(HydroBindingSource)
                     txtSampleIX.Text = comboSearch
                     StatusBarSet("Added New Hydro for Sample " & comboSearch)
                     Exit Sub

@@ -17,7 +17,7 @@ Partial Public Class frmTestHydro
                 If txtSampleIX.Text > "" Then
                     ' A new record is added only when the current one already has a sample. A
                     ' blank current record is reused instead.
-                    HydroBindingSource.AddNew()
+                    AddNewRow(HydroBindingSource)
                 End If
                 txtSampleIX.Text = cboSampleGoTo.Text
                 ' The tester is carried over because the new record clears the bound combo box.

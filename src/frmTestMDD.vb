@@ -573,7 +573,7 @@ L1:
                         If MsgBox(Msg, vbYesNo + vbQuestion, "Enter Test Results?") = vbYes Then
                             ' A blank current record is reused; a new one is added only when the
                             ' current one already has a sample number.
-                            If txtSampleIX.Text > "" Then MDDsBindingSource.AddNew()
+                            If txtSampleIX.Text > "" Then AddNewRow(MDDsBindingSource)
                             txtSampleIX.Text = GoSampleIX
                             StatusBarSet("Added New MDD for Sample " & GoSampleIX)
                         End If
@@ -618,7 +618,7 @@ L1:
         i = MDDsBindingSource.Find("SampleIX", GoSampleIX)
         If i = -1 Then
             tmp = cboTester.Text ' retain last tester's name
-            If txtSampleIX.Text > "" Then MDDsBindingSource.AddNew()
+            If txtSampleIX.Text > "" Then AddNewRow(MDDsBindingSource)
             If dgvMODtrial.RowCount = 0 Then MDDsBindingSource.AddNew()
             txtSampleIX.Text = GoSampleIX
             If tmp > "" Then cboTester.Text = tmp

@@ -179,7 +179,7 @@ L1:     Hed = "Failed to Save - Function SaveAllOK in " & Me.Name.ToString
                     Msg = "No Mechanical Analysis has been saved for Sample " & SampleIX & " as yet."
                     Msg = Msg & " Would You like to enter the Data now?"
                     If MsgBox(Msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Enter Test Results?") = MsgBoxResult.Yes Then
-                        If txtSampleIX.Text > "" Then Me.MechBindingSource.AddNew()
+                        If txtSampleIX.Text > "" Then AddNewRow(MechBindingSource)
                         Me.txtSampleIX.Text = SampleIX
                         StatusBarSet("Added New Mech for Sample " & SampleIX)
                     End If
@@ -225,7 +225,7 @@ L1:     Hed = "Error in Sub cboSampleGoTo_KeyDown in " & Me.Name.ToString
                 tmp = cboTester.Text
                 ' A row with no SampleIX yet is the blank default row, and it is reused rather
                 ' than adding another.
-                If txtSampleIX.Text > "" Then Me.MechBindingSource.AddNew()
+                If txtSampleIX.Text > "" Then AddNewRow(MechBindingSource)
                 txtSampleIX.Text = cboSampleGoTo.Text
                 If tmp > "" Then cboTester.Text = tmp
                 MsgBox("Added New Test for Sample " & txtSampleIX.Text, MsgBoxStyle.Information, "New Mech Test.")

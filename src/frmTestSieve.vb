@@ -250,7 +250,7 @@ Err_:
                         If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Enter Test Results?") = MsgBoxResult.Yes Then
                             ' A current row with no sample is reused rather than adding another.
                             If txtSampleIX.Text > "" Then
-                                SieveBindingSource.AddNew()
+                                AddNewRow(SieveBindingSource)
                             End If
                             txtSampleIX.Text = tmpSampleIX
                             StatusBarSet("Added New Sieve for Sample " & tmpSampleIX)
@@ -298,7 +298,7 @@ ErrHand:
             ' Project does not exists, copy out the old tester so that it is not removed with new record
             tmp = cboTester.Text
             ' Add the data for this sample
-            If Me.txtSampleIX.Text > "" Then SieveBindingSource.AddNew() ' Add a new record
+            If Me.txtSampleIX.Text > "" Then AddNewRow(SieveBindingSource) ' Add a new record
             Me.txtSampleIX.Text = cboSampleGoTo.Text
             If tmp > "" Then cboTester.Text = tmp
             MsgBox("Added new test for sample " & Me.txtSampleIX.Text, MsgBoxStyle.Information, "New Sieve Test.")

@@ -173,6 +173,16 @@ Module modCommon
     End Sub
 
     ''' <summary>
+    ''' AddNew as .NET's does it: the current row takes its bound controls' values before it is
+    ''' ended (Mono's EndEdit writes none) and the new row becomes current (Mono's stays put).
+    ''' </summary>
+    Public Sub AddNewRow(ByVal bs As BindingSource)
+        WriteBoundValues(bs)
+        bs.AddNew()
+        bs.Position = bs.Count - 1
+    End Sub
+
+    ''' <summary>
     ''' Turns on formatting in the control's bindings and its children's, as their designer lines
     ''' ask: Mono's Binding drops it, and then a Null chart or a date that the control cannot take
     ''' throws on every move, which stops the list's later events (related lists never follow).
@@ -181,9 +191,19 @@ Module modCommon
         For Each c As Control In Parent.Controls
             For Each b As Binding In c.DataBindings
                 b.FormattingEnabled = True
+                RemoveHandler b.Parse, AddressOf EmptyIsNull
+                AddHandler b.Parse, AddressOf EmptyIsNull
             Next
             FormatBindings(c)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Parses an empty box as Null where the column is not text, as .NET does: Mono's parse fails,
+    ''' so the box fails validation and the form cannot be closed.
+    ''' </summary>
+    Private Sub EmptyIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
     End Sub
 
     ''' <summary>

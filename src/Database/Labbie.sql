@@ -592,6 +592,6 @@ VALUES ('Labbie Laboratory', 0.15, 30, 1, 3, 3,
 -- The rows the version 18 step makes: one cost centre, and two sample types in it.
 INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, InCentre) VALUES (1, 'Soils Cost Centre', '9223/PPP/###/YY', 1, Null);
 INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Soil?], InCentre) VALUES (2, 'Soil Tests', 'YY/A001', 3, 1, 1);
-INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Asph?], InCentre) VALUES (3, 'Other Tests', 'YY/00000', 1, 1, 1);
+INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Asph?], [Othr?], InCentre) VALUES (3, 'Other Tests', 'YY/00000', 1, 1, 1, 1);
 
 COMMIT;

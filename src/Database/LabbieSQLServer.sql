@@ -662,5 +662,5 @@ INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, InCentre) VALUES (1,
 GO
 INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Soil?], InCentre) VALUES (2, 'Soil Tests', 'YY/A001', 3, 1, 1)
 GO
-INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Asph?], InCentre) VALUES (3, 'Other Tests', 'YY/00000', 1, 1, 1)
+INSERT INTO RefNumbers (RefID, RefName, RefFormat, ResetAt, [Asph?], [Othr?], InCentre) VALUES (3, 'Other Tests', 'YY/00000', 1, 1, 1, 1)
 GO

@@ -254,6 +254,8 @@ Public Class SampleRegisterTests
                   Start()
                   RegisterJob(2, "S001")
                   Dim job = RegisterJob(2, "S002", "S003")
+                  ' a job with no date on site, as one made outside the register
+                  Query("UPDATE Jobs SET DateOnSite=Null, JobDate=? WHERE JobID=?", Today.AddDays(-3), job)
                   ' as mnuTestsSearch_Click
                   Dim frm As New frmSampleRegister
                   Search("Search - Soil Sample Register", "JobSamples", "ViewSample 0:2", CStr(job))
@@ -263,6 +265,31 @@ Public Class SampleRegisterTests
                   Assert.Empty(Messages)
                   Assert.Equal(CStr(job), frm.txtJobID.Text)
                   Assert.Equal({"S002", "S003"}, frm.dgvSamples.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("SampleIX").Value)).ToArray())
+                  ' Date Received
+                  Assert.Equal(Today.AddDays(-3), frm.dtpDateGotSamples.Value.Date)
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' ---- Asphalt / Other Tests > Search Sample Register ----
+    <Theory>
+    <InlineData("Search - Asphalt Sample Register", "ViewAsphalt 0:4", 4)>
+    <InlineData("Search - Other Sample Register", "ViewOther 0:8", 8)>
+    Public Sub SearchingTheAsphaltOrOtherRegisterShowsTheChosenJob(ByVal Title As String, ByVal ReportType As String, ByVal JobType As Integer)
+        RunUi(Sub()
+                  Start()
+                  RegisterJob(2, "S001")
+                  Dim job = RegisterJob(JobType, "A001")
+                  Query("UPDATE Jobs SET RefID=3 WHERE JobID=?", job)
+                  ' as mnuAsphaltSearch_Click and mnuOtherSearch_Click
+                  Dim frm As New frmSampleRegister
+                  Search(Title, "JobSamples", ReportType, CStr(job))
+                  Messages.Clear()
+                  ShowChildForm(MyProject.Forms.MDImain, frm)
+                  Application.DoEvents()
+                  Assert.Empty(Messages)
+                  Assert.Equal(CStr(job), frm.txtJobID.Text)
+                  Assert.Equal("A001", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
                   frm.Close()
               End Sub)
     End Sub

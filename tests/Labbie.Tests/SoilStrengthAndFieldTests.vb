@@ -65,6 +65,8 @@ Public Class SoilStrengthAndFieldTests
                   Assert.Equal("76", frm.txtCBR100.Text)
                   Assert.NotNull(frm.pbxGraphResult.Image)
                   frm.cmdOK.PerformClick()
+                  ' Saved and closed: under Mono an empty number box kept it open.
+                  Assert.True(frm.IsDisposed)
                   Assert.Equal(2000, Labbie.LookupValue("SELECT MDD FROM CBR WHERE SampleIX='S1'"))
                   Assert.Equal(61, Labbie.LookupValue("SELECT CBR98 FROM CBR WHERE SampleIX='S1'"))
               End Sub)
@@ -114,6 +116,8 @@ Public Class SoilStrengthAndFieldTests
                   Assert.NotNull(frm.pbxGraph.Image)
                   frm.cmdOK.PerformClick()
                   Assert.Equal("22", Labbie.LookupString("SELECT CBR FROM DCPReadings WHERE SampleIX='S1' AND TotalBlows=10"))
+                  ' tested today (a new test's date), not the date picker's designer date
+                  Assert.Equal(Today, CDate(Scalar("SELECT TestDate FROM DCPTests")))
                   ' Soil Results > Dynamic Cone Penetration as mnuResultDCP_Click: the job searched (its
                   ' dialog shown here), then the report of its readings.
                   MyProject.Forms.frmReports.AnyReport = New frmReports With {.Text = "Dynamic Cone Penetration"}
@@ -175,6 +179,23 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 35: a picture pasted onto a job that has none is saved with it.
+    <Fact>
+    Public Sub FieldDiagramSavesAPicturePastedOntoAJobWithNone()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Using Pic As New Drawing.Bitmap(40, 30)
+                      Clipboard.SetDataObject(Pic, True)
+                  End Using
+                  Dim frm = OpenChild(Of frmTestFieldDiag)(MyProject.Forms.MDImain.mnuTestsFieldDiagram)
+                  frm.cmdPastePic.PerformClick()
+                  frm.cmdOK.PerformClick()
+                  Assert.IsType(Of Byte())(Scalar("SELECT Diagram FROM Jobs"))
+              End Sub)
+    End Sub
+
     ' Job 36: generic results are entered under the field names set up for the price item.
     <Fact>
     Public Sub GenericResultsAreSavedUnderTheirFieldNames()
@@ -184,9 +205,8 @@ Public Class SoilStrengthAndFieldTests
                   Exec("INSERT INTO Prices (PrIX, Description, Rate, Unit, Test, JobType) VALUES (?,?,?,?,?,?)", "G1", "Moisture content", 80, "ea", "Generic", 2)
                   Exec("INSERT INTO GenFields (PrIX, Num1Name, Text1Name) VALUES (?,?,?)", "G1", "Moisture %", "Method")
                   RegisterSample("G1")
+                  ' A new database has no results yet: the form gives the first result its row.
                   Dim frm = OpenChild(Of frmTestGenData)(MyProject.Forms.MDImain.mnuTestsGeneric)
-                  ' A new database has no results yet: the navigator's Add New gives the first row.
-                  frm.BindingNavigatorAddNewItem.PerformClick()
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.cboPrIXGoTo.SelectedValue = "G1"
                   Assert.Equal("Moisture %", frm.lblNum1Name.Text)
@@ -197,6 +217,26 @@ Public Class SoilStrengthAndFieldTests
                   frm.cmdOK.PerformClick()
                   Assert.Equal(12.5, Labbie.LookupValue("SELECT Num1 FROM GenResults WHERE SampleIX='S1' AND PrIX='G1'"))
                   Assert.Equal("Oven", Labbie.LookupString("SELECT Text1 FROM GenResults WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ' Job 36: a new sample's result is added beside the saved one, not written over it.
+    <Fact>
+    Public Sub GenericResultsOfANewSampleLeaveTheSavedOnes()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Rate, Unit, Test, JobType) VALUES (?,?,?,?,?,?)", "G1", "Moisture content", 80, "ea", "Generic", 2)
+                  Exec("INSERT INTO GenFields (PrIX, Num1Name) VALUES (?,?)", "G1", "Moisture %")
+                  RegisterSample("G1")
+                  Exec("INSERT INTO Samples (SampleIX, JobID, DateMade) VALUES (?,?,?)", "S2", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), Today)
+                  Exec("INSERT INTO GenResults (SampleIX, PrIX, Num1) VALUES (?,?,?)", "S1", "G1", 12.5)
+                  Dim frm = OpenChild(Of frmTestGenData)(MyProject.Forms.MDImain.mnuTestsGeneric)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S2")
+                  frm.cboPrIXGoTo.SelectedValue = "G1"
+                  frm.txtNum1.Text = "7"
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal({"S1|G1|12.5", "S2|G1|7.0"}, Labbie.QueryColumn("SELECT SampleIX || '|' || PrIX || '|' || Num1 FROM GenResults ORDER BY SampleIX").Select(Function(o) CStr(o)).ToArray())
               End Sub)
     End Sub
 
@@ -219,6 +259,7 @@ Public Class SoilStrengthAndFieldTests
                   ' Cu = D60/D10 = 7.7/0.075 > 4 and Cc = D30²/(D60 x D10) = 1.5, with 10 % non-plastic fines.
                   Assert.Equal("GW-GM", frm.txtUnified.Text)
                   frm.cmdOK.PerformClick()
+                  Assert.True(frm.IsDisposed)
                   Assert.Equal("A-1-a (0)", Labbie.LookupString("SELECT AASHTO FROM Classifications WHERE SampleIX='S1'"))
               End Sub)
     End Sub

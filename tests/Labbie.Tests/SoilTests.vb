@@ -31,6 +31,37 @@ Public Class SoilTests
               End Sub)
     End Sub
 
+    ' Each test form takes a second sample in one opening: the first row keeps its own sample and values.
+    <Theory>
+    <InlineData("mnuTestsSieveAnalysis", "txtTotMass", "Sieve", "TotMass", 2)>
+    <InlineData("mnuTestsMechAnalysis", "txtPass00075", "Mech", "Pass00075", 2)>
+    <InlineData("mnuTestsAtterberg", "txtLL3NoTaps", "Atterberg", "LL3NoTaps", 2)>
+    <InlineData("mnuTestsHydroAnalysis", "txtAirDryMass", "Hydro", "AirDryMass", 2)>
+    <InlineData("mnuTestsMod", "txtGuessDD", "MODs", "GuessDD", 2)>
+    <InlineData("mnuTestsFieldData", "txtCompact", "FieldData", "Compact", 2)>
+    <InlineData("mnuTestsCBR", "txtpH", "CBR", "pH", 2)>
+    <InlineData("mnuAsphaltBinder", "txtMassSampA", "AsphaltBinder", "MassSampA", 4)>
+    <InlineData("mnuTestsClassify0", "txtFlakiness", "Classifications", "Flakiness", 2)>
+    <InlineData("mnuTestsClassify", "txtFlakiness", "Classifications", "Flakiness", 2)>
+    Public Sub ATestFormTakesASecondSampleInOneOpening(ByVal Menu As String, ByVal Box As String, ByVal Table As String, ByVal Column As String, ByVal JobType As Integer)
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample("S1", "S2")
+                  Exec("UPDATE Jobs SET JobType=?", JobType)
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim frm = OpenChild(Of Form)(CType(Main.GetType().GetProperty(Menu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main), ToolStripMenuItem))
+                  Dim SampleGoTo = CType(frm.Controls.Find("cboSampleGoTo", True)(0), ComboBox)
+                  For Each Sample In {"S1", "S2"}
+                      SampleGoTo.SelectedIndex = SampleGoTo.FindStringExact(Sample)
+                      frm.Controls.Find(Box, True)(0).Text = Sample.Substring(1)
+                  Next
+                  CType(frm.Controls.Find("cmdOK", True)(0), Button).PerformClick()
+                  Assert.False(Shown("Error in Sub"), String.Join(" | ", Messages))
+                  Assert.Equal({"S1|1.0", "S2|2.0"}, Labbie.QueryColumn("SELECT SampleIX || '|' || CAST(" & Column & " AS REAL) FROM " & Table & " ORDER BY SampleIX").Select(Function(o) CStr(o)).ToArray())
+              End Sub)
+    End Sub
+
     ' ---- Job 28: Soil Tests > Mechanical Analysis ----
     <Fact>
     Public Sub MechanicalAnalysisTakesTheSieveResultsAndGivesFinesAndGradingModulus()
@@ -153,17 +184,20 @@ Public Class SoilTests
     End Sub
 
     ''' <summary>
-    ''' A soil job (type 2, reference Soil Tests) of a new client and project with sample S1 made
+    ''' A soil job (type 2, reference Soil Tests) of a new client and project with the samples (S1 if none named) made
     ''' today, as the Register form writes them.
     ''' </summary>
-    Private Shared Sub RegisterSample()
+    Private Shared Sub RegisterSample(ByVal ParamArray SampleIXs() As String)
         Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST", "Test Client", True)
         Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef) VALUES (?,?,?,?,?)", "TST", 1, "Test Road", True, "TST-01")
         Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, RefOur, JobDate, DateGotSamples, RefID) VALUES (?,?,?,?,?,?,?)", _
              "TST", 1, 2, "9223/TST-01/001/" & Format(Today, "yy"), Today, Today, 2)
-        Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", _
-             "S1", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Gravel", Today, 1)
+        For Each SampleIX In If(SampleIXs.Length > 0, SampleIXs, {"S1"})
+            Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", _
+                 SampleIX, Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Gravel", Today, 1)
+        Next
     End Sub
+
 
     ''' <summary>Raises the control's event through its On... method, as focus moving does.</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal OnEvent As String)
