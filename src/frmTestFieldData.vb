@@ -47,6 +47,8 @@ Public Class frmTestFieldData
         ' The form opens on a blank new row. A blank SampleIX marks this placeholder row
         ' everywhere else in the form.
         FieldDataBindingSource.AddNew()
+        ' Mono's BindingSource stays on the first saved row.
+        FieldDataBindingSource.Position = FieldDataBindingSource.Count - 1
         fLoading = True                                                             'disables changed events on controls
 
         ' fLoading is set first so this reset does not reach the go-to handler and add a test.

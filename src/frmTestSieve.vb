@@ -44,6 +44,8 @@ Public Class frmTestSieve
 
         On Error GoTo Err_
         ErrMsg = "Loading data"
+        ' Filling the Go To list picks its first sample: no test is added while loading.
+        fLoading = True
 
         'Insert all unTested sieves from sieves samples table
         SQL = "SELECT Samples.SampleIX FROM Jobs"

@@ -152,6 +152,23 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 35: with a field test saved, the form opens on a new test, which takes the next sample.
+    <Fact>
+    Public Sub FieldDataOfANewSampleLeavesTheSavedOne()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO Samples (SampleIX, JobID, DateMade) VALUES (?,?,?)", "S2", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), Today)
+                  Exec("INSERT INTO FieldData (SampleIX, Compact) VALUES (?,?)", "S1", 95)
+                  Dim frm = OpenChild(Of frmTestFieldData)(MyProject.Forms.MDImain.mnuTestsFieldData)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S2")
+                  frm.txtCompact.Text = "97.5"
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal({"S1|95.0", "S2|97.5"}, Labbie.QueryColumn("SELECT SampleIX || '|' || Compact FROM FieldData ORDER BY SampleIX").Select(Function(o) CStr(o)).ToArray())
+              End Sub)
+    End Sub
+
     ' Job 35: Field Diagram shows a job's site picture, copies it, clears it and pastes it back
     ' (through xclip under Mono, stubs/Clipboard).
     <Fact>

@@ -13,6 +13,8 @@ Public Class SoilTests
                   RegisterSample()
                   Dim frm = OpenChild(Of frmTestSieve)(MyProject.Forms.MDImain.mnuTestsSieveAnalysis)
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  ' one test added for the sample: none while the form filled its list
+                  Assert.Single(Messages.Where(Function(m) m.Contains("Added new test for sample S1")))
                   frm.optMassRetained.Checked = True
                   frm.txtTotMass.Text = "1000"
                   frm.txtRet26500.Text = "0" : frm.txtRet19000.Text = "100" : frm.txtRet13200.Text = "250"
