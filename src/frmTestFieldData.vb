@@ -47,6 +47,8 @@ Public Class frmTestFieldData
         ' The form opens on a blank new row. A blank SampleIX marks this placeholder row
         ' everywhere else in the form.
         FieldDataBindingSource.AddNew()
+        ' Mono's BindingSource stays on the first saved row.
+        FieldDataBindingSource.Position = FieldDataBindingSource.Count - 1
         fLoading = True                                                             'disables changed events on controls
 
         ' fLoading is set first so this reset does not reach the go-to handler and add a test.
@@ -177,7 +179,7 @@ Error_Renamed:
             tmp = cboTester.Text
             ' A row that already holds a sample gets a new row, while the blank placeholder is
             ' reused.
-            If txtSampleIX.Text > "" Then FieldDataBindingSource.AddNew()    'add a blank line first
+            If txtSampleIX.Text > "" Then AddNewRow(FieldDataBindingSource)    'add a blank line first
             txtSampleIX.Text = cboSampleGoTo.Text
             If tmp > "" Then cboTester.Text = tmp
             MsgBox("Added New Test for Sample " & txtSampleIX.Text, vbInformation, "New FieldData Test.")
