@@ -258,8 +258,8 @@ EH:
                 NaviBindingSource.DataSource = myDataSet
                 NaviBindingSource.DataMember = "CubeBatches"
             ElseIf gGrouping = 2 Then
-                SQL = "SELECT BatchID, Project, Projects.ClientIX, Projects.ProjectNo, Projects.Fax, Projects.Email"
-                SQL += " FROM Projects INNER JOIN CubeBatches"
+                SQL = "SELECT BatchID, Project, Projects.ClientIX, Projects.ProjectNo, Projects.Fax, Projects.Email, Setup.Fax AS SetupFax"
+                SQL += " FROM Setup, Projects INNER JOIN CubeBatches"
                 SQL += " ON Projects.ClientIX = CubeBatches.ClientIX AND Projects.ProjectNo = CubeBatches.ProjectNo"
                 If gWhere > "" Then SQL += " WHERE " & gWhere
                 SQL += " ORDER BY BatchID"

@@ -100,7 +100,7 @@ Partial Public Class frmReports
                 ClientEmail = Replace(ClientEmail, " ", "")
                 SendEmailOrFax = SendAnyMail("", UsersEmail, ClientEmail, "", "", Subject, Text, myFileName, "1", True)
             Else
-                Faxing(ClientEmail, Me.NaviBindingSource.Current("SetupFax"), "", "", "", "", ClientName, "", myFileName)
+                Faxing(ClientEmail, Me.NaviBindingSource.Current("SetupFax").ToString, "", "", "", "", ClientName, "", myFileName)
                 SendEmailOrFax = True
             End If
         Else

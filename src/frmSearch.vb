@@ -296,9 +296,11 @@ L1:
         dtpDateFrom.Value = DateAdd(DateInterval.Day, -7, Today)
         dtpDateTo.Value = Today
         ' The client is cleared first. Its handler removes the project filter, and then the
-        ' project is cleared.
+        ' project is cleared. Mono's Fill above leaves the box on no item with the last text, so
+        ' SelectedIndex = -1 changes nothing there: the text is cleared and the handler called.
         cboClient.SelectedIndex = -1
-        cboProject.SelectedIndex = -1
+        cboClient.Text = ""
+        cboClient_SelectedIndexChanged(cboClient, EventArgs.Empty)
         txtBatchID.Text = ""
         txtCubeIXs.Text = ""
         If chkSampleOnly.Visible Then chkSampleOnly.Checked = False
@@ -758,7 +760,9 @@ L8:     Me.DialogResult = DialogResult.None
         Else
             ProjectsBindingSource.Filter = ""
         End If
+        ' Mono leaves the project on no item but with the text of the list's first one.
         cboProject.SelectedIndex = -1
+        cboProject.Text = ""
     End Sub
 
     Private Sub chkDateMissing_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDateMissing.CheckedChanged

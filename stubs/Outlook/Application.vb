@@ -39,8 +39,10 @@ Namespace Global.Outlook
     Public Class Attachments
         Friend ReadOnly Files As New List(Of String)
 
-        ' Type 1 attaches a copy of the file; a missing file is error 53.
+        ' Type 1 attaches a copy of the file; a missing file is error 53. The program's backslash path
+        ' was written through Mono's path mapping (MONO_IOMAP), to the same path with slashes.
         Public Function Add(ByVal Source As String, Optional ByVal Type As Integer = 1) As Object
+            Source = Source.Replace("\", "/")
             If Not IO.File.Exists(Source) Then Throw New IO.FileNotFoundException("File not found", Source)
             Files.Add(Source)
             Return Source

@@ -196,6 +196,76 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Cube Reports > Report to Client - No Letterhead for batch 1 (a page a batch), the project with
+    ''' its fax and e-mail; what the fax and mail stand-ins send goes to the outbox folder given.
+    ''' </summary>
+    Private Shared Sub ShowCubeReport(ByVal Outbox As String)
+        Fresh()
+        AddClientProjects()
+        AddBatch(1, Today, 3)
+        Exec("UPDATE Projects SET Fax=?, Email=? WHERE ProjectNo=1", "0115550199", "site@example.com")
+        SaveSetting("Labbie", "Settings", "OutboxFolder", Outbox)
+        ' as mnuReportCubeResNoLttrHead_Click
+        MyProject.Forms.frmReports.AnyReport = New frmReports
+        Search("Search - Cube report to client - No Letterhead", "CubeStrength", "CubeStrengthReportsNoLetterHead", "1")
+        MyProject.Forms.frmReports.AnyReport.Text = "Cube report to client - No Letterhead"
+        ShowChildForm(MyProject.Forms.MDImain, MyProject.Forms.frmReports.AnyReport)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the toolbar button and sends in the frmSendReports that it shows, then closes that.</summary>
+    Private Shared Sub SendWith(ByVal Button As ToolStripButton)
+        Dim Answer = Dialogs(New Queue(Of String))
+        Answering(Sub(f)
+                      If Not TypeOf f Is frmSendReports Then
+                          Answer(f)
+                      ElseIf f.Visible Then
+                          CType(f, frmSendReports).cmdOK.PerformClick()
+                          f.Close()
+                      End If
+                  End Sub, Sub() Button.PerformClick())
+    End Sub
+
+    ' Job 42: the toolbar Fax button with the fax service (Users.FaxPrinter 1) faxes the batch's report
+    <Fact>
+    Public Sub TheCubeReportIsFaxedThroughTheFaxService()
+        RunUi(Sub()
+                  Dim Outbox = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-outbox-" & Guid.NewGuid().ToString("N"))
+                  ShowCubeReport(Outbox)
+                  Exec("UPDATE Users SET FaxPrinter=1")
+                  SendWith(MyProject.Forms.MDImain.tsbFaxButton)
+                  Assert.True(Shown("Report Faxed successfully!"), String.Join(" | ", Messages))
+                  Dim Fax = IO.File.ReadAllText(IO.Directory.GetFiles(Outbox).Single())
+                  Assert.Contains("<0115550199>", Fax)
+                  Assert.Contains("rptCubeStrengthNoLttrHead_1.pdf", Fax)
+              End Sub)
+    End Sub
+
+    ' Job 42: the toolbar e-mail button with this PC's mail method Outlook:Send hands the report to Outlook
+    <Fact>
+    Public Sub TheCubeReportIsEmailedThroughOutlook()
+        RunUi(Sub()
+                  Dim Outbox = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-outbox-" & Guid.NewGuid().ToString("N"))
+                  ShowCubeReport(Outbox)
+                  ' SendAnyMail keeps the method it has read in a Static: cleared, as on a new start.
+                  Dim Known = GetType(frmReports).Assembly.GetType("Labbie.modComms").GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Single(Function(f) f.Name.EndsWith("$ClientKnown"))
+                  Known.SetValue(Nothing, "")
+                  SaveSetting("Labbie", "Comms", "e-mail", "Outlook:Send")
+                  Try
+                      SendWith(MyProject.Forms.MDImain.tsbEmailButton)
+                  Finally
+                      SaveSetting("Labbie", "Comms", "e-mail", "")
+                      Known.SetValue(Nothing, "")
+                  End Try
+                  Assert.True(Shown("Report Emailed successfully!"), String.Join(" | ", Messages))
+                  Dim Mail = IO.File.ReadAllText(IO.Directory.GetFiles(Outbox).Single())
+                  Assert.Contains("Via: outlook (Send)", Mail)
+                  Assert.Contains("To: site@example.com", Mail)
+                  Assert.Contains("rptCubeStrengthNoLttrHead_1.pdf", Mail)
+              End Sub)
+    End Sub
+
     ' Job 43: Tools > Edit Dictionary, and Check Spelling Now on the cube receiving form
     <Fact>
     Public Sub TheDictionaryIsEditedAndTheSpellingFormOffersItsWord()

@@ -1,0 +1,47 @@
+Imports System.Windows.Forms
+Imports Labbie.My
+
+''' <summary>The search dialog (frmSearch) that the reports and registers open first.</summary>
+Public Class SearchTests
+
+    ''' <summary>Clicks the menu item and answers its search: Fill, then OK; a search that stays open is cancelled. Gives OK when the search closed.</summary>
+    Private Shared Function Searching(ByVal Menu As ToolStripMenuItem, ByVal Fill As Action(Of frmSearch)) As DialogResult
+        Dim Result = DialogResult.None, Done = False
+        Answering(Sub(f)
+                      Dim S = TryCast(f, frmSearch)
+                      If S Is Nothing OrElse Done Then Exit Sub
+                      Done = True
+                      Fill(S)
+                      S.cmdOK.PerformClick()
+                      Result = S.DialogResult
+                      If Result = DialogResult.None Then S.cmdCancel.PerformClick()
+                  End Sub, Sub() Menu.PerformClick())
+        Return Result
+    End Function
+
+    ' Jobs 39 and 15: Reset (also on the first opening) and a client picked leave no project, and
+    ' Reset no client, as on .NET: what is not chosen gives no condition.
+    <Fact>
+    Public Sub AClientOrProjectNotChosenGivesNoCondition()
+        RunUi(Sub()
+                  MyProject.Forms.frmSearch = Nothing
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?], CoID) VALUES ('ABC001','Abc Builders',1,1),('XYZ001','Xyz Roads',1,1)")
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES ('ABC001',1,'Main Road Bridge',1),('ABC001',2,'Old Depot',1),('XYZ001',1,'N2 Resurfacing',1)")
+                  Exec("INSERT INTO Jobs (JobID, ClientIX, ProjectNo, JobType, RefID) VALUES (20,'ABC001',1,2,2)")
+                  Exec("INSERT INTO Samples (SampleIX, JobID, ClientRef) VALUES ('26/A001',20,'Pit 1')")
+                  Dim Road = MyProject.Forms.MDImain.mnuResultIndicRoad
+                  Assert.Equal(DialogResult.OK, Searching(Road, Sub(S) S.txtBatchID.Text = "20"))
+                  ' The job ID of the first search stays.
+                  Assert.Equal(DialogResult.OK, Searching(Road, Sub(S) S.cboClient.SelectedValue = "ABC001"))
+                  Assert.Equal("Jobs.ClientIX='ABC001' AND Jobs.JobID IN (20)", gWhere)
+                  Assert.Equal(DialogResult.OK, Searching(Road, Sub(S)
+                                                                   S.cmdReset.PerformClick()
+                                                                   S.txtBatchID.Text = "20"
+                                                               End Sub))
+                  Assert.Equal("Jobs.JobID IN (20)", gWhere)
+                  MyProject.Forms.frmSearch = Nothing
+              End Sub)
+    End Sub
+End Class
