@@ -261,6 +261,9 @@ Err_:
         InvoicesData.Relations.Add(relation)
 
         ' Bind the master binding source to the Invoices data
+        ' Mono keeps the old position for the new list, which may be shorter (an invoice deleted),
+        ' and reads it ("list position"): moved to the new list's last row first, as .NET does.
+        If InvoiceBindingSource.Position >= InvoicesData.Tables("Invoices").Rows.Count Then InvoiceBindingSource.Position = InvoicesData.Tables("Invoices").Rows.Count - 1
         InvoiceBindingSource.DataSource = InvoicesData
         InvoiceBindingSource.DataMember = "Invoices"
 

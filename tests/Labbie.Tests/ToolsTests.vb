@@ -138,25 +138,34 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Tools > Invoicing with two batches billed on one invoice, all ticked, View Invoices; the second
+    ''' item is split to a new invoice. Gives the invoice form.
+    ''' </summary>
+    Private Shared Function ViewInvoicesAndSplit() As frmInvoice
+        Fresh()
+        AddClientProjects()
+        AddBatch(1, Today, 3)
+        AddBatch(2, Today, 2)
+        MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+        Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
+        Summary.cmdGetData.PerformClick()
+        Summary.cmdSelectAll.PerformClick()
+        ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
+        Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), String.Join(" | ", Messages))
+        Dim Inv As New frmInvoice
+        Inv.Show()
+        Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
+        Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Inv.cmdSplit.PerformClick()
+        Return Inv
+    End Function
+
     ' Job 41: frmInvoice (the summary's View Invoices) splits, deletes and recalculates
     <Fact>
     Public Sub AnInvoiceIsSplitItsItemDeletedAndRecalculated()
         RunUi(Sub()
-                  Fresh()
-                  AddClientProjects()
-                  AddBatch(1, Today, 3)
-                  AddBatch(2, Today, 2)
-                  MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
-                  Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
-                  Summary.cmdGetData.PerformClick()
-                  Summary.cmdSelectAll.PerformClick()
-                  ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
-                  Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), String.Join(" | ", Messages))
-                  Dim Inv As New frmInvoice
-                  Inv.Show()
-                  Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
-                  Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-                  Inv.cmdSplit.PerformClick()
+                  Dim Inv = ViewInvoicesAndSplit()
                   Assert.True(Shown("Split Labbie Invoice?"), String.Join(" | ", Messages))
                   Assert.Equal("150,100", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
                   Inv.cmdDelete.PerformClick()
@@ -165,6 +174,25 @@ Public Class ToolsTests
                   Inv.BindingNavigator1.BindingSource.MoveLast()
                   Inv.cmdRecalc.PerformClick()
                   Assert.Equal("0,120", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
+                  Inv.Close()
+              End Sub)
+    End Sub
+
+    ' Job 41: View Invoices, Delete on the last invoice once its items are deleted: the invoice goes,
+    ' and the form shows the one that remains.
+    <Fact>
+    Public Sub DeletingTheLastInvoiceOnceEmptyShowsTheOneThatRemains()
+        RunUi(Sub()
+                  Dim Inv = ViewInvoicesAndSplit()
+                  Dim First = Inv.txtInvNo.Text
+                  Inv.BindingNavigator1.BindingSource.MoveLast()
+                  Inv.cmdDelete.PerformClick()
+                  Inv.cmdDelete.PerformClick()
+                  Assert.True(Shown("Delete WHOLE Labbie Invoice?"), String.Join(" | ", Messages))
+                  Assert.False(Shown("Error in Sub cmdDelete_Click"), String.Join(" | ", Messages))
+                  Assert.Equal(1L, CLng(Scalar("SELECT Count(*) FROM Invoices")))
+                  Assert.Equal(First, Inv.txtInvNo.Text)
+                  Assert.Equal(1, Inv.dgvInvItems.Rows.Count)
                   Inv.Close()
               End Sub)
     End Sub
