@@ -125,9 +125,10 @@ Partial Public Class frmReports
     End Sub
     Private Sub form_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         On Error GoTo Err_Handler
-        ' The "InUse" key is the report type with the report number appended only when the number
-        ' is above 1. For example, type X with number 1 uses "X", and with number 2 uses "X2".
-        DeleteSetting("Labbie", gReportType & IIf(myReportNo > 1, myReportNo, ""), "InUse")
+        ' The "InUse" key is this window's report type (as Activated saved it, whatever the shared
+        ' gReportType now holds) with the report number appended only when the number is above 1.
+        ' For example, type X with number 1 uses "X", and with number 2 uses "X2".
+        DeleteSetting("Labbie", myReportType & IIf(myReportNo > 1, myReportNo, ""), "InUse")
         Exit Sub
 Err_Handler:
         Msg = ErrorToString()

@@ -292,5 +292,22 @@ Public Class AsphaltAndReportTests
               End Sub)
     End Sub
 
+    ' Other Tests > Columnar Report opened a second time while it is open, then closed: the window's
+    ' in-use mark goes with it, under the name it was saved under.
+    <Fact>
+    Public Sub TheOtherColumnarReportOpenedTwiceClosesWithoutError()
+        RunUi(Sub()
+                  Start()
+                  Dim job = RegisterJob(8, "G1", "O001")
+                  For i = 1 To 2
+                      Search("Search - Columnar Report Report", "JobSamples", "OtherColumnar 0:8", CStr(job))
+                      ShowReport(MyProject.Forms.frmReports)
+                  Next
+                  MyProject.Forms.frmReports.Close()
+                  Assert.False(Shown("form_Closed"), String.Join(" | ", Messages))
+                  Assert.Equal("", GetSetting("Labbie", "OtherColumnar", "InUse"))
+              End Sub)
+    End Sub
+
     ' Search Sample Register (job 39): see SampleRegisterTests.SearchingTheSampleRegisterShowsTheChosenJob.
 End Class
