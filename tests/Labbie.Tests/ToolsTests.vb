@@ -380,19 +380,21 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
-    ' Job 45: Help > View Log (Notepad) and e-mail Bug Report (the mailto link through xdg-open)
+    ' Job 45: Help > View Log (Notepad), e-mail Bug Report (the mailto link through xdg-open), and Help > Contents
+    ' and a form's help button (the help viewer on Help/Labbie.chm beside Labbie.exe, at the form's topic)
     <Fact>
-    Public Sub ViewLogAndBugReportOpenTheLogAndTheMailLink()
+    Public Sub ViewLogBugReportAndHelpOpenTheLogTheMailLinkAndTheHelpFile()
         Dim Folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "labbie-open-" & Guid.NewGuid().ToString("N"))).FullName
         Dim Got = IO.Path.Combine(Folder, "got.txt")
-        ' A Notepad and a browser (xdg-open's last resort with no desktop) that write down what they got.
-        For Each Name In {"Notepad", "browser"}
+        ' A Notepad, a browser (xdg-open's last resort with no desktop) and a help viewer that write down what they got.
+        For Each Name In {"Notepad", "browser", "viewer"}
             IO.File.WriteAllText(IO.Path.Combine(Folder, Name), "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> '" & Got & "'" & vbLf)
             Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(Folder, Name)).WaitForExit(10000)
         Next
         Dim OldPath = Environment.GetEnvironmentVariable("PATH"), OldBrowser = Environment.GetEnvironmentVariable("BROWSER")
         Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
         Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Folder, "browser"))
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", IO.Path.Combine(Folder, "viewer"))
         Dim Arrived = Function(Words As String)
                           For i = 1 To 100
                               If IO.File.Exists(Got) AndAlso IO.File.ReadAllText(Got).Contains(Words) Then Return True
@@ -408,10 +410,23 @@ Public Class ToolsTests
                       MyProject.Forms.MDImain.mnuHelpEmailBug.PerformClick()
                       Assert.True(Shown("Created and Displayed Help Bug Report"), String.Join(" | ", Messages))
                       Assert.True(Arrived("mailto:support@vendor.example?Subject=Bug Report from Labbie&Body=Note: "))
+                      Dim Chm = HelpFile.Replace("\", "/")
+                      MyProject.Forms.MDImain.mnuHelpContents.PerformClick()
+                      Assert.True(Arrived(Chm & vbLf), Chm)
+                      Dim Refs = OpenChild(Of frmReferences)(MyProject.Forms.MDImain.mnuSetupRefs)
+                      Refs.tabReferences.SelectedTab = Refs.tabCube
+                      Refs.cmdHelp.PerformClick()
+                      Assert.True(Arrived(Chm & "::/05.03 References.htm#CubeRef" & vbLf))
+                      ' The help file that the build leaves beside Labbie.exe (the tests run a shadow copy of it) holds that page.
+                      Assert.EndsWith("/Help/Labbie.chm", Chm)
+                      Chm = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help", "Labbie.chm")
+                      Assert.Contains("/05.03 References.htm", IO.File.ReadAllText(Chm, Text.Encoding.GetEncoding(1252)))
+                      Refs.Close()
                   End Sub)
         Finally
             Environment.SetEnvironmentVariable("PATH", OldPath)
             Environment.SetEnvironmentVariable("BROWSER", OldBrowser)
+            Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
         End Try
     End Sub
 
