@@ -134,7 +134,6 @@ Partial Class frmSearch
         '
         'cmdPrint
         '
-        Me.cmdPrint.DialogResult = System.Windows.Forms.DialogResult.Yes
         Me.cmdPrint.Location = New System.Drawing.Point(352, 40)
         Me.cmdPrint.Name = "cmdPrint"
         Me.cmdPrint.Size = New System.Drawing.Size(96, 24)
@@ -156,7 +155,6 @@ Partial Class frmSearch
         '
         'cmdOK
         '
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Location = New System.Drawing.Point(352, 12)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(96, 24)

@@ -503,7 +503,7 @@ L1:
                 Else
                     Msg = "There are currently no results for your search"
                     MsgBox(Msg, vbExclamation, "Projects")
-                    Me.DialogResult = DialogResult.None
+                    GoTo L8
                 End If
             Case "Cubes"
                 If gWhere > "" Then
@@ -714,14 +714,15 @@ L4:     SQL = ""
                 GoTo L8
             End If
         End If
-        ' cmdPrint's designer DialogResult is Yes and cmdPrintedMark has none, so OK is forced to
-        ' give the caller one result for both print buttons.
+        ' The buttons carry no DialogResult (Mono closes a dialog as soon as one is set, before
+        ' this handler runs): the search has found something, so OK closes it, one result for all
+        ' three buttons.
         If clickedBtn.Name = "cmdPrint" Or clickedBtn.Name = "cmdPrintedMark" Then
             gAction = "Print"
-            Me.DialogResult = DialogResult.OK
         Else
             gAction = ""
         End If
+        Me.DialogResult = DialogResult.OK
         If optNone.Checked Then
             gGrouping = 0
         ElseIf optProject.Checked Then
@@ -744,8 +745,8 @@ L5:     Hed = "Error in Sub cmdOK_Click"
         ErrMsg = Hed + ": " + ErrMsg
         Resume L8
         Resume
-' Every early exit lands here. Clearing DialogResult stops cmdOK's designer DialogResult of OK
-' from closing the dialog, so the user can change the search and try again.
+' Every early exit lands here. Clearing DialogResult (left from the last search) keeps the
+' dialog open, so the user can change the search and try again.
 L8:     Me.DialogResult = DialogResult.None
         Cursor.Current = Cursors.Default
     End Sub

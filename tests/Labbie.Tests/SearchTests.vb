@@ -44,4 +44,25 @@ Public Class SearchTests
                   MyProject.Forms.frmSearch = Nothing
               End Sub)
     End Sub
+
+    ' A search that finds nothing says so and stays open for another try, as on .NET (Mono closed a
+    ' dialog as soon as the button gave it its DialogResult).
+    <Fact>
+    Public Sub ASearchThatFindsNothingStaysOpen()
+        RunUi(Sub()
+                  MyProject.Forms.frmSearch = Nothing
+                  NewDatabase()
+                  LogIn()
+                  Dim Seen = 0
+                  Answering(Sub(f)
+                                Dim S = TryCast(f, frmSearch)
+                                If S Is Nothing Then Exit Sub
+                                Seen += 1
+                                If Seen = 1 Then S.txtBatchID.Text = "99" : S.cmdOK.PerformClick() Else S.cmdCancel.PerformClick()
+                            End Sub, Sub() MyProject.Forms.MDImain.mnuResultIndicRoad.PerformClick())
+                  Assert.True(Shown("No results were found"), String.Join(" | ", Messages))
+                  Assert.True(Seen > 1)
+                  MyProject.Forms.frmSearch = Nothing
+              End Sub)
+    End Sub
 End Class
