@@ -138,25 +138,34 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Tools > Invoicing with two batches billed on one invoice, all ticked, View Invoices; the second
+    ''' item is split to a new invoice. Gives the invoice form.
+    ''' </summary>
+    Private Shared Function ViewInvoicesAndSplit() As frmInvoice
+        Fresh()
+        AddClientProjects()
+        AddBatch(1, Today, 3)
+        AddBatch(2, Today, 2)
+        MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+        Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
+        Summary.cmdGetData.PerformClick()
+        Summary.cmdSelectAll.PerformClick()
+        ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
+        Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), String.Join(" | ", Messages))
+        Dim Inv As New frmInvoice
+        Inv.Show()
+        Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
+        Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Inv.cmdSplit.PerformClick()
+        Return Inv
+    End Function
+
     ' Job 41: frmInvoice (the summary's View Invoices) splits, deletes and recalculates
     <Fact>
     Public Sub AnInvoiceIsSplitItsItemDeletedAndRecalculated()
         RunUi(Sub()
-                  Fresh()
-                  AddClientProjects()
-                  AddBatch(1, Today, 3)
-                  AddBatch(2, Today, 2)
-                  MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
-                  Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
-                  Summary.cmdGetData.PerformClick()
-                  Summary.cmdSelectAll.PerformClick()
-                  ' View Invoices shows frmInvoice modally after this check; the test shows it itself.
-                  Assert.True(Summary.AreInvoiceItemsOnRightInvoices(True), String.Join(" | ", Messages))
-                  Dim Inv As New frmInvoice
-                  Inv.Show()
-                  Assert.Equal(2, Inv.dgvInvItems.Rows.Count)
-                  Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-                  Inv.cmdSplit.PerformClick()
+                  Dim Inv = ViewInvoicesAndSplit()
                   Assert.True(Shown("Split Labbie Invoice?"), String.Join(" | ", Messages))
                   Assert.Equal("150,100", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
                   Inv.cmdDelete.PerformClick()
@@ -165,6 +174,25 @@ Public Class ToolsTests
                   Inv.BindingNavigator1.BindingSource.MoveLast()
                   Inv.cmdRecalc.PerformClick()
                   Assert.Equal("0,120", String.Join(",", QueryColumn("SELECT TotalExcl FROM Invoices ORDER BY InvNo").Select(Function(v) CDbl(v))))
+                  Inv.Close()
+              End Sub)
+    End Sub
+
+    ' Job 41: View Invoices, Delete on the last invoice once its items are deleted: the invoice goes,
+    ' and the form shows the one that remains.
+    <Fact>
+    Public Sub DeletingTheLastInvoiceOnceEmptyShowsTheOneThatRemains()
+        RunUi(Sub()
+                  Dim Inv = ViewInvoicesAndSplit()
+                  Dim First = Inv.txtInvNo.Text
+                  Inv.BindingNavigator1.BindingSource.MoveLast()
+                  Inv.cmdDelete.PerformClick()
+                  Inv.cmdDelete.PerformClick()
+                  Assert.True(Shown("Delete WHOLE Labbie Invoice?"), String.Join(" | ", Messages))
+                  Assert.False(Shown("Error in Sub cmdDelete_Click"), String.Join(" | ", Messages))
+                  Assert.Equal(1L, CLng(Scalar("SELECT Count(*) FROM Invoices")))
+                  Assert.Equal(First, Inv.txtInvNo.Text)
+                  Assert.Equal(1, Inv.dgvInvItems.Rows.Count)
                   Inv.Close()
               End Sub)
     End Sub
@@ -193,6 +221,76 @@ Public Class ToolsTests
                   Assert.Contains("RCPT TO:<client@example.com>", Mail)
                   Assert.Contains("Cube strength for Test Road", Mail)
                   Send.Close()
+              End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Cube Reports > Report to Client - No Letterhead for batch 1 (a page a batch), the project with
+    ''' its fax and e-mail; what the fax and mail stand-ins send goes to the outbox folder given.
+    ''' </summary>
+    Private Shared Sub ShowCubeReport(ByVal Outbox As String)
+        Fresh()
+        AddClientProjects()
+        AddBatch(1, Today, 3)
+        Exec("UPDATE Projects SET Fax=?, Email=? WHERE ProjectNo=1", "0115550199", "site@example.com")
+        SaveSetting("Labbie", "Settings", "OutboxFolder", Outbox)
+        ' as mnuReportCubeResNoLttrHead_Click
+        MyProject.Forms.frmReports.AnyReport = New frmReports
+        Search("Search - Cube report to client - No Letterhead", "CubeStrength", "CubeStrengthReportsNoLetterHead", "1")
+        MyProject.Forms.frmReports.AnyReport.Text = "Cube report to client - No Letterhead"
+        ShowChildForm(MyProject.Forms.MDImain, MyProject.Forms.frmReports.AnyReport)
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks the toolbar button and sends in the frmSendReports that it shows, then closes that.</summary>
+    Private Shared Sub SendWith(ByVal Button As ToolStripButton)
+        Dim Answer = Dialogs(New Queue(Of String))
+        Answering(Sub(f)
+                      If Not TypeOf f Is frmSendReports Then
+                          Answer(f)
+                      ElseIf f.Visible Then
+                          CType(f, frmSendReports).cmdOK.PerformClick()
+                          f.Close()
+                      End If
+                  End Sub, Sub() Button.PerformClick())
+    End Sub
+
+    ' Job 42: the toolbar Fax button with the fax service (Users.FaxPrinter 1) faxes the batch's report
+    <Fact>
+    Public Sub TheCubeReportIsFaxedThroughTheFaxService()
+        RunUi(Sub()
+                  Dim Outbox = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-outbox-" & Guid.NewGuid().ToString("N"))
+                  ShowCubeReport(Outbox)
+                  Exec("UPDATE Users SET FaxPrinter=1")
+                  SendWith(MyProject.Forms.MDImain.tsbFaxButton)
+                  Assert.True(Shown("Report Faxed successfully!"), String.Join(" | ", Messages))
+                  Dim Fax = IO.File.ReadAllText(IO.Directory.GetFiles(Outbox).Single())
+                  Assert.Contains("<0115550199>", Fax)
+                  Assert.Contains("rptCubeStrengthNoLttrHead_1.pdf", Fax)
+              End Sub)
+    End Sub
+
+    ' Job 42: the toolbar e-mail button with this PC's mail method Outlook:Send hands the report to Outlook
+    <Fact>
+    Public Sub TheCubeReportIsEmailedThroughOutlook()
+        RunUi(Sub()
+                  Dim Outbox = IO.Path.Combine(IO.Path.GetTempPath(), "labbie-outbox-" & Guid.NewGuid().ToString("N"))
+                  ShowCubeReport(Outbox)
+                  ' SendAnyMail keeps the method it has read in a Static: cleared, as on a new start.
+                  Dim Known = GetType(frmReports).Assembly.GetType("Labbie.modComms").GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Single(Function(f) f.Name.EndsWith("$ClientKnown"))
+                  Known.SetValue(Nothing, "")
+                  SaveSetting("Labbie", "Comms", "e-mail", "Outlook:Send")
+                  Try
+                      SendWith(MyProject.Forms.MDImain.tsbEmailButton)
+                  Finally
+                      SaveSetting("Labbie", "Comms", "e-mail", "")
+                      Known.SetValue(Nothing, "")
+                  End Try
+                  Assert.True(Shown("Report Emailed successfully!"), String.Join(" | ", Messages))
+                  Dim Mail = IO.File.ReadAllText(IO.Directory.GetFiles(Outbox).Single())
+                  Assert.Contains("Via: outlook (Send)", Mail)
+                  Assert.Contains("To: site@example.com", Mail)
+                  Assert.Contains("rptCubeStrengthNoLttrHead_1.pdf", Mail)
               End Sub)
     End Sub
 
@@ -283,19 +381,21 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
-    ' Job 45: Help > View Log (Notepad) and e-mail Bug Report (the mailto link through xdg-open)
+    ' Job 45: Help > View Log (Notepad), e-mail Bug Report (the mailto link through xdg-open), and Help > Contents
+    ' and a form's help button (the help viewer on Help/Labbie.chm beside Labbie.exe, at the form's topic)
     <Fact>
-    Public Sub ViewLogAndBugReportOpenTheLogAndTheMailLink()
+    Public Sub ViewLogBugReportAndHelpOpenTheLogTheMailLinkAndTheHelpFile()
         Dim Folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "labbie-open-" & Guid.NewGuid().ToString("N"))).FullName
         Dim Got = IO.Path.Combine(Folder, "got.txt")
-        ' A Notepad and a browser (xdg-open's last resort with no desktop) that write down what they got.
-        For Each Name In {"Notepad", "browser"}
+        ' A Notepad, a browser (xdg-open's last resort with no desktop) and a help viewer that write down what they got.
+        For Each Name In {"Notepad", "browser", "viewer"}
             IO.File.WriteAllText(IO.Path.Combine(Folder, Name), "#!/bin/sh" & vbLf & "printf '%s\n' ""$@"" >> '" & Got & "'" & vbLf)
             Diagnostics.Process.Start("chmod", "+x " & IO.Path.Combine(Folder, Name)).WaitForExit(10000)
         Next
         Dim OldPath = Environment.GetEnvironmentVariable("PATH"), OldBrowser = Environment.GetEnvironmentVariable("BROWSER")
         Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
         Environment.SetEnvironmentVariable("BROWSER", IO.Path.Combine(Folder, "browser"))
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", IO.Path.Combine(Folder, "viewer"))
         Dim Arrived = Function(Words As String)
                           For i = 1 To 100
                               If IO.File.Exists(Got) AndAlso IO.File.ReadAllText(Got).Contains(Words) Then Return True
@@ -311,10 +411,23 @@ Public Class ToolsTests
                       MyProject.Forms.MDImain.mnuHelpEmailBug.PerformClick()
                       Assert.True(Shown("Created and Displayed Help Bug Report"), String.Join(" | ", Messages))
                       Assert.True(Arrived("mailto:support@vendor.example?Subject=Bug Report from Labbie&Body=Note: "))
+                      Dim Chm = HelpFile.Replace("\", "/")
+                      MyProject.Forms.MDImain.mnuHelpContents.PerformClick()
+                      Assert.True(Arrived(Chm & vbLf), Chm)
+                      Dim Refs = OpenChild(Of frmReferences)(MyProject.Forms.MDImain.mnuSetupRefs)
+                      Refs.tabReferences.SelectedTab = Refs.tabCube
+                      Refs.cmdHelp.PerformClick()
+                      Assert.True(Arrived(Chm & "::/05.03 References.htm#CubeRef" & vbLf))
+                      ' The help file that the build leaves beside Labbie.exe (the tests run a shadow copy of it) holds that page.
+                      Assert.EndsWith("/Help/Labbie.chm", Chm)
+                      Chm = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Help", "Labbie.chm")
+                      Assert.Contains("/05.03 References.htm", IO.File.ReadAllText(Chm, Text.Encoding.GetEncoding(1252)))
+                      Refs.Close()
                   End Sub)
         Finally
             Environment.SetEnvironmentVariable("PATH", OldPath)
             Environment.SetEnvironmentVariable("BROWSER", OldBrowser)
+            Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", Nothing)
         End Try
     End Sub
 
