@@ -445,7 +445,7 @@ Partial Class frmTestDCP
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.dgvReadings.AutoGenerateColumns = False
-        Me.dgvReadings.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Raised
+        Me.dgvReadings.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Single ' Mono paints no text in Raised cells
         Me.dgvReadings.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvReadings.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SampleIXDataGridViewTextBoxColumn, Me.ReadingDataGridViewTextBoxColumn, Me.TotalBlowsDataGridViewTextBoxColumn, Me.MmDepthDataGridViewTextBoxColumn, Me.IncrDepthDataGridViewTextBoxColumn, Me.MmPerBlowDataGridViewTextBoxColumn, Me.CBRDataGridViewTextBoxColumn, Me.UCSDataGridViewTextBoxColumn})
         Me.dgvReadings.DataSource = Me.DCPReadingsBindingSource1

@@ -70,6 +70,15 @@ DbError:
         End If
     End Sub
 
+    Private Sub dgvHydroData_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvHydroData.Enter
+        ' With no reading yet, the new test is committed first (as MDD's grid does): committing it
+        ' later reads its readings list again under Mono, and the reading being added is lost.
+        If dgvHydroData.CurrentRow Is Nothing And txtSampleIX.Text > "" Then
+            WriteBoundValues(HydroBindingSource)
+            HydroBindingSource.EndEdit()
+        End If
+    End Sub
+
     Private Sub dgvHydroData_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvHydroData.CellEndEdit
         On Error GoTo DbError
 

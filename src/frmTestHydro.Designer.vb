@@ -65,7 +65,7 @@ Partial Class frmTestHydro
         Me.txtSampleIX = New System.Windows.Forms.TextBox
         Me.HydroTimesBindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.HydroTimesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.HydroTimesTableAdapter
-        Me.dgvHydroData = New System.Windows.Forms.DataGridView
+        Me.dgvHydroData = New BoundGrid ' Mono: see BoundGrid
         Me.SampleIX = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -1061,7 +1061,6 @@ Partial Class frmTestHydro
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(889, 448)
-        Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.pbxGraph)
         Me.Controls.Add(Me.cmdInterpolate)
         Me.Controls.Add(Me.txtPass00015)
@@ -1084,6 +1083,7 @@ Partial Class frmTestHydro
         Me.Controls.Add(Me.txtPass00500)
         Me.Controls.Add(Me.txtPass00600)
         Me.Controls.Add(Me.cmdAddTimes)
+        Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.cboCylinder)
         Me.Controls.Add(Me.cboHydrometer)
         Me.Controls.Add(CylinderLabel)

@@ -67,7 +67,7 @@ Partial Class frmTestMDD
         Me.txtGuessDD = New System.Windows.Forms.TextBox()
         Me.txtGuessMC = New System.Windows.Forms.TextBox()
         Me.tbpTab2 = New System.Windows.Forms.TabPage()
-        Me.dgvResults = New System.Windows.Forms.DataGridView()
+        Me.dgvResults = New BoundGrid() ' Mono: see BoundGrid
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.WetDens = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewCheckBoxColumn3 = New System.Windows.Forms.DataGridViewCheckBoxColumn()

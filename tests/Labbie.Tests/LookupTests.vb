@@ -13,21 +13,33 @@ Public Class LookupTests
                   Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "RI", "Road indicator", "Soil")
                   Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "SV", "Sieve analysis", "Soil")
                   Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G1", "Sand equivalent", "Generic")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G2", "Point load", "Generic")
                   Dim main = MyProject.Forms.MDImain
+                  ' Two rows, each typed into the grid's new row, then back to the first (the list is
+                  ' sorted: the second row is committed and sorted as the grid moves).
                   Dim comp = OpenChild(Of frmComponents)(main.mnuSetupTestComponents)
-                  TypeCell(comp.dgvComponents, 0, "PrIX", "RI")
-                  TypeCell(comp.dgvComponents, 0, "PrIX2", "SV")
+                  For Each PrIX2 In {"SV", "G1"}
+                      Dim Row = comp.dgvComponents.NewRowIndex
+                      TypeCell(comp.dgvComponents, Row, "PrIX", "RI")
+                      TypeCell(comp.dgvComponents, Row, "PrIX2", PrIX2)
+                  Next
+                  comp.dgvComponents.CurrentCell = comp.dgvComponents.Rows(0).Cells("PrIX")
                   comp.BindNavSaveItem.PerformClick()
                   Assert.True(Shown("Update Successful!"), String.Join(" | ", Messages))
-                  Assert.Equal(1, CInt(Scalar("SELECT Count(*) FROM Components WHERE PrIX='RI' AND PrIX2='SV'")))
+                  Assert.Equal(2, CInt(Scalar("SELECT Count(*) FROM Components WHERE PrIX='RI' AND PrIX2 IN ('SV','G1')")))
                   comp.Close()
 
                   Dim gen = OpenChild(Of frmTestGenFields)(main.mnuSetupGenericTests)
-                  TypeCell(gen.dgvGenFields, 0, "PrIX", "G1")
-                  TypeCell(gen.dgvGenFields, 0, "DataGridViewTextBoxColumn2", "SE value")
-                  TypeCell(gen.dgvGenFields, 0, "DataGridViewTextBoxColumn10", "Colour")
+                  For Each Item In {({"G1", "SE value", "Colour"}), ({"G2", "Is50", "Shape"})}
+                      Dim Row = gen.dgvGenFields.NewRowIndex
+                      TypeCell(gen.dgvGenFields, Row, "PrIX", Item(0))
+                      TypeCell(gen.dgvGenFields, Row, "DataGridViewTextBoxColumn2", Item(1))
+                      TypeCell(gen.dgvGenFields, Row, "DataGridViewTextBoxColumn10", Item(2))
+                  Next
+                  gen.dgvGenFields.CurrentCell = gen.dgvGenFields.Rows(0).Cells("PrIX")
                   gen.BindNavSaveItem.PerformClick()
                   Assert.Equal("SE value", Scalar("SELECT Num1Name FROM GenFields WHERE PrIX='G1'"))
+                  Assert.Equal("Is50", Scalar("SELECT Num1Name FROM GenFields WHERE PrIX='G2'"))
                   gen.Close()
 
                   Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST", "Test Client", True)
@@ -63,7 +75,16 @@ Public Class LookupTests
                   Dim tins = OpenChild(Of frmTestLookupTins)(main.mnuTestsTins)
                   Assert.Equal("T1", tins.dgvTins.Rows(0).Cells(0).Value)
                   TypeCell(tins.dgvTins, 1, "DataGridViewTextBoxColumn1", "T2")
+                  ' A letter in the mass is refused with .NET's message (the form has no DataError of its
+                  ' own), and the grid keeps its rows and takes the corrected mass.
+                  TypeCell(tins.dgvTins, 1, "DataGridViewTextBoxColumn2", "2o.5")
+                  Assert.True(Shown("DataGridView Default Error Dialog"), String.Join(" | ", Messages))
+                  Assert.Equal(3, tins.dgvTins.Rows.Count)
                   TypeCell(tins.dgvTins, 1, "DataGridViewTextBoxColumn2", "20.5")
+                  ' On into the new row, then to OK: the empty record added for the new row goes again.
+                  tins.dgvTins.Select()
+                  tins.dgvTins.CurrentCell = tins.dgvTins.Rows(tins.dgvTins.NewRowIndex).Cells(0)
+                  tins.cmdOK.Select()
                   tins.cmdOK.PerformClick()
                   Assert.Equal(20.5, CDbl(Scalar("SELECT Mass FROM LookupTins WHERE TinNo='T2'")))
                   Dim moulds = OpenChild(Of frmTestLookupMoulds)(main.mnuTestsMoulds)

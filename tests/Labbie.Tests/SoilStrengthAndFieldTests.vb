@@ -102,14 +102,25 @@ Public Class SoilStrengthAndFieldTests
                   Dim frm = OpenChild(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
                   frm.txtStartDepth.Text = "100"
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
-                  TypeCell(frm.dgvReadings, 0, "Reading", "150")
-                  frm.DCPReadingsBindingSource1.EndEdit()
-                  TypeCell(frm.dgvReadings, 1, "Reading", "200")
+                  ' Each reading in the grid's new row, its blows counted on by DefaultValuesNeeded (5, 10).
+                  TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", "150")
+                  TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", "200")
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(0).Cells("Reading")
+                  ' Into the new row's reading and away again, typing nothing: no error, and no reading.
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(frm.dgvReadings.NewRowIndex).Cells("Reading")
+                  frm.dgvReadings.BeginEdit(True)
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(0).Cells("Reading")
+                  Assert.False(Shown("Data Grid Error"), String.Join(" | ", Messages))
                   ' 50 mm over 5 blows: 10 mm/blow, CBR 410 x 10^-1.27 = 22.0, UCS 10^(3.04758 - 1.06166) = 97 kPa.
                   Dim Row = frm.dgvReadings.Rows(1)
                   Assert.Equal(10D, CDec(Row.Cells("mmPerBlow").Value))
                   Assert.Equal("22", CStr(Row.Cells("CBR").Value))
                   Assert.Equal(97D, CDec(Row.Cells("UCS").Value))
+                  ' The grid shows the readings: dark text across the middle of the second one's cell.
+                  Dim Shot As New Drawing.Bitmap(frm.dgvReadings.Width, frm.dgvReadings.Height)
+                  frm.dgvReadings.DrawToBitmap(Shot, New Drawing.Rectangle(0, 0, Shot.Width, Shot.Height))
+                  Dim Cell = frm.dgvReadings.GetCellDisplayRectangle(frm.dgvReadings.Columns("Reading").Index, 1, False)
+                  Assert.True(Enumerable.Range(Cell.Left + 2, Cell.Width - 4).Any(Function(x) Shot.GetPixel(x, Cell.Top + Cell.Height \ 2).GetBrightness() < 0.5))
                   frm.cmdGraphPlot.PerformClick()
                   Assert.NotNull(frm.pbxGraph.Image)
                   frm.cmdOK.PerformClick()

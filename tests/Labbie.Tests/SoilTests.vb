@@ -65,13 +65,19 @@ Public Class SoilTests
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
                   frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
+                  ' Readings at 2, 5 and 15 min at 20 C, each typed into the grid's new row, which takes
+                  ' the next typical time (DefaultValuesNeeded): oven-dry mass 48 g, so 30 is 62.5 % finer.
+                  Raise(frm.dgvHydroData, "OnEnter")
+                  For Each Reading In {"30", "24", "12"}
+                      Dim Row = frm.dgvHydroData.NewRowIndex
+                      TypeCell(frm.dgvHydroData, Row, "HydRead", Reading)
+                      TypeCell(frm.dgvHydroData, Row, "TempRead", "20")
+                  Next
+                  frm.dgvHydroData.CurrentCell = frm.dgvHydroData.Rows(0).Cells("HydRead")
+                  ' "Add Default Times" lies in front of the "Typical Times" label, to be clicked.
+                  Assert.True(frm.Controls.GetChildIndex(frm.cmdAddTimes) < frm.Controls.GetChildIndex(frm.Label8))
                   frm.cmdAddTimes.PerformClick()
                   Assert.Equal({2.0, 5.0, 15.0, 30.0, 60.0, 250.0, 1440.0}, (From r As DataRowView In frm.HydroTimesBindingSource2.List Where Not IsDBNull(r("TimeRead")) Select CDbl(r("TimeRead"))).ToArray())
-                  ' Readings at 2, 5 and 15 min at 20 C: oven-dry mass 48 g, so 30 is 62.5 % finer.
-                  For Each rd In {New Object() {0, "30"}, New Object() {1, "24"}, New Object() {2, "12"}}
-                      TypeCell(frm.dgvHydroData, CInt(rd(0)), "HydRead", CStr(rd(1)))
-                      TypeCell(frm.dgvHydroData, CInt(rd(0)), "TempRead", "20")
-                  Next
                   Assert.Equal(62.5, CDbl(frm.dgvHydroData.Rows(0).Cells("PercFiner").Value))
                   ' Diamm is a Single column: 5 decimals, as the form rounds it.
                   Assert.Equal(0.03256, CDbl(frm.dgvHydroData.Rows(0).Cells("Diamm").Value), 5)
@@ -129,13 +135,19 @@ Public Class SoilTests
                   frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
                   ' Clicking into the trial grid saves the new MOD record first.
                   Raise(frm.dgvMODtrial, "OnGotFocus")
-                  ' Dry densities 1900, 1975, 2000, 1975, 1900 at 6 to 14 % moisture (1 l mould, 100 g dry soil).
+                  ' Dry densities 1900, 1975, 2000, 1975, 1900 at 6 to 14 % moisture (1 l mould, 100 g dry soil):
+                  ' the trials first, each in the trial grid's new row, then their moisture contents.
                   Dim pts = {New Double() {6, 1900}, New Double() {8, 1975}, New Double() {10, 2000}, New Double() {12, 1975}, New Double() {14, 1900}}
                   For i = 0 To pts.Length - 1
                       TypeCell(frm.dgvMODtrial, i, "PercWater", CStr(pts(i)(0)))
                       TypeCell(frm.dgvMODtrial, i, "MassMould", "4000")
                       TypeCell(frm.dgvMODtrial, i, "MouldVol", "1000")
                       TypeCell(frm.dgvMODtrial, i, "MassMouldWet", CStr(4000 + pts(i)(1) * (100 + pts(i)(0)) / 100))
+                  Next
+                  frm.dgvMODtrial.CurrentCell = frm.dgvMODtrial.Rows(0).Cells("PercWater")
+                  ' The moisture grid shows the same trials, no more.
+                  Assert.Equal(pts.Length, frm.dgvResults.Rows.Count)
+                  For i = 0 To pts.Length - 1
                       TypeCell(frm.dgvResults, i, "MassTin", "40")
                       TypeCell(frm.dgvResults, i, "MassTinDry", "140")
                       TypeCell(frm.dgvResults, i, "MassTinWet", CStr(140 + pts(i)(0)))

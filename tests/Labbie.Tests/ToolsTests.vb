@@ -203,14 +203,17 @@ Public Class ToolsTests
                   Fresh()
                   MyProject.Forms.MDImain.mnuToolsDictionary.PerformClick()
                   Dim Dict = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmDictionary)().Last()
-                  ' A new line of the grid, as typed.
-                  Dim Row = Dict.LabbieDataSet2.Dictionary.NewRow()
-                  Row("Right") = "weather"
-                  Row("Wrong") = "wether"
-                  Dict.LabbieDataSet2.Dictionary.Rows.Add(Row)
+                  ' Two pairs, each typed into the grid's new row, then back to the first.
+                  For Each Pair In {({"weather", "wether"}), ({"cloudy", "cloudey"})}
+                      Dim Row = Dict.dgvDictionary.NewRowIndex
+                      TypeCell(Dict.dgvDictionary, Row, "DataGridViewTextBoxColumn2", Pair(0))
+                      TypeCell(Dict.dgvDictionary, Row, "DataGridViewTextBoxColumn3", Pair(1))
+                  Next
+                  Dict.dgvDictionary.CurrentCell = Dict.dgvDictionary.Rows(0).Cells("DataGridViewTextBoxColumn2")
                   Dict.BindNavSaveItem.PerformClick()
                   Assert.False(Shown("Error in Sub SaveDataChanges"), String.Join(" | ", Messages))
                   Assert.Equal("weather", CStr(Scalar("SELECT [Right] FROM Dictionary WHERE Wrong='wether'")))
+                  Assert.Equal("cloudy", CStr(Scalar("SELECT [Right] FROM Dictionary WHERE Wrong='cloudey'")))
                   Dict.Close()
                   Dim Cubes = MyProject.Forms.frmCubeReceive
                   Cubes.MdiParent = MyProject.Forms.MDImain
