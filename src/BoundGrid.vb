@@ -103,8 +103,9 @@ Public Class BoundGrid
 
     ''' <summary>
     ''' Mono's grid also takes the list's ItemAdded for a new record being committed as one more
-    ''' record and shows it twice: then the row it added is taken away again (rows show the list
-    ''' by their place, and it is never the current one).
+    ''' record and shows it twice: then the rows are read again from the list, or, while the grid
+    ''' moves or edits (where that would take away the cell being left or edited), the row it added
+    ''' is taken away again (rows show the list by their place, and it is never the current one).
     ''' </summary>
     Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
         MyBase.OnDataSourceChanged(e)
@@ -117,7 +118,8 @@ Public Class BoundGrid
     Private Sub ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse sender IsNot DataSource OrElse BindingContext Is Nothing Then Exit Sub
         Dim Cm = CType(BindingContext(DataSource, DataMember), CurrencyManager)
-        If Rows.Count > Cm.Count + If(AllowUserToAddRows, 1, 0) Then Rows.RemoveAt(Cm.Count)
+        If Rows.Count <= Cm.Count + If(AllowUserToAddRows, 1, 0) Then Exit Sub
+        If Moving OrElse IsCurrentCellInEditMode Then Rows.RemoveAt(Cm.Count) Else Cm.Refresh()
     End Sub
 
     ''' <summary>
