@@ -300,19 +300,6 @@ ErrHnd:
         End If
     End Sub
 
-    ''' <summary>
-    ''' As .NET's grid does when it is left, the record of a new row entered (e.g. by Enter in the last
-    ''' row) but not typed in is dropped, without the grid's new row adding another: saving it would
-    ''' fail on its empty ClientIX.
-    ''' </summary>
-    Private Sub DataGridView_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvProjectPrices.Leave
-        If TypeOf ProjectPricesBindingSource.Current Is DataRowView AndAlso ProjectPricesBindingSource.Current.IsNew AndAlso Not dgvProjectPrices.IsCurrentRowDirty Then
-            dgvProjectPrices.AllowUserToAddRows = False
-            ProjectPricesBindingSource.CancelEdit()
-            dgvProjectPrices.AllowUserToAddRows = True
-        End If
-    End Sub
-
     Private Sub DataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvProjectPrices.CellEndEdit
         ' Cells 4 and 5 are Modified By and Modified On. They are read-only to the user but can be
         ' set in code. Every finished cell edit stamps them, even if the value is unchanged.
