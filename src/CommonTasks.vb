@@ -13,6 +13,7 @@ Module CommonTasks
         If Child.MdiParent IsNot Parent Then Child.MdiParent = Parent
         ' Before Load fills the lists: a Null that an unformatted binding cannot show stops their later events.
         FormatBindings(Child)
+        CheckStateBindings(Child)
         Child.Show()
         If Former IsNot Nothing Then RemoveHandler Former.Deactivate, Keep
         If Child.WindowState = FormWindowState.Minimized Then Child.WindowState = FormWindowState.Normal

@@ -10,9 +10,7 @@ Partial Public Class frmProjects
         Cursor.Current = Cursors.AppStarting
         Try
             fLoading = True
-            ' Mono's Binding drops the formatting that the designer lines ask for, and the price
-            ' list misses a new project row.
-            FormatBindings(Me)
+            ' Mono's price list misses a new project row.
             FollowParent(ProjectPricesBindingSource)
             SetupTableAdapter.Connection.ConnectionString = ConStr 'settings screen
             SetupTableAdapter.Fill(LabbieDataSet2.Setup)

@@ -75,7 +75,6 @@ Public Class frmTestDCP
         ErrMsg = "Adding Default Record"
         ' A blank test row is started at once. fLoading stays True so bound-control events do not
         ' mark it modified, and Exit_Handler clears it.
-        FormatBindings(Me)
         ' Mono's BindingSource drops the relation the designer sets before its DataSource.
         RelDCPTestReadingsBindingSource.DataMember = "Rel_DCPTest_Readings"
         FollowParent(RelDCPTestReadingsBindingSource)

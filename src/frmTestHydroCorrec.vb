@@ -41,7 +41,6 @@ Public Class frmTestHydroCorrec
         Msg = ""
         ' The form opens on a new blank record.
         FollowParent(HydroCurvesBindingSource)
-        FormatBindings(Me)
         Me.HydroCorrectionsBindingSource.AddNew()
         ' Mono's grid bound its columns before the readings list knew its fields: bind it again.
         dgvHydroData.DataSource = Nothing

@@ -62,7 +62,6 @@ Public Class frmTestMDD
 
         ErrMsg = "Adding Default Record"
         FollowParent(MDDdataBindingSource1)
-        FormatBindings(Me)
         MDDsBindingSource.AddNew()
         ' Mono's grids bound their columns before the trial list knew its fields: bind them again.
         dgvMODtrial.DataSource = Nothing

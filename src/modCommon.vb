@@ -61,7 +61,7 @@ Module modCommon
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
                               Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
         Dim K As String = WindowKey(Key, FormNo)
-        ' Every form passes through here: its bindings work under Mono as in .NET.
+        ' Every form passes through here (a child window first in ShowChildForm): its bindings work under Mono as in .NET.
         FormatBindings(frm)
         CheckStateBindings(frm)
         ' The form is open: its FormClosed handler deletes this "InUse" mark again.
@@ -214,12 +214,22 @@ Module modCommon
         For Each c As Control In Parent.Controls
             For Each b As Binding In c.DataBindings
                 If b.PropertyName <> "CheckState" Then Continue For
-                ' Only a value not yet converted is converted: the form may pass through here again.
-                AddHandler b.Format, Sub(s As Object, e As ConvertEventArgs) If Not TypeOf e.Value Is CheckState Then e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
-                AddHandler b.Parse, Sub(s As Object, e As ConvertEventArgs) If TypeOf e.Value Is CheckState Then e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, DBNull.Value, CObj(CType(e.Value, CheckState) = CheckState.Checked))
+                ' Once a binding: the form may pass through here again.
+                RemoveHandler b.Format, AddressOf FormatCheckState
+                RemoveHandler b.Parse, AddressOf ParseCheckState
+                AddHandler b.Format, AddressOf FormatCheckState
+                AddHandler b.Parse, AddressOf ParseCheckState
             Next
             CheckStateBindings(c)
         Next
+    End Sub
+
+    Private Sub FormatCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = If(IsDBNull(e.Value), CheckState.Indeterminate, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked))
+    End Sub
+
+    Private Sub ParseCheckState(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, DBNull.Value, CObj(CType(e.Value, CheckState) = CheckState.Checked))
     End Sub
 
     ''' <summary>
