@@ -210,7 +210,7 @@ L2:     Hed = "Failed to Save - Function SaveAllOK in " & Me.Name
                     If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Enter Test Results?") = MsgBoxResult.Yes Then
                         ' A current row with no sample number is reused for the new sample.
                         ' Otherwise a fresh row is added.
-                        If Me.txtSampleIX.Text > "" Then Me.AsphaltSieveBindingSource.AddNew()
+                        If Me.txtSampleIX.Text > "" Then AddNewRow(AsphaltSieveBindingSource)
                         Me.txtSampleIX.Text = testIX
                         StatusBarSet("Added New AsphaltSieve for Sample " & testIX)
                     End If
@@ -253,7 +253,7 @@ L1:     Hed = "Error in Sub cboSampleGoTo_KeyDown in " & Me.Name
             ' The tester is kept, because AddNew would leave the new row's tester blank.
             tmp = Me.cboTester.Text
             'Add new test:
-            If Me.txtSampleIX.Text > "" Then Me.AsphaltSieveBindingSource.AddNew()
+            If Me.txtSampleIX.Text > "" Then AddNewRow(AsphaltSieveBindingSource)
             Me.txtSampleIX.Text = Me.cboSampleGoTo.Text
             If tmp > "" Then Me.cboTester.Text = tmp
             MsgBox("Added New Test for Sample " & Me.txtSampleIX.Text, MsgBoxStyle.Information, "New Asphalt Sieve Test.")

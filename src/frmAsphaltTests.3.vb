@@ -246,7 +246,7 @@ ErrHandler:
                             Msg = "No Asphalt Tests have been saved for Sample " & cboSampleGoTo.Text & " as yet."
                             Msg &= " Would You like to enter the Data now?"
                             If MsgBox(Msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Enter Test Results?") = MsgBoxResult.Yes Then
-                                If txtSampleIX.Text > "" Then AsphaltTestsBindingSource.AddNew()
+                                If txtSampleIX.Text > "" Then AddNewRow(AsphaltTestsBindingSource)
                                 txtSampleIX.Text = cboSampleGoTo.Text       ' Put the New Sample ID into the new record... 
                                 StatusBarSet("Added New Asphalt Test for Sample " & cboSampleGoTo.Text)     ' Force notice in status Bar
                                 GoTo NormalExit
@@ -296,7 +296,7 @@ ErrHandler:
             rTmp = cboTesterRice.Text
             iTmp = cboTesterITS.Text
             ' Not Found.... ok let's go and add one...
-            If txtSampleIX.Text > "" Then AsphaltTestsBindingSource.AddNew()    'Save current record is data has been entered
+            If txtSampleIX.Text > "" Then AddNewRow(AsphaltTestsBindingSource)    'Save current record is data has been entered
             txtSampleIX.Text = cboSampleGoTo.Text       ' Put the New Sample ID into the new record... 
             If bTmp > "" Then cboTesterBRD.Text = bTmp   'Restore unsaved values
             If rTmp > "" Then cboTesterRice.Text = rTmp   'Restore unsaved values

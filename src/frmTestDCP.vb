@@ -82,6 +82,7 @@ Public Class frmTestDCP
         ' Mono's grid bound its columns before the readings list knew its fields: bind it again.
         dgvReadings.DataSource = Nothing
         dgvReadings.DataSource = DCPReadingsBindingSource1
+        AddHandler DCPReadingsBindingSource1.CurrencyManager.MetaDataChanged, AddressOf ReadingsListReplaced
         fLoading = True
 
         ' The selection is cleared while fLoading is True, so SelectedIndexChanged returns without
@@ -336,6 +337,14 @@ Err_Handler:
         Resume Exit_Handler
         Resume
 
+    End Sub
+
+    ''' <summary>
+    ''' Another test's readings replace the list: Mono's grid reads the rows anew at the old
+    ''' row's position ("y" out of range) unless the position follows the new list first.
+    ''' </summary>
+    Private Sub ReadingsListReplaced(ByVal sender As Object, ByVal e As EventArgs)
+        DCPReadingsBindingSource1.CurrencyManager.Refresh()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -699,7 +708,7 @@ Err_Handler:
 
                         ' A new row is added only when the current one already has a sample; an
                         ' empty current row is reused.
-                        If Me.txtSampleIX.Text > "" Then Me.DCPTestsBindingSource.AddNew()
+                        If Me.txtSampleIX.Text > "" Then AddNewRow(DCPTestsBindingSource)
                         txtSampleIX.Text = saveSampleNo
                         StatusBarSet("Added New DCP for Sample " & saveSampleNo)
                     End If
@@ -754,7 +763,7 @@ Err_Handler:
             ' back.
             Dim SaveTester As String = cboTester.Text
             ' As above, an empty current row is reused rather than a second one added.
-            If txtSampleIX.Text > "" Then Me.DCPTestsBindingSource.AddNew()
+            If txtSampleIX.Text > "" Then AddNewRow(DCPTestsBindingSource)
             txtSampleIX.Text = cboSampleGoTo.Text
             If SaveTester > "" Then cboTester.Text = SaveTester
 

@@ -145,6 +145,32 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 34, a second sample in one opening: each test keeps its own start depth and readings.
+    <Fact>
+    Public Sub DcpTakesASecondSampleWithItsOwnReadings()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO Samples (SampleIX, JobID, Description, DateMade, [OK2Test?]) VALUES (?,?,?,?,?)", _
+                       "S2", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Sand", Today, 1)
+                  Dim frm = OpenChild(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
+                  ' Each new test asks its start depth; its readings are typed, then the first one clicked.
+                  Typing(New Queue(Of String)({"100", "200"}), Sub()
+                                                                   For Each Depth In {100, 200}
+                                                                       frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact(If(Depth = 100, "S1", "S2"))
+                                                                       TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", CStr(Depth + 50))
+                                                                       TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", CStr(Depth + 100))
+                                                                       frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(0).Cells("Reading")
+                                                                   Next
+                                                               End Sub)
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("Error in Sub"), String.Join(" | ", Messages))
+                  Assert.Equal({"S1|100.0", "S2|200.0"}, Labbie.QueryColumn("SELECT SampleIX || '|' || StartDepth FROM DCPTests ORDER BY SampleIX").Select(Function(o) CStr(o)).ToArray())
+                  Assert.Equal({"S1|150.0", "S1|200.0", "S2|250.0", "S2|300.0"}, Labbie.QueryColumn("SELECT SampleIX || '|' || Reading FROM DCPReadings ORDER BY SampleIX, TotalBlows").Select(Function(o) CStr(o)).ToArray())
+              End Sub)
+    End Sub
+
     ' Job 35: Field Data saves the field density of a sample.
     <Fact>
     Public Sub FieldDataIsSavedForTheSample()

@@ -43,6 +43,8 @@ Public Class SoilTests
     <InlineData("mnuTestsFieldData", "txtCompact", "FieldData", "Compact", 2)>
     <InlineData("mnuTestsCBR", "txtpH", "CBR", "pH", 2)>
     <InlineData("mnuAsphaltBinder", "txtMassSampA", "AsphaltBinder", "MassSampA", 4)>
+    <InlineData("mnuAsphaltSieve", "txtTotMass", "AsphaltSieve", "TotMass", 4)>
+    <InlineData("mnuAsphaltTests", "txtMassA", "AsphaltTests", "MassA", 4)>
     <InlineData("mnuTestsClassify0", "txtFlakiness", "Classifications", "Flakiness", 2)>
     <InlineData("mnuTestsClassify", "txtFlakiness", "Classifications", "Flakiness", 2)>
     Public Sub ATestFormTakesASecondSampleInOneOpening(ByVal Menu As String, ByVal Box As String, ByVal Table As String, ByVal Column As String, ByVal JobType As Integer)
