@@ -23,6 +23,8 @@ Partial Public Class frmTestHydro
         On Error GoTo Catch_Exception
 
         ErrMsg = "Loading data"
+        ' Filling the Go To list picks its first sample: no test is added while loading.
+        fLoading = True
 
         SamplesTableAdapter.Connection.ConnectionString = ConStr
         SQL = "SELECT Samples.SampleIX"
@@ -75,6 +77,8 @@ Partial Public Class frmTestHydro
         fLoading = True
 
         cboSampleGoTo.SelectedIndex = -1
+        ' Mono's box keeps the first sample's text and picks it again as it loses focus: no test until the user picks one.
+        cboSampleGoTo.Text = ""
         ' The tester comes from the value saved at close, or from gUser when none has been saved.
         cboTester.Text = GetSetting("Labbie", Name, "Tester", gUser)
 

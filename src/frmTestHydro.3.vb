@@ -247,6 +247,12 @@ DbError:
         Resume
     End Sub
 
+    Private Sub HydroTimesBindingSource2_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles HydroTimesBindingSource2.ListChanged
+        ' Another test's readings replace the rows: .NET's grid then raises DataBindingComplete, Mono's does
+        ' not, and the new test's times would carry on from the last test's.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then dgvHydroData_DataBindingComplete(dgvHydroData, Nothing)
+    End Sub
+
     Private Sub dgvHydroData_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles dgvHydroData.DefaultValuesNeeded
         On Error GoTo DbError
         ErrMsg = "Addding next Default Time & Temperature"

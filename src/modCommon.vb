@@ -251,6 +251,8 @@ Module modCommon
                          Dim ResetList = GetType(BindingSource).GetMethod("ResetList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                          If ResetList IsNot Nothing Then ResetList.Invoke(child, Nothing)
                      End Sub
+        ' Mono's grid reads a new list's rows at the old list's position ("list position" out of range): the position follows first.
+        AddHandler child.CurrencyManager.MetaDataChanged, Sub(s, e) child.CurrencyManager.Refresh()
         AddHandler Parent.ListChanged, Sub(s, e) Follow()
         AddHandler Parent.CurrentChanged, Sub(s, e) Follow()
     End Sub

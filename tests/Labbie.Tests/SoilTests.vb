@@ -97,18 +97,7 @@ Public Class SoilTests
                   LogIn()
                   RegisterSample()
                   Dim frm = OpenChild(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
-                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
-                  frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
-                  frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
-                  ' Readings at 2, 5 and 15 min at 20 C, each typed into the grid's new row, which takes
-                  ' the next typical time (DefaultValuesNeeded): oven-dry mass 48 g, so 30 is 62.5 % finer.
-                  Raise(frm.dgvHydroData, "OnEnter")
-                  For Each Reading In {"30", "24", "12"}
-                      Dim Row = frm.dgvHydroData.NewRowIndex
-                      TypeCell(frm.dgvHydroData, Row, "HydRead", Reading)
-                      TypeCell(frm.dgvHydroData, Row, "TempRead", "20")
-                  Next
-                  frm.dgvHydroData.CurrentCell = frm.dgvHydroData.Rows(0).Cells("HydRead")
+                  EnterHydrometerReadings(frm, "S1")
                   ' "Add Default Times" lies in front of the "Typical Times" label, to be clicked.
                   Assert.True(frm.Controls.GetChildIndex(frm.cmdAddTimes) < frm.Controls.GetChildIndex(frm.Label8))
                   frm.cmdAddTimes.PerformClick()
@@ -125,6 +114,27 @@ Public Class SoilTests
                   frm.cmdOK.PerformClick()
                   Assert.InRange(CDbl(Labbie.LookupValue("SELECT Pass00150 FROM Hydro WHERE SampleIX='S1'", 0)), 31.1, 31.2)
                   Assert.Equal(7, Labbie.LookupInt("SELECT Count(*) FROM HydroTimes WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ' Two samples in one opening, as a user takes them: each its own readings (from the first typical time) and % finer.
+    <Fact>
+    Public Sub HydrometerAnalysisTakesTwoSamplesWithTheirOwnReadings()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample("S1", "S2")
+                  Dim frm = OpenChild(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
+                  Assert.False(Shown("Added New Test"), "no test added before a sample is picked")
+                  For Each Sample In {"S1", "S2"}
+                      EnterHydrometerReadings(frm, Sample)
+                      Answers.Enqueue(DialogResult.Cancel) ' linear interpolation only
+                      frm.cmdInterpolate.PerformClick()
+                  Next
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("Error in Sub"), String.Join(" | ", Messages))
+                  Assert.Equal({"S1|2.0", "S1|5.0", "S1|15.0", "S2|2.0", "S2|5.0", "S2|15.0"}, Labbie.QueryColumn("SELECT SampleIX || '|' || CAST(TimeRead AS REAL) FROM HydroTimes ORDER BY SampleIX, TimeRead").Select(Function(o) CStr(o)).ToArray())
+                  Assert.Equal(2, Labbie.LookupInt("SELECT Count(*) FROM Hydro WHERE Pass00150 BETWEEN 31.1 AND 31.2"))
               End Sub)
     End Sub
 
@@ -214,6 +224,23 @@ Public Class SoilTests
         Next
     End Sub
 
+
+    ''' <summary>
+    ''' Picks the sample in Hydrometer Analysis and enters its masses and readings at 2, 5 and 15 min at 20 C, each typed into
+    ''' the grid's new row, which takes the next typical time (DefaultValuesNeeded): oven-dry mass 48 g, so 30 is 62.5 % finer.
+    ''' </summary>
+    Private Shared Sub EnterHydrometerReadings(ByVal frm As frmTestHydro, ByVal Sample As String)
+        frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact(Sample)
+        frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
+        frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.65" : frm.txtCorrection.Text = "0"
+        Raise(frm.dgvHydroData, "OnEnter")
+        For Each Reading In {"30", "24", "12"}
+            Dim Row = frm.dgvHydroData.NewRowIndex
+            TypeCell(frm.dgvHydroData, Row, "HydRead", Reading)
+            TypeCell(frm.dgvHydroData, Row, "TempRead", "20")
+        Next
+        frm.dgvHydroData.CurrentCell = frm.dgvHydroData.Rows(0).Cells("HydRead")
+    End Sub
 
     ''' <summary>Raises the control's event through its On... method, as focus moving does.</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal OnEvent As String)
