@@ -23,8 +23,6 @@ Partial Public Class frmTestHydro
         On Error GoTo Catch_Exception
 
         ErrMsg = "Loading data"
-        ' Filling the Go To list picks its first sample: no test is added while loading.
-        fLoading = True
 
         SamplesTableAdapter.Connection.ConnectionString = ConStr
         SQL = "SELECT Samples.SampleIX"

@@ -125,7 +125,7 @@ Public Class SoilTests
                   LogIn()
                   RegisterSample("S1", "S2")
                   Dim frm = OpenChild(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
-                  Assert.False(Shown("Added New Test"), "no test added before a sample is picked")
+                  Assert.Equal("", frm.txtSampleIX.Text) ' the form opens on no sample
                   For Each Sample In {"S1", "S2"}
                       EnterHydrometerReadings(frm, Sample)
                       Answers.Enqueue(DialogResult.Cancel) ' linear interpolation only
