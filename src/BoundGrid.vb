@@ -11,9 +11,10 @@
 Public Class BoundGrid
     Inherits DataGridView
 
-    Private Moving, Added, Edited As Boolean
+    Private Moving, Added, Edited, EditValidated As Boolean
 
     Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If (columnIndex <> CurrentCellAddress.X OrElse rowIndex <> CurrentCellAddress.Y) AndAlso Not ValidateEdit() Then Return False
         EndEmptyEdit()
         If Moving OrElse DataSource Is Nothing OrElse rowIndex < 0 OrElse rowIndex = CurrentCellAddress.Y Then
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
@@ -38,7 +39,10 @@ Public Class BoundGrid
         Finally
             Moving = False
         End Try
-        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+        ' The list's move (AddNew, a row gone) may have made the clicked cell current already: a click
+        ' on another row only enters it, as in .NET; to Mono a click on the current cell begins its
+        ' edit (a combo cell drops down, and the click on its button closes it again).
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, False)
     End Function
 
     ''' <summary>
@@ -67,6 +71,29 @@ Public Class BoundGrid
     End Function
 
     ''' <summary>
+    ''' Mono's grid parses the value typed before it raises CellValidating, so a value that does not
+    ''' parse (a letter in a number) never reaches the form's own check, only DataError. Here
+    ''' CellValidating is raised first with the text typed, as .NET does: where it cancels, the edit
+    ''' stays (as where Mono's commit fails); else Mono's own raise for this edit goes.
+    ''' </summary>
+    Private Function ValidateEdit() As Boolean
+        If EditValidated OrElse Not IsCurrentCellInEditMode Then Return True
+        Dim Args = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {CurrentCell.ColumnIndex, CurrentCell.RowIndex, CurrentCell.EditedFormattedValue}, Nothing), DataGridViewCellValidatingEventArgs)
+        OnCellValidating(Args)
+        If Args.Cancel Then EditingControl.Focus() Else EditValidated = True
+        Return Not Args.Cancel
+    End Function
+
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        If EditValidated Then EditValidated = False Else MyBase.OnCellValidating(e)
+    End Sub
+
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        If e.KeyCode = Keys.Enter AndAlso Not ValidateEdit() Then Return True
+        Return MyBase.ProcessDataGridViewKey(e)
+    End Function
+
+    ''' <summary>
     ''' Mono's grid fails to parse a cell left empty (a number not typed yet) and gives DataError:
     ''' the edit is ended with Null instead, as .NET does. Called before each of Mono's own ends of
     ''' an edit (a move, a click, focus leaving).
@@ -75,10 +102,12 @@ Public Class BoundGrid
         If Not IsCurrentCellInEditMode OrElse Not TypeOf CurrentCell Is DataGridViewTextBoxCell OrElse CurrentCell.ValueType Is GetType(String) OrElse CStr(CurrentCell.EditedFormattedValue) <> "" Then Exit Sub
         Dim Cell = CurrentCell
         CancelEdit()
+        EditValidated = False
         If Not IsDBNull(Cell.Value) Then Cell.Value = DBNull.Value
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        If Not ValidateEdit() Then Exit Sub
         EndEmptyEdit()
         MyBase.OnMouseDown(e)
     End Sub
@@ -90,6 +119,7 @@ Public Class BoundGrid
 
     ''' <summary>Focus leaving the grid from a new row where nothing was typed takes its record away, as .NET does.</summary>
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        If Not ValidateEdit() Then Exit Sub
         EndEmptyEdit()
         MyBase.OnLeave(e)
         If Not Added OrElse Edited OrElse Moving Then Exit Sub
@@ -127,6 +157,7 @@ Public Class BoundGrid
     ''' takes it, Mono's grid says nothing: show .NET's default dialog.
     ''' </summary>
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+        EditValidated = False
         Dim Key = GetType(DataGridView).GetField("DataErrorEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
         If Key Is Nothing OrElse Events(Key.GetValue(Nothing)) IsNot Nothing Then
             MyBase.OnDataError(displayErrorDialogIfNoHandler, e)

@@ -42,7 +42,7 @@ Partial Class frmPriceList
         Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton
         Me.PricesBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton
         Me.cmdResetCols = New System.Windows.Forms.ToolStripButton
-        Me.dgvPrices = New System.Windows.Forms.DataGridView
+        Me.dgvPrices = New BoundGrid ' Mono: see BoundGrid
         Me.cmdOK = New System.Windows.Forms.Button
         Me.cmdCancel = New System.Windows.Forms.Button
         Me.PricesTableAdapter = New Labbie.LabbieDataSet2TableAdapters.PricesTableAdapter

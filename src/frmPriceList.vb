@@ -154,6 +154,11 @@ L1:
         PricesBindingNavigatorSaveItem.Enabled = False
     End Sub
 
+    Private Sub PricesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PricesBindingSource.ListChanged
+        ' Mono's BindingSource stays on the current row when Add new adds one: go to the new row, as .NET does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(PricesBindingSource(e.NewIndex), DataRowView).IsNew Then PricesBindingSource.Position = e.NewIndex
+    End Sub
+
     Private Sub PricesDGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPrices.CellEndEdit
         dgvPrices.CurrentRow.Cells(ModifiedBy.Index).Value = gUser
         dgvPrices.CurrentRow.Cells(ModifiedOn.Index).Value = Now

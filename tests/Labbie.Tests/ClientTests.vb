@@ -64,6 +64,53 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 8: Setup > Price List
+    <Fact>
+    Public Sub TwoItemsAddedAreSavedAndALetterInTheRateGetsTheProgramsMessage()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim frm = OpenChild(Of frmPriceList)(MyProject.Forms.MDImain.mnuSetupPrice)
+                  Dim grid = frm.dgvPrices
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  TypeCell(grid, 0, "PrIX", "01.01")
+                  TypeCell(grid, 0, "Rate", "125.5")
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  TypeCell(grid, 1, "PrIX", "01.02")
+                  grid.CurrentCell = grid.Rows(1).Cells("Rate")
+                  grid.BeginEdit(True)
+                  grid.EditingControl.Text = "abc"
+                  grid.NotifyCurrentCellDirty(True)
+                  ClickCell(grid, 1, "BillingCode")
+                  Assert.True(Shown("'Rate' must not be a string"), String.Join(" | ", Messages))
+                  grid.CancelEdit()
+                  TypeCell(grid, 1, "Rate", "88")
+                  ClickCell(grid, 0, "PrIX")
+                  ' No row but the two items' (Mono's grid showed each committed item twice).
+                  Assert.Equal(2, grid.Rows.Count)
+                  frm.PricesBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal("01.01=125.5,01.02=88", Labbie.ListValues("SELECT PrIX & '=' & Rate FROM Prices ORDER BY PrIX"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' Job 8: Setup > Price List, typing straight after Add new
+    <Fact>
+    Public Sub AnItemTypedAfterAddNewIsANewItem()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Rate) VALUES (?,?)", "01.01", 125.5)
+                  Dim frm = OpenChild(Of frmPriceList)(MyProject.Forms.MDImain.mnuSetupPrice)
+                  Dim grid = frm.dgvPrices
+                  frm.BindingNavigatorAddNewItem.PerformClick()
+                  TypeCell(grid, grid.CurrentCellAddress.Y, "PrIX", "01.02")
+                  frm.PricesBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal("01.01=125.5,01.02=", Labbie.ListValues("SELECT PrIX & '=' & Rate FROM Prices ORDER BY PrIX"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' Job 10: Setup > Project Pricing
     <Fact>
     Public Sub ARateChangedWithEnterIsSaved()

@@ -58,6 +58,29 @@ Public Class LookupTests
               End Sub)
     End Sub
 
+    ' Job 11: Setup > Generic Tests, the item picked with the mouse
+    <Fact>
+    Public Sub AClickOnTheNewRowsItemOnlyEntersItAndTheNextDropsItsListDown()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G1", "Sand equivalent", "Generic")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G2", "Point load", "Generic")
+                  Dim gen = OpenChild(Of frmTestGenFields)(MyProject.Forms.MDImain.mnuSetupGenericTests)
+                  Dim grid = gen.dgvGenFields
+                  ClickCell(grid, grid.NewRowIndex, "PrIX")
+                  ' Not yet editing: else the click on the drop-down button closes the list it opened.
+                  Assert.False(grid.IsCurrentCellInEditMode)
+                  ClickCell(grid, 0, "PrIX")
+                  CType(grid.EditingControl, ComboBox).SelectedIndex = 1
+                  grid.NotifyCurrentCellDirty(True)
+                  ClickCell(grid, 0, "DataGridViewTextBoxColumn2")
+                  gen.BindNavSaveItem.PerformClick()
+                  Assert.Equal("G2", Scalar("SELECT PrIX FROM GenFields"))
+                  gen.Close()
+              End Sub)
+    End Sub
+
     ' Job 12: Soil Tests > Lookup Tins / Lookup Moulds, File > Import > Tins / Moulds
     <Fact>
     Public Sub TinsAndMouldsAreImportedAndSavedAndTheCbrCombosFillTheirMasses()

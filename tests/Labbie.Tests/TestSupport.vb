@@ -191,6 +191,12 @@ Public Module TestSupport
         Grid.EndEdit()
     End Sub
 
+    ''' <summary>Clicks the middle of the grid's cell with the mouse (Mono's grid acts on the button going down).</summary>
+    Public Sub ClickCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String)
+        Dim r = Grid.GetCellDisplayRectangle(Grid.Columns(Col).Index, Row, False)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+    End Sub
+
     ''' <summary>Picks the file in the program's file dialog (Mono's form: file-name box, then the accept button).</summary>
     Public Sub PickFile(ByVal f As Form, ByVal file As String)
         f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
