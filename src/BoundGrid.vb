@@ -107,6 +107,8 @@ Public Class BoundGrid
     End Sub
 
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        ' Mono's click may leave the focus where it was (a button clicked before): the grid takes it, as in .NET.
+        If Not ContainsFocus Then Focus()
         If Not ValidateEdit() Then Exit Sub
         EndEmptyEdit()
         MyBase.OnMouseDown(e)

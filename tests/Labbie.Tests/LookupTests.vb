@@ -151,4 +151,27 @@ Public Class LookupTests
                   Assert.Equal(3, CInt(Scalar("SELECT Count(*) FROM HydroCurves WHERE Hydrometer='H1' AND Cylinder='C1'")))
               End Sub)
     End Sub
+
+    ' Job 13: after Plot's one-point message, a click into the grid's new row takes the keys typed next
+    <Fact>
+    Public Sub AClickIntoTheGridAfterPlotTakesTheFocus()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim frm = OpenChild(Of frmTestHydroCorrec)(MyProject.Forms.MDImain.mnuTestsHydroCorrec)
+                  Dim grid = frm.dgvHydroData
+                  frm.txtHydrometer.Text = "H1"
+                  frm.txtCylinder.Text = "C1"
+                  frm.ValidateChildren()
+                  ClickCell(grid, grid.NewRowIndex, "Temper")
+                  TypeCell(grid, 0, "Temper", "15")
+                  TypeCell(grid, 0, "HydReading", "1.0")
+                  frm.cmdPlot.Focus()
+                  frm.cmdPlot.PerformClick()
+                  Assert.True(Shown("ONE point"), String.Join(" | ", Messages))
+                  ClickCell(grid, grid.NewRowIndex, "Temper")
+                  Assert.True(grid.ContainsFocus)
+                  frm.Close()
+              End Sub)
+    End Sub
 End Class

@@ -191,10 +191,13 @@ Public Module TestSupport
         Grid.EndEdit()
     End Sub
 
-    ''' <summary>Clicks the middle of the grid's cell with the mouse (Mono's grid acts on the button going down).</summary>
+    ''' <summary>Clicks the middle of the grid's cell with the mouse: the button's down and up messages, as the window gets them.</summary>
     Public Sub ClickCell(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Col As String)
         Dim r = Grid.GetCellDisplayRectangle(Grid.Columns(Col).Index, Row, False)
-        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)})
+        Dim At = New IntPtr((r.Y + r.Height \ 2) << 16 Or (r.X + r.Width \ 2))
+        Dim WndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H201, New IntPtr(1), At)}) ' WM_LBUTTONDOWN, MK_LBUTTON
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H202, IntPtr.Zero, At)}) ' WM_LBUTTONUP
     End Sub
 
     ''' <summary>Picks the file in the program's file dialog (Mono's form: file-name box, then the accept button).</summary>
