@@ -58,6 +58,29 @@ Public Class LookupTests
               End Sub)
     End Sub
 
+    ' Job 11: Setup > Generic Tests, the item picked with the mouse
+    <Fact>
+    Public Sub AClickOnTheNewRowsItemOnlyEntersItAndTheNextDropsItsListDown()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G1", "Sand equivalent", "Generic")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "G2", "Point load", "Generic")
+                  Dim gen = OpenChild(Of frmTestGenFields)(MyProject.Forms.MDImain.mnuSetupGenericTests)
+                  Dim grid = gen.dgvGenFields
+                  ClickCell(grid, grid.NewRowIndex, "PrIX")
+                  ' Not yet editing: else the click on the drop-down button closes the list it opened.
+                  Assert.False(grid.IsCurrentCellInEditMode)
+                  ClickCell(grid, 0, "PrIX")
+                  CType(grid.EditingControl, ComboBox).SelectedIndex = 1
+                  grid.NotifyCurrentCellDirty(True)
+                  ClickCell(grid, 0, "DataGridViewTextBoxColumn2")
+                  gen.BindNavSaveItem.PerformClick()
+                  Assert.Equal("G2", Scalar("SELECT PrIX FROM GenFields"))
+                  gen.Close()
+              End Sub)
+    End Sub
+
     ' Job 12: Soil Tests > Lookup Tins / Lookup Moulds, File > Import > Tins / Moulds
     <Fact>
     Public Sub TinsAndMouldsAreImportedAndSavedAndTheCbrCombosFillTheirMasses()
@@ -126,6 +149,29 @@ Public Class LookupTests
                   Assert.False(Shown("Failed to Save"), String.Join(" | ", Messages))
                   Assert.Equal(0.105, CDbl(Scalar("SELECT Correction FROM HydroCorrections WHERE Hydrometer='H1' AND Cylinder='C1'")))
                   Assert.Equal(3, CInt(Scalar("SELECT Count(*) FROM HydroCurves WHERE Hydrometer='H1' AND Cylinder='C1'")))
+              End Sub)
+    End Sub
+
+    ' Job 13: after Plot's one-point message, a click into the grid's new row takes the keys typed next
+    <Fact>
+    Public Sub AClickIntoTheGridAfterPlotTakesTheFocus()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim frm = OpenChild(Of frmTestHydroCorrec)(MyProject.Forms.MDImain.mnuTestsHydroCorrec)
+                  Dim grid = frm.dgvHydroData
+                  frm.txtHydrometer.Text = "H1"
+                  frm.txtCylinder.Text = "C1"
+                  frm.ValidateChildren()
+                  ClickCell(grid, grid.NewRowIndex, "Temper")
+                  TypeCell(grid, 0, "Temper", "15")
+                  TypeCell(grid, 0, "HydReading", "1.0")
+                  frm.cmdPlot.Focus()
+                  frm.cmdPlot.PerformClick()
+                  Assert.True(Shown("ONE point"), String.Join(" | ", Messages))
+                  ClickCell(grid, grid.NewRowIndex, "Temper")
+                  Assert.True(grid.ContainsFocus)
+                  frm.Close()
               End Sub)
     End Sub
 End Class
