@@ -9,6 +9,7 @@ Public Class frmCheckBTemp
   End Sub
 
   Private Sub frmBathTemp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    FollowAddNew(CubeBathTempsBindingSource)
     Try
       Me.UsersTableAdapter.Connection.ConnectionString = ConStr
       ' Users are filled before the temperature rows so the checker list has names to show.
@@ -87,11 +88,6 @@ Public Class frmCheckBTemp
 
     Me.BindingNavigatorSaveItem.Enabled = True
     Dirty = True
-  End Sub
-
-  Private Sub CubeBathTempsBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CubeBathTempsBindingSource.ListChanged
-    ' Mono's BindingSource stays on the current record when Add new adds one: go to the new record, as .NET does.
-    If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(CubeBathTempsBindingSource(e.NewIndex), DataRowView).IsNew Then CubeBathTempsBindingSource.Position = e.NewIndex
   End Sub
 
   Private Sub frmBathTemp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -10,6 +10,7 @@ Public Class frmCheckHumidity
 
     ' CubeHumidity
     Private Sub frmCHumidity_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        FollowAddNew(CubeHumidityBindingSource)
         Try
             Me.UsersTableAdapter.Connection.ConnectionString = ConStr
             Me.UsersTableAdapter.Fill(Me.LabbieDataSet2.Users)
@@ -75,15 +76,11 @@ Public Class frmCheckHumidity
         CubeHumidityBindingNavigatorSaveItem.Enabled = True
     End Sub
 
-    Private Sub CubeHumidityBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles CubeHumidityBindingSource.ListChanged
-        ' Mono's BindingSource stays on the current record when Add new adds one: go to the new record, as .NET does.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(CubeHumidityBindingSource(e.NewIndex), DataRowView).IsNew Then CubeHumidityBindingSource.Position = e.NewIndex
-    End Sub
-
     Private Sub HumidityTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HumidityTextBox.TextChanged
-        ' Text is a property passed ByRef, so Visual Basic writes the stripped text back into the
-        ' box: only when it differs, as Mono raises TextChanged again for every write.
-        If MakeNumeric((Me.HumidityTextBox.Text)) <> Me.HumidityTextBox.Text Then MakeNumeric(Me.HumidityTextBox.Text)
+        ' The stripped text goes back into the box only when it differs, as Mono raises TextChanged
+        ' again for every write.
+        Dim Stripped As String = MakeNumeric((Me.HumidityTextBox.Text))
+        If Stripped <> Me.HumidityTextBox.Text Then Me.HumidityTextBox.Text = Stripped
 
         If IsNumeric(Me.HumidityTextBox.Text) Then
             ' Val reads the number, so 94.9 shows red and 95 shows white. Text that is not numeric

@@ -30,6 +30,7 @@ Public Class frmPriceList
 
     Private Sub form_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.AppStarting
+        FollowAddNew(PricesBindingSource)
 
         Try
             LoadData()
@@ -152,11 +153,6 @@ L1:
         ' Dirty already makes OK and SaveAsk act, but Save stays off until a cell value changes.
         Dirty = True
         PricesBindingNavigatorSaveItem.Enabled = False
-    End Sub
-
-    Private Sub PricesBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PricesBindingSource.ListChanged
-        ' Mono's BindingSource stays on the current row when Add new adds one: go to the new row, as .NET does.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(PricesBindingSource(e.NewIndex), DataRowView).IsNew Then PricesBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub PricesDGrid_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPrices.CellEndEdit

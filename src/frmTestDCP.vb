@@ -82,7 +82,7 @@ Public Class frmTestDCP
         ' Mono's grid bound its columns before the readings list knew its fields: bind it again.
         dgvReadings.DataSource = Nothing
         dgvReadings.DataSource = DCPReadingsBindingSource1
-        AddHandler DCPReadingsBindingSource1.CurrencyManager.MetaDataChanged, AddressOf ReadingsListReplaced
+        PositionFollowsList(DCPReadingsBindingSource1)
         fLoading = True
 
         ' The selection is cleared while fLoading is True, so SelectedIndexChanged returns without
@@ -337,14 +337,6 @@ Err_Handler:
         Resume Exit_Handler
         Resume
 
-    End Sub
-
-    ''' <summary>
-    ''' Another test's readings replace the list: Mono's grid reads the rows anew at the old
-    ''' row's position ("y" out of range) unless the position follows the new list first.
-    ''' </summary>
-    Private Sub ReadingsListReplaced(ByVal sender As Object, ByVal e As EventArgs)
-        DCPReadingsBindingSource1.CurrencyManager.Refresh()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click

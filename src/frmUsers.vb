@@ -19,6 +19,7 @@ Public Class frmUsers
         Cursor.Current = Cursors.AppStarting
         ' Mono's bindings as .NET's (SetWindowState does this for the other forms).
         FormatBindings(Me) : CheckStateBindings(Me)
+        FollowAddNew(UsersBindingSource)
 
         Call ReadOnlyAll()
 
@@ -285,11 +286,6 @@ Public Class frmUsers
 
     Private Sub UsersBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsersBindingSource.CurrentChanged
 
-    End Sub
-
-    Private Sub UsersBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles UsersBindingSource.ListChanged
-        ' Mono's BindingSource stays on the current row when Add New adds one: go to the new row, as .NET does.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then UsersBindingSource.Position = e.NewIndex
     End Sub
 
 

@@ -251,10 +251,22 @@ Module modCommon
                          Dim ResetList = GetType(BindingSource).GetMethod("ResetList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                          If ResetList IsNot Nothing Then ResetList.Invoke(child, Nothing)
                      End Sub
-        ' Mono's grid reads a new list's rows at the old list's position ("list position" out of range): the position follows first.
-        AddHandler child.CurrencyManager.MetaDataChanged, Sub(s, e) child.CurrencyManager.Refresh()
+        PositionFollowsList(child)
         AddHandler Parent.ListChanged, Sub(s, e) Follow()
         AddHandler Parent.CurrentChanged, Sub(s, e) Follow()
+    End Sub
+
+    ''' <summary>
+    ''' Another list (a new parent row's) replaces the binding source's rows: Mono's grid reads them at the
+    ''' old list's position ("list position" or "y" out of range) unless the position follows the new list first.
+    ''' </summary>
+    Public Sub PositionFollowsList(ByVal bs As BindingSource)
+        AddHandler bs.CurrencyManager.MetaDataChanged, Sub(s, e) bs.CurrencyManager.Refresh()
+    End Sub
+
+    ''' <summary>Add new goes to the new record, as .NET's BindingSource does: Mono's stays on the current one.</summary>
+    Public Sub FollowAddNew(ByVal bs As BindingSource)
+        AddHandler bs.ListChanged, Sub(s, e) If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(bs(e.NewIndex), DataRowView).IsNew Then bs.Position = e.NewIndex
     End Sub
 
 End Module

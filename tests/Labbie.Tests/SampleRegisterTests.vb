@@ -17,9 +17,7 @@ Public Class SampleRegisterTests
         LogIn()
         ' as MDImain_Shown does after the log-in: the Register menus take their reference names
         main.CustomiseMenus()
-        If main.Visible Then Exit Sub
-        GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(main, True)
-        main.Show()
+        ShowMain()
     End Sub
 
     ''' <summary>Runs the SQL, its ? markers taking Args in order, through the program's own query helper.</summary>
@@ -50,25 +48,6 @@ Public Class SampleRegisterTests
         Next
         Return jobID
     End Function
-
-    ''' <summary>Answers the next input box with the text while the body runs (as a user types it and presses OK).</summary>
-    Private Shared Sub Typing(ByVal text As String, ByVal body As Action)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.Visible AndAlso f.Modal AndAlso f.GetType() Is GetType(Form) Then
-                                       f.Controls.OfType(Of TextBox)().First().Text = text
-                                       f.DialogResult = DialogResult.OK
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            body()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
 
     ''' <summary>Types the text into the cell of the grid's row as a user does (enter the cell, edit, leave).</summary>
     Private Shared Sub TypeCell(ByVal dgv As DataGridView, ByVal row As Integer, ByVal column As String, ByVal text As String)
@@ -235,7 +214,7 @@ Public Class SampleRegisterTests
                   ShowChildForm(MyProject.Forms.MDImain, frm)
                   Application.DoEvents()
                   frm.SamplesBindingSource.Position = 1
-                  Typing("2", Sub() frm.cmdLabelsPrintOne.PerformClick())
+                  Answering(Typing("2"), Sub() frm.cmdLabelsPrintOne.PerformClick())
                   Application.DoEvents()
                   ' two copies to a printer this machine lacks: the report's own error handling tells of it
                   Assert.True(Shown("Labbie Error in Sub DisplaySoilLabels"), String.Join(" | ", Messages))
