@@ -163,6 +163,9 @@ Module modCommon
             Try
                 ' As in .NET, empty text is stored as Null, and a value that cannot be stored is left out.
                 If CStr(CallByName(b.Control, b.PropertyName, CallType.Get)) = "" Then
+                    ' An empty box leaves alone the text of another box on the same column (the hidden group's twin in
+                    ' Asphalt Test Results): .NET writes only a box that was changed; Mono wrote Null over the other's value.
+                    If bs.CurrencyManager.Bindings.Cast(Of Binding)().Any(Function(o) o.BindingMemberInfo.BindingField = b.BindingMemberInfo.BindingField AndAlso CStr(CallByName(o.Control, o.PropertyName, CallType.Get)) > "") Then Continue For
                     If Not IsDBNull(Row(b.BindingMemberInfo.BindingField)) Then Row(b.BindingMemberInfo.BindingField) = DBNull.Value
                 Else
                     b.WriteValue()

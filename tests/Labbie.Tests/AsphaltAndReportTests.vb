@@ -145,6 +145,32 @@ Public Class AsphaltAndReportTests
               End Sub)
     End Sub
 
+    ' Issue 26: briquettes 4-6 in the immersed group (2): their readings go into the group-2 boxes; the hidden,
+    ' empty group-1 boxes bound to the same columns leave them alone on OK, and a reopened test shows them.
+    <Fact>
+    Public Sub TheImmersedGroupsReadingsAreSavedAndShownAgain()
+        RunUi(Sub()
+                  Start()
+                  Dim job = RegisterJob(4, "AT1", "A001")
+                  MyProject.Forms.MDImain.mnuAsphaltTests.PerformClick()
+                  Dim frm = Child(Of frmAsphaltTests)()
+                  GoToSample(frm.cboSampleGoTo, "A001")
+                  frm.chkGroup24.Checked = True
+                  frm.txtHeight24.Text = "64" : frm.txtLoadKN24.Text = "8.6" : frm.txtFlow24.Text = "3.2"
+                  frm.cmdCalcMarshall.PerformClick()
+                  Assert.Equal("0.987", frm.txtCorr24.Text)
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("2|64.0|0.987|8.6|3.2", CStr(Scalar("SELECT Group4 || '|' || Height4 || '|' || Corr4 || '|' || LoadKN4 || '|' || Flow4 FROM AsphaltTests WHERE SampleIX='A001'")))
+                  MyProject.Forms.MDImain.mnuAsphaltTests.PerformClick()
+                  frm = Child(Of frmAsphaltTests)()
+                  ' a tested sample is not in the Go to list: the toolbar's Search for the job, as tsbSearch_Click loads it
+                  Search(frm.Text, "Tests", "", CStr(job))
+                  frm.LoadData()
+                  Assert.Equal({"64", "8.6"}, {frm.txtHeight24.Text, frm.txtLoadKN24.Text})
+                  frm.Close()
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheAsphaltReportShowsTheChosenJobsResultsInColumns()
         RunUi(Sub()
