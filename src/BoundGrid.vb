@@ -179,4 +179,22 @@ Public Class BoundGrid
         End If
         MyBase.OnCellEndEdit(e)
     End Sub
+
+    ''' <summary>
+    ''' Mono's combo cell begins its edit on its list's first item, which the end of the edit stores where
+    ''' nothing was picked (a cell made before its column was given its list has none), and puts the text
+    ''' shown in a saved row at once (too long for its column): the edit shows the column's list on the
+    ''' cell's own value, and the row is in its edit until it is left, as .NET does.
+    ''' </summary>
+    Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+        Dim Column = TryCast(CurrentCell.OwningColumn, DataGridViewComboBoxColumn)
+        If Column IsNot Nothing AndAlso Column.DataSource IsNot Nothing Then
+            With CType(e.Control, ComboBox)
+                .DataSource = Column.DataSource : .ValueMember = Column.ValueMember : .DisplayMember = Column.DisplayMember
+                .SelectedValue = If(CurrentCell.Value, DBNull.Value)
+            End With
+            If Column.DisplayMember <> Column.ValueMember Then TryCast(CurrentRow.DataBoundItem, System.ComponentModel.IEditableObject)?.BeginEdit()
+        End If
+        MyBase.OnEditingControlShowing(e)
+    End Sub
 End Class

@@ -548,4 +548,34 @@ Public Class SetupTests
                   Assert.Equal(gUser, Scalar("SELECT ModifiedBy FROM ProjectPrices WHERE PrIX='01.01'"))
               End Sub)
     End Sub
+
+    ' Issue 26: Setup > Test Components, a saved row's drop-down list opened and closed without a pick
+    <Fact>
+    Public Sub ASavedRowsItemListOpensOnItsItemAndKeepsItWhenNothingIsPicked()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "01.01", "Sieve analysis", "Sieve")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "05.01", "Point load index", "Generic")
+                  Exec("INSERT INTO Prices (PrIX, Description, Test) VALUES (?,?,?)", "05.02", "Slake durability", "Generic")
+                  Exec("INSERT INTO Components (PrIX, PrIX2) VALUES (?,?)", "05.01", "01.01")
+                  Exec("INSERT INTO Components (PrIX, PrIX2) VALUES (?,?)", "05.01", "05.02")
+                  Dim frm = OpenChild(Of frmComponents)(Main().mnuSetupTestComponents)
+                  Dim grid = frm.dgvComponents
+                  For Row = 0 To 1
+                      ' A click enters the cell, the next begins its edit; a click on another cell ends it.
+                      If grid.CurrentCell.RowIndex <> Row Then ClickCell(grid, Row, "PrIX")
+                      ClickCell(grid, Row, "PrIX")
+                      Dim Combo = CType(grid.EditingControl, ComboBox)
+                      Assert.Equal("05.01", Combo.SelectedValue)
+                      Assert.Equal("05.01  Point load index", Combo.Text)
+                      ClickCell(grid, Row, "PrIX2")
+                      Assert.Equal("05.01", grid.Rows(Row).Cells("PrIX").Value)
+                  Next
+                  Assert.False(Shown("Grid_DataError") OrElse Shown("CellValidating"), String.Join(" | ", Messages))
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.Equal(2, CInt(Scalar("SELECT Count(*) FROM Components WHERE PrIX='05.01'")))
+                  frm.Close()
+              End Sub)
+    End Sub
 End Class
