@@ -207,6 +207,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
         Me.Text = "Spelling:"
     End Sub
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
+        Dim I As Integer ' this loop's own counter: BeginProcess's loops set the global I
         txtNotDictionary.Text = txtEdit.Text
         L = ""
         L = txtNotDictionary.Text

@@ -65,4 +65,33 @@ Public Class SearchTests
                   MyProject.Forms.frmSearch = Nothing
               End Sub)
     End Sub
+
+    ' Job 15: Search Received Cubes opens a batch of the second client (both clients have a
+    ' ProjectNo 1) with its own client's project, and so does moving; saving keeps both.
+    <Fact>
+    Public Sub ABatchOfTheSecondClientShowsItsOwnProject()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  ' The main window shown (for its children to load), without the reports left by a search before.
+                  For Each f In MyProject.Forms.MDImain.MdiChildren : f.Close() : Next
+                  ShowMain()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES ('ACM001','Acme Builders',1),('BET001','Beta Concrete',1)")
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef) VALUES ('ACM001',1,'Harbour Bridge',1,'ACM001-01'),('BET001',1,'Dam Wall',1,'BET001-01')")
+                  Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, RefOur, DateGotCubes) VALUES (1,'ACM001',1,'A-1',?),(3,'BET001',1,'B-1',?),(4,'BET001',1,'B-2',?)", Today, Today, Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim Seen As New List(Of String)
+                  For Each IDs In {"3,4", "1,3"}
+                      Assert.Equal(DialogResult.OK, Searching(Main.mnuCubeSearchCubes, Sub(S) S.txtBatchID.Text = IDs))
+                      Dim Receive = Main.MdiChildren.OfType(Of frmCubeReceive)().Last()
+                      For Each Move In {Receive.BindNavMoveNext, Receive.BindNavSaveItem}
+                          Seen.Add(Receive.txtBatchID.Text & " " & Receive.cboClient.Text & " / " & Receive.cboProject.Text)
+                          Move.PerformClick()
+                      Next
+                      Receive.Close()
+                  Next
+                  Assert.Equal("3 Beta Concrete / Dam Wall|4 Beta Concrete / Dam Wall|1 Acme Builders / Harbour Bridge|3 Beta Concrete / Dam Wall", String.Join("|", Seen))
+                  Assert.Equal("ACM001 1,BET001 1,BET001 1", Labbie.ListValues("SELECT ClientIX & ' ' & ProjectNo FROM CubeBatches ORDER BY BatchID"))
+              End Sub)
+    End Sub
 End Class

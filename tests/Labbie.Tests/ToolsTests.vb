@@ -434,4 +434,35 @@ Public Class ToolsTests
         End Try
     End Sub
 
+    ' Job 43: Check Spelling Now on Receive Cubes takes Weather and then Position in turn (OK goes
+    ' on to the next field), and each keeps its own correction.
+    <Fact>
+    Public Sub CheckSpellingNowCorrectsEachFieldInTurn()
+        RunUi(Sub()
+                  Fresh()
+                  Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?),(?,?)", "cloudy", "cloudey", "overcast", "overcsat")
+                  AddClientProjects()
+                  Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                  Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
+                  Cubes.WeatherTextBox.Text = "cloudey"
+                  Cubes.PositionTextBox1.Text = "overcsat slab"
+                  Cubes.WeatherTextBox.Focus()
+                  ' Each field as it comes up: the suggestion picked, Change, OK.
+                  Dim Checked As New List(Of String)
+                  Answering(Sub(f)
+                                Dim Spell = TryCast(f, frmSpelling)
+                                If Spell Is Nothing OrElse Checked.Count > 0 Then Exit Sub
+                                Do Until Shown("The spell check is complete") Or Checked.Count = 3
+                                    Checked.Add(Spell.txtEdit.Text)
+                                    Spell.lstSuggestions.SelectedIndex = 0
+                                    Spell.cmdChange.PerformClick()
+                                    Spell.cmdStart.PerformClick()
+                                Loop
+                            End Sub, Sub() MyProject.Forms.MDImain.mnuToolsSpellCheck.PerformClick())
+                  Assert.Equal("cloudey|overcsat slab", String.Join("|", Checked))
+                  Assert.Equal("cloudy/overcast slab", Cubes.WeatherTextBox.Text.Trim() & "/" & Cubes.PositionTextBox1.Text.Trim())
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
