@@ -406,8 +406,9 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
         Do
             Word = Parse(list, " ")
             L = Word
+            action = "" ' only this word's pieces: cmdStart_Click leaves a control's name in action
             separator()
-            Word = Parse(action, " ")
+            If action > "" Then Word = Parse(action, " ") ' a word without punctuation is looked up as it is
 
             r = New System.Text.RegularExpressions.Regex(SQL, System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             m = r.Match(Word)
@@ -418,7 +419,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
                     start = start - 1
                     ' InStr returned 0, so the wrong form is not in the text and the search stops.
                     If start = -1 Then Exit Do 'exit the loop
-                    no = Len(Word)
+                    no = Len(Word) + 1 ' and the following space, as highlight selects it (Change puts the suggestion and a space)
                     txtEdit.Focus()
                     txtEdit.SelectionStart = start
                     txtEdit.SelectionLength = no

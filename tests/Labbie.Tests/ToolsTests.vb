@@ -454,6 +454,7 @@ Public Class ToolsTests
                                 If Spell Is Nothing OrElse Checked.Count > 0 Then Exit Sub
                                 Do Until Shown("The spell check is complete") Or Checked.Count = 3
                                     Checked.Add(Spell.txtEdit.Text)
+                                    Spell.txtEdit.SelectAll() ' as a click into the box does: the pick selects the misspelling again
                                     Spell.lstSuggestions.SelectedIndex = 0
                                     Spell.cmdChange.PerformClick()
                                     Spell.cmdStart.PerformClick()
