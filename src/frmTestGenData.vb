@@ -89,7 +89,7 @@ Public Class frmTestGenData
         PopulatePrIXComboBox()
         cboSampleGoTo.SelectedIndex = -1
 
-        Call SetWindowState(Me, FormWindowState.Normal, "", 1)
+        Call SetWindowState(Me, FormWindowState.Normal, "", myFormNo)
 
 bye:
         ErrMsg = ""

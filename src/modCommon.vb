@@ -56,10 +56,16 @@ Module modCommon
 
     ''' <summary>
     ''' Puts the window back where SaveWindowState left it: position, size and state. Without a
-    ''' saved state the window takes State.
+    ''' saved state the window takes State. A window without a number yet (FormNo 0) takes the
+    ''' first whose "InUse" mark is free, and the form keeps it for its later calls.
     ''' </summary>
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
-                              Optional ByVal Key As String = "", Optional ByVal FormNo As Integer = 0)
+                              Optional ByVal Key As String = "", Optional ByRef FormNo As Integer = 0)
+        If FormNo = 0 Then
+            Do
+                FormNo += 1
+            Loop While GetSetting("Labbie", WindowKey(IIf(Key > "", Key, frm.Name), FormNo), "InUse", "") > ""
+        End If
         Dim K As String = WindowKey(Key, FormNo)
         ' Every form passes through here (a child window first in ShowChildForm): its bindings work under Mono as in .NET.
         FormatBindings(frm)

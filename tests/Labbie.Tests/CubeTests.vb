@@ -434,4 +434,25 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 19, twice: two Report to Client windows (batch 1, then batch 2) each have their own number,
+    ' so closing the first and then the second shows no error and leaves no in-use mark.
+    <Fact>
+    Public Sub TwoStrengthReportsCloseWithoutErrorAndLeaveNoInUseMark()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  Dim First = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Dim Second = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "2")
+                  Assert.NotSame(First, Second)
+                  First.Close()
+                  Second.Close()
+                  Assert.False(Shown("form_Closed"), String.Join(" | ", Messages))
+                  Assert.Equal("", GetSetting("Labbie", "CubeStrengthReportsNoLetterHead", "InUse", ""))
+                  Assert.Equal("", GetSetting("Labbie", "CubeStrengthReportsNoLetterHead2", "InUse", ""))
+              End Sub)
+    End Sub
+
 End Class
