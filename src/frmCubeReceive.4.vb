@@ -144,11 +144,11 @@ Partial Public Class frmCubeReceive
 #Region "Client, project and batch fields"
     Private Sub cboClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         ' Shows the client's projects; a client without projects is offered a new one.
-        If IsNothing(cboClient.SelectedValue) Then Exit Sub
-        ' Also while a batch loads, so that its project is found among its own client's.
-        Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
-        If fLoading Or Cursor.Current = Cursors.AppStarting Then Exit Sub
+        ' A batch loading (as the search opens it) finds its project among its own client's.
+        If fLoading And Not IsNothing(cboClient.SelectedValue) Then Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
+        If fLoading Or IsNothing(cboClient.SelectedValue) Or Cursor.Current = Cursors.AppStarting Then Exit Sub
         Me.txtClientIX.Text = Me.cboClient.SelectedValue
+        Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
         If fMoving Then Exit Sub
         If Me.cboProject.Items.Count > 0 Then
             cboProject.Enabled = True

@@ -444,14 +444,16 @@ Public Class CubeTests
                   AddBatchWithCube(Today)
                   AddSecondBatch(Today)
                   Dim Main = MyProject.Forms.MDImain
+                  ' (a report window left open by an earlier test keeps its mark: these windows take the next numbers)
+                  Dim Marks = Function() String.Join(",", From n In {"", "2", "3"} Select GetSetting("Labbie", "CubeStrengthReportsNoLetterHead" & n, "InUse", ""))
+                  Dim Before = Marks()
                   Dim First = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
                   Dim Second = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "2")
                   Assert.NotSame(First, Second)
                   First.Close()
                   Second.Close()
                   Assert.False(Shown("form_Closed"), String.Join(" | ", Messages))
-                  Assert.Equal("", GetSetting("Labbie", "CubeStrengthReportsNoLetterHead", "InUse", ""))
-                  Assert.Equal("", GetSetting("Labbie", "CubeStrengthReportsNoLetterHead2", "InUse", ""))
+                  Assert.Equal(Before, Marks())
               End Sub)
     End Sub
 
