@@ -57,10 +57,11 @@ Module modCommon
     ''' <summary>
     ''' Puts the window back where SaveWindowState left it: position, size and state. Without a
     ''' saved state the window takes State. A window without a number yet (FormNo 0) takes the
-    ''' first whose "InUse" mark is free, and the form keeps it for its later calls.
+    ''' first whose "InUse" mark is free, and the form keeps it for its later calls; a form that
+    ''' passes none is the one window of its kind.
     ''' </summary>
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
-                              Optional ByVal Key As String = "", Optional ByRef FormNo As Integer = 0)
+                              Optional ByVal Key As String = "", Optional ByRef FormNo As Integer = 1)
         If FormNo = 0 Then
             Do
                 FormNo += 1
