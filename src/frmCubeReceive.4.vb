@@ -144,12 +144,11 @@ Partial Public Class frmCubeReceive
 #Region "Client, project and batch fields"
     Private Sub cboClient_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         ' Shows the client's projects; a client without projects is offered a new one.
-        ' A batch loading (as the search opens it) finds its project among its own client's.
-        If fLoading And Not IsNothing(cboClient.SelectedValue) Then Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
-        If fLoading Or IsNothing(cboClient.SelectedValue) Or Cursor.Current = Cursors.AppStarting Then Exit Sub
-        Me.txtClientIX.Text = Me.cboClient.SelectedValue
+        If IsNothing(cboClient.SelectedValue) Or (Cursor.Current = Cursors.AppStarting And Not fLoading) Then Exit Sub
+        If Not fLoading Then Me.txtClientIX.Text = Me.cboClient.SelectedValue
+        ' Also while a batch loads (as the search opens it), so that it finds its project among its own client's.
         Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
-        If fMoving Then Exit Sub
+        If fLoading Or fMoving Then Exit Sub
         If Me.cboProject.Items.Count > 0 Then
             cboProject.Enabled = True
             cmdProjects.Enabled = True

@@ -62,17 +62,18 @@ Module modCommon
     ''' </summary>
     Public Sub SetWindowState(ByVal frm As Form, Optional ByVal State As FormWindowState = FormWindowState.Normal, _
                               Optional ByVal Key As String = "", Optional ByRef FormNo As Integer = 1)
+        Dim Mark As String = IIf(Key > "", Key, frm.Name) ' the "InUse" mark's section, with the number
         If FormNo = 0 Then
             Do
                 FormNo += 1
-            Loop While GetSetting("Labbie", WindowKey(IIf(Key > "", Key, frm.Name), FormNo), "InUse", "") > ""
+            Loop While GetSetting("Labbie", WindowKey(Mark, FormNo), "InUse", "") > ""
         End If
         Dim K As String = WindowKey(Key, FormNo)
         ' Every form passes through here (a child window first in ShowChildForm): its bindings work under Mono as in .NET.
         FormatBindings(frm)
         CheckStateBindings(frm)
         ' The form is open: its FormClosed handler deletes this "InUse" mark again.
-        SaveSetting("Labbie", WindowKey(IIf(Key > "", Key, frm.Name), FormNo), "InUse", "True")
+        SaveSetting("Labbie", WindowKey(Mark, FormNo), "InUse", "True")
         Dim Size As String = GetSetting("Labbie", frm.Name, "WindowSize" & K, "")
         Dim Saved As Integer = Val(GetSetting("Labbie", frm.Name, "WindowState" & K, CStr(CInt(State))))
         If Saved = FormWindowState.Minimized Then Saved = FormWindowState.Normal
