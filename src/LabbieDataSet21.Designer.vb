@@ -130,7 +130,7 @@ Partial Public Class LabbieDataSet2
             Me.columnSampleIX.AllowDBNull = false
             Me.columnSampleIX.MaxLength = 12
             Me.columnPrIX.AllowDBNull = false
-            Me.columnPrIX.Unique = true
+            Me.columnPrIX.Unique = false
             Me.columnPrIX.MaxLength = 10
         End Sub
         
