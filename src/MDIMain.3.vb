@@ -282,7 +282,7 @@ Partial Public Class MDImain
         Me.mnuFile.ImageTransparentColor = System.Drawing.SystemColors.ActiveBorder
         Me.mnuFile.Name = "mnuFile"
         Me.mnuFile.ShortcutKeyDisplayString = "Ctrl+L"
-        Me.mnuFile.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.L), System.Windows.Forms.Keys)
+        Me.mnuFile.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.mnuFile.Size = New System.Drawing.Size(35, 20)
         Me.mnuFile.Text = "&File"
         '
