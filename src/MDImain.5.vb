@@ -152,6 +152,7 @@ Partial Public Class MDImain
 			' The connection is closed before copying, so both copies are taken of a file this
 			' session is not writing to.
 			Ad.Close()
+			BackendOpen = False
 			ErrMsg = "Copying database " & DBPathFile & " to Backup " & DBName
 			Call LogSetStatus(0, ErrMsg, 0)
 			' The backup and the new database start as identical copies. Each one is then trimmed
