@@ -119,6 +119,7 @@ L1: 'SQLerror:
     End Sub
     Private Sub mnuHelpContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHelpContents.Click
         On Error GoTo L2
+        tmp = HelpFile
         Help.ShowHelp(Me, HelpFile)
         Exit Sub
 L0:
@@ -162,7 +163,7 @@ L1: 'HelpNofile:
     End Sub
 
     Private Sub mnuFileCloseForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileCloseForm.Click
-        ActiveMdiChild.Close()
+        If Not ActiveMdiChild Is Nothing Then ActiveMdiChild.Close()
     End Sub
     Private Sub mnuFileCloseAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileCloseAll.Click
         ' This closes whichever child is active until ActiveMdiChild is Nothing.
@@ -353,7 +354,7 @@ L1: 'HelpNofile:
         ' UNION drops rows that are identical in both halves, so each cube appears once.
         SQL = myFROM & " WHERE " & DueDate & " and LabTester IS NULL UNION "
         SQL = SQL & myFROM & " WHERE Cubes.BatchID IN (Select DISTINCT Cubes.BatchID FROM Cubes"
-        SQL = SQL & " WHERE " & DueDate & " and LabTester IS NULL) and Labtester <> Null"
+        SQL = SQL & " WHERE " & DueDate & " and LabTester IS NULL) and Labtester IS NOT NULL"
 
         frmReports.AnyReport = New frmReports
         frmReports.AnyReport.Text = "Cube Crushing Diary for Today"
@@ -384,9 +385,11 @@ L1: 'HelpNofile:
     End Sub
 
     Private Sub tsbHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHelp.Click
+        On Error GoTo L1
         Help.ShowHelp(Me, HelpFile)
         Exit Sub
 
+L1: 'HelpNofile:
         Hed = "Error in Sub tsbHelp_Click on " & Me.Name
         ErrMsg = ErrorToString() & vbLf & vbLf & HelpFile & " could not be opened."
         MsgBox(ErrMsg, CType(MsgBoxStyle.Exclamation, MsgBoxStyle), Hed)
