@@ -360,9 +360,9 @@ UpdtErrHand:
                 Select Case UpdateInterval
                     Case 0, 1 : UpdateApplication()
                     ' DateDiff by Day counts midnights crossed, not 24-hour spans. Checked Monday
-                    ' 23:00 and run Wednesday 00:01 gives 2, so it updates; any time Tuesday gives
-                    ' 1, so it does not.
-                    Case 2 : If DateDiff(DateInterval.Day, UpdtChkd, Now()) > 1 Then UpdateApplication()
+                    ' 23:00 and run Tuesday 00:01 gives 1, so it updates; any later time on Monday
+                    ' gives 0, so it does not.
+                    Case 2 : If DateDiff(DateInterval.Day, UpdtChkd, Now()) > 0 Then UpdateApplication()
                     ' Needs 7 or more midnights since the last recorded check.
                     Case 3 : If DateDiff(DateInterval.Day, UpdtChkd, Now()) > 6 Then UpdateApplication()
                     Case 4 ' Never
