@@ -115,7 +115,7 @@ L1:
             If tmp = "" Then
                 Msg = "Senders e-mail to fax address is not set." & vbLf
                 Msg = Msg & "Would you like to create it now?"
-                If MsgBoxResult.Yes = MsgBox(Msg, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Create sender e-mail to fax address?") Then
+                If MsgBoxResult.Yes = MsgBox(Msg, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Create sender e-mail to fax address?") Then
                     ' Limits the users form to the current user while it is open. The filter is
                     ' cleared afterwards so later opens show every user.
                     frmUsers.UsersBindingSource.Filter = "UserID=" & gUserID
@@ -128,7 +128,7 @@ L1:
                 If tmp = "" Then
                     Msg = "Senders e-mail address is not set." & vbLf
                     Msg = Msg & "Would you like to create it now?"
-                    If MsgBoxResult.Yes = MsgBox(Msg, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Create sender e-mail to fax address?") Then
+                    If MsgBoxResult.Yes = MsgBox(Msg, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Create sender e-mail to fax address?") Then
                         frmUsers.UsersBindingSource.Filter = "UserID=" & gUserID
                         frmUsers.ShowDialog()
                         frmUsers.UsersBindingSource.Filter = Nothing
@@ -296,6 +296,7 @@ L1:
 
     Private Sub mnuViewResetColumnWidths_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuViewResetColumnWidths.Click
         ' Child forms whose Name is not listed here are left unchanged.
+        If ActiveMdiChild Is Nothing Then Exit Sub
         Select Case ActiveMdiChild.Name
             Case "frmCubesBatches"
                 frmCubesBatches.ResetColumnWidths()
