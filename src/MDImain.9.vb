@@ -95,6 +95,11 @@ Partial Public Class MDImain
         Exit Sub
 
 ErrorHandler:
+        System.Windows.Forms.Cursor.Current = Cursors.Default
+        If Not DB Is Nothing Then
+            If (DB.State And ObjectStateEnum.adStateOpen) <> 0 Then DB.Close()
+            DB = Nothing
+        End If
         Hed = "Error in Sub mnuReportCubeList_Click in " & Name
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, Hed)
@@ -220,7 +225,9 @@ FieldDiagErr:
             MsgBox(Msg, MsgBoxStyle.Exclamation, "No File to Reconnect!")
             Exit Sub
         End If
-        Ad.Close()
+        If Not Ad Is Nothing Then
+            If (Ad.State And ObjectStateEnum.adStateOpen) <> 0 Then Ad.Close()
+        End If
         Ad = Nothing
         ' The old connection is released first so that the database is opened again on a fresh
         ' connection.
@@ -276,7 +283,7 @@ FieldDiagErr:
         gWhere = "DateDue<#" & VB6.Format(Today, "d mmmm yyyy") & "#"
         ' This ordering is kept in a shared variable, so it stays set for later reports that read
         ' it.
-        gAction = " Order by DateDue and CubeIX"
+        gAction = " Order by DateDue, CubeIX"
         gHeading = "Cubes Due " & VB6.Format(Today, "d mmmm yyyy")
         frmReports.AnyReport = New frmReports
         frmReports.AnyReport.Text = "Missed Cubes (cubes never tested)"

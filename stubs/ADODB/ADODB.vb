@@ -18,6 +18,11 @@ Namespace Global.ADODB
         adLockOptimistic = 3
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
     Public Class Connection
         Friend Db As OleDbConnection
         Public Property ConnectionString() As String = ""
@@ -37,6 +42,11 @@ Namespace Global.ADODB
         Public Sub Dispose()
             If Db IsNot Nothing Then Close()
         End Sub
+        Public ReadOnly Property State() As ObjectStateEnum
+            Get
+                Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
         ' Runs a statement; a row-returning one gives an open Recordset, as in ADO.
         Public Function Execute(ByVal CommandText As String, Optional ByRef RecordsAffected As Object = Nothing, Optional ByVal Options As Integer = -1) As Recordset
             Dim rs As New Recordset
