@@ -408,9 +408,9 @@ L0:
         Dim DBAdapter As New System.Data.OleDb.OleDbDataAdapter(SQL, ConStr)
         DBAdapter.Fill(Me.LabbieDataSet2.AsphaltBinder)
         DBAdapter = Nothing
-        fLoading = False
 
 L0:
+        fLoading = False
         Exit Sub
 L1:
         ErrMsg = ErrorToString() & vbLf & ErrMsg
