@@ -233,31 +233,43 @@ ErrorHandler:
         SumFlow = 0.0
         CntMar = 0
 
-        ' Unlike the first set, a second-set specimen that is unchecked or incomplete keeps
-        ' whatever stability text it already had.
+        ' As in the first set, a second-set specimen that is unchecked or incomplete has its
+        ' stability cleared.
         If chkGroup21.Checked = True And txtHeight21.Text > "" And txtLoadKN21.Text > "" And txtFlow21.Text > "" Then
             txtCorr21.Text = CalcMarshCorr(txtHeight21.Text)
             txtStab21.Text = CalcMarshall(txtCorr21.Text, txtLoadKN21.Text, txtFlow21.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab21.Text = ""
         End If
         If chkGroup22.Checked = True And txtHeight22.Text > "" And txtLoadKN22.Text > "" And txtFlow22.Text > "" Then
             txtCorr22.Text = CalcMarshCorr(txtHeight22.Text)
             txtStab22.Text = CalcMarshall(txtCorr22.Text, txtLoadKN22.Text, txtFlow22.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab22.Text = ""
         End If
         If chkGroup23.Checked = True And txtHeight23.Text > "" And txtLoadKN23.Text > "" And txtFlow23.Text > "" Then
             txtCorr23.Text = CalcMarshCorr(txtHeight23.Text)
             txtStab23.Text = CalcMarshall(txtCorr23.Text, txtLoadKN23.Text, txtFlow23.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab23.Text = ""
         End If
         If chkGroup24.Checked = True And txtHeight24.Text > "" And txtLoadKN24.Text > "" And txtFlow24.Text > "" Then
             txtCorr24.Text = CalcMarshCorr(txtHeight24.Text)
             txtStab24.Text = CalcMarshall(txtCorr24.Text, txtLoadKN24.Text, txtFlow24.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab24.Text = ""
         End If
         If chkGroup25.Checked = True And txtHeight25.Text > "" And txtLoadKN25.Text > "" And txtFlow25.Text > "" Then
             txtCorr25.Text = CalcMarshCorr(txtHeight25.Text)
             txtStab25.Text = CalcMarshall(txtCorr25.Text, txtLoadKN25.Text, txtFlow25.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab25.Text = ""
         End If
         If chkGroup26.Checked = True And txtHeight26.Text > "" And txtLoadKN26.Text > "" And txtFlow26.Text > "" Then
             txtCorr26.Text = CalcMarshCorr(txtHeight26.Text)
             txtStab26.Text = CalcMarshall(txtCorr26.Text, txtLoadKN26.Text, txtFlow26.Text, SumStab, SumFlow, CntMar)
+        Else
+            txtStab26.Text = ""
         End If
 
         If CntMar Then
