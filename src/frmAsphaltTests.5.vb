@@ -393,10 +393,11 @@ HandleErr:  ErrMsg = ErrorToString() & vbLf & ErrMsg
         ' earlier filter from staying on screen.
         LabbieDataSet2.AsphaltTests.Clear()
         LoadDataExt()
-        Exit Sub
+ExitProc:   Exit Sub
 
 HandleErr:  ErrMsg = ErrorToString()
             MsgBox(ErrMsg, vbExclamation, "Error in Sub LoadData in " & Me.Name)
+            Resume ExitProc
             Resume
     End Sub
 
