@@ -1157,6 +1157,7 @@ Partial Class frmAsphaltTests
         '
         'txtSDial21
         '
+        Me.txtSDial21.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AsphaltTestsBindingSource, "SDial1", True))
         Me.txtSDial21.Location = New System.Drawing.Point(208, 448)
         Me.txtSDial21.Name = "txtSDial21"
         Me.txtSDial21.RightToLeft = System.Windows.Forms.RightToLeft.No
