@@ -46,6 +46,7 @@ Public Class frmCheckBTemp
     Catch ex As Exception
       Msg = ex.Message & vbLf & "on " & ex.Source
       MsgBox(Msg, 16, "CubeBathTempsBindingNavigatorSaveItem_Click failed")
+      Exit Sub
     End Try
 
     Dirty = False
@@ -114,6 +115,7 @@ Public Class frmCheckBTemp
       Select Case MsgBox(Msg, Ans + 32, "Save Data Now?")
         Case MsgBoxResult.Yes
           SaveAll()
+          If Dirty AndAlso CanCancel Then Return True
         Case MsgBoxResult.Cancel
           Return True
       End Select
