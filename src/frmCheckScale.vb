@@ -82,6 +82,7 @@ Public Class frmCheckScale
         Catch ex As Exception
             Msg = ex.Message + vbLf + "on " + ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "ScaleChecksBindingNavigatorSaveItem_Click failed")
+            Exit Sub
         End Try
 
         Dirty = False
