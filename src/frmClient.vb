@@ -376,6 +376,8 @@ L1:
         End Try
 
         Me.Close()
+        ' Cancel in the closing prompt keeps the form open with its edits.
+        If Me.Visible And Me.DialogResult = DialogResult.None Then Exit Sub
         Me.Dispose()
         Me.ClientsBindingNavigatorSaveItem.Enabled = False
     End Sub
@@ -530,6 +532,7 @@ L1:
                 Msg = "Client '" & ClientIX & "' will be deleted, together with its"
                 ' Single quotes are doubled so a code containing one stays inside the SQL literal.
                 Where = " WHERE ClientIX='" & Replace(ClientIX, "'", "''") & "'"
+                Nr = QueryColumn("SELECT Count(*) FROM Invoices WHERE ClientIX=?", ClientIX)(0)
                 Msg = Msg & Statistics(Where)
                 Msg = Msg & vbLf
                 Msg = Msg & vbLf & "Do you really want to delete this Client?"
