@@ -109,10 +109,10 @@ ErrHandler:
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindNavAddNewItem.Click
         ' Whenever a new Row is added, Dirty is set True (and may already have been)
+        ' Save stays disabled until a cell value actually changes (unless earlier changes are
+        ' pending), so an added row left untouched cannot be saved on its own.
+        If Not Dirty Then BindNavSaveItem.Enabled = False
         Dirty = True
-        ' Save stays disabled until a cell value actually changes, so an added row left untouched
-        ' cannot be saved on its own.
-        BindNavSaveItem.Enabled = False
     End Sub
 
     Private Sub BindNavSaveItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BindNavSaveItem.Click
@@ -179,7 +179,7 @@ ErrHandler:
         If fLoading Then Exit Sub
         Msg = e.Exception.Message
         Msg &= vbLf & dgvComponents.Columns.Item(e.ColumnIndex).HeaderText
-        Msg &= " Value=" & dgvComponents.CurrentRow.Cells(e.ColumnIndex).Value
+        Msg &= " Value=" & dgvComponents.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
         MsgBox(Msg, MsgBoxStyle.Exclamation, "Data Grid Error trapped in Sub Grid_DataError")
     End Sub
 
