@@ -141,7 +141,7 @@ Partial Class frmCubeReceive
         If Me.BindNavSaveItem.Enabled Then
             e.Cancel = SaveAsk("Closing the Form")
         End If
-        Me.Dispose()
+        If Not e.Cancel Then Me.Dispose()
         Exit Sub
 ErrHandler:
         ErrMsg = ErrorToString()
@@ -185,8 +185,8 @@ ErrHandler:
                     Case "'"
                         ' Text between quotes is literal, and the scan jumps ahead so it is not
                         ' read as placeholders. With no later quote the scan stays where it is.
-                        I = ProjectFormat.IndexOf("'", Counter2 + 1)
-                        If I > 0 Then Counter2 = I
+                        I = ProjectFormat.IndexOf("'", Counter2)
+                        If I > 0 Then Counter2 = I + 1
                     Case "0"
                         ProjTag = "0"
                         ProjNoStart = Counter2
