@@ -65,9 +65,9 @@ Partial Public Class frmCubeReceive
                 ' the format is treated as A or P.
                 Select Case Mid(BatchFormat, Counter, 1)
                     Case "'"
-                        I = BatchFormat.IndexOf("'", Counter + 1)
-                        If I > 0 Then
-                            Counter = I
+                        I = BatchFormat.IndexOf("'", Counter)
+                        If I >= 0 Then
+                            Counter = I + 1
                         End If
                     Case "0"
                         'Numeric Increments
@@ -175,9 +175,9 @@ Partial Public Class frmCubeReceive
                 ErrMsg = "Working out Cube Reference: 1, Counter3=" & Counter3 & "/" & CubeFormat.Length
                 Select Case Mid(CubeFormat, Counter3, 1)
                     Case "'"
-                        I = CubeFormat.IndexOf("'", Counter3 + 1)
-                        If I > 0 Then
-                            Counter3 = I
+                        I = CubeFormat.IndexOf("'", Counter3)
+                        If I >= 0 Then
+                            Counter3 = I + 1
                         End If
                     Case "0"
                         CubeNoStart = Counter3
@@ -289,6 +289,7 @@ Partial Public Class frmCubeReceive
                 cboClient.SelectedValue, cboProject.SelectedValue, BatNum, BatMask)
 
 Done:
+        If Not IsNothing(o) Then o.Dispose()
         ErrMsg = ""
         Exit Sub
 
