@@ -19,6 +19,7 @@ Public Class frmCubeReg
 
         MDImain.mnuViewResetColumnWidths.Enabled = True
         MDImain.tsbSearch.Visible = True
+        MDImain.tsbSearch.Enabled = True
         modCommon.SetWindowState(Me, FormWindowState.Normal, "", myFormNo)
 
     End Sub
@@ -54,8 +55,12 @@ Public Class frmCubeReg
 
     Private Sub frmCubeReg_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Check to see if the dataset has changes and if so, ask to save?
-        Dim modifiedRecords As LabbieDataSet2.CubesDataTable = Me.LabbieDataSet2.Cubes.GetChanges(DataRowState.Modified)
+        Dim modifiedRecords As LabbieDataSet2.CubesDataTable = Nothing
         Try
+            Msg = "CubesBindingSource.EndEdit()"
+            Me.Validate()
+            Me.CubesBindingSource.EndEdit()
+            modifiedRecords = Me.LabbieDataSet2.Cubes.GetChanges()
             If Not modifiedRecords Is Nothing Then
                 CubesBindingNavigatorSaveItem.Enabled = False
                 Msg = "Do you want to save " & Plural(modifiedRecords.Count, " modified Record", "") & "?"
@@ -102,8 +107,13 @@ Public Class frmCubeReg
         ' reach Update.
         Me.Validate()
         Me.CubesBindingSource.EndEdit()
-        Me.CubesTableAdapter.Update(Me.LabbieDataSet2.Cubes)
-        CubesBindingNavigatorSaveItem.Enabled = False
+        Try
+            Me.CubesTableAdapter.Update(Me.LabbieDataSet2.Cubes)
+            CubesBindingNavigatorSaveItem.Enabled = False
+        Catch ex As Exception
+            Msg = ex.Message & vbLf & vbLf & "Data may not have been Saved!"
+            MsgBox(Msg, MsgBoxStyle.Critical, "CubesTableAdapter.Update failed")
+        End Try
 
     End Sub
 
