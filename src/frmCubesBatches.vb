@@ -100,8 +100,8 @@ ErrorHandler:
         masterDataGridView.RowHeadersWidth = 20
         detailsDataGridView.RowHeadersWidth = 20
 
-        masterDataGridView.Columns(2).Frozen = True
-        detailsDataGridView.Columns(2).Frozen = True
+        If masterDataGridView.Columns.Count > 2 Then masterDataGridView.Columns(2).Frozen = True
+        If detailsDataGridView.Columns.Count > 2 Then detailsDataGridView.Columns(2).Frozen = True
 
         SetColumnWidths(Me.Name, masterDataGridView, "71,68,79,74,115,115,109,102,115,99,579,80,109,59,100,96,93,85,77,46,95,89,58,76,72,59,71,78,82,87,86,93,73,105,94,72,77,81,52,104,90,115,91,65,62,464,55,82,57,48,73,87,76,66,61")
         SetColumnWidths(Me.Name, detailsDataGridView, "67,71,75,76,75,81,52,56,76,57,56,73,72,73,75,58,59,80,115,58")
