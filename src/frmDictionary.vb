@@ -103,6 +103,7 @@ HandleErr:
             Case MsgBoxResult.Retry
                 Resume
             Case MsgBoxResult.Ignore
+                If ErrMsg = "DictionaryTableAdapter.Update(LabbieDataSet2.Dictionary)" Then Resume ExitHere
                 Resume Next
         End Select
     End Sub
