@@ -56,7 +56,7 @@ Public Class frmHolidays
                 Case "DayOff?"
                     CoDayOff = Co
                     dgvHolidays.Columns(Co).HeaderText = "Day Off?"
-                Case "FixedDate"
+                Case "FixedDate?"
                     CoFDate = Co
                     dgvHolidays.Columns(Co).HeaderText = "Fixed Date"
                 Case "ModifiedBy"
@@ -109,9 +109,10 @@ Public Class frmHolidays
         Catch ex As Exception
             Msg = ex.Message & vbLf & "on " & ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "Save failed")
+            Exit Sub
         End Try
 
-        ' Dirty is cleared even when Update throws, so closing will not ask about a failed save.
+        ' Dirty is cleared only after Update succeeds, so closing still asks after a failed save.
         Dirty = False
         BindingNavigatorSaveItem.Enabled = False
     End Sub
@@ -133,11 +134,11 @@ Public Class frmHolidays
         cy = Year(CurDate)
         ' The holidate of the latest stored row is round-tripped through a "dd MMM yyyy" string
         ' and a date literal, dropping any time part before the Easter-based days are derived.
-        EM = CDate("#" & VB6.Format(F_easter_date(Year(CDate(CurDate))), "dd MMM yyyy") & "#")
+        EM = CDate("#" & VB6.Format(F_easter_date(Year(CDate(CurDate)) + 1), "dd MMM yyyy") & "#")
         GF = EM.AddDays(-2)
-        ' GF is two days before EM and FD four days after GF. If EM is 20 Apr, GF is 18 Apr and FD
-        ' is 22 Apr.
-        FD = GF.AddDays(4)
+        ' GF is two days before EM and FD three days after GF. If EM is 20 Apr, GF is 18 Apr and FD
+        ' is 21 Apr.
+        FD = GF.AddDays(3)
         ' This only goes ahead when the latest stored holiday is not in a year later than today's
         ' year.
         If cy > BY Then
@@ -202,6 +203,7 @@ Err_BindingNavigatorCopyHolidays_Click:
         Hed = "Error in Sub BindingNavigatorCopyHolidays_Click in " & Me.Name
         Msg = ErrorToString() & vbLf & ErrMsg
         MsgBox(Msg, MsgBoxStyle.Exclamation, Hed)
+        If Not RSDates Is Nothing AndAlso RSDates.State <> ADODB.ObjectStateEnum.adStateClosed Then RSDates.Close()
         Resume Exit_BindingNavigatorCopyHolidays_Click
         Resume
     End Sub
