@@ -282,6 +282,10 @@ ErrorHandler:
 			M = 0
 			With lstFields1
 				.Items.Clear()
+				lstFields2.Items.Clear()
+				For I = 1 To Flds
+					lstFields2.Items.Add(New VB6.ListBoxItem(Friendly(I), I))
+				Next I
 				TextField.TextFieldType = FileIO.FieldType.Delimited
 				TextField.SetDelimiters(",")
 				LogSetStatus(1, "Reading " & InPath)
@@ -314,11 +318,11 @@ ErrorHandler:
 									' the InStr positions bitwise, which is nonzero whenever any
 									' test hit. The first unused field wins, so a "New Rate"
 									' heading in Prices matches Rate (8) before New Rate (9).
-									If _
+									If L <> "" AndAlso ( _
 InStr(L, Mid(Field(I), 3)) Or _
 InStr(Field(I), L) Or _
 InStr(L, Friendly(I)) Or _
-InStr(Friendly(I), L) _
+InStr(Friendly(I), L)) _
 Then
 										' Friendly names already taken by an earlier column carry
 										' a "*" prefix, so each field is auto-assigned to at most
@@ -568,6 +572,15 @@ ErrorHandler:
 			Case Else
 				On Error GoTo ErrorHandler
 				OutPath = saveDlg1.FileName
+				C = 0
+				For I = 0 To lstFields1.Items.Count - 1
+					If VB6.GetItemData(lstFields1, I) Then C = C + 1
+				Next I
+				If C = 0 Then
+					Msg = "Please Select Fields to use, or Cancel."
+					MsgBox(Msg, MsgBoxStyle.Exclamation, "No Fields Chosen!")
+					GoTo Cleanup
+				End If
 				FileOpen(2, OutPath, OpenMode.Output)
 
 				C = 0
@@ -583,12 +596,6 @@ ErrorHandler:
 						C = C + 1
 					End If
 				Next I
-
-				' The file has already been written by now, holding just the table name.
-				If C = 0 Then
-					Msg = "Please Select Fields to use, or Cancel."
-					MsgBox(Msg, MsgBoxStyle.Exclamation, "No Fields Chosen!")
-				End If
 		End Select
 
 Cleanup:
@@ -677,7 +684,7 @@ ErrorHandler:
 
 		' LB_SETTABSTOPS lines up the mapped field after the tab in lstFields1; the stops are in
 		' dialog units.
-		Dim R As Integer = SendMessage(List1.Handle.ToInt32(), LB_SETTABSTOPS, UBound(iTab) + 1, iTab(1))
+		Dim R As Integer = SendMessage(List1.Handle.ToInt32(), LB_SETTABSTOPS, UBound(iTab), iTab(1))
 		List1.Refresh()
 	End Sub
 
