@@ -83,7 +83,6 @@ Partial Public Class frmInvoice
     Private Sub frmInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         On Error GoTo Err_
 
-        Me.Dispose()
         Me.DialogResult = DialogResult.OK
 
 Exit_:
@@ -95,6 +94,10 @@ Err_:
         MsgBox(Msg, MsgBoxStyle.Exclamation, Hed)
         Resume Exit_
         Resume
+    End Sub
+
+    Private Sub frmInvoice_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.Dispose()
     End Sub
 
     ''' <summary>
@@ -228,6 +231,7 @@ Err_:
 
         ' Open the connection.
         connection.Open()
+        Try
 
         ' Create a single new DataSet.
         InvoicesData = New DataSet()
@@ -274,7 +278,9 @@ Err_:
         InvoiceItemBindingSource.DataMember = "InvoiceRelation"
         ' The adapters keep this connection object; Fill and Update open and close it themselves
         ' when it is closed.
-        connection.Close()
+        Finally
+            connection.Close()
+        End Try
 
     End Sub
 
@@ -582,11 +588,11 @@ Err_:
     ''' </summary>
     Private Sub dgvInvItems_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dgvInvItems.Validating
         ' Confirm that the cell is not empty.
-        Dim Batch As Integer = txtInvNo.Text
+        Dim Batch As Integer = Val(txtInvNo.Text)
         If dgvInvItems.Rows.Count = 0 Then
             Exit Sub
         End If
-        If Not IsDBNull(dgvInvItems.Rows(0).Cells(0)) Then
+        If Not IsDBNull(dgvInvItems.Rows(0).Cells(0).Value) Then
             If Batch <> 0 Then
                 BatchID = Batch
             End If
