@@ -166,8 +166,8 @@ L1:
     ''' </summary>
     Private Sub cmdInvoiceNow_Click(sender As Object, e As EventArgs) Handles cmdInvoiceNow.Click
         'Check Invoices, set columns; assign refs; show Preview; ask to continue
-        Dim mycell As DataGridViewCell = dgvInvoices.CurrentRow.Cells(2)
         On Error GoTo L1
+        Dim mycell As DataGridViewCell = dgvInvoices.CurrentRow.Cells(2)
         If Not AreInvoiceItemsOnRightInvoices(True, True) Then GoTo L0
         Cursor.Current = Cursors.WaitCursor
         gSearchType = "Invoices"
@@ -329,7 +329,12 @@ L1:
 
     Private Sub cmdView_Click(sender As Object, e As EventArgs) Handles cmdView.Click
         InvoiceBindingSource.Filter = Nothing
-        getByAmounts(Me.txtFrom.Text, Me.txtTo.Text)
+        Try
+            getByAmounts(Me.txtFrom.Text, Me.txtTo.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Labbie Error in Sub cmdView_Click in " & Me.Name)
+            Exit Sub
+        End Try
         If InvoiceBindingSource.Count = 0 Then
             Msg = "No Invoices where found for your search criteria"
             MsgBox(Msg, MsgBoxStyle.Information, "Labbie Message")
@@ -433,6 +438,7 @@ L0:
 L1:
         Msg = ErrorToString()
         MsgBox(Msg, MsgBoxStyle.Exclamation, "Error in Sub GetData in " & Me.Name)
+        connection.Close()
         Resume L0
         Resume
     End Sub
@@ -468,6 +474,7 @@ L0:
 L1:
         Msg = ErrorToString()
         MsgBox(Msg, MsgBoxStyle.Exclamation, "Error in Sub getByAmounts in " & Me.Name)
+        connection.Close()
         Resume L0
         Resume
     End Sub
@@ -727,7 +734,7 @@ L1:
                             BatNoEnd = BatNoEnd - BatNoStart
                             BatNum = Mid(BatchFormat, BatNoStart, BatNoEnd)
                             BatMask = Replace(BatNum, "A", "[A-Z]")
-                            BatMask = Replace(BatMask, "#", "[0-9]")
+                            BatMask = Replace(BatMask, "0", "[0-9]")
                         Else
                             BatNoEnd = BatNoEnd - BatNoStart
                             Counter = Counter - 1
@@ -941,6 +948,7 @@ L1:
             SQL += " ON Invoices.InvNo = InvoiceItems.InvNo"
             SQL += " WHERE (" & ProjectFN & ".ClientIX<>Invoices.ClientIX OR " & ProjectFN & ".ProjectNo<>Invoices.ProjectNo)"
             SQL += " AND Invoices.DateSent Is Null AND Invoices_1.DateSent Is Null"
+            SQL += " AND Invoices_1.JobType=0" + Me.txtTestType.Text
             If Selected Then SQL += " AND Invoices.InvNo IN (" & Invoiceslist & ")"
             SQL += " GROUP BY InvoiceItems.InvID, Invoices.InvNo"
             SQL += " ORDER BY Invoices.InvNo,InvoiceItems.InvID"
