@@ -81,6 +81,13 @@ Friend Class frmLogin
 
             On Error GoTo L1
 
+            RS.Close()
+
+            InsertSQL = "INSERT INTO Users ([UserName], [Password], [Level], [Permission])"
+            InsertSQL = InsertSQL & " VALUES ('Administrator', 'labbie', 5, 'ALL')"
+
+            Ad.Execute(InsertSQL)
+
             If DBType <> "S" Then
                 Star = GetWildCard()
 
@@ -91,13 +98,6 @@ Friend Class frmLogin
                     MsgBox(Msg, MsgBoxStyle.Critical, "WildCards not accepted")
                 End If
             End If
-
-            RS.Close()
-
-            InsertSQL = "INSERT INTO Users ([UserName], [Password], [Level], [Permission])"
-            InsertSQL = InsertSQL & " VALUES ('Administrator', 'labbie', 5, 'ALL')"
-
-            Ad.Execute(InsertSQL)
 
             RS.Open(CheckSQL, Ad, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
 
@@ -113,6 +113,7 @@ Friend Class frmLogin
                     Msg = "This machine is not able to handle Access WildCards, therefore Labbie cannot run."
                     Msg = Msg & vbLf & "Please contact support@vendor.example for assistance."
 
+                    MsgBox(Msg, MsgBoxStyle.Critical, "WildCards not accepted")
                 End If
             End If
 
@@ -140,6 +141,9 @@ Friend Class frmLogin
                 Ad.Execute(InsertSQL)
 
             End If
+
+            RS.Close()
+            RS.Open("SELECT UserName, Password, [Level], Permission FROM Users ORDER BY UserName", Ad, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
 
         End If
 
@@ -583,6 +587,10 @@ L1:
                         SQL = SQL & EngDate(gProgDate, 0, 1)
                         SQL = SQL & ")"
 
+                        Ad.Execute(SQL)
+
+                        CheckForUpdates()
+
                     Else '(try to) update date record
 
                         '======================================================================
@@ -610,13 +618,13 @@ L1:
 
                         Ad.Execute(SQL)
 
-                        LogMessage(False, gUser & " Logged ON on " & Replace(PC, "''", "'", , , CompareMethod.Text))
-
-                        SQL = "UPDATE Users SET [Online?]=True, LoggedOn=" & EngDate(Now, 1, 1)
-                        SQL = SQL & ", [PC] = '" & PC & "'"
-                        SQL = SQL & " WHERE UserName='" & SQLQuotes(gUser) & "'"
-
                     End If
+
+                    LogMessage(False, gUser & " Logged ON on " & Replace(PC, "''", "'", , , CompareMethod.Text))
+
+                    SQL = "UPDATE Users SET [Online?]=True, LoggedOn=" & EngDate(Now, 1, 1)
+                    SQL = SQL & ", [PC] = '" & PC & "'"
+                    SQL = SQL & " WHERE UserName='" & SQLQuotes(gUser) & "'"
 
                     Ad.Execute(SQL)
 
