@@ -187,12 +187,18 @@ L1:
         If deletedRecords IsNot Nothing Then
             ErrMsg = "Updating deleted Prices"
             PricesTableAdapter.Update(deletedRecords)
+            For Each dr As DataRow In Me.LabbieDataSet2.Prices.Select("", "", DataViewRowState.Deleted)
+                dr.AcceptChanges()
+            Next
         End If
 
         If addedRecords IsNot Nothing Then
             ErrMsg = "Updating New Prices"
 
             PricesTableAdapter.Update(addedRecords)
+            For Each dr As DataRow In Me.LabbieDataSet2.Prices.Select("", "", DataViewRowState.Added)
+                dr.AcceptChanges()
+            Next
         End If
 
         If modifiedRecords IsNot Nothing Then
@@ -227,7 +233,8 @@ L1:
                 SQL = SQL & ", BillingCode='" & Replace(row.BillingCode, "'", "''") & "'"
 
                 On Error GoTo L1
-                SQL = SQL & " WHERE PrIX='" & Replace(row.PrIX, "'", "''") & "'"
+                SQL = SQL & ", PrIX='" & Replace(row.PrIX, "'", "''") & "'"
+                SQL = SQL & " WHERE PrIX='" & Replace(row("PrIX", DataRowVersion.Original), "'", "''") & "'"
                 Ad.Execute(SQL)
             Next
         End If
@@ -251,7 +258,7 @@ L0:
         Exit Sub
 L1:
         Msg = "Data cannot be Saved!" & vbLf & vbLf
-        Msg = ErrorToString() & vbLf & ErrMsg
+        Msg = Msg & ErrorToString() & vbLf & ErrMsg
         MsgBox(Msg, MsgBoxStyle.Exclamation, "Error in Sub SaveAll")
         Resume L0
         Resume 'for debugging
@@ -536,6 +543,7 @@ L1:
 
 L0:
         ' Both normal completion and an error reach this line, so the grid always reloads.
+        If Rs2 IsNot Nothing AndAlso Rs2.State <> ADODB.ObjectStateEnum.adStateClosed Then Rs2.Close()
         LoadData()
         Exit Sub
 L1:
