@@ -23,7 +23,7 @@ Public Class frmPrinterDialog
                 Msg = "Unknown Printer to set: '" & gWhere & "'"
                 Msg = Msg & vbLf & "Please report this Program Error to support@helpdesk.example!"
                 Msg = Msg & vbLf & "(Press Ctrl+Insert to put this message on the Clipboard)"
-                MsgBox("Unknown Printer to set!", MsgBoxStyle.Critical, "Program Error!")
+                MsgBox(Msg, MsgBoxStyle.Critical, "Program Error!")
         End Select
 
         lstPrinters.Items.Clear()
