@@ -38,7 +38,7 @@ Public Class frmProjectPrices
         On Error GoTo ErrHnd
         ' Commits any pending grid edit first, so it counts toward HasChanges.
         ProjectPricesBindingSource.EndEdit()
-        If Me.LabbieDataSet2.HasChanges Then Dirty = True
+        Dirty = Me.LabbieDataSet2.HasChanges
         ' True keeps the form open.
         e.Cancel = SaveAsk("Closing the Form", True)
 CleanUp:
@@ -252,7 +252,7 @@ ErrHnd:
 
     ''' <summary>
     ''' Returns True to cancel the caller's action. Style 3 is YesNoCancel and 4 is YesNo. When
-    ''' nothing is dirty, or on Yes or No, it returns False.
+    ''' nothing is dirty, on No, or on Yes with a successful save, it returns False.
     ''' </summary>
     Function SaveAsk(ByVal [Event] As String, ByVal CanCancel As Boolean) As Boolean
         'function returns true to cancel!
@@ -269,6 +269,7 @@ ErrHnd:
             Select Case MsgBox(Msg, MsgBoxStyle.Question + L, "Save Data Now?")
                 Case MsgBoxResult.Yes
                     SaveAll()
+                    If CanCancel AndAlso Me.LabbieDataSet2.HasChanges Then Return True
                 Case MsgBoxResult.Cancel
                     Return True
             End Select
