@@ -242,8 +242,8 @@ Partial Public Class frmProjects
             Msg = ex.Message + vbLf + "on " + ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "Update failed")
         End Try
-        ' Runs even when the close was cancelled.
-        DataIsDirty(False)
+        ' Runs only when the close goes ahead.
+        If Not e.Cancel Then DataIsDirty(False)
         SetStatus("Closed Projects form")
     End Sub
 
@@ -432,7 +432,8 @@ ErrorHandler:
                     ' ValidateProjectTxt returns True for a problem, so only False leads to a
                     ' save.
                     If Not ValidateProjectTxt() Then
-                        SaveProject()
+                        SaveAll()
+                        If LabbieDataSet2.HasChanges Then Return True 'cancel the closure, changes are still unsaved
                     Else
                         txtProject.Focus()
                         txtProject.Text = ""
@@ -478,6 +479,7 @@ ErrorHandler:
         ErrMsg = "Create delProjects before saving Projects" : Dim delProjects As LabbieDataSet2.ProjectsDataTable = LabbieDataSet2.Projects.GetChanges(DataRowState.Deleted)
         ErrMsg = "Create newProjects before saving Projects" : Dim newProjects As LabbieDataSet2.ProjectsDataTable = LabbieDataSet2.Projects.GetChanges(DataRowState.Added)
         ErrMsg = "Create modProjects before saving Projects" : Dim modProjects As LabbieDataSet2.ProjectsDataTable = LabbieDataSet2.Projects.GetChanges(DataRowState.Modified)
+        ErrMsg = "ProjectPricesTableAdapter.Update(deleted ProjectPrices)" : Me.ProjectPricesTableAdapter.Update(Me.LabbieDataSet2.ProjectPrices.Select("", "", DataViewRowState.Deleted))
         ErrMsg = "ProjectsTableAdapter.Update(delProjects)" : If Not delProjects Is Nothing Then ProjectsTableAdapter.Update(delProjects)
         ErrMsg = "ProjectsTableAdapter.Update(newProjects)" : If Not newProjects Is Nothing Then ProjectsTableAdapter.Update(newProjects)
         ErrMsg = "ProjectsTableAdapter.Update(modProjects)" : If Not modProjects Is Nothing Then ProjectsTableAdapter.Update(modProjects)
