@@ -24,6 +24,7 @@ Partial Public Class frmProjects
     Private Sub DataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgvProjectPrice.EditingControlShowing
         If dgvProjectPrice.CurrentCell.ColumnIndex = 0 Then
             Dim comboBox As ComboBox = CType(e.Control, ComboBox)
+            RemoveHandler comboBox.SelectionChangeCommitted, AddressOf Me.ComboBox_SelectedIndexChanged
             AddHandler comboBox.SelectionChangeCommitted, New EventHandler(AddressOf Me.ComboBox_SelectedIndexChanged)
         End If
     End Sub
@@ -38,9 +39,9 @@ Partial Public Class frmProjects
 
             dv = New DataView(bDataSet.Tables("PricesClientPrices"))
             ' The first price row whose PrIX matches the chosen item supplies the test and rate.
-            dv.RowFilter = "PrIX = '" & comboBox1.SelectedValue & "'"
-            If Not IsDBNull(dv(0).Item("Test")) Then TestCell.Value = dv(0).Item("Test").ToString
-            If Not IsDBNull(dv(0).Item("Rate")) Then PrIXCell.Value = dv(0).Item("Rate").ToString
+            dv.RowFilter = "PrIX = '" & Replace(Convert.ToString(comboBox1.SelectedValue), "'", "''") & "'"
+            If dv.Count > 0 AndAlso Not IsDBNull(dv(0).Item("Test")) Then TestCell.Value = dv(0).Item("Test").ToString
+            If dv.Count > 0 AndAlso Not IsDBNull(dv(0).Item("Rate")) Then PrIXCell.Value = dv(0).Item("Rate").ToString
             ' The user and time stamp the row whenever an item is picked.
             uCell.Value = gUser
             dCell.Value = Now
@@ -235,7 +236,7 @@ Err_Handler:
 
     Private Function FindRecord(ColumnName As String, ColumnName2 As String, Field1 As String, Field2 As String, YourBindingsource As BindingSource, Optional ToCount As Integer = 1) As Integer
         Try
-            If Field1 = "" Then Return Nothing
+            If Field1 = "" Then Return -1
             Dim i As Integer = 0, z As Integer
             ' ToCount trims rows off the end of the scan; with Count 10 and ToCount 2 only
             ' positions 0 to 8 are searched.
@@ -253,7 +254,7 @@ Err_Handler:
             Return z
         Catch ex As Exception
             MsgBox(ex.Message.ToString)
-            Exit Function
+            Return -1
         End Try
     End Function
 
@@ -360,7 +361,7 @@ Err_Handler:
         tmp = e.Exception.ToString()
         ' Invalid combo box values and missing ClientIX only go to the status line; every other
         ' grid error opens a message box.
-        If tmp = "System.ArgumentException: DataGridViewComboBoxCell value is not valid." Then
+        If tmp.StartsWith("System.ArgumentException: DataGridViewComboBoxCell value is not valid.") Then
             Msg = tmp & "  ColumnIndex=" & e.ColumnIndex
             Count += 1
             Txt = Count & ": " & Msg
