@@ -69,6 +69,8 @@ Fin:
         ' ErrMsg changes before the summary step, so an error from here on resumes at Xit instead
         ' of looping back to Fin.
         ErrMsg = "Re-loading the data into the ProjectPrices table"
+        If Not rs Is Nothing AndAlso (rs.State And ObjectStateEnum.adStateOpen) <> 0 Then rs.Close()
+        rs = Nothing
         dgvProjectPrice.Sort(dgvProjectPrice.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
         Msg = Plural(inserted, "Item was", "Items were") & " added from the Price List."
         ' DupNames begins with a comma; ",12,15" is shown as "12, 15".
@@ -196,6 +198,7 @@ Err:
         If nr <> 0 Then
             ' SQ2 keeps its WHERE clause and gains the FROM and JOIN in front of it.
             SQ2 = " FROM ProjectPrices INNER JOIN SampleTests ON ProjectPrices.PrIX = SampleTests.PrIX" & SQ2
+            nr = LookupInt("SELECT Count(SampleTests.PrIX)" & SQ2, 0)
             SQL = "SELECT DISTINCT ProjectPrices.PrIX" & SQ2 & " ORDER BY ProjectPrices.PrIX"
             tsts = ListValues(SQL)
             SQL = "SELECT DISTINCT SampleTests.SampleIX" & SQ2 & " ORDER BY SampleTests.SampleIX"
