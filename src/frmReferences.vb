@@ -205,6 +205,7 @@ Err_CustomizeDataGridCombo:
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         Call SaveWindowState(Me, "", 1)
         Call SaveAll()
+        If Me.LabbieDataSet2.HasChanges() Then Exit Sub
         Me.Close()
         ' Menus are rebuilt after closing, so they reflect the saved settings.
         MDImain.CustomiseMenus()
@@ -260,7 +261,7 @@ Err_SaveAll:
         For Pos As Integer = 1 To txtBatchFormat.Text.Length
             Select Case Mid(txtBatchFormat.Text, Pos, 1)
                 Case "'" 'Allow text between ' ' marks
-                    I = txtBatchFormat.Text.IndexOf("'", Pos + 1)
+                    I = txtBatchFormat.Text.IndexOf("'", Pos)
                     If I > 0 Then 'If no closing ' assume format argument
                         Pos = I + 1
                     End If
@@ -597,7 +598,7 @@ Err_dgvSamples_RowEnter:
     Private Sub dgvCostCentres_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvCostCentres.DataError
         Msg = e.Exception.Message
         Msg = Msg & vbLf & dgvCostCentres.Columns(e.ColumnIndex).HeaderText
-        Msg = Msg & " Value=" & dgvCostCentres.CurrentRow.Cells(e.ColumnIndex).Value
+        Msg = Msg & " Value=" & dgvCostCentres.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
         ' The numeric hint is added only when the exception text matches exactly.
         If e.Exception.Message = "Input string was not in a correct format." Then
             Msg = Msg + vbLf + "Data must be Numeric"
@@ -611,7 +612,7 @@ Err_dgvSamples_RowEnter:
     Private Sub dgvSamples_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvSamples.DataError
         Msg = e.Exception.Message
         Msg = Msg & vbLf & dgvSamples.Columns(e.ColumnIndex).HeaderText
-        Msg = Msg & " Value=" & dgvSamples.CurrentRow.Cells(e.ColumnIndex).Value
+        Msg = Msg & " Value=" & dgvSamples.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
         If e.Exception.Message = "Input string was not in a correct format." Then
             Msg = Msg + vbLf + "Data must be Numeric"
         End If
