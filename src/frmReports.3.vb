@@ -158,7 +158,7 @@ Partial Public Class frmReports
                     ' the selection formula should be there already...
                     ' but make the corrections NOW!
                     If InStr(gWheCR, "ClientIX") = 0 Then
-                        gWheCR += " AND {CubeBatches.ClientIX}='" & CurrentClientIX & "'"
+                        gWheCR += " AND {CubeBatches.ClientIX}='" & Replace(CurrentClientIX, "'", "''") & "'"
                     End If
                     If InStr(gWheCR, "ProjectNo") = 0 Then
                         gWheCR += " AND {CubeBatches.ProjectNo}=" & CurrentProjectNo
@@ -221,6 +221,7 @@ hell:
         Cursor.Current = Cursors.Default
         Exit Sub
 EH:
+        If connection IsNot Nothing AndAlso connection.State <> ConnectionState.Closed Then connection.Close()
         Hed = "Error in Sub DisplayCubeStrengthLetterHead in " & Me.Name
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, Hed)
@@ -344,6 +345,8 @@ EH:
         End If
     End Sub
 
+    Private AnyFailed As Boolean
+
     Public Sub ExportSelection()
         frmSendReports.cmdOK.Text = "Sending"
         frmSendReports.cmdOK.Enabled = False
@@ -352,6 +355,8 @@ EH:
         ' Resuming, InnerCounter is one-based and Position is zero-based, hence the minus one.
         If localFlag Then
             NaviBindingSource.Position = InnerCounter - 1
+        Else
+            AnyFailed = False
         End If
         Dim SuccessfullySent As Boolean
         ' Counter is one-based and runs from InnerCounter up to and including Count. If
@@ -378,6 +383,7 @@ EH:
             SuccessfullySent = SendEmailOrFax()
             If localFlag Then Exit Sub
             If SuccessfullySent = False Then
+                AnyFailed = True
                 Msg = "Report NOT " & eMailOrFax & "ed successfully!"
                 Msg += vbLf & "Abort this Process?"
                 Msg += vbLf & "(Click 'No' to try the next report)"
@@ -386,9 +392,9 @@ EH:
             NaviBindingSource.MoveNext()
             UpdateClientNme = ""
         Next Counter
-        ' Reflects only the last report. For example, if report 2 fails and the user clicks No,
-        ' then report 3 succeeds, the success message is still shown.
-        If SuccessfullySent Then
+        ' Shown only when every report was sent. For example, if report 2 fails and the user
+        ' clicks No, then report 3 succeeds, the success message is not shown.
+        If SuccessfullySent And Not AnyFailed Then
             MsgBox("Results to be " & eMailOrFax & "ed sent successfully!")
         End If
         ' change the buttons 
