@@ -91,8 +91,8 @@ Partial Public Class frmReports
                         ClientEmail = ClientEmail.Remove(0, 1) 'remove leading "0" in international dial code
                         Msg = tmp.Substring(I) 'Get country code
                         ClientEmail = Msg & ClientEmail
-                        tmp = Trim(Strings.Left(tmp, I - 1)) 'Get everything before "+"
                     End If
+                    tmp = Trim(Strings.Left(tmp, I - 1)) 'Get everything before "+"
                 End If
                 ClientEmail &= "@" & tmp
                 ' Spaces are removed only after the join, so spaces in the number and around the
@@ -210,8 +210,11 @@ myError:
         myCommand.CommandText = tmp
         myCommand.Connection = connection
         connection.Open()
-        myCommand.ExecuteNonQuery()
-        connection.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
 
     Public Sub SaveApproveSoil(ByVal ApprovingID As Integer)
@@ -232,8 +235,11 @@ myError:
         myCommand.CommandText = tmp
         myCommand.Connection = connection
         connection.Open()
-        myCommand.ExecuteNonQuery()
-        connection.Close()
+        Try
+            myCommand.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -287,7 +293,7 @@ myError:
                     gWhere &= " AND "
                 End If
                 gWhere &= "[ResultByEmail?]=True AND [EMailed?]=False AND [Approved?]=True"
-                SQL = "Select DISTINCT Cubes.BatchID FROM (CubeBatches INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID)"
+                SQL = "Select DISTINCT Cubes.BatchID FROM (CubeBatches INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID) WHERE " & gWhere
                 tmp = ListValues(SQL)
                 If tmp > "" Then
                     ' The mark button only flags the matching batches as sent after a Yes. No
@@ -312,13 +318,14 @@ myError:
             End If '----End of Create E-mail
             If frmSearch.chkFaxResults.Checked = True Then
                 SQL = "Select DISTINCT Cubes.BatchID FROM (CubeBatches INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID)"
-                ' The fax filter is appended to whatever gWhere the e-mail step left behind. After
-                ' an e-mail send that is the BatchID list, not gWherOld.
+                ' The fax filter is appended to the saved search filter, not to whatever gWhere
+                ' the e-mail step left behind.
+                gWhere = gWherOld
                 If gWhere > "" Then
                     gWhere &= " AND "
                 End If
                 gWhere &= "[ResultByFax?]=True AND [Faxed?]=False AND [Approved?]=True"
-                tmp = ListValues(SQL)
+                tmp = ListValues(SQL & " WHERE " & gWhere)
                 If tmp > "" Then
                     If frmSearch.clickedBtn.Name = "cmdPrintedMark" Then
                         SQL = "SELECT Count(BatchID) FROM CubeBatches WHERE " & gWhere
@@ -440,8 +447,11 @@ myError:
                     myCommand.CommandText = "UPDATE CubeBatches SET DateReported=Now()," & Sql1 & " WHERE " & gWhere
                     myCommand.Connection = connection
                     connection.Open()
-                    myCommand.ExecuteNonQuery()
-                    connection.Close()
+                    Try
+                        myCommand.ExecuteNonQuery()
+                    Finally
+                        connection.Close()
+                    End Try
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Labbie Error in Sub OperationSuccess")
                 End Try
