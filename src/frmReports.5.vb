@@ -16,6 +16,7 @@ Partial Public Class frmReports
         ListBox.DataSource = BlockedBindingSource
         ListBox.DisplayMember = "Client"
         myForm.ShowDialog()
+        myForm.Dispose()
     End Sub
 
     ''' <summary>
