@@ -445,6 +445,7 @@ Err_Renamed:
     Public Sub DisplayCubes()
 
         CubeBatchesTableAdapter.Connection.ConnectionString = ConStr
+        CubesTableAdapter.Connection.ConnectionString = ConStr
 
         CubesTableAdapter.Fill(LabbieDataSet2.Cubes)
 
