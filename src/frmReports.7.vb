@@ -30,7 +30,7 @@ Partial Public Class frmReports
             If PasExport > 0 Then
                 Msg = Msg & " and Export"
             Else
-                Msg = Msg & "and NOT export"
+                Msg = Msg & " and NOT export"
             End If
             If NaviBindingSource.Count = 1 Then
                 Msg = Msg & " it to file Now?"
@@ -202,8 +202,8 @@ Partial Public Class frmReports
                             BillCode = dataReader.GetValue(5).ToString
                         End If
                         BatchID = dataReader.GetValue(6).ToString 'JobID for Made Tests
-                        DateCast = dataReader.GetValue(7)
-                        DitInidto = dataReader.GetValue(8)
+                        If IsDBNull(dataReader.GetValue(7)) Then DateCast = Nothing Else DateCast = dataReader.GetValue(7)
+                        If IsDBNull(dataReader.GetValue(8)) Then DitInidto = Nothing Else DitInidto = dataReader.GetValue(8)
 
                         ' A working copy is used so that PasExtras stays whole for every row.
                         InvoiceFormat = PasExtras
@@ -295,7 +295,7 @@ Partial Public Class frmReports
             ' Others holds the debtors file path at this point.
             Msg = Msg & vbCrLf & "and written to file " & Others
         Else
-            Msg = Msg & "and NOT exported."
+            Msg = Msg & " and NOT exported."
         End If
         Msg = Msg & vbCrLf
         Msg = Msg & vbCrLf & "Invoice Preview will now close."
@@ -307,6 +307,7 @@ Partial Public Class frmReports
 TidyUpAndExit:
         ' Errors while closing are ignored so that they cannot re-enter BadDan.
         On Error Resume Next
+        If PasExport > 0 Then connection.Close()
         CloseCSVFiles()
         Exit Sub
 
