@@ -143,7 +143,7 @@ Partial Public Class frmReports
                 StatusBarSet("Columnar Soil Report: Getting Data - Sheet " & LoopCounter)
                 Ctr = 0
                 JobIX = 0
-                SheetSamples = SamplesL
+                SheetSamples = ""
                 ' Samples fill from index 1 to at most 6, so Samples(0) is never set by this loop.
                 Do While SamplesL > "" And Ctr < 6
                     Ctr += 1
@@ -164,6 +164,10 @@ Partial Public Class frmReports
                         End If
                     End If
                 Loop
+                For Ctr2 = 1 To Ctr
+                    SheetSamples &= "," & Samples(Ctr2)
+                Next
+                SheetSamples = Mid(SheetSamples, 2)
 
                 ' Option Compare Text makes this and the other string comparisons
                 ' case-insensitive.
@@ -227,6 +231,7 @@ Partial Public Class frmReports
                         "Desired TRH 14 Material,TRH 14 Material Type (1985),Desired COLTO Material,Limited COLTO Type of Material (1998)"
                     ColumnL = "AASHTO,Unified,FACT,Flakiness,ReqTRH14,TRH14,ReqCOLTO,COLTO"
                     'Before we add that table, let's get the COLTOType into SoilColumnarL for later calculation of the > 20 COLTO class. (SK3058)
+                    ClassSamples = ""
                     For Ctr2 = 0 To Ctr
                         If Samples(Ctr2) > "" Then ClassSamples = ClassSamples & ",'" & Replace(Samples(Ctr2), "'", "''") & "'"
                     Next
@@ -241,7 +246,7 @@ Partial Public Class frmReports
                     ' classification values read above.
                     SoilColumnarL = " † Limited COLTO uses only: Atterberg Limits (-0.425 mm fraction; not arithmetic mean), Nominal."
                     SoilColumnarL &= " Max Size, Grading Curve, Coarse Sand Ratio, Grading Modulus, Strength (CBR), and Swell." & vbCrLf
-                    If InStr(UninCl, "‡") <> 0 Then SoilColumnarL = "‡ Unified: If LL(oven dried) / LL(not dried) < 0.75 then use O-symbol (Organic Material)." & vbCrLf
+                    If InStr(UninCl, "‡") <> 0 Then SoilColumnarL &= "‡ Unified: If LL(oven dried) / LL(not dried) < 0.75 then use O-symbol (Organic Material)." & vbCrLf
                     If InStr(TRH, "*") <> 0 Then SoilColumnarL &= " * Subject to further testing as required by TRH14." & vbCrLf
                     If InStr(COLTO, "#") <> 0 Then SoilColumnarL &= " # COLTO: Max Size must be <= 2/3 of compacted layer thickness." & vbCrLf
                     If InStr(COLTO, "¥") <> 0 Then SoilColumnarL &= " ¥ COLTO: Treat with lime until pH > 10." & vbCrLf
@@ -291,6 +296,9 @@ Partial Public Class frmReports
                             ColumnL = Mid(ColumnL, 2)
                             ColumnHeader = Mid(ColumnHeader, 2)
                             DisplaySoilColumns(RealPass, LoopCounter, NewSheet, Ctr, JobIX, TableHeading, TableCols, ColumnL, ColumnHeader, Samples, False, TestIX, "")
+                        Else
+                            rs3.Close()
+                            rs3 = Nothing
                         End If
                         rs2.MoveNext()
                     Loop
@@ -372,6 +380,9 @@ Partial Public Class frmReports
                             ColumnL = Mid(ColumnL, 2)
                             ColumnHeader = Mid(ColumnHeader, 2)
                             DisplaySoilColumns(RealPass, LoopCounter, NewSheet, Ctr, JobIX, TableHeading, TableCols, ColumnL, ColumnHeader, Samples, False, TestIX, "")
+                        Else
+                            rs3.Close()
+                            rs3 = Nothing
                         End If
                         rs2.MoveNext()
                     Loop
