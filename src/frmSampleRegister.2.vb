@@ -240,11 +240,12 @@ Err_Handler:
 
         fLoading = True
 
-        ' SaveAsk's result becomes e.Cancel, so True keeps the form open. The prompt appears only
-        ' while the Save button is enabled, and form_Load starts it disabled.
-        If BindNavSaveItem.Enabled Then e.Cancel = SaveAsk("Closing the Form", False)
+        ' SaveAsk is True after Yes too, so the form stays open only while the Save button is still
+        ' enabled (a failed save). The prompt appears only while the Save button is enabled, and
+        ' form_Load starts it disabled.
+        If BindNavSaveItem.Enabled Then e.Cancel = SaveAsk("Closing the Form", False) AndAlso BindNavSaveItem.Enabled
 
-        Me.Dispose()
+        If Not e.Cancel Then Me.Dispose()
 
 Resume_Next:
 
@@ -361,7 +362,7 @@ Err_Handler:
             ErrMsg = "Filling DataSet using DataAdapter, GetData$ = " & GetData
             TempAdapter.Fill(dataset1, "SampleTest1")
 
-            For I = 0 To dataset1.Tables("SampleTest1").Rows.Count
+            For I = 0 To dataset1.Tables("SampleTest1").Columns.Count - 1
                 For Each r As DataRow In dataset1.Tables("SampleTest1").Rows
                     CheckBoxListTests.Items.Add(r(I))
                 Next
