@@ -35,7 +35,7 @@ Partial Public Class frmSampleRegister
         SampleFormat = LookupString("SELECT RefFormat FROM RefNumbers WHERE RefID=" & RefID)
         SampleResetEvery = LookupInt("SELECT ResetAt FROM RefNumbers WHERE RefID=" & RefID)
 
-        ' ResetAt of 0 counts as unset. Answering No is what supplies the YY/00000 default with a
+        ' ResetAt of 0 counts as unset. Answering No supplies the YY/00000 default with a
         ' reset of 1 and ends the loop.
         While SampleFormat = "" Or SampleResetEvery = Nothing
             Msg = "There is no Number Format set for Samples of type " & cboSampleRef.Text
@@ -46,6 +46,8 @@ Partial Public Class frmSampleRegister
             If MsgBox(Msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Labbie Warning in Sub ParseSampleFormat") = vbYes Then
                 Tab = cboSampleRef.Text
                 frmReferences.ShowDialog()
+                SampleFormat = LookupString("SELECT RefFormat FROM RefNumbers WHERE RefID=" & RefID)
+                SampleResetEvery = LookupInt("SELECT ResetAt FROM RefNumbers WHERE RefID=" & RefID)
             Else
                 SampleFormat = "YY/00000"
                 SampleResetEvery = 1
@@ -352,9 +354,9 @@ oops:
             ' Find tests
             For Itm = 0 To CheckBoxListTests.Items.Count - 1
                 PrIX = CheckBoxListTests.Items(Itm).Item(0)
-                CheckBoxListTests.SetItemChecked(Itm, (InStr(List, PrIX) > 0))
+                CheckBoxListTests.SetItemChecked(Itm, ListHas(List, CStr(PrIX)))
             Next
-            StatusBarSet("Refreshed CheckBoxList for Sample = " & Sample & " - " & Cnt & " Tests.")
+            StatusBarSet("Refreshed CheckBoxList for Sample = " & Sample & " - " & CheckBoxListTests.CheckedItems.Count & " Tests.")
         End If
 Done:
         fLoading = False
@@ -371,6 +373,13 @@ oops:
                 Resume Next
         End Select
     End Sub
+
+    Private Function ListHas(ByVal List As String, ByVal Item As String) As Boolean
+        For Each Part As String In Split(List, ",")
+            If Trim(Replace(Part, "'", "")) = Trim(Item) Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub CheckBoxListTests_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles CheckBoxListTests.ItemCheck
         If fLoading Then Exit Sub
