@@ -87,7 +87,6 @@ Partial Public Class frmSampleRegister
                             End If
                         End If
                 End Select
-                Counter2 = Counter2 + 1
             Next
             ' Measured while the client token is still widened, so Total2 counts real characters.
             ' It is 10 for "CCCCC-0000".
@@ -111,6 +110,7 @@ Partial Public Class frmSampleRegister
                 ' The project token is widened to the full project length, client part included,
                 ' so job positions count real characters.
                 ProjectRefSize = ProjectFormat.Length
+                ProjectFormat = Replace(ProjectFormat, ClientLength, "CCC")
                 ProjectLength = Strings.Left("PPPPPPPPPPPPPPPPPPPPPPP", ProjectRefSize)
                 ' With a 10-character project format, "PPP/000" becomes "PPPPPPPPPP/000", which
                 ' gives a job run that starts at 12 with length 3 and a Total of 14.
@@ -181,7 +181,6 @@ Partial Public Class frmSampleRegister
                             End If
                         End If
                 End Select
-                Counter = Counter + 1
             Next
             Total = JobFormat.Length
             ' The client token is put back before the project token, and both are restored only
@@ -251,7 +250,6 @@ Partial Public Class frmSampleRegister
                             End If
                         End If
                 End Select
-                Counter3 = Counter3 + 1
             Next
             SampleTotal = SampleFormat.Length
         Catch ex As Exception
@@ -271,8 +269,8 @@ Partial Public Class frmSampleRegister
         Projects.Open()
 
         'Need to handle error where no ClientIX and/or no ProjectNo
-        If IsNothing(cboClient.SelectedValue) Then Exit Sub
-        If IsNothing(cboProject.SelectedValue) Then Exit Sub
+        If IsNothing(cboClient.SelectedValue) Then GoTo ExitHand
+        If IsNothing(cboProject.SelectedValue) Then GoTo ExitHand
         ' OLE DB matches ? placeholders by position, not by name, so the parameters must be added
         ' in the same order as the placeholders.
         cmdCheck = New OleDbCommand("SELECT ProjectRef FROM Projects WHERE ClientIX=? AND ProjectNo=?", Projects)
@@ -308,6 +306,7 @@ Partial Public Class frmSampleRegister
         ' This relies on JobNoStart, JobNoEnd, JobNum and JobMask set by ParseJobFormat.
         txtOurRef.Text = RefOurJob(JobNoStart, JobNoEnd, JobFormat, JobResetEvery, dtpDateGotSamples.Value, cboClient.SelectedValue, cboProject.SelectedValue, JobNum, JobMask)
 ExitHand:
+        If Projects IsNot Nothing Then Projects.Close()
         ErrMsg = ""
         Exit Sub
 ErrHand:
