@@ -115,6 +115,7 @@ PROC_CONT2:
 
 PROC_CONT3:
         SaveSampleDetail()
+        If ErrMsg = "Aborted SaveSampleDetail" Then GoTo PROC_ERR
         GoTo PROC_CONT1
 
 PROC_ERR0:
@@ -273,6 +274,7 @@ PROC_ERR0:
         LogSetStatus(2, "Error in Sub SaveSampleDetail: " & ErrorToString)
 
         MsgBox(ErrorToString, vbExclamation, "Error in Sub SaveSampleDetail in " & Me.Name)
+        ErrMsg = "Aborted SaveSampleDetail"
         Resume PROC_ERR
     End Sub
 
@@ -393,7 +395,7 @@ PROC_ERR0:
         Msg = e.Exception.Message
         Msg = Msg & vbLf & dgvSamples.Columns(e.ColumnIndex).HeaderText
         Msg = Msg & " Value=" & dgvSamples.CurrentRow.Cells(e.ColumnIndex).Value
-        If Msg = "Input string was not in a correct format." Then
+        If e.Exception.Message = "Input string was not in a correct format." Then
             Msg = Msg & vbLf & "Data must be Numeric"
         End If
         MsgBox(Msg, vbExclamation, "Samples Data Grid Error trapped in Sub dgvSamples_DataError")
