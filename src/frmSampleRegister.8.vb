@@ -203,9 +203,9 @@ ErrHandler:
             tmp = Replace(tmp, "0", "%")
             tmp = Replace(tmp, " ", "")
             tmp = Replace(tmp, "'", Chr(34))
-            ' The pattern is formatted with Today, not with dtpDateMade, so any date parts in it
-            ' come from the current day.
-            tmp = VB6.Format(Today, tmp)
+            ' The pattern is formatted with dtpDateMade, so any date parts in it
+            ' come from the made date.
+            tmp = VB6.Format(dtpDateMade.Value, tmp)
             SQL = SQL & " AND SampleIX LIKE '" & Strings.Left(tmp, InStr(tmp & "%", "%")) & "'"
             ' The length must also match, so MAX only compares references of the same shape as the
             ' format. Longer ones with suffixes are skipped.
@@ -441,11 +441,11 @@ ErrHandler:
             Msg = Msg & vbLf & "Add the required tests to the list and then return here."
             MsgBox(Msg, MsgBoxStyle.Information, "No Tests to Copy!")
             '
-        ElseIf CheckBoxListTests.SelectedItems.Count = 0 Then
+        ElseIf CheckBoxListTests.CheckedItems.Count = 0 Then
             Msg = "There are no Tests Selected for this Sample!"
             Msg = Msg & vbLf & "Tick the required tests in the list and then copy again."
             Msg = Msg & vbLf & "(Remember, you can Duplicate a Sample with its tests)"
-            MsgBox(Msg, MsgBoxStyle.Information, "No Selected Tests to Copy!")
+            If TellUs Then MsgBox(Msg, MsgBoxStyle.Information, "No Selected Tests to Copy!")
             '
         Else
             For Itm = 0 To CheckBoxListTests.Items.Count - 1
@@ -486,7 +486,7 @@ ErrHandler:
             Msg = Msg & vbLf & "Tick the required tests in the list for one Sample,"
             Msg = Msg & vbLf & "then Click 'Copy Tests' and Paste again."
             Msg = Msg & vbLf & "Otherwise just Duplicate a Sample with its tests."
-            MsgBox(Msg, MsgBoxStyle.Information, "No Tests to Paste!")
+            If TellUs Then MsgBox(Msg, MsgBoxStyle.Information, "No Tests to Paste!")
         Else
             NotFound = ""
             tmp = CopyTests
