@@ -464,7 +464,7 @@ L1:
                 ' Only the Preview button limits the search to approved results. The print buttons
                 ' discard the output-channel conditions.
                 If clickedBtn.Name = "cmdOK" Then gWhere = gWhere & " AND [Approved?]=True" Else sWhereDateCondition = ""
-            Case "CubeStrength"
+            Case "CubeStrength", "CubeStrengthSearch"
                 ' Each ticked status is OR-ed in. With none ticked, status is not filtered.
                 If chkNoResultsYet.Checked Then sWhereDateCondition = sWhereDateCondition & " OR ([Printed?]=True AND [Approved?]=False AND [Rejected?]=False)"
                 If chkResultsNotApproved.Checked Then sWhereDateCondition = sWhereDateCondition & " OR ([Printed?]=False AND [Approved?]=False AND [Rejected?]=False)"
@@ -515,7 +515,7 @@ L1:
                         tmp = ListValues(SQL)
                         If tmp > "" Then gWhere = " AND BatchID IN (" & tmp & ")"
                     End If
-                    gWhere = Replace(gWhere, "CubeBatches.BatchID", "Cubes.BatchID")
+                    gWhere = Replace(gWhere, "CubeBatches.BatchID", "BatchID")
                 End If
             Case "Approve"
                 ' With explicit batch IDs, those batches show whatever their state. Otherwise only
@@ -538,8 +538,10 @@ L1:
         End If
         ' Drop the leading " AND " (5 characters). The heading below drops its leading ", " the
         ' same way.
-        gWhere = Trim(Mid(gWhere, 6))
-        gHeading = Mid(gHeading, 3)
+        If SearchType <> "Projects" Then
+            gWhere = Trim(Mid(gWhere, 6))
+            gHeading = Mid(gHeading, 3)
+        End If
         '--------------- Batch ID Searches before here
         If sWhereDate1 > "" Then
             ' sWhereDate1 holds cube- or sample-level conditions (cube dates, cube refs). These
@@ -616,6 +618,7 @@ L4:     SQL = ""
             Case "Invoices"
                 gWhere = Replace(gWhere, "CubeBatches.ClientIX", "Invoices.ClientIX")
                 gWhere = Replace(gWhere, "CubeBatches.ProjectNo", "Invoices.ProjectNo")
+                gWhere = Replace(gWhere, "[CubeBatches.DateSent]", "Invoices.[DateSent]")
                 SQL = "SELECT Invoices.InvNo, Invoices.ClientIX, Clients.Client, Projects.Project, Invoices.ProjectNo "
                 SQL = SQL & "FROM ((Invoices INNER JOIN Clients ON Invoices.ClientIX = Clients.ClientIX) "
                 SQL = SQL & "INNER JOIN Projects ON Invoices.ClientIX = Projects.ClientIX AND "
