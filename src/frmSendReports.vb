@@ -122,9 +122,13 @@ L1:
         Cmd.CommandText = "UPDATE Projects SET " & Field & "=? WHERE " & Nm
         Cmd.Parameters.AddWithValue("?", txtEmailAdd.Text)
         Cmd.Connection = Conn
-        Conn.Open()
-        Cmd.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            Conn.Open()
+            Cmd.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+            Cmd.Dispose()
+        End Try
         ' The saved address is handed back through gAction.
         gAction = txtEmailAdd.Text
     End Sub
