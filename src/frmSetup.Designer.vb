@@ -228,7 +228,7 @@ Partial Class frmSetup
         '
         Me.InvoiceNoteTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.SetupBindingSource, "InvoiceNote", True))
         Me.HelpProvider1.SetHelpKeyword(Me.InvoiceNoteTextBox1, "05.02 Setting Up your Company.htm")
-        Me.HelpProvider1.SetHelpNavigator(Me.InvoiceNoteTextBox1, System.Windows.Forms.HelpNavigator.TableOfContents)
+        Me.HelpProvider1.SetHelpNavigator(Me.InvoiceNoteTextBox1, System.Windows.Forms.HelpNavigator.Topic)
         Me.HelpProvider1.SetHelpString(Me.InvoiceNoteTextBox1, "Note to appear at the bottom of Invoices")
         Me.InvoiceNoteTextBox1.Location = New System.Drawing.Point(92, 124)
         Me.InvoiceNoteTextBox1.Multiline = True
