@@ -99,6 +99,7 @@ Partial Public Class frmTestAtterberg
             SumXFXsXs = LogTp1 * LogTp1 + LogTp2 * LogTp2 + LogTp3 * LogTp3
             ' Det is zero when all three tap counts are equal.
             Det = SumXs * SumXs - 3 * SumXFXsXs
+            If Tp1 = Tp2 And Tp2 = Tp3 Then txtLL.Text = "" : PlasticityIndex() : Exit Sub
             M = (SumXs * SumYs - 3 * SumXFXs) / Det
             C = (SumXs * SumXFXs - SumYs * SumXFXsXs) / Det
             ' The three-point result is rounded to a whole number, while the other branches keep 1
@@ -298,11 +299,12 @@ Err_Handler:
         ' Cleared first because Fill adds to the table's existing rows.
         LabbieDataSet2.Atterberg.Clear()
         LoadDataExt()
+L0:
         Exit Sub
 Err_Handler:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name)
-        Resume
+        Resume L0
     End Sub
 
     Public Sub LoadDataExt()
