@@ -643,7 +643,7 @@ ErrHandler: 'and trap any errors that happen
         Data = txtProcUse.Text
         ' The text is compared as a number: 3 and 2 pick those options, and any other number picks
         ' option 1.
-        Select Case Data
+        Select Case Val(Data)
             Case 3
                 optUseProc3.Checked = True
             Case 2
