@@ -236,7 +236,7 @@ Partial Public Class frmTestCBR
 Err_Renamed:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name)
-        Resume
+        Exit Sub
     End Sub
     ''' <summary>
     ''' Fills CBR without clearing it first. Called directly, it adds to the rows already loaded.
