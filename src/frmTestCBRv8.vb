@@ -77,9 +77,9 @@ Partial Public Class frmTestCBR
 
     Private Sub Compaction1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMassMouldWet1.Leave, txtMassMould1.Leave, txtMouldVol1.Leave
         If sender.name = "txtMouldVol1" Then
-            ' Anything under 100, including an empty box (Val gives 0), is taken as a possible
+            ' Anything under 100, except an empty or zero box (Val gives 0), is taken as a possible
             ' mould factor. Mould Volume = 100000 / factor, so a factor of 20 gives 5000.
-            If Val(sender.text) < 100 Then
+            If Val(sender.text) <> 0 And Val(sender.text) < 100 Then
                 Msg = sender.text & " is too small to be a Mould Volume."
                 ' should be mod factor - if mould volume, then mod factor could be between 2 & 20 (ml)
                 Msg = Msg & vbLf & "Is this a Mould Factor from which you want to calculate Mould Volume?"
@@ -159,6 +159,7 @@ Partial Public Class frmTestCBR
             txtWetDens1.Text = ""
             txtDryDens1.Text = ""
             txtPercComp1.Text = ""
+            txtCompacMOD.Text = ""
         Else
             ' WetMass holds the mould plus wet soil and DryMass the empty mould, so this
             ' difference is the soil alone.
@@ -173,6 +174,8 @@ Partial Public Class frmTestCBR
                 ' need Adjusted Moisture Content to find Dry Density
                 If Val(txtAMC.Text) <= 0 Then
                     txtDryDens1.Text = ""
+                    txtPercComp1.Text = ""
+                    txtCompacMOD.Text = ""
                     StatusBarSet("Moisture content (Previous Tab) is needed to Dry Density")
                 Else
                     ' Wet density is divided by (1 + moisture/100). For example 2000 at 10 % gives
@@ -185,6 +188,7 @@ Partial Public Class frmTestCBR
                     MDD = Val(txtMDD.Text)
                     If MDD <= 0 Then
                         txtPercComp1.Text = ""
+                        txtCompacMOD.Text = ""
                         StatusBarSet("MDD (Max Dry Density) is needed to calculate % Compaction")
                     Else
 
@@ -202,6 +206,11 @@ Partial Public Class frmTestCBR
                     End If
 
                 End If
+            Else
+                txtWetDens1.Text = ""
+                txtDryDens1.Text = ""
+                txtPercComp1.Text = ""
+                txtCompacMOD.Text = ""
             End If ' NB empty fields you get nothing
         End If
     End Sub
