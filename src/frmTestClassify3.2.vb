@@ -198,10 +198,9 @@ Partial Public Class frmTestClassify3
         If Msg = "" Then
             Addendum = AASHTO(Pass2, Pass425, Pass7475, LL, PI)
         Else
-            Msg = "Unable to Calculate AASHTO Classification & Group Index!"
-            Msg = Msg & vbLf & _
+            Msg = "Unable to Calculate AASHTO Classification & Group Index!" & vbLf & _
                   "% Passing is zero for" & _
-                   Mid(Msg, 4) & " sieve."
+                   Mid(Msg, 5) & " sieve."
             MsgBox(Msg, MsgBoxStyle.Exclamation, "Critical Grading Analysis Data Missing")
             Addendum = "No Sieve"
         End If
@@ -280,7 +279,7 @@ Partial Public Class frmTestClassify3
 
         Addendum = Unified(PI, LL, Pass4, Pass7475, D10, D30, D60, GType)
         txtUnified.Text = Addendum
-        TRH14Reason = SampleDescription
+        TRH14Reason = vbCrLf & SampleDescription
         AttLimits = ""
         COLTOAddendum = ""
         Material = ""
@@ -626,10 +625,12 @@ Partial Public Class frmTestClassify3
                             COLTOClassification = "G4 (26.5)"
                         Else
                             COLTOClassification = "FAIL"
-                            COLTOReason = vbNewLine & ReqColto & _
+                            COLTOReason = COLTOReason & vbNewLine & ReqColto & _
                                 " failed on Material=" & Material & _
                                 " and COLTO wanted Crushed Material"
                         End If
+                    Else
+                        COLTOClassification = "FAIL"
                     End If
                 Case "G4 (37.5 Crushed)"
                     If AttLims(COLTOReason, ReqColto, LL, PI, LS, 25, 6, 3) AndAlso _
@@ -642,10 +643,12 @@ Partial Public Class frmTestClassify3
                             COLTOClassification = "G4 (37.5)"
                         Else
                             COLTOClassification = "FAIL"
-                            COLTOReason = vbNewLine & ReqColto & _
+                            COLTOReason = COLTOReason & vbNewLine & ReqColto & _
                                 " failed on Material=" & Material & _
                                 " and COLTO wanted Crushed Material"
                         End If
+                    Else
+                        COLTOClassification = "FAIL"
                     End If
                 Case "G4 (Uncrushed)"
                     If AttLims(COLTOReason, ReqColto, LL, PI, LS, 25, 6, 3) AndAlso _
@@ -658,10 +661,12 @@ Partial Public Class frmTestClassify3
                             COLTOClassification = "G4"
                         Else
                             COLTOClassification = "FAIL"
-                            COLTOReason = vbNewLine & ReqColto & _
+                            COLTOReason = COLTOReason & vbNewLine & ReqColto & _
                                 " failed on Material=" & Material & _
                                 " and COLTO wanted Uncrushed Material"
                         End If
+                    Else
+                        COLTOClassification = "FAIL"
                     End If
                 Case "G5 (63 Uncrushed)", "G5 (53 Crushed)"
                     If ColtoG5(COLTOReason, ReqColto, Material, Pass63, Pass53, _
@@ -740,7 +745,7 @@ Partial Public Class frmTestClassify3
         End If  ' Chk for ReqColto = ""
 
         ' Warn if pH is under 6
-        If pH < 6 And (COLTOClassification <> "--" Or COLTOClassification <> "FAIL") And COLTOClassification.Contains("G") Then
+        If pH < 6 And (COLTOClassification <> "--" And Not COLTOClassification.StartsWith("FAIL")) And COLTOClassification.Contains("G") Then
             COLTOClassification = COLTOClassification & " ¥ "
         End If
         ' The crushed/uncrushed label appears only when Material is set and the COLTO text
@@ -764,7 +769,7 @@ Partial Public Class frmTestClassify3
         COLTOAddendum = "† Limited COLTO uses only: Atterberg Limits (-0.425 mm fraction; not arithmetic mean), Nominal" & vbCrLf
         COLTOAddendum = COLTOAddendum & " Max Size, Grading Curve, Coarse Sand Ratio, Grading Modulus, Strength (CBR), and Swell." & vbCrLf
         If InStr(txtUnified.Text, "‡", CompareMethod.Text) Then
-            COLTOAddendum = "‡ Unified: If LL(oven dried) / LL(not dried) < 0.75 then use O-symbol (Organic Material)." & vbCrLf
+            COLTOAddendum = COLTOAddendum & "‡ Unified: If LL(oven dried) / LL(not dried) < 0.75 then use O-symbol (Organic Material)." & vbCrLf
         End If
         ' Each marker in a result box adds its footnote line.
         If InStr(txtTRH14.Text, "*", CompareMethod.Text) Then
