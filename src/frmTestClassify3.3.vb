@@ -245,7 +245,7 @@ Partial Public Class frmTestClassify3
                         tmpSoilCls = "SM-SC"
                     End If
                 Else
-                    If Cu >= 4 And 1 <= Cc And Cc <= 3 Then
+                    If Cu >= 6 And 1 <= Cc And Cc <= 3 Then
                         If PI < 4 Or PI < Uc Then
                             tmpSoilCls = "SW-SM"
                         ElseIf PI > 7 And PI >= Uc Then
