@@ -76,7 +76,7 @@ Partial Public Class frmTestClassify3
         End If
         ' Either strength measure is enough, but Flakiness and Sand Equivalent must both pass. On
         ' success only "*" is appended to Cls and the function returns "".
-        If (FACTVal >= 110 Or ACVVal <= 35) And FlakeVal <= 35 And SandEqVal >= 30 Then 'Backgrounded OK
+        If (FACTVal >= 110 Or (ACV > "" And ACVVal <= 35)) And FlakeVal <= 35 And SandEqVal >= 30 Then 'Backgrounded OK
             Cls = Cls + "*"
         Else 'Not Backgrounded
             ' Cls is changed through ByRef. For example, "C2 (26.5)" becomes "C3 C2 (26.5)", and
@@ -234,7 +234,7 @@ PROC_EXIT:
             'Has crushing strength
             If Not COLTO_C(Stabilised, GClass) Then
                 StabWhy = "C-Classification failed."
-                StabWhy = " Could not find the G-Classification for the preceding Natural Sample that is needed to do the C-Classification."
+                StabWhy = StabWhy + " Could not find the G-Classification for the preceding Natural Sample that is needed to do the C-Classification."
                 GoTo PROC_EXIT
             End If
             If ColtoC1(G, StabWhy, GClass, LLtx, UCS100, UCS97) Then GoTo PROC_EXIT
@@ -322,13 +322,13 @@ PROC_ERR:
     'GM needed for sure in some classes
     'LL, PI, FACT wet and PassAfterDMI needed in some classes
     Private Function AttLims(ByRef Rsn As String, ByVal Gr As String, ByVal LL As Single, ByVal PI As Single, ByVal LS As Single, ByVal LL1 As Integer, ByVal PI1 As Integer, ByVal LS1 As Integer) As Boolean
-        ' The limits are exclusive: with LL1=25, an LL of exactly 25 fails. The first limit
+        ' The limits are inclusive: with LL1=25, an LL of exactly 25 passes. The first limit
         ' exceeded is the only one reported.
-        If LL >= LL1 Then
+        If LL > LL1 Then
             why = "LL=" & LL & " > " & LL1
-        ElseIf PI >= PI1 Then
+        ElseIf PI > PI1 Then
             why = "PI=" & PI & " > " & PI1
-        ElseIf LS >= LS1 Then
+        ElseIf LS > LS1 Then
             why = "LS=" & LS & " > " & LS1
         Else
             Return True
