@@ -69,9 +69,9 @@ Partial Public Class frmTestClassify3
         If CBR98 < 80 Then
             why = "CBR98=" & CBR98 & " < 80"
         ElseIf Swell > 0.2 Then
-            Rsn = Rsn & vbCrLf & "Swell=" & VB6.Format(Swell, "0.00") & "% > 0.2%"
+            why = "Swell=" & VB6.Format(Swell, "0.00") & "% > 0.2%"
         ElseIf Flakiness > 35 Then
-            Rsn = Rsn & "Flakiness Index > 35"
+            why = "Flakiness Index > 35"
         Else
             sgs = True
             Return sgs
@@ -131,15 +131,18 @@ ErrHand:
                 ' 99.5 gives "53 mm sieve=99.5 < 100%".
                 If Outside(Pas53000, 100, 100, why, "53 mm sieve") = False Then
                     COLTO = "G5 (53)"
+                Else
+                    GoTo failed
                 End If
             Else
                 If Outside(Pas63000, 100, 100, why, "63 mm sieve") = False Then
                     COLTO = "G5 (63)"
+                Else
+                    GoTo failed
                 End If
             End If
-            ' COLTO stays unchanged when the sieve test fails, so the result depends on the
-            ' incoming value. An empty COLTO returns False here without anything being added to
-            ' Rsn.
+            ' A failed sieve test goes to the failed label, so COLTO holds the sieve-qualified
+            ' G5 label here.
             Return COLTO > ""
         End If
 
@@ -296,11 +299,11 @@ ErrHand:
             End If
 
             ' A passing CBR93 changes COLTO to "G8 #", so the G9 block below is skipped. When
-            ' COLTO starts empty, a CBR93 below 10 goes to failed before the G9 test is reached.
+            ' COLTO starts empty, a CBR93 below 10 goes on to the G9 test.
             If COLTO = "G8" Or COLTO = "" Then
                 If CBR93 < 10 Then
                     why = "CBR93=" & CBR93 & "% < 10%"
-                    GoTo failed
+                    If COLTO = "G8" Then GoTo failed
                 Else
                     COLTO = "G8 #"
                 End If
