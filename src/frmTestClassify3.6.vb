@@ -50,7 +50,7 @@ Partial Public Class frmTestClassify3
                     CrushingStatus(Matl)
                 End If
 
-            Case "G5 (63 Uncrushed)", "G5 (53 Crushed)", "G6 (Uncrushed)", "G6 (63 Crushed)", "G7 (Uncrushed)", " G7 (75 Crushed)"
+            Case "G5 (63 Uncrushed)", "G5 (53 Crushed)", "G6 (Uncrushed)", "G6 (63 Crushed)", "G7 (Uncrushed)", "G7 (75 Crushed)", " G7 (75 Crushed)"
                 If RockGroup < 0 Then
                     MsgBox("Please select Rock Group to proceed", MsgBoxStyle.Exclamation, "Rock Group Missing")
                     Exit Function
@@ -58,7 +58,7 @@ Partial Public Class frmTestClassify3
                     MsgBox("Please enter 10% FACT(Wet) to proceed", MsgBoxStyle.Exclamation, "10% FACT(Wet) Missing")
                     Exit Function
                 Else
-                    CrushingStatus(Matl)
+                    Matl = CrushingStatus(Matl)
                 End If
 
             Case "G8", "G9"
