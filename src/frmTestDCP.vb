@@ -144,7 +144,7 @@ Err_Handler:
             e.Cancel = SaveAsk("Closing the Form", False)
         End If
 
-        Dispose()
+        If Not e.Cancel Then Dispose()
 
 Exit_Handler:
         Exit Sub
@@ -207,8 +207,8 @@ Err_Handler:
 
         With e.Row
             .Cells("SampleIX").Value = txtSampleIX.Text
-            ' Blow counts always step by 5, whatever NoBlows holds; after 15 the next row gets 20.
-            .Cells("TotalBlows").Value = PreviousTotalBlow + 5
+            ' Blow counts step by the blows per reading in NoBlows; with 5, after 15 the next row gets 20.
+            .Cells("TotalBlows").Value = PreviousTotalBlow + CInt(Val(txtNoBlows.Text))
         End With
         totalBlows = PreviousTotalBlow
 
@@ -429,12 +429,12 @@ Err_Handler:
             If CanCancel Then
                 Msg &= vbLf & "(Cancel to stop " & [Event] & ")"
                 Select Case MsgBox(Msg, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Save Data Now?")
-                    Case MsgBoxResult.Yes : SaveAsk = Not SaveAllOK() : SaveAsk = True
+                    Case MsgBoxResult.Yes : SaveAsk = Not SaveAllOK()
                     Case MsgBoxResult.Cancel : SaveAsk = True
                 End Select
             Else
                 Select Case MsgBox(Msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Save Data Now?")
-                    Case MsgBoxResult.Yes : SaveAsk = Not SaveAllOK() : SaveAsk = True
+                    Case MsgBoxResult.Yes : SaveAsk = Not SaveAllOK()
                 End Select
             End If
         End If
@@ -506,6 +506,11 @@ Err_Handler:
         CheckSamplesIX()
         tmp = ""
         For Each row As LabbieDataSet2.DCPReadingsRow In Me.LabbieDataSet2.DCPReadings
+            If row.RowState = DataRowState.Deleted Then
+                SQL = "DELETE FROM DCPReadings WHERE SampleIX='" & SQLQuotes(CStr(row("SampleIX", DataRowVersion.Original))) & "' AND TotalBlows = " & CStr(row("TotalBlows", DataRowVersion.Original))
+                Ad.Execute(SQL)
+                Continue For
+            End If
             ErrMsg = "Saving " & row.SampleIX
             If InStr(tmp, row.SampleIX) = 0 Then tmp &= vbLf & row.SampleIX
             ' SampleIX with TotalBlows identifies a reading. A second grid row with the same pair
@@ -598,6 +603,7 @@ Err_Handler:
                 countMod += 1
             End If
         Next
+        Me.LabbieDataSet2.DCPReadings.AcceptChanges()
 
         ' Any nonzero count adds a line.
         If countNew Then
@@ -634,8 +640,7 @@ Err_Handler:
     End Function
 
     Private Sub BindNavSaveItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindNavSaveItem.Click
-        SaveAllOK()
-        BindNavSaveItem.Enabled = False
+        If SaveAllOK() Then BindNavSaveItem.Enabled = False
     End Sub
 
     Private Sub BindingNavigatorMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveFirstItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMovePreviousItem.Click
@@ -782,7 +787,7 @@ Err_Handler:
         Hed = "Error in Sub cboSampleGoTo_SelectedIndexChanged in " & Me.Name
         Msg = ErrorToString()
         If Msg = "Column 'SampleIX' does not allow nulls." Then
-            Resume
+            Msg &= vbLf & "(Move to the LAST record and try again)"
         End If
         MsgBox(Msg, MsgBoxStyle.Exclamation + vbOKOnly, Hed)
         Resume Exit_Handler
