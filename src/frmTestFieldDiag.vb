@@ -165,7 +165,7 @@ Err_Save:
                 SQL = "SELECT Project FROM Projects INNER JOIN Jobs ON Projects.ClientIX=Jobs.ClientIX"
                 SQL &= " AND Projects.ProjectNo=Jobs.ProjectNo WHERE Jobs.JobID=" & txtJobIX.Text
                 txtProject.Text = LookupString(SQL)
-                Me.Text = MyTitle & " - Job:" & txtJobIX.Text
+                Me.Text = MyTitle & " - Job " & txtJobIX.Text & ": " & myFormNo & " - " & txtClient.Text & " " & txtProject.Text
             Case Else
                 Me.Text = MyTitle
         End Select
@@ -236,7 +236,7 @@ L1:
                 pbxDiagram.SizeMode = PictureBoxSizeMode.StretchImage
                 SetStatus("Picture Size Mode = Stretch Image")
             Case Else
-                Msg = "Unknown SizeMode = '" & cmdCopyPic.Text & "'"
+                Msg = "Unknown SizeMode = '" & cboSizeMode.Text & "'"
                 Msg &= vbLf & "Please report this Program Error to support@vendor.example!"
                 MsgBox(Msg, MsgBoxStyle.Exclamation, "Program Error in Sub cboSizeMode_SelectedIndexChanged")
         End Select
