@@ -47,7 +47,7 @@ Public Class frmTestGenData
         Dim daPrices As New OleDb.OleDbDataAdapter(SQL, ConStr)
         daPrices.Fill(LabbieDataSet2.Prices)
 
-        ErrMsg = " Loading Generic Results data"
+        ErrMsg = "Loading Generic Results data"
         Dim OffErr As String = "Please copy (use Ctrl+Insert) and forward the error"
         OffErr += " message along with the log file to developers at support@vendor.example"
         Me.GenResultsTableAdapter.Connection.ConnectionString = ConStr
@@ -499,10 +499,12 @@ bye2:
         fLoading = True
         LabbieDataSet2.GenResults.Clear()
         LoadDataExt()
+byeExit:
         Exit Sub
 bye:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name)
+        Resume byeExit
         Resume
 
     End Sub
