@@ -16,10 +16,10 @@ Partial Public Class frmTestHydro
         Dim ErrStr As String
         Dim L() As Double, M() As Double, C() As Double, D() As Double
         Dim Org() As Double, Etchl As String
-        Dim Skus(20) As Single, MinMax As Single
+        Dim Skus(Max(20, dgvHydroData.RowCount)) As Single, MinMax As Single
         Dim SdMin As Single, SdMax As Single, PMin As Single, PMax As Single
         Dim Tag As String, P() As Double
-        Dim Sf(20) As Single, Sifty As Single, Lus As Single
+        Dim Sf(Max(20, dgvHydroData.RowCount)) As Single, Sifty As Single, Lus As Single
         Dim IDia() As Single, IFiner() As Single, Sep As String
         Dim i As Integer, j As Integer, k As Integer, t As Integer, N As Integer
         Dim Dt As Double
