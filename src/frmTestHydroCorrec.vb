@@ -431,7 +431,7 @@ lblErr1:
         ElseIf x(1) = x(2) Then
             ' Two points at one temperature get a very large slope instead of dividing by zero.
             Slope = 999999999999999
-            a = x(1)
+            a = -Slope * x(1)
         Else
             Slope = (y(1) - y(2)) / (x(1) - x(2))
             a = y(1) - Slope * x(1)
