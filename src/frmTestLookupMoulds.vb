@@ -80,6 +80,7 @@ E1:
     End Sub
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         SaveDataChanges()
+        If Me.LabbieDataSet2.LookupMoulds.GetChanges() IsNot Nothing Then Exit Sub
 
         SaveColumnWidths(Me.Name, dgvMoulds)
         BindNavSaveItem.Enabled = False
