@@ -288,7 +288,7 @@ L1:
 
         ' Reruns the moisture and dry-density step on the results grid's current row so dry
         ' density follows a changed wet mass or volume.
-        dgvResults_CellEndEdit(sender, e)
+        dgvResults_CellEndEdit(sender, New System.Windows.Forms.DataGridViewCellEventArgs(dgvResults.Columns("MassTin").Index, e.RowIndex))
 
 
 L0:
@@ -434,6 +434,12 @@ L3:
         ErrMsg = "MODdataBindingSource1.EndEdit"
         MDDdataBindingSource1.EndEdit()
 
+        ' Updating a changed header also accepts its MODdata rows, so the % Water each row was
+        ' loaded with is kept first.
+        Dim LoadedPercWater As New Dictionary(Of Labbie.LabbieDataSet2.MODdataRow, Object)
+        For Each MODD As Labbie.LabbieDataSet2.MODdataRow In LabbieDataSet2.MODdata
+            If MODD.RowState = System.Data.DataRowState.Modified Then LoadedPercWater(MODD) = MODD("PercWater", System.Data.DataRowVersion.Original)
+        Next
         ErrMsg = "MODsTableAdapter.Update"
         ' Header rows go through the table adapter; detail rows below are written with hand-built
         ' SQL instead.
@@ -444,14 +450,22 @@ L3:
         ' Every row loaded in MODdata is written, not only changed ones, so the counts report rows
         ' sent rather than rows edited.
         For Each MODD As Labbie.LabbieDataSet2.MODdataRow In LabbieDataSet2.MODdata
+            If MODD.RowState = System.Data.DataRowState.Deleted Then
+                ErrMsg = "Deleting a % Water row"
+                SQL = "DELETE FROM MODdata WHERE SampleIX='" & SQLQuotes(MODD("SampleIX", System.Data.DataRowVersion.Original)) & "' AND PercWater=" & MODD("PercWater", System.Data.DataRowVersion.Original)
+                Ad.Execute(SQL)
+                Continue For
+            End If
+            Dim OldPercWater As Object = MODD.PercWater
+            If LoadedPercWater.ContainsKey(MODD) Then OldPercWater = LoadedPercWater(MODD)
 
             ErrMsg = "Saving " & MODD.SampleIX & " " & MODD.PercWater & " % Water"
 
             If InStr(tmp, MODD.SampleIX) = 0 Then tmp &= vbLf & MODD.SampleIX & " % Water:"
             tmp &= " " & MODD.PercWater
-            ' Detail rows are matched on SampleIX and PercWater only. Changing PercWater therefore
-            ' saves a new row under the new value and leaves the old one in place.
-            SQL = "SELECT SampleIX FROM MODdata WHERE SampleIX='" & SQLQuotes(MODD.SampleIX) & "' AND PercWater=" & MODD.PercWater
+            ' Detail rows are matched on SampleIX and the PercWater they were loaded with, so a
+            ' changed PercWater updates the existing row.
+            SQL = "SELECT SampleIX FROM MODdata WHERE SampleIX='" & SQLQuotes(MODD.SampleIX) & "' AND PercWater=" & OldPercWater
             If LookupString(SQL) = "" Then
                 tmp &= "N"
                 SQL = "INSERT INTO MODdata (SampleIX, PercWater, [Use?], Mould, MassMould, MassMouldWet, MassWet, MouldVol, WetDens, TinNo, MassTinWet, MassTinDry, MassTin, MC, HygroM, [Use4Avg?], HygroCorr, Moist, DryDens)"
@@ -489,6 +503,7 @@ L3:
                 tmp &= "U"
                 SQL = "UPDATE MODdata SET "
                 SQL &= "[Use?]=" & MODD._Use_ & ","
+                SQL &= "PercWater=" & MODD.PercWater & ","
                 On Error Resume Next
                 If IsDBNull(MODD.Mould) Then SQL &= "Mould=Null," Else SQL &= "Mould='" & SQLQuotes(MODD.Mould) & "',"
                 If IsDBNull(MODD.MassMould) Then SQL &= "MassMould=Null," Else SQL &= "MassMould=" & MODD.MassMould & ","
@@ -507,11 +522,12 @@ L3:
                 If IsDBNull(MODD.Moist) Then SQL &= "Moist=Null," Else SQL &= "Moist=" & MODD.Moist & ","
                 If IsDBNull(MODD.DryDens) Then SQL &= "DryDens= Null" Else SQL &= "DryDens=" & MODD.DryDens
                 On Error GoTo L1
-                SQL &= " WHERE SampleIX='" & SQLQuotes(MODD.SampleIX) & "' AND PercWater=" & MODD.PercWater
+                SQL &= " WHERE SampleIX='" & SQLQuotes(MODD.SampleIX) & "' AND PercWater=" & OldPercWater
                 Ad.Execute(SQL)
                 iMod += 1
             End If
         Next
+        LabbieDataSet2.MODdata.AcceptChanges()
 
         If iNew Then Msg &= vbLf & "Saved " & Plural(iNew, "New Row")
         If iMod Then Msg &= vbLf & "Saved " & Plural(iMod, "Modified Row")
@@ -578,6 +594,7 @@ L1:
                         End If
                     Else
                         If txtSampleIX.Text = "" Then MDDsBindingSource.CancelEdit()
+                        If (BindNavSaveItem.Enabled OrElse LabbieDataSet2.MODdata.GetChanges() IsNot Nothing) AndAlso Not SaveAllOK() Then Exit Sub
                         gWhere = "SampleIX='" & SQLQuotes(GoSampleIX) & "'"
                         ' LoadDataExt adds this sample's header to those already loaded but clears
                         ' MODdata, so only this sample's details stay in the dataset.
@@ -710,12 +727,13 @@ L1:
             Dim fMC As Single
             N = 0
             For I = 1 To Points
-                ' Only ticked rows with a nonzero MC are plotted. An unticked row adds to M, while
-                ' a ticked row with a blank or zero MC is dropped without notice.
+                ' Only ticked rows with a nonzero MC and a dry density are plotted. An unticked row
+                ' adds to M, while a ticked row with a blank or zero MC, or a blank dry density, is
+                ' dropped without notice.
                 If dgvResults.Rows(I - 1).Cells("Use?").Value Then
                     If Not IsDBNull(dgvResults.Rows(I - 1).Cells("MC").Value) Then
                         fMC = dgvResults.Rows(I - 1).Cells("MC").Value
-                        If fMC <> 0 Then
+                        If fMC <> 0 AndAlso Not IsDBNull(dgvResults.Rows(I - 1).Cells("DryDens").Value) Then
                             N = N + 1
                             Pts(N) = fMC
                             Rs(N) = dgvResults.Rows(I - 1).Cells("DryDens").Value
@@ -880,6 +898,7 @@ L0:
         fLoading = False
 
 L0:
+        fLoading = False
         Exit Sub
 L1:
         ErrMsg = ErrorToString() & vbLf & ErrMsg
