@@ -264,7 +264,7 @@ L1:     Hed = "Error in Sub cboSampleGoTo_SelectedIndexChanged in " & Me.Name.To
         CtlValue = sender.ToString()
     End Sub
 
-    Private Sub Leaving(ByVal sender As Object, ByVal e As EventArgs) Handles txtPass02000.Leave, txtPass00425.Leave, txtPass00425.Leave, txtRet00250.Leave, txtRet00150.Leave, txtRet00075.Leave
+    Private Sub Leaving(ByVal sender As Object, ByVal e As EventArgs) Handles txtPass02000.Leave, txtPass00425.Leave, txtRet00425.Leave, txtRet00250.Leave, txtRet00150.Leave, txtRet00075.Leave
         Debug.Print("Leaving " & sender.ToString)
         Recalc(True)
     End Sub
@@ -369,6 +369,7 @@ L2:     Hed = "Error in Sub Recalc in " & Me.Name.ToString
         txtSS00250.Text = ""
         txtSS00150.Text = ""
         txtSS00075.Text = ""
+        txtSSPan.Text = ""
         txtSM00425.Text = ""
         txtSM00250.Text = ""
         txtSM00150.Text = ""
@@ -377,6 +378,7 @@ L2:     Hed = "Error in Sub Recalc in " & Me.Name.ToString
         txtPass00250.Text = ""
         txtPass00150.Text = ""
         txtPass00075.Text = ""
+        txtGM.Text = ""
     End Sub
 
     Private Sub cmdGetSieve_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdGetSieve.Click
