@@ -470,7 +470,7 @@ Err_:
         If txtRet13200.Text = "" And PercPass(6) > 0.999 And PercPass(7) < 1 Then txtPass13200.Text = "100"
         If txtRet04750.Text = "" And PercPass(7) > 0.999 And PercPass(8) < 1 Then txtPass04750.Text = "100"
         If txtRet02000.Text = "" And PercPass(8) > 0.999 And PercPass(9) < 1 Then txtPass02000.Text = "100"
-        If txtRet00425.Text = "" And PercPass(9) > 0.999 And PercPass(10) < 1 Then txtPass00425.Text = "100"
+        If txtRet00425.Text = "" And PercPass(9) > 0.999 And PercPass(11) < 1 Then txtPass00425.Text = "100"
 
         If txtRetPan.Text > "" Then
             ' Warn of significant deviations in Total mass.
@@ -673,12 +673,13 @@ Err_:
         fLoading = True
         LabbieDataSet2.Sieve.Clear()
         LoadDataExt()
+Exit_Err_:
         Exit Sub
 
 Err_:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name)
-        Resume
+        Resume Exit_Err_
     End Sub
     Sub LoadDataExt()
         On Error GoTo Err_
