@@ -216,6 +216,8 @@ Err_Handler:
                         ' The row position is looked up again after the fill, because the new rows
                         ' change the list.
                         UCSBindingSource.Position = UCSBindingSource.Find("SampleIX", mySample)
+                        ' This clears the averages and the graph, which belong to the previous record.
+                        BindingNavigatorMove(sender, e)
                     End If
                 End If
 
@@ -223,6 +225,8 @@ Err_Handler:
                 'make sure we don't add a blank record.
                 If txtSampleIX.Text = "" Then UCSBindingSource.CancelEdit()
                 UCSBindingSource.Position = NewRowIX
+                ' This clears the averages and the graph, which belong to the previous record.
+                BindingNavigatorMove(sender, e)
             End If
         End If
 Exit_Sub:
@@ -458,6 +462,10 @@ Err_Handler:
             ' Slope of log10(strength) against compaction. For example, 1000 kPa at 100% and 100
             ' kPa at 90% give (3 - 2) / (100 - 90) = 0.1 per percent. If both averaged compactions
             ' are equal, the divisor is zero.
+            If myCpc1 = myCpc2 Then
+                MsgBox("MOD and Proctor Compactions must be different.", MsgBoxStyle.Exclamation, "Can't Calculate.")
+                Exit Sub
+            End If
             myBIN = (myMOD - myPRO) / (myCpc1 - myCpc2)
             ' Intercept, so the line passes through the MOD point. With the numbers above, 3 - 0.1
             ' * 100 = -7, and 95% gives 10 ^ (9.5 - 7), about 316 kPa.
