@@ -129,6 +129,7 @@ Public Class frmUsers
                 Msg = Msg & vbLf & "at: " & ex.InnerException.Source
             End If
             MsgBox(Msg, MsgBoxStyle.Critical, "Saved failed")
+            Exit Sub
         End Try
 
         Dirty = False
@@ -175,7 +176,9 @@ Public Class frmUsers
 
     End Function
 
-    Private Sub ChangedText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserNameTextBox.ModifiedChanged, UserIDTextBox.ModifiedChanged, cboDefReport.Click, PasswordTextBox.ModifiedChanged, cboLevels.Click
+    Private Sub ChangedText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserNameTextBox.ModifiedChanged, UserIDTextBox.ModifiedChanged, cboDefReport.Click, PasswordTextBox.ModifiedChanged, cboLevels.Click, _
+            txtSenderAdd.ModifiedChanged, txtCC.ModifiedChanged, txtBCC.ModifiedChanged, rchEmailSig.ModifiedChanged, txtSupplierDomain.ModifiedChanged, txtSignaturetxt.ModifiedChanged, _
+            cboNotification.Click, cboPrinted.Click, cboFaxPrinter.Click, cboElectronic.Click, cboFileCopy.Click, cboStartUpForm.Click, chkSupCvrSheet.Click
 
         UsersBindingNavigatorSaveItem.Enabled = True
         Dirty = True
@@ -229,8 +232,8 @@ Public Class frmUsers
     End Sub
 
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
-        EnableControls(False)   'disable until Password and Level are entered
         ActivateAll()
+        EnableControls(False)   'disable until Password and Level are entered
     End Sub
 
     Private Sub LevelComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboLevels.SelectedIndexChanged
