@@ -180,7 +180,7 @@ Module modPlotting
                 ' Any run of keywords before the next number is handled here. Text takes four more
                 ' tokens: the text, x, y and the justification (0 left, 1 centre, anything else
                 ' right).
-                While Not IsNumeric(Pt)
+                While Not IsNumeric(Pt) And (Pt > "" Or PlotVals > "")
                     Txt = ""
                     Select Case Pt
 
@@ -504,7 +504,7 @@ L0:
         pbx.Image = bmp
         Exit Sub
 L1:
-        Msg = ErrorToString() & ControlChars.Lf & ErrMsg
+        Msg = ErrorToString() & ControlChars.Lf & ErMsg
         MsgBox(Msg, MsgBoxStyle.Exclamation, "Error in Sub DrawChartSplines")
         Resume L0
         Resume
@@ -588,8 +588,10 @@ L1:
 
 L0:
         ErMsg = ""
+        On Error Resume Next
         PenLine.Dispose()
         PenInter.Dispose()
+        PenGrey.Dispose()
         gfx.Dispose()
 
         pbx.Image = bmp
@@ -703,6 +705,7 @@ L1:
 
 L0:
         ErMsg = ""
+        On Error Resume Next
         PenLine.Dispose()
         PenMax.Dispose()
         gfx.Dispose()
@@ -1258,7 +1261,7 @@ L1:
         sf.Alignment = StringAlignment.Center
 
         Y2 = ScaleY(Ymin - 2.2 * HtScal)
-        gfx.DrawString(Label, FontTitles, Brushes.Black, ScaleX((Xmax + Xmin) / 2), Y2, sf)
+        gfx.DrawString(Label, FontTitles, Brushes.Black, ScaleX(CSng((Math.Log10(Xmax) + Math.Log10(Xmin)) / 2)), Y2, sf)
 
         'Calculate TIC! spacing
         ErMsg = "Calculate X-Axis Tic! spacing"
@@ -1705,7 +1708,10 @@ L1:
         'Returns Length in Pixels.
         'Can change Font and TextHeight!!!!
 
-        Dim dime As SizeF = Control.CreateGraphics().MeasureString(sText, Control.Font)
+        Dim dime As SizeF
+        Using g As Graphics = Control.CreateGraphics()
+            dime = g.MeasureString(sText, Control.Font)
+        End Using
         TextWidth1 = dime.Width
     End Function
 
@@ -1714,7 +1720,10 @@ L1:
         'Determines Length in whatever current ScaleMode for Form1
         'Returns Length in Pixels.
         'Can change Font and TextHeight!!!!
-        Dim dime As SizeF = Control.CreateGraphics().MeasureString(sText, Control.Font)
+        Dim dime As SizeF
+        Using g As Graphics = Control.CreateGraphics()
+            dime = g.MeasureString(sText, Control.Font)
+        End Using
         TextHeight1 = dime.Height
     End Function
 
