@@ -28,4 +28,36 @@ Public Class LoginTests
                   login.Close()
               End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheFirstLogInFromAPcMarksTheUserOnline()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Assert.True(CBool(Scalar("SELECT [Online?] FROM Users WHERE UserName='Administrator'")))
+                  Assert.NotEqual("", Convert.ToString(Scalar("SELECT PC FROM Users WHERE UserName='Administrator'")))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutAnAdministratorTheLoginListOffersTheOneItAdds()
+        RunUi(Sub()
+                  NewDatabase()
+                  ' Users left, none of them at level 5.
+                  Exec("DELETE FROM Users")
+                  Exec("INSERT INTO Users (UserName, [Password], [Level]) VALUES (?, ?, ?)", "Bob Lab", "bob123", 1)
+                  Dim dlg As New frmLogin()
+                  Answering(Sub(f) If TypeOf f Is frmLicence Then f.Close(), Sub() dlg.Show())
+                  Assert.NotEqual(-1, dlg.cboUserName.FindStringExact("Administrator"))
+                  dlg.Close()
+                  ' No user left at all: the wildcard is still found.
+                  Exec("DELETE FROM Users")
+                  dlg = New frmLogin()
+                  Answering(Sub(f) If TypeOf f Is frmLicence Then f.Close(), Sub() dlg.Show())
+                  Assert.NotEqual(-1, dlg.cboUserName.FindStringExact("Administrator"))
+                  Assert.False(Shown("WildCards not accepted"))
+                  Assert.Equal("*", Labbie.modDatabase.Star)
+                  dlg.Close()
+              End Sub)
+    End Sub
 End Class
