@@ -277,6 +277,21 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AnEmailEditIsOfferedForSavingWhenTheFormCloses()
+        RunUi(Sub()
+                  InUsers(Sub(frm)
+                              frm.BindingNavigatorMoveLastItem.PerformClick()
+                              frm.btnEdit.PerformClick()
+                              ' Typed in, as the user does: the box marks itself modified.
+                              frm.txtCC.Text = "boss@lab.example"
+                              frm.txtCC.Modified = True
+                          End Sub)
+                  Assert.True(Shown("Save Modified Data"))
+                  Assert.Equal("boss@lab.example", Scalar("SELECT emailCC FROM Users WHERE UserName='Bob Lab'"))
+              End Sub)
+    End Sub
+
     ' Job 6: Setup > Reference Numbers
     <Fact>
     Public Sub ReferenceFormatsAreSavedAndTheRegisterMenusFollowThem()
