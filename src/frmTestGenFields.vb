@@ -100,6 +100,7 @@ ErrorRoutine:
             Case MsgBoxResult.Retry
                 Resume
             Case MsgBoxResult.Ignore
+                If ErrMsg = "GenFieldsTableAdapter.Update(Me.LabbieDataSet2.GenFields)" Then Resume ExitRoutine
                 Resume Next
         End Select
     End Sub
