@@ -354,6 +354,18 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ' Job 44: File > Restore Connection after the connection was lost
+    <Fact>
+    Public Sub RestoreConnectionReopensALostConnection()
+        RunUi(Sub()
+                  Fresh()
+                  AddClientProjects()
+                  Labbie.modDatabase.Ad.Close()
+                  MyProject.Forms.MDImain.mnuFileReconnect.PerformClick()
+                  Assert.Equal("Test Road", CStr(Scalar("SELECT Project FROM Projects WHERE ProjectNo=1")))
+              End Sub)
+    End Sub
+
     ' Job 45: Help > Debug, Limit Log, About, More about, Check for Updates (not network-deployed)
     <Fact>
     Public Sub TheHelpMenuSetsDebugAndLogLimitAndTellsAboutTheProgram()
