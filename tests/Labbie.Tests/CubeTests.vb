@@ -258,6 +258,30 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 19: Preview and Print Results with e-mail and fax both ticked marks the batch to e-mail as
+    ' e-mailed and the batch to fax as faxed.
+    <Fact>
+    Public Sub TheBatchToEmailAndTheBatchToFaxAreMarkedEach()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  AddSecondBatch(Today)
+                  Exec("UPDATE CubeBatches SET [Approved?]=?, [ResultByEmail?]=? WHERE BatchID=?", True, True, 1)
+                  Exec("UPDATE CubeBatches SET [Approved?]=?, [ResultByFax?]=? WHERE BatchID=?", True, True, 2)
+                  Searched(Of frmReports)(MyProject.Forms.MDImain.mnuCubeViewPrint, "1,2", Sub(S)
+                                                                                             S.chkCreateEmails.Checked = True
+                                                                                             S.chkFaxResults.Checked = True
+                                                                                             S.chkPrintPosting.Checked = False
+                                                                                             S.chkResultsCollection.Checked = False
+                                                                                             S.chkPrintFileCopy.Checked = False
+                                                                                         End Sub, "cmdPrintedMark")
+                  Assert.True(Shown("mark these 1 reports as faxed"), String.Join(" | ", Messages))
+                  Assert.Equal("1", Labbie.ListValues("SELECT BatchID FROM CubeBatches WHERE [EMailed?]=True"))
+                  Assert.Equal("2", Labbie.ListValues("SELECT BatchID FROM CubeBatches WHERE [Faxed?]=True"))
+              End Sub)
+    End Sub
+
     ' Job 20: Cube Reports > Cube Progress, Statistics by Month and Cube Variation Graphs show the rows of their period.
     <Fact>
     Public Sub TheCubeReportsShowTheRowsOfTheirPeriod()
