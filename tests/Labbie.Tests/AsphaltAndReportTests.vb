@@ -301,6 +301,27 @@ Public Class AsphaltAndReportTests
               End Sub)
     End Sub
 
+    ' The classifications' footnote of each sheet: the Limited COLTO note always, the Unified (‡) note
+    ' only on the sheet whose samples carry ‡.
+    <Fact>
+    Public Sub TheSoilColumnarFootnotesFollowTheSamplesOfTheirSheet()
+        RunUi(Sub()
+                  Start()
+                  Dim job = RegisterJob(2, "AT1", "S001", "S002", "S003", "S004", "S005", "S006", "S007")
+                  Exec("INSERT INTO Classifications (SampleIX, Unified) VALUES ('S001', 'CL‡')")
+                  Exec("INSERT INTO Classifications (SampleIX, Unified) VALUES ('S007', 'SM')")
+                  MyProject.Forms.frmReports.AnyReport = New frmReports
+                  MyProject.Forms.frmReports.AnyReport.Text = "Soil Columnar Report"
+                  Search("Search - Columnar Report Report", "Samples", "SoilColumnar 0:2", CStr(job))
+                  Dim rows = ShowReport(MyProject.Forms.frmReports.AnyReport)
+                  Dim notes = rows.Cast(Of DataRowView)().Where(Function(r) CStr(r("Description")).Contains("Limited COLTO uses only")).ToList()
+                  Assert.Equal(2, notes.Count)
+                  Assert.Contains("‡ Unified", CStr(notes(0)("Description")))
+                  Assert.Equal(2, CInt(notes(1)("PageNo")))
+                  Assert.DoesNotContain("‡", CStr(notes(1)("Description")))
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheOtherColumnarReportShowsGenericResults()
         RunUi(Sub()
