@@ -90,12 +90,12 @@ Partial Public Class frmReports
         Do Until rs2.EOF
             ' ClientIX is quoted as text and ProjectNo is left unquoted as a number; each pair
             ' becomes one OR term.
-            SqlProjects &= " OR (ClientIX='" & rs2.Fields(0).Value
+            SqlProjects &= " OR (ClientIX='" & Replace(rs2.Fields(0).Value, "'", "''")
             SqlProjects &= "' AND ProjectNo=" & rs2.Fields(1).Value & ")"
             ' The search includes the quotes so client 12 is not taken as already listed when
             ' '123' is present.
-            If InStr(SqlClients, "'" & rs2.Fields(0).Value & "'") = 0 Then _
-                SqlClients &= ",'" & rs2.Fields(0).Value & "'"
+            If InStr(SqlClients, "'" & Replace(rs2.Fields(0).Value, "'", "''") & "'") = 0 Then _
+                SqlClients &= ",'" & Replace(rs2.Fields(0).Value, "'", "''") & "'"
             rs2.MoveNext()
         Loop
         rs2.Close()
