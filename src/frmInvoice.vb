@@ -125,6 +125,7 @@ Err_:
         ' and leads to creating one.
         SQL = "SELECT InvNo FROM Invoices WHERE DateSent IS NULL AND InvNo<>" & InvNo
         SQL = SQL & " AND ProjectNo=" & PrjNo & " AND ClientIX= '" & Replace(cIx, "'", "''") & "'"
+        SQL = SQL & " AND JobType=" & gInvTyp
         NewInvNo = LookupInt(SQL, 0)
         If NewInvNo = 0 Then
             Msg = "Do you want to split this invoice into two and move"
@@ -172,7 +173,7 @@ Err_:
                 SQL = "INSERT INTO Invoices ( VATRate, PaymentNote, InvoiceNote, OurBank, ClientIX"
                 SQL = SQL & ", ProjectNo, JobType, ModifiedBy, ModifiedOn)"
                 SQL = SQL & " SELECT Setup.VATRate, Setup.PaymentNote, Setup.InvoiceNote, Setup.OurBank"
-                SQL = SQL & ",'" & Replace(cIx, "'", "''") & "', " & PrjNo & ",0, '" & Replace(gUser, "'", "''")
+                SQL = SQL & ",'" & Replace(cIx, "'", "''") & "', " & PrjNo & "," & gInvTyp & ", '" & Replace(gUser, "'", "''")
                 SQL = SQL & "','" & VB6.Format(Now(), "dd mmm yyyy") & "' FROM Setup"
                 Ad.Execute(SQL)
 
@@ -180,7 +181,7 @@ Err_:
                 ' Descending order makes the lookup return the highest open InvNo for this client
                 ' and project, which is taken to be the row just inserted.
                 SQL = "SELECT InvNo FROM Invoices WHERE DateSent IS NULL"
-                SQL = SQL & " AND ProjectNo=" & PrjNo & " AND ClientIX= '" & Replace(cIx, "'", "''") & "' ORDER BY InvNo DESC"
+                SQL = SQL & " AND ProjectNo=" & PrjNo & " AND ClientIX= '" & Replace(cIx, "'", "''") & "' AND JobType=" & gInvTyp & " ORDER BY InvNo DESC"
                 NewInvNo = LookupInt(SQL, 0)
 
                 ' SQLInv is a parenthesised list such as "(101,102)". Replacing ")" appends the
