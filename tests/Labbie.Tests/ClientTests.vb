@@ -111,6 +111,21 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 8: Setup > Price List, the Item of a saved item changed
+    <Fact>
+    Public Sub AnItemsNewNumberIsSaved()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Rate) VALUES (?,?)", "01.01", 125.5)
+                  Dim frm = OpenChild(Of frmPriceList)(MyProject.Forms.MDImain.mnuSetupPrice)
+                  TypeCell(frm.dgvPrices, 0, "PrIX", "04.01")
+                  frm.PricesBindingNavigatorSaveItem.PerformClick()
+                  Assert.Equal("04.01=125.5", Labbie.ListValues("SELECT PrIX & '=' & Rate FROM Prices"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' Job 10: Setup > Project Pricing
     <Fact>
     Public Sub ARateChangedWithEnterIsSaved()
