@@ -197,6 +197,66 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Project 1 has an open asphalt invoice (1) and an open cube invoice (2); batch 1 of project 1
+    ''' is billed on InvNo (with batch 2 when Both).
+    ''' </summary>
+    Private Shared Sub AddInvoicesOfTwoCostCentres(ByVal InvNo As Integer, ByVal Both As Boolean)
+        Fresh()
+        AddClientProjects()
+        Exec("INSERT INTO Invoices (InvNo, VATRate, ClientIX, ProjectNo, JobType) VALUES (?,?,?,?,?)", 1, 0.15, "TST", 1, 3)
+        Exec("INSERT INTO Invoices (InvNo, VATRate, ClientIX, ProjectNo, JobType) VALUES (?,?,?,?,?)", 2, 0.15, "TST", 1, 0)
+        If InvNo = 3 Then Exec("INSERT INTO Invoices (InvNo, VATRate, ClientIX, ProjectNo, JobType) VALUES (?,?,?,?,?)", 3, 0.15, "TST", 2, 0)
+        For Batch = 1 To If(Both, 2, 1)
+            Exec("INSERT INTO CubeBatches (BatchID, ClientIX, ProjectNo, BatchNo, RefOur, DateGotCubes, [Chargeable?]) VALUES (?,?,?,?,?,?,?)", Batch, "TST", 1, Batch, "B" & Batch, Today, True)
+            Exec("INSERT INTO InvoiceItems (InvNo, BatchID, Description, Unit, Qty, Rate, PrIX) VALUES (?,?,?,?,?,?,?)", InvNo, Batch, "Cube crushing", "each", 3, 50, "C1")
+        Next
+        SaveInvoiceCalculations(InvNo)
+    End Sub
+
+    ' Job 41: Tools > Invoicing repairs a cube item billed on project 2's invoice
+    <Fact>
+    Public Sub ARepairedItemGoesToAnInvoiceOfItsCostCentre()
+        RunUi(Sub()
+                  AddInvoicesOfTwoCostCentres(3, False)
+                  MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+                  Assert.True(Shown("Repairing of Invoices completed"), String.Join(" | ", Messages))
+                  Assert.Equal(2L, CLng(Scalar("SELECT InvNo FROM InvoiceItems")))
+              End Sub)
+    End Sub
+
+    ' Job 41: View Invoices, Split of a cube item
+    <Fact>
+    Public Sub ASplitItemStaysInItsCostCentre()
+        RunUi(Sub()
+                  AddInvoicesOfTwoCostCentres(2, True)
+                  gInvTyp = 0
+                  SQLInv = "(2)"
+                  Dim Inv As New frmInvoice
+                  Inv.Show()
+                  Inv.dgvInvItems.CurrentCell = Inv.dgvInvItems.Rows(1).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                  Inv.cmdSplit.PerformClick()
+                  Assert.True(Shown("split this invoice into two"), String.Join(" | ", Messages))
+                  Assert.Equal("0", Labbie.ListValues("SELECT JobType FROM Invoices WHERE InvNo IN (SELECT InvNo FROM InvoiceItems WHERE BatchID=2)"))
+                  Inv.Close()
+              End Sub)
+    End Sub
+
+    ' Job 41: Tools > Invoicing, a letter in the Amount filter
+    <Fact>
+    Public Sub ALetterInTheAmountGetsAMessage()
+        RunUi(Sub()
+                  AddInvoicesOfTwoCostCentres(2, False)
+                  MyProject.Forms.MDImain.mnuToolsInvoicing.PerformClick()
+                  Dim Summary = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmInvoiceSummary)().Last()
+                  Summary.chkAmount.Checked = True
+                  Summary.txtFrom.Text = "1o"
+                  Summary.txtTo.Text = "1000"
+                  Summary.cmdView.PerformClick()
+                  Assert.True(Shown("Error in Sub cmdView_Click"), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
     ' Job 42: the toolbar e-mail button sends the current report by SMTP (Setup.ServerAdd)
     <Fact>
     Public Sub TheCurrentReportIsEmailedBySmtp()
