@@ -364,6 +364,22 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub GoodFridayAndFamilyDayAreCopiedToNextYearsEaster()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim Easter = F_easter_date(Today.Year)
+                  Exec("INSERT INTO Holidays (Holidate, Holiday) VALUES (?,?)", Easter.AddDays(-2), "Good Friday")
+                  Exec("INSERT INTO Holidays (Holidate, Holiday) VALUES (?,?)", Easter.AddDays(1), "Family Day")
+                  Main().mnuSetupHolidays.PerformClick()
+                  MyProject.Forms.frmHolidays.BindingNavigatorCopyHolidays.PerformClick()
+                  Easter = F_easter_date(Today.Year + 1)
+                  Assert.Equal(Easter.AddDays(-2), CDate(Scalar("SELECT Max(Holidate) FROM Holidays WHERE Holiday='Good Friday'")))
+                  Assert.Equal(Easter.AddDays(1), CDate(Scalar("SELECT Max(Holidate) FROM Holidays WHERE Holiday='Family Day'")))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AllHolidaysAreListedWhenTheFormOpens()
         RunUi(Sub()
                   NewDatabase()
