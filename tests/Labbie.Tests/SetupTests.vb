@@ -337,6 +337,15 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub AQuoteTypedAtTheEndOfTheBatchFormatIsTaken()
+        RunUi(Sub()
+                  Dim frm = References("tabBatch")
+                  frm.txtBatchFormat.Text = "YY'"
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MMInAReferenceFormatIsTheMonth()
         RunUi(Sub()
                   Dim frm = References("tabCube")
