@@ -29,6 +29,29 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 9: Setup > Clients, OK on a code already taken, then Cancel to the closing question
+    <Fact>
+    Public Sub CancelInTheClosingQuestionKeepsTheClientFormOpen()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client) VALUES (?,?)", "GRA001", "Granite Roads Ltd")
+                  Exec("INSERT INTO Clients (ClientIX, Client) VALUES (?,?)", "BLU001", "Bluewater Civils")
+                  Dim frm = OpenChild(Of frmClient)(MyProject.Forms.MDImain.mnuSetupClients)
+                  frm.ClientsBindingSource.Position = frm.ClientsBindingSource.Find("ClientIX", "BLU001")
+                  frm.cmdEdit.PerformClick()
+                  frm.txtClientIX.Text = "GRA001"
+                  frm.txtClientIX.Modified = True
+                  Answers.Enqueue(DialogResult.OK)
+                  Answers.Enqueue(DialogResult.Cancel)
+                  frm.cmdOK.PerformClick()
+                  Assert.True(Shown("Save Modified Data before Closing the Form?"), String.Join(" | ", Messages))
+                  Assert.False(frm.IsDisposed)
+                  Answers.Enqueue(DialogResult.No)
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' Job 10: Setup > Projects
     <Fact>
     Public Sub TwoProjectsAreSavedWithTheClientAndRefShown()
