@@ -87,6 +87,25 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 10: Setup > Projects, a price changed in the billing grid, then Yes to the closing question
+    <Fact>
+    Public Sub APriceChangedInTheProjectIsSavedWhenClosingWithYes()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project) VALUES (?,?,?)", "BLU001", 1, "Harbour Wall Repairs")
+                  Exec("INSERT INTO Prices (PrIX, Test, Rate) VALUES (?,?,?)", "01.01", "Cube", 50)
+                  Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES (?,?,?,?,?)", "BLU001", 1, "01.01", 50, "Cube")
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  frm.tbProjects.SelectTab(frm.tbPgeBilling)
+                  TypeCell(frm.dgvProjectPrice, 0, "Rate", "65")
+                  frm.Close()
+                  Assert.True(Shown("Save Modified Data before Closing the Form?"), String.Join(" | ", Messages))
+                  Assert.Equal(65D, CDec(Scalar("SELECT Rate FROM ProjectPrices WHERE PrIX='01.01'")))
+              End Sub)
+    End Sub
+
     ' Job 8: Setup > Price List
     <Fact>
     Public Sub TwoItemsAddedAreSavedAndALetterInTheRateGetsTheProgramsMessage()
