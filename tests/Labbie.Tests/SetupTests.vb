@@ -477,6 +477,18 @@ Public Class SetupTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AColumnWithNoHeadingIsNotImportedAsTheItemNo()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Dim imp = Importing("Prices", ",Item No,Description,Rate" & vbCrLf & "x,1.1,Cube test,50" & vbCrLf)
+                  imp.cmdImport.PerformClick()
+                  imp.Close()
+                  Assert.Equal("1.1", ListValues("SELECT PrIX FROM Prices"))
+              End Sub)
+    End Sub
+
     ' Job 9: Setup > Clients, File > Import > Clients
     <Fact>
     Public Sub AClientIsAddedFoundSavedCountedAndDeleted()
