@@ -364,6 +364,7 @@ clickError:
     Private Sub dgvBilling_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgvBilling.EditingControlShowing
         If dgvBilling.CurrentCell.ColumnIndex = 0 Then
             Dim cb As ComboBox = CType(e.Control, ComboBox)
+            RemoveHandler cb.SelectionChangeCommitted, AddressOf ComboBox_SelectedIndexChanged
             AddHandler cb.SelectionChangeCommitted, AddressOf ComboBox_SelectedIndexChanged
         End If
     End Sub
