@@ -48,6 +48,7 @@ Partial Public Class frmCubeReceive
                     ProjectFormat = Replace(ProjectFormat, "CCC", ClientLength, 1, -1, CompareMethod.Text)
                 End If
                 ProjectRefSize = ProjectFormat.Length
+                ProjectFormat = Replace(ProjectFormat, ClientLength, "CCC", 1, -1, CompareMethod.Text)
                 ProjectLength = Microsoft.VisualBasic.Left("PPPPPPPPPPPPPPPPPPPPPPP", ProjectRefSize)
                 BatchFormat = Replace(BatchFormat, "PPP", ProjectLength, 1, -1, CompareMethod.Text)
             End If
@@ -152,7 +153,7 @@ Partial Public Class frmCubeReceive
             Total = BatchFormat.Length
 
             ' This collapses the expanded runs back to CCC and PPP, so the stored format keeps its
-            ' placeholders. ProjectFormat is not collapsed and keeps its expanded client run.
+            ' placeholders.
             BatchFormat = Replace(BatchFormat, ClientLength, "CCC", 1, -1, CompareMethod.Text)
             BatchFormat = Replace(BatchFormat, ProjectLength, "PPP", 1, -1, CompareMethod.Text)
 
