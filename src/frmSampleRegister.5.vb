@@ -111,6 +111,7 @@ PROC_ERR:
 
 PROC_CONT2:
         SaveJobDetail()
+        If ErrMsg = "Aborted SaveJobDetail" Then GoTo PROC_ERR
         GoTo PROC_CONT0
 
 PROC_CONT3:
