@@ -138,6 +138,30 @@ Public Class SampleRegisterTests
               End Sub)
     End Sub
 
+    ' A client code of the full six characters (three letters, three numbers): the next job and the
+    ' next sample follow the last ones, 9223/ABC001-01/001/YY and YY/B001 (the counter past A99).
+    <Fact>
+    Public Sub TheNextJobAndSampleFollowTheLastNumbers()
+        RunUi(Sub()
+                  Start()
+                  Dim yy = Format(Today, "yy")
+                  Query("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,1)", "ABC001", "Acme")
+                  Query("INSERT INTO Projects (ClientIX, ProjectNo, Project, ProjectRef, [Active?]) VALUES (?,?,?,?,1)", "ABC001", 1, "Main Road", "ABC001-01")
+                  Query("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, JobNo, RefOur, JobDate, DateOnSite, DateGotSamples, RefID) VALUES (?,?,?,?,?,?,?,?,?)",
+                        "ABC001", 1, 2, 1, "9223/ABC001-01/001/" & yy, Today, Today, Today, 2)
+                  Query("INSERT INTO Samples (SampleIX, JobID, ClientRef, DateMade) VALUES (?,?,?,?)", yy & "/B001", Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), "Pit 0", Today)
+                  MyProject.Forms.MDImain.mnuTestsReg1.PerformClick()
+                  Dim frm = MyProject.Forms.MDImain.MdiChildren.OfType(Of frmSampleRegister)().Last()
+                  frm.cboClient.SelectedValue = "ABC001"
+                  Application.DoEvents()
+                  Assert.Equal("9223/ABC001-01/002/" & yy, frm.txtOurRef.Text)
+                  TypeCell(frm.dgvSamples, frm.dgvSamples.NewRowIndex, "ClientRef", "Pit 1")
+                  Assert.Equal(yy & "/B011", CStr(frm.dgvSamples.Rows(0).Cells("SampleIX").Value))
+                  Answers.Enqueue(DialogResult.No)
+                  frm.Close()
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub TestsCopiedToTheNextSampleAreSavedAndBilledForBoth()
         RunUi(Sub()
