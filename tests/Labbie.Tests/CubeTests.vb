@@ -481,4 +481,49 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 14: closing Receive Cubes with a batch unsaved and answering Cancel keeps the form and its
+    ' batch.
+    <Fact>
+    Public Sub CancellingTheCloseKeepsTheReceivingFormAndItsBatch()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddClientProject()
+                  Dim frm = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                  frm.cboClient.SelectedIndex = frm.cboClient.FindStringExact("Test Client")
+                  frm.txtReqdMPa.Text = "25"
+                  Leave(frm.cboClient, frm.txtReqdMPa)
+                  Answers.Enqueue(DialogResult.Cancel)
+                  frm.Close()
+                  Application.DoEvents()
+                  Assert.True(Shown("Save Data Now?"), String.Join(" | ", Messages))
+                  Assert.False(frm.IsDisposed)
+                  Assert.Equal("25", frm.txtReqdMPa.Text)
+                  Answers.Enqueue(DialogResult.No)
+                  frm.Close()
+              End Sub)
+    End Sub
+
+    ' Job 14: a project without a reference is offered the client's first one when its cubes are
+    ' received (the project format CCC-## with the client's code once).
+    <Fact>
+    Public Sub AProjectWithoutAReferenceIsOfferedItsClientsFirstOne()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "TST001", "Test Client", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "TST001", 1, "Test Road", True)
+                  Dim frm As frmCubeReceive = Nothing
+                  ' The offer in the input box is accepted as it is.
+                  Answering(Sub(f) If f.GetType() Is GetType(Form) AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.OK,
+                            Sub()
+                                frm = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                                frm.cboClient.SelectedIndex = frm.cboClient.FindStringExact("Test Client")
+                                Application.DoEvents()
+                            End Sub)
+                  Assert.Equal("TST001-01", Labbie.LookupString("SELECT ProjectRef FROM Projects WHERE ClientIX='TST001'"))
+                  Assert.Equal("9223/TST001-01/001/" & Format(Today, "yy"), frm.txtOurRef.Text)
+              End Sub)
+    End Sub
+
 End Class
