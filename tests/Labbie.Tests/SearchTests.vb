@@ -66,6 +66,32 @@ Public Class SearchTests
               End Sub)
     End Sub
 
+    ' Closed Invoices searched by Date Invoiced find the invoice closed in that range.
+    <Fact>
+    Public Sub ClosedInvoicesSearchedByDateInvoicedFindTheInvoice()
+        RunUi(Sub()
+                  MyProject.Forms.frmSearch = Nothing
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES ('ABC001','Abc Builders',1)")
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES ('ABC001',1,'Main Road Bridge',1)")
+                  Exec("INSERT INTO Invoices (InvNo, ClientIX, ProjectNo, DateSent) VALUES (5,'ABC001',1,?)", Today.AddDays(-2))
+                  ' as frmInvoiceSummary's Search button
+                  gSearch = "Search - Closed Invoices" : gSearchType = "Invoices" : gReportType = "ClosedInvoices"
+                  Dim S = MyProject.Forms.frmSearch
+                  S.Show()
+                  S.chkDatesAll.Checked = False
+                  S.cboWhichDate.Text = "Date Invoiced"
+                  S.dtpDateFrom.Value = Today.AddDays(-7)
+                  S.dtpDateTo.Value = Today
+                  S.cmdOK.PerformClick()
+                  Assert.Equal(DialogResult.OK, S.DialogResult)
+                  S.Close()
+                  Assert.Equal("5", Labbie.ListValues("SELECT Invoices.InvNo FROM Invoices WHERE " & gWhere))
+                  MyProject.Forms.frmSearch = Nothing
+              End Sub)
+    End Sub
+
     ' Job 15: Search Received Cubes opens a batch of the second client (both clients have a
     ' ProjectNo 1) with its own client's project, and so does moving; saving keeps both.
     <Fact>
