@@ -47,7 +47,7 @@ Partial Public Class frmTestClassify3
                 Else
                     ' Matl is changed only for the G4 to G7 grades, and only after all their
                     ' checks pass.
-                    CrushingStatus(Matl)
+                    Matl = CrushingStatus(Matl)
                 End If
 
             Case "G5 (63 Uncrushed)", "G5 (53 Crushed)", "G6 (Uncrushed)", "G6 (63 Crushed)", "G7 (Uncrushed)", "G7 (75 Crushed)", " G7 (75 Crushed)"
