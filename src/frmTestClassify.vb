@@ -305,8 +305,7 @@ L1:
             If Msg = "" Then
                 [Class] = AASHTO(Pas02000, Pas00425, Pas00075, LL, PI)
             Else
-                Msg = "Unable to Calculate AASHTO Classification & Group Index!"
-                Msg = Msg & vbLf & "% Passing is zero for" & Mid(Msg, 4) & " sieve."
+                Msg = "Unable to Calculate AASHTO Classification & Group Index!" & vbLf & "% Passing is zero for" & Mid(Msg, 5) & " sieve."
                 MsgBox(Msg, MsgBoxStyle.Exclamation, "Critical Gradiing Analysis Data Missing")
                 [Class] = "No Sieve"
             End If
