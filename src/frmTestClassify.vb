@@ -660,7 +660,7 @@ L1:
                         [Class] = "SM-SC"
                     End If
                 Else
-                    If Cu >= 4 And 1 <= Cc And Cc <= 3 Then
+                    If Cu >= 6 And 1 <= Cc And Cc <= 3 Then
                         If PI < 4 Or PI < A Then
                             [Class] = "SW-SM"
                         ElseIf PI > 7 And PI >= A Then
