@@ -1153,7 +1153,7 @@ L2:
         End If
         ' On a pass, the label keeps its C1 or C2 class with "*" added and the reason stays empty.
         ' On a fail, it is prefixed with "C3 " and each measured property is listed.
-        If (F >= 110 Or C <= 35) And X <= 35 And E >= 30 Then
+        If (F >= 110 Or (F3 > "" And C <= 35)) And X <= 35 And E >= 30 Then
             Cls += "*"
         Else
             Cls = "C3 " & Cls
