@@ -391,10 +391,12 @@ L1:
         fLoading = True
         Me.LabbieDataSet2.AsphaltBinder.Clear()
         LoadDataExt()
+L1:
         Exit Sub
 L0:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData")
+        Resume L1
         Resume
     End Sub
 
