@@ -635,9 +635,10 @@ L1:     ErrMsg = ErrorToString() & vbLf & ErrMsg
         fLoading = True
         Me.LabbieDataSet2.AsphaltSieve.Clear()
         LoadDataExt()
-        Exit Sub
+L1:     Exit Sub
 L0:     ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name)
+        Resume L1
         Resume
     End Sub
     Sub LoadDataExt()
