@@ -188,6 +188,7 @@ Public Class frmCheckScale
             Select Case MsgBox(Msg, vbQuestion + Options, "Save Data Now?")
                 Case vbYes
                     Call SaveAll()
+                    If Dirty AndAlso CanCancel Then SaveAsk = True
                 Case vbCancel  '... "No" is Discard Change
                     SaveAsk = True
             End Select
