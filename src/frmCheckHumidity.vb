@@ -49,6 +49,7 @@ Public Class frmCheckHumidity
         Catch ex As System.Exception
             Msg = ex.Message & vbLf & "on " & ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "CubeHumidityBindingNavigatorSaveItem_Click failed")
+            Exit Sub
         End Try
 
         Dirty = False
@@ -124,6 +125,7 @@ Public Class frmCheckHumidity
             Select Case MsgBox(Msg, MBstyle + vbExclamation, "Save Data Now?")
                 Case MsgBoxResult.Yes
                     SaveAll()
+                    If Dirty AndAlso CanCancel Then Return True
                 Case MsgBoxResult.Cancel
                     Return True
             End Select
