@@ -56,6 +56,7 @@ Public Class frmCheckPress
         Catch ex As Exception
             Msg = ex.Message & vbLf & "on " & ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "mnuTFail2_Click failed")
+            Exit Sub
         End Try
         Dirty = False
         CubePressChecksBindingNavigatorSaveItem.Enabled = False
@@ -235,6 +236,7 @@ Public Class frmCheckPress
             Select Case MsgBox(Msg, MsgBoxStyle.Question + Buttons, "Save Data Now?")
                 Case MsgBoxResult.Yes
                     SaveAll()
+                    If Dirty AndAlso CanCancel Then SaveAsk = True
                 Case MsgBoxResult.No
 
                 Case MsgBoxResult.Cancel
