@@ -344,4 +344,51 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 37: a sand with 6 % fines and Cu = 4.9 (under the 6 a well-graded sand needs) is poorly graded in both classifications.
+    <Fact>
+    Public Sub ASandWithCuUnderSixIsPoorlyGraded()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO Sieve (SampleIX, Pass63000, Pass53000, Pass37500, Pass26500, Pass19000, Pass13200, Pass04750, Pass02000, Pass00425) VALUES (?,?,?,?,?,?,?,?,?,?)", _
+                       "S1", 100, 100, 100, 100, 100, 100, 100, 85, 12)
+                  Exec("INSERT INTO Mech (SampleIX, Pass00075, GM) VALUES (?,?,?)", "S1", 6, 1.0)
+                  Exec("INSERT INTO Atterberg (SampleIX, LL, PI, LS) VALUES (?,?,?,?)", "S1", "0", "0", "0")
+                  Exec("INSERT INTO CBR (SampleIX, CBR90, CBR93, CBR95, CBR98, Swell, pH) VALUES (?,?,?,?,?,?,?)", "S1", 15, 20, 25, 30, 0.5, 7)
+                  Dim frm = OpenChild(Of frmTestClassify)(MyProject.Forms.MDImain.mnuTestsClassify0)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.cmdCalc.PerformClick()
+                  Assert.Equal("SP-SM", frm.txtUnified.Text)
+                  frm.Close()
+                  Dim frm3 = OpenChild(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
+                  frm3.cboSampleGoTo.SelectedIndex = frm3.cboSampleGoTo.FindStringExact("S1")
+                  frm3.cmdCalc.PerformClick()
+                  Assert.Equal("SP-SM", frm3.txtUnified.Text)
+              End Sub)
+    End Sub
+
+    ' Job 37: a requested TRH14 C1 with 10 % FACT under 110 and no ACV entered is backgrounded to C3: the ACV left
+    ' blank does not count as strong.
+    <Fact>
+    Public Sub AWeakFactWithoutAcvIsBackgroundedToC3()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO Sieve (SampleIX, Pass63000, Pass53000, Pass37500, Pass26500, Pass19000, Pass13200, Pass04750, Pass02000, Pass00425) VALUES (?,?,?,?,?,?,?,?,?,?)", _
+                       "S1", 100, 100, 100, 100, 90, 78, 50, 35, 20)
+                  Exec("INSERT INTO Mech (SampleIX, Pass00075, GM) VALUES (?,?,?)", "S1", 8, 2.4)
+                  Exec("INSERT INTO Atterberg (SampleIX, LL, PI, LS) VALUES (?,?,?,?)", "S1", "0", "0", "0")
+                  Exec("INSERT INTO CBR (SampleIX, CBR90, CBR93, CBR95, CBR98, Swell, pH) VALUES (?,?,?,?,?,?,?)", "S1", 15, 20, 25, 30, 0.5, 7)
+                  Exec("INSERT INTO UCS (SampleIX, UCS100, UCS97) VALUES (?,?,?)", "S1", 7000, 5000)
+                  Dim frm = OpenChild(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.cboReqTRH14.Text = "C1 (26.5)"
+                  frm.txtFACT.Text = "100" : frm.txtFlakiness.Text = "20" : frm.txtSandEq.Text = "40" : frm.txtACV.Text = ""
+                  frm.cmdCalc.PerformClick()
+                  Assert.Equal("C3 C1 (26.5)", frm.txtTRH14.Text)
+              End Sub)
+    End Sub
+
 End Class
