@@ -171,6 +171,22 @@ Public Class AsphaltAndReportTests
               End Sub)
     End Sub
 
+    ' Job 38: briquette 1 in the immersed group (2): its stability dial reading is saved like its other readings.
+    <Fact>
+    Public Sub TheImmersedBriquetteOnesDialReadingIsSaved()
+        RunUi(Sub()
+                  Start()
+                  RegisterJob(4, "AT1", "A001")
+                  MyProject.Forms.MDImain.mnuAsphaltTests.PerformClick()
+                  Dim frm = Child(Of frmAsphaltTests)()
+                  GoToSample(frm.cboSampleGoTo, "A001")
+                  frm.chkGroup21.Checked = True
+                  frm.txtHeight21.Text = "64" : frm.txtSDial21.Text = "412"
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("64.0|412.0", CStr(Scalar("SELECT Height1 || '|' || SDial1 FROM AsphaltTests WHERE SampleIX='A001'")))
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub TheAsphaltReportShowsTheChosenJobsResultsInColumns()
         RunUi(Sub()
