@@ -657,7 +657,7 @@ ErrHandler: 'and trap any errors that happen
     Private Sub txtNRBUse_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtNRBUse.TextChanged
         Dim Data As String
         Data = txtNRBUse.Text
-        Select Case Data
+        Select Case Val(Data)
             Case 3
                 optUseNRB3.Checked = True
             Case 2
@@ -671,7 +671,7 @@ ErrHandler: 'and trap any errors that happen
     Private Sub txtMODUse_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtModUse.TextChanged
         Dim Data As String
         Data = txtModUse.Text
-        Select Case Data
+        Select Case Val(Data)
             Case 3
                 optUseMOD3.Checked = True
             Case 2
