@@ -95,7 +95,7 @@ Partial Public Class frmTestCBR
     Private Sub Compaction2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMouldVol2.Leave, txtMassMouldWet2.Leave, txtMassMould2.Leave
         'mod factor coz mould volume cannot be less than 100ml in CBR test
         If sender.name = "txtMouldVol2" Then
-            If Val(sender.text) < 100 Then
+            If Val(sender.text) <> 0 And Val(sender.text) < 100 Then
                 Msg = sender.text & " is too small to be a Mould Volume."
                 ' should be mod factor - if mould volume, then mod factor could be between 2 & 20 (ml)
                 Msg = Msg & vbLf & "Is this a Mould Factor from which you want to calculate Mould Volume?"
@@ -111,7 +111,7 @@ Partial Public Class frmTestCBR
     Private Sub Compaction3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMouldVol3.Leave, txtMassMouldWet3.Leave, txtMassMould3.Leave
         'mod factor coz mould volume cannot be less than 100ml in CBR test
         If sender.name = "txtMouldVol3" Then
-            If Val(sender.text) < 100 Then
+            If Val(sender.text) <> 0 And Val(sender.text) < 100 Then
                 Msg = sender.text & " is too small to be a Mould Volume."
                 ' should be mod factor - if mould volume, then mod factor could be between 2 & 20 (ml)
                 Msg = Msg & vbLf & "Is this a Mould Factor from which you want to calculate Mould Volume?"
@@ -237,6 +237,7 @@ Partial Public Class frmTestCBR
             txtWetDens2.Text = ""
             txtDryDens2.Text = ""
             txtPercComp2.Text = ""
+            txtCompacNRB.Text = ""
         Else
             MassWet = WetMass - DryMass
             txtMassWet2.Text = Math.Round(MassWet, 2)
@@ -247,6 +248,8 @@ Partial Public Class frmTestCBR
                 ' need Adjusted Moisture Content to find Dry Density
                 If Val(txtAMC.Text) <= 0 Then
                     txtDryDens2.Text = ""
+                    txtPercComp2.Text = ""
+                    txtCompacNRB.Text = ""
                     StatusBarSet("Moisture content (Previous Tab) is needed to Dry Density")
                 Else
                     DryDens = (WetDens / (100 + (Val(txtAMC.Text))) * 100)
@@ -257,6 +260,7 @@ Partial Public Class frmTestCBR
                     MDD = Val(txtMDD.Text)
                     If MDD <= 0 Then
                         txtPercComp2.Text = ""
+                        txtCompacNRB.Text = ""
                         StatusBarSet("MDD (Max Dry Density) is needed to calculate % Compaction")
                     Else
 
@@ -270,6 +274,11 @@ Partial Public Class frmTestCBR
                     End If
 
                 End If
+            Else
+                txtWetDens2.Text = ""
+                txtDryDens2.Text = ""
+                txtPercComp2.Text = ""
+                txtCompacNRB.Text = ""
             End If ' NB empty fields you get nothing
         End If
     End Sub
@@ -296,6 +305,7 @@ Partial Public Class frmTestCBR
             txtWetDens3.Text = ""
             txtDryDens3.Text = ""
             txtPercComp3.Text = ""
+            txtCompacProc.Text = ""
         Else
             MassWet = WetMass - DryMass
             txtMassWet3.Text = Math.Round(MassWet, 2)
@@ -306,6 +316,8 @@ Partial Public Class frmTestCBR
                 ' need Adjusted Moisture Content to find Dry Density
                 If Val(txtAMC.Text) <= 0 Then
                     txtDryDens3.Text = ""
+                    txtPercComp3.Text = ""
+                    txtCompacProc.Text = ""
                     StatusBarSet("Moisture content (Previous Tab) is needed to Dry Density")
                 Else
                     DryDens = (WetDens / (100 + (Val(txtAMC.Text))) * 100)
@@ -316,6 +328,7 @@ Partial Public Class frmTestCBR
                     MDD = Val(txtMDD.Text)
                     If MDD <= 0 Then
                         txtPercComp3.Text = ""
+                        txtCompacProc.Text = ""
                         StatusBarSet("MDD (Max Dry Density) is needed to calculate % Compaction")
                     Else
 
@@ -329,6 +342,11 @@ Partial Public Class frmTestCBR
                     End If
 
                 End If
+            Else
+                txtWetDens3.Text = ""
+                txtDryDens3.Text = ""
+                txtPercComp3.Text = ""
+                txtCompacProc.Text = ""
             End If 'empty fields you get nothing
         End If
     End Sub
