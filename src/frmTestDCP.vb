@@ -368,7 +368,7 @@ Err_Handler:
 Err_Handler:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Error in Sub LoadData in " & Me.Name)
-        Resume
+        Exit Sub
     End Sub
 
     Sub LoadDataExt()
