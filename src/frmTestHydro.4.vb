@@ -273,7 +273,7 @@ L1:
 L1:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Name)
-        Resume
+        Exit Sub
     End Sub
 
     Public Sub LoadDataExt()
