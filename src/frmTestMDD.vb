@@ -857,7 +857,7 @@ L1:
 L0:
         ErrMsg = ErrorToString()
         MsgBox(ErrMsg, vbExclamation, "Error in Sub LoadData in " & Me.Name)
-        Resume
+        Exit Sub
     End Sub
 
     Public Sub LoadDataExt()
