@@ -443,7 +443,7 @@ L2:     Hed = "Error in Sub Recalc in " & Me.Name.ToString
         Exit Sub
 L0:     ErrMsg = ErrorToString()
         MsgBox(ErrMsg, MsgBoxStyle.Exclamation, "Error in Sub LoadData in " & Me.Name.ToString)
-        Resume
+        Exit Sub
 
     End Sub
 
