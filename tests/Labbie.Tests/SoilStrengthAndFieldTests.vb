@@ -145,6 +145,32 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 34: readings every 10 blows count on by 10, and a reading deleted after a save leaves the database.
+    <Fact>
+    Public Sub DcpCountsTheBlowsPerReadingAndDropsADeletedReading()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestDCP)(MyProject.Forms.MDImain.mnuDCP)
+                  frm.txtStartDepth.Text = "100"
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtNoBlows.Text = "10"
+                  TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", "150")
+                  TypeCell(frm.dgvReadings, frm.dgvReadings.NewRowIndex, "Reading", "200")
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(0).Cells("Reading")
+                  frm.BindNavSaveItem.PerformClick()
+                  Assert.Equal({"10.0|150.0", "20.0|200.0"}, Labbie.QueryColumn("SELECT TotalBlows || '|' || Reading FROM DCPReadings ORDER BY TotalBlows").Select(Function(o) CStr(o)).ToArray())
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(1).Cells("Reading")
+                  frm.dgvReadings.Rows(1).Selected = True
+                  GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgvReadings, {Keys.Delete})
+                  frm.dgvReadings.CurrentCell = frm.dgvReadings.Rows(0).Cells("Reading")
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("Failed to Save"), String.Join(" | ", Messages))
+                  Assert.Equal({"10.0|150.0"}, Labbie.QueryColumn("SELECT TotalBlows || '|' || Reading FROM DCPReadings ORDER BY TotalBlows").Select(Function(o) CStr(o)).ToArray())
+              End Sub)
+    End Sub
+
     ' Job 34, a second sample in one opening: each test keeps its own start depth and readings.
     <Fact>
     Public Sub DcpTakesASecondSampleWithItsOwnReadings()

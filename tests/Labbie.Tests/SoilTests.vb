@@ -33,6 +33,24 @@ Public Class SoilTests
               End Sub)
     End Sub
 
+    ' Fine soil: all passes 2 mm, the 0.425 mm sieve left blank and the mass on the pan: 100 % passes 0.425 mm.
+    <Fact>
+    Public Sub SieveAnalysisGivesAllPassingABlankSieveAboveThePan()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestSieve)(MyProject.Forms.MDImain.mnuTestsSieveAnalysis)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.optMassRetained.Checked = True
+                  frm.txtTotMass.Text = "500"
+                  frm.txtRet02000.Text = "0" : frm.txtRetPan.Text = "500"
+                  frm.cmdRecalc.PerformClick()
+                  Assert.Equal("100", frm.txtPass02000.Text)
+                  Assert.Equal("100", frm.txtPass00425.Text)
+              End Sub)
+    End Sub
+
     ' Each test form takes a second sample in one opening: the first row keeps its own sample and values.
     <Theory>
     <InlineData("mnuTestsSieveAnalysis", "txtTotMass", "Sieve", "TotMass", 2)>
@@ -138,6 +156,25 @@ Public Class SoilTests
               End Sub)
     End Sub
 
+    ' At 28 C and specific gravity 2.70 ASTM D422 table 3 gives K = 0.01225: reading 30 at 2 min is 0.01225 x sqrt(11.381 / 2) = 0.02922 mm.
+    <Fact>
+    Public Sub HydrometerDiameterAt28DegreesUsesTheTableConstant()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestHydro)(MyProject.Forms.MDImain.mnuTestsHydroAnalysis)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtMassTin.Text = "20" : frm.txtMassTinAirDry.Text = "70" : frm.txtMassTinOvenDry.Text = "68"
+                  frm.txtAirDryMass.Text = "50" : frm.txtSpecGrav.Text = "2.70" : frm.txtCorrection.Text = "0"
+                  Raise(frm.dgvHydroData, "OnEnter")
+                  Dim Row = frm.dgvHydroData.NewRowIndex
+                  TypeCell(frm.dgvHydroData, Row, "HydRead", "30")
+                  TypeCell(frm.dgvHydroData, Row, "TempRead", "28")
+                  Assert.Equal(0.02922, CDbl(frm.dgvHydroData.Rows(0).Cells("Diamm").Value), 5)
+              End Sub)
+    End Sub
+
     ' ---- Job 30: Soil Tests > Atterberg Limits ----
     <Fact>
     Public Sub AtterbergLimitsGiveLiquidAndPlasticLimitsAndShrinkage()
@@ -166,6 +203,24 @@ Public Class SoilTests
                   Assert.NotNull(frm.pbxPotenExpan.Image)
                   frm.cmdOK.PerformClick()
                   Assert.Equal("10", Labbie.LookupString("SELECT PI FROM Atterberg WHERE SampleIX='S1'"))
+              End Sub)
+    End Sub
+
+    ' Three trials at one tap count give no flow line: no liquid limit rather than a number.
+    <Fact>
+    Public Sub AtterbergThreeTrialsAtOneTapCountGiveNoLiquidLimit()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestAtterberg)(MyProject.Forms.MDImain.mnuTestsAtterberg)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.txtLL1NoTaps.Text = "22" : frm.txtLL1MassWet.Text = "47.02" : frm.txtLL1MassDry.Text = "40" : frm.txtLL1MassTin.Text = "20"
+                  frm.txtLL2NoTaps.Text = "22" : frm.txtLL2MassWet.Text = "46" : frm.txtLL2MassDry.Text = "40" : frm.txtLL2MassTin.Text = "20"
+                  frm.txtLL3NoTaps.Text = "22" : frm.txtLL3MassWet.Text = "45.33" : frm.txtLL3MassDry.Text = "40" : frm.txtLL3MassTin.Text = "20"
+                  frm.cmdRecalc.PerformClick()
+                  Assert.Equal("", frm.txtLL.Text)
+                  Assert.False(Shown("Error in Sub"), String.Join(" | ", Messages))
               End Sub)
     End Sub
 
