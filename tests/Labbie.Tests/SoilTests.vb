@@ -264,6 +264,32 @@ Public Class SoilTests
               End Sub)
     End Sub
 
+    ' A saved sample gone to: its first trial's % water corrected and its second trial deleted, then saved.
+    <Fact>
+    Public Sub MaximumDryDensityCorrectsAndDeletesSavedTrials()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Exec("INSERT INTO MODs (SampleIX) VALUES (?)", "S1")
+                  For Each Water In {6, 8}
+                      Exec("INSERT INTO MODdata (SampleIX, PercWater, [Use?], MassMould, MassMouldWet, MouldVol) VALUES (?,?,?,?,?,?)", "S1", Water, True, 4000, 6000, 1000)
+                  Next
+                  Dim frm = OpenChild(Of frmTestMDD)(MyProject.Forms.MDImain.mnuTestsMod)
+                  frm.cboSampleGoTo.Text = "S1"
+                  GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.cboSampleGoTo, {New KeyEventArgs(Keys.Enter)})
+                  Assert.Equal(2, frm.LabbieDataSet2.MODdata.Rows.Count)
+                  TypeCell(frm.dgvMODtrial, 0, "PercWater", "7")
+                  frm.dgvMODtrial.CurrentCell = frm.dgvMODtrial.Rows(1).Cells("PercWater")
+                  frm.dgvMODtrial.Rows(1).Selected = True
+                  GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.dgvMODtrial, {Keys.Delete})
+                  frm.dgvMODtrial.CurrentCell = frm.dgvMODtrial.Rows(0).Cells("PercWater")
+                  frm.cmdOK.PerformClick()
+                  Assert.False(Shown("Failed to Save"), String.Join(" | ", Messages))
+                  Assert.Equal({"7.0"}, Labbie.QueryColumn("SELECT PercWater || '' FROM MODdata WHERE SampleIX='S1'").Select(Function(o) CStr(o)).ToArray())
+              End Sub)
+    End Sub
+
     ''' <summary>
     ''' A soil job (type 2, reference Soil Tests) of a new client and project with the samples (S1 if none named) made
     ''' today, as the Register form writes them.
