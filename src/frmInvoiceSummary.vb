@@ -126,7 +126,7 @@ L1:
             Me.ClientsTableAdapter.FillBy(Me.LabbieDataSet2.Clients)
             ' SelectedValue is the ClientIX, because the client list uses ClientIX as its value
             ' member.
-            Me.InvoiceBindingSource.Filter = "ClientIX='" & Me.cboClient.SelectedValue & "' AND JobType=0" & Me.txtTestType.Text
+            Me.InvoiceBindingSource.Filter = "ClientIX='" & Replace(Me.cboClient.SelectedValue, "'", "''") & "' AND JobType=0" & Me.txtTestType.Text
         ElseIf Me.chkAmount.Checked Then
             Me.grpFilterByProject.Enabled = False
             Me.grpFilterByDate.Enabled = True
@@ -156,7 +156,7 @@ L1:
     End Sub
 
     Private Sub cboClient_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClient.SelectedIndexChanged
-        Me.InvoiceBindingSource.Filter = "ClientIX='" & Me.cboClient.SelectedValue & "' AND JobType=" & Me.txtTestType.Text
+        Me.InvoiceBindingSource.Filter = "ClientIX='" & Replace(Me.cboClient.SelectedValue, "'", "''") & "' AND JobType=" & Me.txtTestType.Text
     End Sub
 
     ''' <summary>

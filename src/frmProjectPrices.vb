@@ -101,7 +101,7 @@ ErrHnd:
                 ' A new view per row, so each dropdown offers only that row's client's projects.
                 ' The shared dv field is just the latest one built.
                 dv = New DataView(LabbieDataSet2.Projects)
-                dv.RowFilter = "ClientIX='" & Client & "'"
+                dv.RowFilter = "ClientIX='" & Replace(Client, "'", "''") & "'"
                 pcell.DataSource = dv
             Else
                 Exit For
@@ -295,7 +295,7 @@ ErrHnd:
                 Dim ClientId As String = dgvProjectPrices(0, dgvProjectPrices.CurrentRow.Index).Value.ToString
 
                 dv = New DataView(LabbieDataSet2.Projects)
-                dv.RowFilter = "ClientIX = '" & ClientId & "'"
+                dv.RowFilter = "ClientIX = '" & Replace(ClientId, "'", "''") & "'"
                 prcell.DataSource = dv
             End If
         End If

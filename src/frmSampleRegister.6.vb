@@ -75,7 +75,7 @@ LocalError:
         With Me.ProjectsBindingSource
             .Filter = ""
             ' The client key is compared as a quoted text literal in the filter expression.
-            .Filter = "ClientIX='" & cboClient.SelectedValue & "'"
+            .Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
         End With
 
         ' While navigating, only the project filter is updated, so the loaded record keeps its own

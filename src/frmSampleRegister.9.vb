@@ -129,7 +129,7 @@ Err_:
         Me.txtClientIX.Text = Me.cboClient.SelectedValue
         Me.ProjectsBindingSource.Filter = ""
         ' With no client selected, this becomes ClientIX='' and no projects are listed.
-        Me.ProjectsBindingSource.Filter = "ClientIX='" & Me.cboClient.SelectedValue & "'"
+        Me.ProjectsBindingSource.Filter = "ClientIX='" & Replace(Me.cboClient.SelectedValue, "'", "''") & "'"
 
         fLoading = False
 

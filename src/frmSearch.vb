@@ -398,19 +398,19 @@ L1:
             ' client, every ClientIX owning this project name and number is collected. For
             ' example, "X,Y" becomes IN ('X','Y').
             If (cboClient.SelectedValue > "") Then
-                gWhere = gWhere & " AND CubeBatches.ClientIX='" & cboClient.SelectedValue & "'"
+                gWhere = gWhere & " AND CubeBatches.ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
                 gWhere = gWhere & " AND CubeBatches.ProjectNo=" & cboProject.SelectedValue
             Else
                 SQL = "SELECT ClientIX FROM Projects WHERE Project='" & Replace(cboProject.Text, "'", "''") & "'"
                 SQL = SQL & " AND ProjectNo=" & cboProject.SelectedValue
                 tmp = ListValues(SQL)
-                tmp = Replace(tmp, ",", "','")
+                tmp = Replace(Replace(tmp, "'", "''"), ",", "','")
                 gWhere = gWhere & " AND CubeBatches.ClientIX IN ('" & tmp & "')"
                 gWhere = gWhere & " AND CubeBatches.ProjectNo=" & cboProject.SelectedValue
             End If
         ElseIf cboClient.Text > "" Then
             gHeading = gHeading & ", " & cboClient.Text
-            gWhere = gWhere & " AND CubeBatches.ClientIX='" & cboClient.SelectedValue & "'"
+            gWhere = gWhere & " AND CubeBatches.ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
         End If
         ' Cube refs win over batch IDs: when both are filled, the batch IDs are ignored.
         If txtCubeIXs.Visible And txtCubeIXs.Text > "" Then
@@ -760,7 +760,7 @@ L8:     Me.DialogResult = DialogResult.None
     ''' </summary>
     Private Sub cboClient_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboClient.SelectedIndexChanged
         If Not IsNothing(cboClient.SelectedValue) Then
-            ProjectsBindingSource.Filter = "ClientIX='" & cboClient.SelectedValue & "'"
+            ProjectsBindingSource.Filter = "ClientIX='" & Replace(cboClient.SelectedValue, "'", "''") & "'"
         Else
             ProjectsBindingSource.Filter = ""
         End If
