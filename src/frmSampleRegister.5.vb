@@ -395,7 +395,7 @@ PROC_ERR0:
     Private Sub dgvSamples_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvSamples.DataError
         Msg = e.Exception.Message
         Msg = Msg & vbLf & dgvSamples.Columns(e.ColumnIndex).HeaderText
-        Msg = Msg & " Value=" & dgvSamples.CurrentRow.Cells(e.ColumnIndex).Value
+        Msg = Msg & " Value=" & dgvSamples.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
         If e.Exception.Message = "Input string was not in a correct format." Then
             Msg = Msg & vbLf & "Data must be Numeric"
         End If
