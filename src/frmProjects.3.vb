@@ -505,7 +505,7 @@ ErrorHandler:
             Msg += vbLf & "Please report this PROGRAM ERROR to support@vendor.example!"
             Msg += vbLf & "(Press Ctrl+Insert to put this message on the Clipboard)"
         End If
-        Select Case MsgBox(Msg, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Error in Sub SaveAll in " & Name)
+        Select Case MsgBox(Msg, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.Critical, "Error in Sub SaveAll in " & Name)
             Case MsgBoxResult.Abort : Resume ErrorExit
             ' Retry reruns the failing statement, Ignore skips to the next one, and Abort jumps to
             ' the cleanup.

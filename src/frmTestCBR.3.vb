@@ -246,7 +246,7 @@ Error_Handler:
         Hed = "Error in Sub cboSampleGoTo_SelectedIndexChanged in " & Me.Name
         Msg = ErrorToString() & ControlChars.Lf & "Ignore?"
         ' Yes resumes at the statement after the one that failed, and No leaves the handler.
-        If MsgBox(Msg, vbQuestion + vbYesNo + vbCritical + vbDefaultButton2, Hed) = vbYes Then Resume Next
+        If MsgBox(Msg, vbYesNo + vbCritical + vbDefaultButton2, Hed) = vbYes Then Resume Next
         Resume Error_Handler_Exit
         Resume
     End Sub
