@@ -249,7 +249,7 @@ ErrFunc:
         ' Body is always appended, even when empty.
         SendStr = SendStr & "Body=" & Body
         ' Only opens a compose window in the default mail handler. The user still has to send it.
-        ' Mono's Process.Start hands no link to the desktop's opener (mono/mono#19836): there xdg-open is started with it.
+        ' Mono's Process.Start hands no link to the desktop's opener: there xdg-open is started with it.
         If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & SendStr & """") Else Process.Start(SendStr)
 
 EndFunc:

@@ -145,7 +145,7 @@ Public Class AsphaltAndReportTests
               End Sub)
     End Sub
 
-    ' Issue 26: briquettes 4-6 in the immersed group (2): their readings go into the group-2 boxes; the hidden,
+    ' Briquettes 4-6 in the immersed group (2): their readings go into the group-2 boxes; the hidden,
     ' empty group-1 boxes bound to the same columns leave them alone on OK, and a reopened test shows them.
     <Fact>
     Public Sub TheImmersedGroupsReadingsAreSavedAndShownAgain()

@@ -601,7 +601,7 @@ Public Class SetupTests
               End Sub)
     End Sub
 
-    ' Issue 26: Setup > Test Components, a saved row's drop-down list opened and closed without a pick
+    ' Setup > Test Components, a saved row's drop-down list opened and closed without a pick
     <Fact>
     Public Sub ASavedRowsItemListOpensOnItsItemAndKeepsItWhenNothingIsPicked()
         RunUi(Sub()

@@ -41,7 +41,7 @@ Public Class SqlServerTests
         Return "[Server]" & vbLf & server & vbLf & vbLf & "[Database]" & vbLf & database & vbLf
     End Function
 
-    ' Step 1: the creation script makes a new database and the file becomes the connection file.
+    ' The creation script makes a new database and the file becomes the connection file.
     <Fact>
     Public Sub TheCreationScriptMakesTheDatabaseAndBecomesTheConnectionFile()
         RunUi(Sub()
@@ -54,7 +54,7 @@ Public Class SqlServerTests
               End Sub)
     End Sub
 
-    ' Step 2: the connection file opens its database without asking.
+    ' The connection file opens its database without asking.
     <Fact>
     Public Sub TheConnectionFileOpensItsDatabase()
         RunUi(Sub()
@@ -66,7 +66,7 @@ Public Class SqlServerTests
               End Sub)
     End Sub
 
-    ' Step 3: Administrator / labbie logs in to the SQL Server database.
+    ' Administrator / labbie logs in to the SQL Server database.
     <Fact>
     Public Sub AdministratorLogsInToTheServerDatabase()
         RunUi(Sub()
