@@ -8,12 +8,12 @@ Partial Public Class frmReports
     Public Sub InvoiceAll()
         'Nov2022 rewritten to use, but not amend, the recordset.  No more batches!
         '28Jul2022 Added Initial Ditto's
-        Dim DateCast As Date, DitInidto As Date, Done As Integer
+        Dim DateCast As Date, DateGot As Date, Done As Integer
         Dim JobID As String, LastInv As Integer
         Dim NewExt As String, NewInv As String, PasDataDir As String
         Dim FileAlreadyOpen As Boolean, OKCancel As String, Others As String, PasExtras As String
-        Dim FileEnd As String, strNote As String, PriceCode As String, ItmUnit As String, ItmDesc As String
-        Dim ItmQty As String, ItmRate As String, InvoiceFormat As String
+        Dim FileEnd As String, Sep As String, Extra As String, PrevPrefix As String, PrevDesc As String
+        Dim ItmDesc As String, ItmPrefix As String, ExtrasLeft As String
         Dim VATR As Double
 
         On Error GoTo BadDan
@@ -182,14 +182,14 @@ Partial Public Class frmReports
                     WriteRemLine("----------------------------------------")
                 End If
 
-                ItmUnit = ""
-                ItmDesc = ""
+                PrevPrefix = ""
+                PrevDesc = ""
                 'Write separate lines of instructions
                 Do While HasRows
                     Do While dataReader.Read()
-                        ' ItmQty holds the description column, and ItmRate holds the prefix built
+                        ' ItmDesc holds the description column, and ItmPrefix holds the prefix built
                         ' from the PasExtras options.
-                        ItmQty = dataReader.GetValue(0).ToString
+                        ItmDesc = dataReader.GetValue(0).ToString
                         CostCode = dataReader.GetValue(1).ToString
                         Qty = dataReader.GetValue(2)
                         UnitPrice = dataReader.GetValue(3)
@@ -203,35 +203,35 @@ Partial Public Class frmReports
                         End If
                         BatchID = dataReader.GetValue(6).ToString 'JobID for Made Tests
                         If IsDBNull(dataReader.GetValue(7)) Then DateCast = Nothing Else DateCast = dataReader.GetValue(7)
-                        If IsDBNull(dataReader.GetValue(8)) Then DitInidto = Nothing Else DitInidto = dataReader.GetValue(8)
+                        If IsDBNull(dataReader.GetValue(8)) Then DateGot = Nothing Else DateGot = dataReader.GetValue(8)
 
                         ' A working copy is used so that PasExtras stays whole for every row.
-                        InvoiceFormat = PasExtras
-                        ItmRate = ""
-                        ' The loop ends only when InvoiceFormat is empty, so each Parse call must
+                        ExtrasLeft = PasExtras
+                        ItmPrefix = ""
+                        ' The loop ends only when ExtrasLeft is empty, so each Parse call must
                         ' remove the item it returns.
-                        Do While InvoiceFormat > ""
-                            strNote = ","
-                            PriceCode = Trim(Parse(InvoiceFormat, strNote))
+                        Do While ExtrasLeft > ""
+                            Sep = ","
+                            Extra = Trim(Parse(ExtrasLeft, Sep))
                             'Ditto Start:
                             'Until there are any Ditto facilities, leave this Select Case:
-                            Select Case PriceCode
+                            Select Case Extra
                                 Case "Date Cast"
-                                    ItmRate = ItmRate & "Cast " & VB6.Format(DateCast, "dd/mm") & ", "
+                                    ItmPrefix = ItmPrefix & "Cast " & VB6.Format(DateCast, "dd/mm") & ", "
                                 Case "Date Made"
-                                    ItmRate = ItmRate & "Made " & VB6.Format(DateCast, "dd/mm") & ", "
+                                    ItmPrefix = ItmPrefix & "Made " & VB6.Format(DateCast, "dd/mm") & ", "
                                 Case "Received"
-                                    ItmRate = ItmRate & "Received " & VB6.Format(DitInidto, "dd/mm") & ", "
+                                    ItmPrefix = ItmPrefix & "Received " & VB6.Format(DateGot, "dd/mm") & ", "
                                 Case "Batch No"
-                                    ItmRate = ItmRate & "Batch " & BatchID & ", "
+                                    ItmPrefix = ItmPrefix & "Batch " & BatchID & ", "
                                 Case "Job No"
-                                    ItmRate = ItmRate & "Job " & BatchID & ", "
+                                    ItmPrefix = ItmPrefix & "Job " & BatchID & ", "
                                 Case "Our Ref"
                                     SQL = SQ2 & BatchID
                                     NewExt = LookupString(SQL)
-                                    ItmRate = ItmRate & "Our Ref " & NewExt & ", "
+                                    ItmPrefix = ItmPrefix & "Our Ref " & NewExt & ", "
                                 Case "Price Code"
-                                    ItmRate = ItmRate & "Code " & CostCode & ": "
+                                    ItmPrefix = ItmPrefix & "Code " & CostCode & ": "
                             End Select
                             'Ditto End.
                         Loop
@@ -240,15 +240,15 @@ Partial Public Class frmReports
                         If InStr(PasExtras, "ditto") > 0 Then
                             ' A prefix or description that repeats the previous row is blanked. If
                             ' both repeat, the line reads "ditto".
-                            If ItmRate = ItmUnit Then ItmRate = ""
-                            If ItmDesc = ItmQty Then ItmQty = ""
-                            If ItmRate & ItmQty = "" Then ItmRate = "ditto"
+                            If ItmPrefix = PrevPrefix Then ItmPrefix = ""
+                            If PrevDesc = ItmDesc Then ItmDesc = ""
+                            If ItmPrefix & ItmDesc = "" Then ItmPrefix = "ditto"
                         End If
-                        WriteInvLine(ItmRate & ItmQty)
+                        WriteInvLine(ItmPrefix & ItmDesc)
                         ' The remembered values change only when something non-blank was written,
                         ' so a blanked line keeps the earlier values for the next comparison.
-                        If ItmRate > "" And ItmRate <> "ditto" Then ItmUnit = ItmRate
-                        If ItmQty > "" Then ItmDesc = ItmQty
+                        If ItmPrefix > "" And ItmPrefix <> "ditto" Then PrevPrefix = ItmPrefix
+                        If ItmDesc > "" Then PrevDesc = ItmDesc
                     Loop
                     ' NextResult moves on to any further result set. The outer loop ends when none
                     ' is left.
