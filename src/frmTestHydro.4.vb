@@ -15,11 +15,11 @@ Partial Public Class frmTestHydro
         Dim PercFiner As Single
         Dim ErrStr As String
         Dim L() As Double, M() As Double, C() As Double, D() As Double
-        Dim Org() As Double, Etchl As String
-        Dim Skus(Max(20, dgvHydroData.RowCount)) As Single, MinMax As Single
+        Dim Org() As Double, xLab As String
+        Dim Sx(Max(20, dgvHydroData.RowCount)) As Single, MinMax As Single
         Dim SdMin As Single, SdMax As Single, PMin As Single, PMax As Single
         Dim Tag As String, P() As Double
-        Dim Sf(Max(20, dgvHydroData.RowCount)) As Single, Sifty As Single, Lus As Single
+        Dim Sf(Max(20, dgvHydroData.RowCount)) As Single, LinFiner As Single, SplineFiner As Single
         Dim IDia() As Single, IFiner() As Single, Sep As String
         Dim i As Integer, j As Integer, k As Integer, t As Integer, N As Integer
         Dim Dt As Double
@@ -33,7 +33,7 @@ Partial Public Class frmTestHydro
             PercFiner = NoNull(dgvHydroData.Rows(i).Cells("PercFiner").Value)
             If Dia > 0.0# And PercFiner > 0.0# Then
                 POINTS = POINTS + 1
-                Skus(POINTS) = Dia
+                Sx(POINTS) = Dia
                 Sf(POINTS) = PercFiner
             End If
         Next i
@@ -43,13 +43,13 @@ Partial Public Class frmTestHydro
         For i = 1 To POINTS - 1
             j = i
             For t = i + 1 To POINTS
-                If (Skus(t) < Skus(j)) Then j = t
+                If (Sx(t) < Sx(j)) Then j = t
             Next t
             If (j > i) Then
-                Swap(Skus(i), Skus(j))
+                Swap(Sx(i), Sx(j))
                 Swap(Sf(i), Sf(j))
             End If
-            If (Skus(1) = 0) Then
+            If (Sx(1) = 0) Then
                 MsgBox("X!(1)=0", MsgBoxStyle.OkOnly, "X!(1)=0")
             End If
         Next i
@@ -57,10 +57,10 @@ Partial Public Class frmTestHydro
         ' ------------------- Plot raw Data Pairs ---------------------
         ErrMsg = "Interpolate: Plot raw Data Pairs"
         Tag = "Hydrometer Grading Curve"
-        Etchl = "Particle Size (mm)"                ' X-Axis label
-        Dim YEtchl As String = "Cumulative % Finer than Size"
+        xLab = "Particle Size (mm)"                 ' X-Axis label
+        Dim yLab As String = "Cumulative % Finer than Size"
 
-        If POINTS Then DrawChartLogGrading(pbxGraph, POINTS, Skus, Sf, Etchl, YEtchl, Tag, True, 1, 1) '-------
+        If POINTS Then DrawChartLogGrading(pbxGraph, POINTS, Sx, Sf, xLab, yLab, Tag, True, 1, 1) '-------
 
         ReDim Org(POINTS), P(POINTS), C(POINTS), D(POINTS), M(POINTS), L(POINTS), IDia(20), IFiner(20)
 
@@ -82,31 +82,31 @@ Partial Public Class frmTestHydro
             Case Is > 2
 
                 For i = 1 To POINTS
-                    Skus(i) = Log10(Skus(i))
+                    Sx(i) = Log10(Sx(i))
                 Next i
 
                 ErrMsg = "Linear Interpolation"
 
-                Etchl = "0015,0020,0036,0050,0074,0100,0150,0260,0500,0600"   ' sizes in mm without the leading "0."
+                xLab = "0015,0020,0036,0050,0074,0100,0150,0260,0500,0600"    ' sizes in mm without the leading "0."
                 k = 1
                 t = 0                                                          ' .015mm, .020mm, .036mm, .050mm, .074mm, .100mm, .150mm, .26mm, .5mm, .6mm
-                Do While Etchl > ""
+                Do While xLab > ""
                     t = t + 1
                     Sep = ","
-                    ErrStr = Parse(Etchl, Sep)
+                    ErrStr = Parse(xLab, Sep)
                     IDia(t) = Val("0." & ErrStr)            '.015,.020,.036,.050,.074,.100,.150,.260,.5,.6
                     MinMax = Log10(IDia(t))                 'log10 
                     ErrStr = "txtPass0" & ErrStr            ' text box name is "txtPass0" + "0015" for 0.015mm
-                    Do While MinMax > Skus(k + 1) And k < POINTS - 1
+                    Do While MinMax > Sx(k + 1) And k < POINTS - 1
                         k = k + 1
                     Loop
-                    SdMin = Skus(k) : SdMax = Skus(k + 1)           ' line or curve connecting two meshes
+                    SdMin = Sx(k) : SdMax = Sx(k + 1)               ' line or curve connecting two meshes
                     PMin = Sf(k) : PMax = Sf(k + 1)
-                    Sifty = PMin + (MinMax - SdMin) * (PMax - PMin) / (SdMax - SdMin)     ' Y = PMin + delta * slope
-                    If Sifty > 100! Then Sifty = 100!               ' No Finer Stops we were told!!
-                    IFiner(t) = Sifty
+                    LinFiner = PMin + (MinMax - SdMin) * (PMax - PMin) / (SdMax - SdMin)  ' Y = PMin + delta * slope
+                    If LinFiner > 100! Then LinFiner = 100!         ' No Finer Stops we were told!!
+                    IFiner(t) = LinFiner
                     ' --------------------- Pass % Finer for each IDia(t) - Limited to 2 Decimals
-                    Controls(ErrStr).Text = Round(Sifty, 2) ' Rounds to 2 decimals
+                    Controls(ErrStr).Text = Round(LinFiner, 2) ' Rounds to 2 decimals
                 Loop
 
                 BindNavSaveItem.Enabled = True
@@ -124,13 +124,13 @@ Partial Public Class frmTestHydro
                 ErrMsg = "Computing Best-Fit Spline Curve"
 
                 For k = 1 To POINTS - 1                                       'computes the difference between sequential log sizes
-                    If Abs(Skus(k + 1) - Skus(k)) < 0.000001 Then
-                        Msg = "Identical X (Size) Values = " & VB6.Format(Skus(k), "!0.0000") & " at two points!"
+                    If Abs(Sx(k + 1) - Sx(k)) < 0.000001 Then
+                        Msg = "Identical X (Size) Values = " & VB6.Format(Sx(k), "!0.0000") & " at two points!"
                         Msg &= vbLf & "Interpolation Curve will be ill-conditioned: We suggest you delete one."
                         MsgBox(Msg, MsgBoxStyle.Exclamation, "Data Error in Spline Interpolation in Sub cmdInterpolate_Click")
-                        Skus(k + 1) = CSng(Skus(k) + 0.000001)  ' Fudge to skip past bug
+                        Sx(k + 1) = CSng(Sx(k) + 0.000001)      ' Fudge to skip past bug
                     End If
-                    Org(k) = Skus(k + 1) - Skus(k)                    'delta log size of two sequential points
+                    Org(k) = Sx(k + 1) - Sx(k)                        'delta log size of two sequential points
                 Next k
 
                 For k = 2 To POINTS - 1
@@ -174,35 +174,35 @@ Partial Public Class frmTestHydro
                     L(k) = Sf(k)
                 Next k
 
-                Etchl = "0015,0020,0036,0050,0074,0100,0150,0260,0500,0600"   ' sizes in mm without the leading "0."
+                xLab = "0015,0020,0036,0050,0074,0100,0150,0260,0500,0600"    ' sizes in mm without the leading "0."
                 k = 1
                 t = 0
                 Msg = ""
-                Do While Etchl > ""                                            'reads the standard sizes
+                Do While xLab > ""                                             'reads the standard sizes
                     t = t + 1
                     Sep = ","
-                    ErrStr = Parse(Etchl, Sep)
+                    ErrStr = Parse(xLab, Sep)
                     IDia(t) = Val("0." & ErrStr)
                     MinMax = Log10(IDia(t))                                     ' changes them to log sizes
                     ErrStr = "txtPass0" & ErrStr
 
-                    Do While MinMax > Skus(k + 1) And k < POINTS - 1              ' and then finds the point size interval
+                    Do While MinMax > Sx(k + 1) And k < POINTS - 1                ' and then finds the point size interval
                         k = k + 1
                     Loop
 
-                    If Skus(k) <= MinMax And MinMax <= Skus(k + 1) Then
+                    If Sx(k) <= MinMax And MinMax <= Sx(k + 1) Then
 
-                        PMin = MinMax - Skus(k)
-                        Lus = C(k) * Pow(PMin, 3.0#) + D(k) * PMin * PMin + M(k) * PMin + L(k)
+                        PMin = MinMax - Sx(k)
+                        SplineFiner = C(k) * Pow(PMin, 3.0#) + D(k) * PMin * PMin + M(k) * PMin + L(k)
 
                         ' % Limits within the range of the two points
 
-                        If Lus < Sf(k) Then Lus = Sf(k)
-                        If Lus > Sf(k + 1) Then Lus = Sf(k + 1)
+                        If SplineFiner < Sf(k) Then SplineFiner = Sf(k)
+                        If SplineFiner > Sf(k + 1) Then SplineFiner = Sf(k + 1)
 
-                        IFiner(t) = Lus
+                        IFiner(t) = SplineFiner
                         '--- Pass % Finer for each IDia(t) - Limited to 2 Decimals
-                        Controls(ErrStr).Text = Round(Lus, 2) ' Rounds to 2 decimals
+                        Controls(ErrStr).Text = Round(SplineFiner, 2) ' Rounds to 2 decimals
 
                     Else                                ' Outside range
                         Msg = Msg & ", " & CStr(IDia(t))
@@ -215,13 +215,13 @@ Partial Public Class frmTestHydro
                 DrawChartLogGrading(pbxGraph, t, IDia, IFiner, "", "", Tag, False, 0, -6) '-------
 
                 For k = 1 To POINTS - 1
-                    MinMax = (Skus(k + 1) - Skus(k)) / 10.0!
+                    MinMax = (Sx(k + 1) - Sx(k)) / 10.0!
                     For i = 0 To 10
                         PMin = i * MinMax
-                        PMax = Skus(k) + PMin
+                        PMax = Sx(k) + PMin
                         IDia(i + 1) = 10.0# ^ PMax
-                        Lus = C(k) * Pow(PMin, 3.0#) + D(k) * PMin * PMin + M(k) * PMin + L(k)
-                        IFiner(i + 1) = Lus
+                        SplineFiner = C(k) * Pow(PMin, 3.0#) + D(k) * PMin * PMin + M(k) * PMin + L(k)
+                        IFiner(i + 1) = SplineFiner
                     Next i
 
                     ' ------- plot Spline Interpolation Curve -----------------
