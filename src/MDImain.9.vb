@@ -12,7 +12,7 @@ Partial Public Class MDImain
         'produces a list of existing Cube Numbers in order so that it is easy to pick up an integrity check ie those Cube numbers which were
         'never assigned (skipped), maybe because there were 2 batches entered with the same Cube Index - a common issue.
         Dim DB As ADODB.Recordset
-        Dim ClipBoard As String
+        Dim CubeList As String
         Dim NextCube As Integer
         Dim CNo As Integer
         Dim ThisCube As Integer
@@ -48,8 +48,8 @@ Partial Public Class MDImain
         DB.Open(SQL, Ad)
         Since = Today
         ' The first header column holds the run date, so a pasted sheet shows when it was taken.
-        ClipBoard = Since.ToString("d MMM yyyy") & ControlChars.Tab & "Client" & ControlChars.Tab & "Proj No"
-        ClipBoard = ClipBoard & ControlChars.Tab & "BatchID"
+        CubeList = Since.ToString("d MMM yyyy") & ControlChars.Tab & "Client" & ControlChars.Tab & "Proj No"
+        CubeList = CubeList & ControlChars.Tab & "BatchID"
         NextCube = 0
         CNo = 0
         Orph = 0
@@ -63,15 +63,15 @@ Partial Public Class MDImain
             ' the first cube. A repeated number leaves NextCube above ThisCube, so the duplicate
             ' rows sit together.
             Do While NextCube < ThisCube And NextCube > 0
-                ClipBoard = ClipBoard & ControlChars.Lf
+                CubeList = CubeList & ControlChars.Lf
                 NextCube = NextCube + 1
             Loop
             ' Each row starts with a line feed and fields are tab-separated, so a paste into Excel
             ' splits them into rows and columns.
-            ClipBoard = ClipBoard & ControlChars.Lf & DB.Fields(0).Value
-            ClipBoard = ClipBoard & ControlChars.Tab & DB.Fields(1).Value     'Client
-            ClipBoard = ClipBoard & ControlChars.Tab & DB.Fields(2).Value     'ProjectNo
-            ClipBoard = ClipBoard & ControlChars.Tab & DB.Fields(3).Value     'BatchID
+            CubeList = CubeList & ControlChars.Lf & DB.Fields(0).Value
+            CubeList = CubeList & ControlChars.Tab & DB.Fields(1).Value     'Client
+            CubeList = CubeList & ControlChars.Tab & DB.Fields(2).Value     'ProjectNo
+            CubeList = CubeList & ControlChars.Tab & DB.Fields(3).Value     'BatchID
             ' A null client means the batch row is missing, so the cube is counted as orphaned.
             If IsDBNull(DB.Fields(1).Value) Then Orph = Orph + 1
             NextCube = ThisCube + 1
@@ -80,12 +80,12 @@ Partial Public Class MDImain
             DB.MoveNext()
         Loop
         ' This is the count of records read, so gap rows are not included.
-        ClipBoard = ClipBoard & ControlChars.Lf & "COUNT:" & ControlChars.Tab & CStr(CNo)
+        CubeList = CubeList & ControlChars.Lf & "COUNT:" & ControlChars.Tab & CStr(CNo)
         DB.Close()
         DB = Nothing
         ' The text is never empty here because the header is always present.
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(ClipBoard)
+        My.Computer.Clipboard.SetText(CubeList)
         System.Windows.Forms.Cursor.Current = Cursors.Default
 
         Msg = CStr(CNo) & " Cube numbers placed on Clipboard.  Now swap to Excel and paste."

@@ -96,14 +96,14 @@ Partial Public Class frmCubeReceive
     Dim CubeNoStart As Integer
     Dim CubeNoEnd As Integer
     Dim Total As Integer
-    Dim TatalClient As Integer
+    Dim TotalClient As Integer
     Dim Count As Integer
     Dim BatchID As Long
     Dim BatchIDs As String
     Dim Length2 As Integer
     Dim StartIndex2 As Integer
     Dim Total2 As Integer
-    Dim TatalClient2 As Integer
+    Dim TotalClient2 As Integer
     Dim Counter As Integer
     Dim Counter2 As Integer
     Dim Counter3 As Integer

@@ -108,14 +108,14 @@ Partial Public Class frmSampleRegister
     Dim SampleNoStart As Integer
     Dim SampleNoEnd As Integer
     Dim Total As Integer
-    Dim TatalClient As Integer
+    Dim TotalClient As Integer
     Private JobID As Long
     Dim JobIDs As String
 
     Dim Length2 As Integer
     Dim StartIndex2 As Integer
     Dim Total2 As Integer
-    Dim TatalClient2 As Integer
+    Dim TotalClient2 As Integer
     Dim Counter As Integer
     Dim Counter2 As Integer
     Dim Counter3 As Integer

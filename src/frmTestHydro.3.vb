@@ -177,7 +177,7 @@ DbError:
             Od = Val(txtOvenDryMass.Text)
             If Od = 0 Then
                 MsgBox("Please correct data: Oven-Dry Mass cannot equal zero.", MsgBoxStyle.Exclamation, "Data Missing or Wrong!")
-                GoTo DbErrorpart2
+                GoTo DbErrorPart2
             End If
 
             Dim Pf As Double
