@@ -24,7 +24,7 @@ Public Class frmCheckBTemp
         Msg &= vbLf & vbLf & "Inner Exception: " & ex.InnerException.Message
         Msg &= vbLf & "at: " & ex.InnerException.Source
       End If
-      MsgBox(Msg, 16, "ClientsTableAdapter.Fill failed")
+      MsgBox(Msg, MsgBoxStyle.Critical, "ClientsTableAdapter.Fill failed")
     End Try
 
     Dirty = False
@@ -45,7 +45,7 @@ Public Class frmCheckBTemp
 
     Catch ex As Exception
       Msg = ex.Message & vbLf & "on " & ex.Source
-      MsgBox(Msg, 16, "CubeBathTempsBindingNavigatorSaveItem_Click failed")
+      MsgBox(Msg, MsgBoxStyle.Critical, "CubeBathTempsBindingNavigatorSaveItem_Click failed")
       Exit Sub
     End Try
 
@@ -111,8 +111,7 @@ Public Class frmCheckBTemp
       Else
         Ans = MsgBoxStyle.YesNo
       End If
-      ' Adding 32 shows the question icon with the buttons.
-      Select Case MsgBox(Msg, Ans + 32, "Save Data Now?")
+      Select Case MsgBox(Msg, Ans + MsgBoxStyle.Question, "Save Data Now?")
         Case MsgBoxResult.Yes
           SaveAll()
           If Dirty AndAlso CanCancel Then Return True

@@ -903,13 +903,12 @@ L1:
             If Selected Then Msg += vbLf & "(Selected Invoices only)"
             Msg += vbLf
             Msg += vbLf & "Is it OK for Labbie to fix this now? (a few seconds)"
-            ' Flags 33 is OK/Cancel with a question icon and 36 is Yes/No with a question icon.
             ' Only a forced call can return Cancel and stop invoicing.
             If Force Then
-                Flags = 33
+                Flags = MsgBoxStyle.OkCancel Or MsgBoxStyle.Question
                 Msg += vbLf & "(Click CANCEL to stop Invoicing)"
             Else
-                Flags = 36
+                Flags = MsgBoxStyle.YesNo Or MsgBoxStyle.Question
             End If
             'Give user a chance to cancel the fix!
             errmsg = "Repairing Invoices 1/4: Listing Affected Invoices"

@@ -298,8 +298,8 @@ L1:
     End Sub
 
     ''' <summary>
-    ''' This returns True only when the user picks Cancel. Flags 3 is YesNoCancel and 4 is YesNo. On
-    ''' No nothing is saved, and the caller goes on.
+    ''' This returns True only when the user picks Cancel. On No nothing is saved, and the caller
+    ''' goes on.
     ''' </summary>
     Public Function SaveAsk(ByVal [Event] As String, ByVal CanCancel As Boolean) As Boolean
         If Dirty Then
@@ -308,9 +308,9 @@ L1:
             Dim Flags As Integer
             If CanCancel Then
                 Msg = Msg & vbLf & "(Cancel to stop " & [Event] & ")"
-                Flags = 3
+                Flags = MsgBoxStyle.YesNoCancel
             Else
-                Flags = 4
+                Flags = MsgBoxStyle.YesNo
             End If
             Select Case MsgBox(Msg, Flags + MsgBoxStyle.Question, "Save Data Now?")
                 Case MsgBoxResult.Yes : SaveAll() 'yes

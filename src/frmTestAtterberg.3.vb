@@ -73,7 +73,7 @@ SaveError:
         ' The InUse key carries the form number only for a second or later copy of the form.
         ' DeleteSetting raises error 5 when the key is missing, and the handler below names that
         ' key.
-        DeleteSetting("Labbie", Me.Name & IIf(myFormNo > 1, CObj(myFormNo), ""), "InUse")
+        DeleteSetting("Labbie", Me.Name & IIf(myFormNo > 1, myFormNo, ""), "InUse")
 ExitHere:
         ErrMsg = ""
         Exit Sub
@@ -176,7 +176,7 @@ SaveError:
                     gWhere = "SampleIX='" & Replace(s, "'", "''") & "'"
                     LoadDataExt()
                     StatusBarSet("Loaded Existing Atterberg for Sample " & s & " from Database.")
-                    I = .Find("SampleIX", CObj(s))
+                    I = .Find("SampleIX", s)
                     .Position = I
                 End If
             Else

@@ -11,7 +11,7 @@ Public Class frmTestMech
 
     Private Sub frmTestMech_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Activated
         ' The Activated event occurs when this form is the top form of this application and this form is activated.
-        Call SetWindowState(CType(Me, System.Windows.Forms.Form), FormWindowState.Normal, "", myFormNo)
+        Call SetWindowState(Me, FormWindowState.Normal, "", myFormNo)
         Me.Text = Parse(Me.Text, ":") & ": " & myFormNo & " - " & txtSampleIX.Text
         MDImain.tsbSearch.Enabled = True
         gSearch = "Search " & Me.Text
@@ -421,7 +421,7 @@ L2:     Hed = "Error in Sub Recalc in " & Me.Name.ToString
     End Sub
 
     Private Sub frmTestMech_Deactivate(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Deactivate
-        Call SaveWindowState(CType(Me, System.Windows.Forms.Form), "", myFormNo)
+        Call SaveWindowState(Me, "", myFormNo)
     End Sub
 
     Private Sub cmdRecalculate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdRecalculate.Click
