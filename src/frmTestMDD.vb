@@ -895,7 +895,6 @@ L0:
             ' OK reloads through LoadData, which clears both tables before filling again.
             If frmSearch.DialogResult = Windows.Forms.DialogResult.OK Then LoadData()
         End If
-        fLoading = False
 
 L0:
         fLoading = False
