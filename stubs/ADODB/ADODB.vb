@@ -100,9 +100,9 @@ Namespace Global.ADODB
         Public Sub Close()
             _open = False
         End Sub
-        Public ReadOnly Property State() As Integer
+        Public ReadOnly Property State() As ObjectStateEnum
             Get
-                Return If(_open, 1, 0)
+                Return If(_open, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
             End Get
         End Property
         Public ReadOnly Property EOF() As Boolean
