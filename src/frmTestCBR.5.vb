@@ -30,16 +30,15 @@ Partial Public Class frmTestCBR
 		
 		On Error GoTo ErrHandler
 
-        ' A summary box is filled only when empty. Compaction column 3 feeds Proctor and column 1
-        ' feeds MOD, while swell column 1 feeds Proctor and column 3 feeds MOD. SwapCBRdata and
-        ' SwapSwelldata use the same mapping.
+        ' A summary box is filled only when empty. Column 3 feeds Proctor and column 1 feeds MOD,
+        ' for compaction and swell alike. SwapCBRdata and SwapSwelldata use the same mapping.
         If txtCompacProc.Text = "" Then txtCompacProc.Text = txtPercComp3.Text
         If txtCompacNRB.Text = "" Then txtCompacNRB.Text = txtPercComp2.Text
         If txtCompacMOD.Text = "" Then txtCompacMOD.Text = txtPercComp1.Text
 
-        If txtSwellProc.Text = "" Then txtSwellProc.Text = txtPercSwell1.Text
+        If txtSwellProc.Text = "" Then txtSwellProc.Text = txtPercSwell3.Text
         If txtSwellNRB.Text = "" Then txtSwellNRB.Text = txtPercSwell2.Text
-        If txtSwellMOD.Text = "" Then txtSwellMOD.Text = txtPercSwell3.Text
+        If txtSwellMOD.Text = "" Then txtSwellMOD.Text = txtPercSwell1.Text
 
         For J = 1 To 3 'loop for Prov, NRB and MOD
             ' The depths and readings are refilled on every pass because the gap removal and the
@@ -628,8 +627,8 @@ ErrHandler: 'and trap any errors that happen
         txtPercSwell1.Text = txtPercSwell3.Text
         txtPercSwell3.Text = tmp
 
-        txtSwellProc.Text = txtPercSwell1.Text
-        txtSwellMOD.Text = txtPercSwell3.Text
+        txtSwellProc.Text = txtPercSwell3.Text
+        txtSwellMOD.Text = txtPercSwell1.Text
 
         Msg = "Data Swapped.  Calculate again."
         MsgBox(Msg, MsgBoxStyle.OKOnly + MsgBoxStyle.Information, "Swapped Swell Data.")

@@ -388,9 +388,9 @@ Partial Public Class frmTestCBR
             ' direction. For example start 1.00 and final 2.27 give 1.0.
             txtPercSwell1.Text = Math.Abs(Math.Round(((Final1 - Start1) / 127) * 100, 2))
         End If
-        ' interim step to prepare for Proctor swell test
+        ' interim step to prepare for MOD swell test
         '   they get same info
-        txtSwellProc.Text = txtPercSwell1.Text
+        txtSwellMOD.Text = txtPercSwell1.Text
         SwellWarn()
     End Sub
     Private Sub Swell2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFinalSwell2.Leave, txtStartSwell2.Leave
@@ -419,8 +419,8 @@ Partial Public Class frmTestCBR
         Else
             txtPercSwell3.Text = Math.Abs(Math.Round(((Final3 - Start3) / 127) * 100, 2))
         End If
-        ' interim step to prepare for MOD swell test
-        txtSwellMOD.Text = txtPercSwell3.Text
+        ' interim step to prepare for Proctor swell test
+        txtSwellProc.Text = txtPercSwell3.Text
         SwellWarn()
     End Sub
     Private Sub SwellWarn()

@@ -72,6 +72,36 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 32: each mould's swell goes to the summary of its own effort, as its compaction does: mould 1 MOD, mould 3 Proctor.
+    <Fact>
+    Public Sub CbrMouldSwellGoesToTheSummaryOfItsEffort()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestCBR)(MyProject.Forms.MDImain.mnuTestsCBR)
+                  frm.cboSampleGoTo.SelectedIndex = frm.cboSampleGoTo.FindStringExact("S1")
+                  frm.tabControl.SelectedIndex = 1
+                  frm.txtStartSwell1.Text = "1.00" : frm.txtFinalSwell1.Text = "1.50"
+                  frm.txtStartSwell2.Text = "1.10" : frm.txtFinalSwell2.Text = "1.90"
+                  frm.txtStartSwell3.Text = "1.20" : frm.txtFinalSwell3.Text = "2.60"
+                  For Each Box In {frm.txtFinalSwell1, frm.txtFinalSwell2, frm.txtFinalSwell3}
+                      GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {EventArgs.Empty})
+                  Next
+                  ' (final - start) / 1.27: 0.39, 0.63 and 1.1 % in the MOD, NRB and Proctor moulds.
+                  Assert.Equal("0.39", frm.txtPercSwell1.Text)
+                  Assert.Equal("0.39", frm.txtSwellMOD.Text)
+                  Assert.Equal("0.63", frm.txtSwellNRB.Text)
+                  Assert.Equal("1.1", frm.txtSwellProc.Text)
+                  ' Calculate fills emptied summary boxes the same way.
+                  frm.txtSwellMOD.Text = "" : frm.txtSwellProc.Text = ""
+                  frm.tabControl.SelectedIndex = 4
+                  frm.cmdResults.PerformClick()
+                  Assert.Equal("0.39", frm.txtSwellMOD.Text)
+                  Assert.Equal("1.1", frm.txtSwellProc.Text)
+              End Sub)
+    End Sub
+
     ' Job 33: UCS at each compaction from the MOD and Proctor pairs, and its graph.
     <Fact>
     Public Sub UcsIsInterpolatedBetweenModAndProctor()
