@@ -118,7 +118,7 @@ ErrHand:
         ElseIf LS > 5 Then
             why = "LS=" & LS & " > 5%"
         Else
-            If RockGroup = 4 Then 'Mudrock
+            If RockGroup = 5 Then 'Mudrock
                 If FACTwet < 90 Then
                     why = "Mudrock 10% FACT (Wet)=" & FACTwet & " < 90 kN"
                     GoTo failed
@@ -183,7 +183,7 @@ ErrHand:
         ElseIf GM < 1.2 Then
             why = "Grading Modulus=" & GM & "% < 1.2%"
         Else
-            If RockGroup = 4 Then 'Mudrock
+            If RockGroup = 5 Then 'Mudrock
                 If FACTwet < 90 Then
                     why = "Mudrock 10% FACT (Wet)=" & FACTwet & " < 90 kN"
                     GoTo failed
@@ -246,7 +246,7 @@ ErrHand:
             Else
                 COLTO = "G7 (#)"
             End If
-            If RockGroup = 4 Then 'Mudrock
+            If RockGroup = 5 Then 'Mudrock
                 If FACTwet < 60 Then
                     why = "Mudrock 10% FACT (Wet)=" & FACTwet & " < 60 kN"
                     GoTo failed
@@ -291,7 +291,7 @@ ErrHand:
         ElseIf Swell > 1.5 Then
             why = "Swell=" & VB6.Format(Swell, "0.00") & "% > 1.5%"
         Else
-            If RockGroup = 4 Then 'Mudrock
+            If RockGroup = 5 Then 'Mudrock
                 If FACTwet < 60 Then
                     why = "Mudrock 10% FACT (Wet)=" & FACTwet & " < 60 kN"
                     GoTo failed

@@ -400,6 +400,23 @@ Public Class SoilStrengthAndFieldTests
               End Sub)
     End Sub
 
+    ' Job 37: COLTO G5-G9 hold mudrock (rock group 5, as the G4 durability check codes it) to its 10 % FACT (Wet), and not grit (group 4).
+    <Fact>
+    Public Sub ColtoHoldsMudrockNotGritToTheWetFact()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  RegisterSample()
+                  Dim frm = OpenChild(Of frmTestClassify3)(MyProject.Forms.MDImain.mnuTestsClassify)
+                  ' A G5 material but for its CBR98 of 50 (under G4's 80), with a wet 10 % FACT of 50 kN.
+                  Dim Why = "Uncrushed"
+                  Assert.Equal("--", frm.COLTO(Why, 100, 100, 100, 95, 85, 70, 50, 40, 30, 10, 2.0, "20", 5, 3, 50, 50, 40, 0.2, 0, 0, 0, 100, 50, 0.29, 20, 5, 100, 20, False, ""))
+                  Assert.Contains("G5 failed on Mudrock 10% FACT (Wet)=50 < 90 kN", Why)
+                  Why = "Uncrushed"
+                  Assert.Equal("G5 (63)", frm.COLTO(Why, 100, 100, 100, 95, 85, 70, 50, 40, 30, 10, 2.0, "20", 5, 3, 50, 50, 40, 0.2, 0, 0, 0, 100, 50, 0.29, 20, 4, 100, 20, False, ""))
+              End Sub)
+    End Sub
+
     ' Job 37: a sand with 6 % fines and Cu = 4.9 (under the 6 a well-graded sand needs) is poorly graded in both classifications.
     <Fact>
     Public Sub ASandWithCuUnderSixIsPoorlyGraded()
