@@ -115,9 +115,10 @@ Partial Public Class frmReports
     End Sub
     Private Sub form_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         gAction = ""
-        ' Approvals are saved only when the current search type is "Approve". EndEdit comes first
-        ' so a row still being edited is committed before SaveData runs.
-        If gSearchType = "Approve" Then
+        ' Approvals are saved only when this window's own search type is "Approve" (the shared
+        ' gSearchType belongs to whichever window was activated last). EndEdit comes first so a
+        ' row still being edited is committed before SaveData runs.
+        If mySearchType = "Approve" Then
             NaviBindingSource.EndEdit()
             SaveData()
         End If

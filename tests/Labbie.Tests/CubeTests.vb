@@ -136,6 +136,30 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 18: a batch approved in Approve Cube Results stays approved when the windows are closed
+    ' while a report opened after it is the active window.
+    <Fact>
+    Public Sub AnApprovalIsSavedWhenAnotherReportIsActiveAtTheClose()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  gUsrLvl = 3
+                  MyProject.Forms.MDImain.EnableMenus(True)
+                  AddBatchWithCube(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
+                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
+                  Application.DoEvents()
+                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
+                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Application.DoEvents()
+                  Main.mnuWindCloseAll.PerformClick()
+                  Application.DoEvents()
+                  Assert.True(Approve.IsDisposed)
+                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
     ''' <summary>
     ''' Does the work on the next modal window that Which picks, once it is up (a search, an input box),
     ''' as the user would; a failure closes the window and is kept in DialogFailure.
