@@ -164,7 +164,7 @@ Err_Handler:
          ",CubeBatches.[DateOnSiteReal], CubeBatches.[DateGotCubes],CubeBatches.[EngSpec], CubeBatches.[Subcont], CubeBatches.[SeeTest?], CubeBatches.[SubconOK?]," & _
          "CubeBatches.[DateOnSiteReal], [CubeBatches].[DateGotCubes], CubeBatches.[DateCubesWet], CubeBatches.[DateReported], CubeBatches.[Position], CubeBatches.[ReqdMPa], CubeBatches.[Weather], CubeBatches.[Temp], CubeBatches.[Supplier], CubeBatches.[Truck], CubeBatches.[WeighBridge], CubeBatches.[TravelTime]," & _
          "Cubes.[CubeDate], [Cubes.Size], [Cubes.Size2], Cubes.[Condition], Cubes.[DayMPa], CubeBatches.[ResultByPost?], CubeBatches.[ResultPickup?], CubeBatches.[EMailed?], CubeBatches.[Faxed?], CubeBatches.[PrintedPost?]" & _
-         " FROM (((Clients INNER JOIN CubeBatches ON Clients.ClientIX = CubeBatches.ClientIX) INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID) INNER JOIN Projects ON Clients.ClientIX = Projects.ClientIX)"
+         " FROM (((Clients INNER JOIN CubeBatches ON Clients.ClientIX = CubeBatches.ClientIX) INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID) INNER JOIN Projects ON CubeBatches.ClientIX = Projects.ClientIX AND CubeBatches.ProjectNo = Projects.ProjectNo)"
 
         ' gWhere is appended as raw SQL. When it is empty, every joined row is returned.
         If gWhere > "" Then SQL = SQL & " WHERE " + gWhere

@@ -346,6 +346,22 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 21: the Cube Receiving form of a client with two projects shows each cube once, with
+    ' the batch's own project.
+    <Fact>
+    Public Sub TheReceivingFormOfAClientWithTwoProjectsShowsEachCubeOnce()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef, ContactName) VALUES (?,?,?,?,?,?)", "TST", 2, "Other Road", True, "TST-02", "Other Site")
+                  Exec("UPDATE Projects SET ContactName=? WHERE ClientIX=? AND ProjectNo=?", "Road Site", "TST", 1)
+                  Dim Rows = ViewerRows(Searched(Of frmReports)(MyProject.Forms.MDImain.mnuCubeReceiveData, "1"))
+                  Assert.Equal("1", Column(Rows, "BatchID"))
+                  Assert.Equal("Road Site", Column(Rows, "ContactName"))
+              End Sub)
+    End Sub
+
     ' Job 22: Cube Reports > Cube List puts the year's cube numbers on the clipboard, a blank row per gap,
     ' with their count and a warning of the orphans.
     <Fact>
