@@ -32,11 +32,13 @@ Partial Public Class frmReports
         End If
         StatusBarSet("Activating Crystal Report form for " + Me.Text)
         ' Several report windows share these globals. Each activation restores this window's own
-        ' search settings, which form_Load saved, before the toolbar and search use them.
+        ' search settings, which form_Load saved, and makes it the report the toolbar works on,
+        ' before the toolbar and search use them.
         gWhere = WherSQL
         gWherOld = WherOld
         gSearchType = mySearchType
         gReportType = myReportType
+        My.Forms.frmReports.AnyReport = Me
         ' Matching on the window title means each Case string must equal the caption the window
         ' was opened with. Option Compare Text makes the match ignore case, so "Cube report to
         ' client" and "Cube Report to Client" are both caught.

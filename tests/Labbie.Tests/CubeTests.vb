@@ -160,6 +160,31 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 18: after a report is opened beside Approve Cube Results, the approval window, active
+    ' again, approves its own batch with the toolbar's Approved?.
+    <Fact>
+    Public Sub TheApprovalWindowActiveAgainApprovesItsBatch()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  gUsrLvl = 3
+                  MyProject.Forms.MDImain.EnableMenus(True)
+                  AddBatchWithCube(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
+                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
+                  Application.DoEvents()
+                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Application.DoEvents()
+                  Approve.Activate()
+                  Application.DoEvents()
+                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
+                  Assert.Equal(gUserID, CInt(Labbie.LookupValue("SELECT ApprovingID FROM CubeBatches WHERE BatchID=1")))
+                  Approve.Close()
+                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
     ''' <summary>
     ''' Does the work on the next modal window that Which picks, once it is up (a search, an input box),
     ''' as the user would; a failure closes the window and is kept in DialogFailure.
