@@ -32,11 +32,13 @@ Partial Public Class frmReports
         End If
         StatusBarSet("Activating Crystal Report form for " + Me.Text)
         ' Several report windows share these globals. Each activation restores this window's own
-        ' search settings, which form_Load saved, before the toolbar and search use them.
+        ' search settings, which form_Load saved, and makes it the report the toolbar works on,
+        ' before the toolbar and search use them.
         gWhere = WherSQL
         gWherOld = WherOld
         gSearchType = mySearchType
         gReportType = myReportType
+        My.Forms.frmReports.AnyReport = Me
         ' Matching on the window title means each Case string must equal the caption the window
         ' was opened with. Option Compare Text makes the match ignore case, so "Cube report to
         ' client" and "Cube Report to Client" are both caught.
@@ -115,9 +117,10 @@ Partial Public Class frmReports
     End Sub
     Private Sub form_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         gAction = ""
-        ' Approvals are saved only when the current search type is "Approve". EndEdit comes first
-        ' so a row still being edited is committed before SaveData runs.
-        If gSearchType = "Approve" Then
+        ' Approvals are saved only when this window's own search type is "Approve" (the shared
+        ' gSearchType belongs to whichever window was activated last). EndEdit comes first so a
+        ' row still being edited is committed before SaveData runs.
+        If mySearchType = "Approve" Then
             NaviBindingSource.EndEdit()
             SaveData()
         End If
@@ -163,7 +166,7 @@ Err_Handler:
          ",CubeBatches.[DateOnSiteReal], CubeBatches.[DateGotCubes],CubeBatches.[EngSpec], CubeBatches.[Subcont], CubeBatches.[SeeTest?], CubeBatches.[SubconOK?]," & _
          "CubeBatches.[DateOnSiteReal], [CubeBatches].[DateGotCubes], CubeBatches.[DateCubesWet], CubeBatches.[DateReported], CubeBatches.[Position], CubeBatches.[ReqdMPa], CubeBatches.[Weather], CubeBatches.[Temp], CubeBatches.[Supplier], CubeBatches.[Truck], CubeBatches.[WeighBridge], CubeBatches.[TravelTime]," & _
          "Cubes.[CubeDate], [Cubes.Size], [Cubes.Size2], Cubes.[Condition], Cubes.[DayMPa], CubeBatches.[ResultByPost?], CubeBatches.[ResultPickup?], CubeBatches.[EMailed?], CubeBatches.[Faxed?], CubeBatches.[PrintedPost?]" & _
-         " FROM (((Clients INNER JOIN CubeBatches ON Clients.ClientIX = CubeBatches.ClientIX) INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID) INNER JOIN Projects ON Clients.ClientIX = Projects.ClientIX)"
+         " FROM (((Clients INNER JOIN CubeBatches ON Clients.ClientIX = CubeBatches.ClientIX) INNER JOIN Cubes ON CubeBatches.BatchID = Cubes.BatchID) INNER JOIN Projects ON CubeBatches.ClientIX = Projects.ClientIX AND CubeBatches.ProjectNo = Projects.ProjectNo)"
 
         ' gWhere is appended as raw SQL. When it is empty, every joined row is returned.
         If gWhere > "" Then SQL = SQL & " WHERE " + gWhere

@@ -136,6 +136,55 @@ Public Class CubeTests
               End Sub)
     End Sub
 
+    ' Job 18: a batch approved in Approve Cube Results stays approved when the windows are closed
+    ' while a report opened after it is the active window.
+    <Fact>
+    Public Sub AnApprovalIsSavedWhenAnotherReportIsActiveAtTheClose()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  gUsrLvl = 3
+                  MyProject.Forms.MDImain.EnableMenus(True)
+                  AddBatchWithCube(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
+                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
+                  Application.DoEvents()
+                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
+                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Application.DoEvents()
+                  Main.mnuWindCloseAll.PerformClick()
+                  Application.DoEvents()
+                  Assert.True(Approve.IsDisposed)
+                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
+    ' Job 18: after a report is opened beside Approve Cube Results, the approval window, active
+    ' again, approves its own batch with the toolbar's Approved?.
+    <Fact>
+    Public Sub TheApprovalWindowActiveAgainApprovesItsBatch()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  gUsrLvl = 3
+                  MyProject.Forms.MDImain.EnableMenus(True)
+                  AddBatchWithCube(Today)
+                  Dim Main = MyProject.Forms.MDImain
+                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
+                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
+                  Application.DoEvents()
+                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Application.DoEvents()
+                  Approve.Activate()
+                  Application.DoEvents()
+                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
+                  Assert.Equal(gUserID, CInt(Labbie.LookupValue("SELECT ApprovingID FROM CubeBatches WHERE BatchID=1")))
+                  Approve.Close()
+                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
+              End Sub)
+    End Sub
+
     ''' <summary>
     ''' Does the work on the next modal window that Which picks, once it is up (a search, an input box),
     ''' as the user would; a failure closes the window and is kept in DialogFailure.
@@ -319,6 +368,22 @@ Public Class CubeTests
                   Assert.Equal("2", Column(Rows, "BatchID"))
                   Assert.Equal("Test Client", Column(Rows, "Client"))
                   Assert.Equal(0, ViewerRows(OpenChild(Of frmReports)(Main.mnuCubeReceiveBlank)).Count)
+              End Sub)
+    End Sub
+
+    ' Job 21: the Cube Receiving form of a client with two projects shows each cube once, with
+    ' the batch's own project.
+    <Fact>
+    Public Sub TheReceivingFormOfAClientWithTwoProjectsShowsEachCubeOnce()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  AddBatchWithCube(Today)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?], ProjectRef, ContactName) VALUES (?,?,?,?,?,?)", "TST", 2, "Other Road", True, "TST-02", "Other Site")
+                  Exec("UPDATE Projects SET ContactName=? WHERE ClientIX=? AND ProjectNo=?", "Road Site", "TST", 1)
+                  Dim Rows = ViewerRows(Searched(Of frmReports)(MyProject.Forms.MDImain.mnuCubeReceiveData, "1"))
+                  Assert.Equal("1", Column(Rows, "BatchID"))
+                  Assert.Equal("Road Site", Column(Rows, "ContactName"))
               End Sub)
     End Sub
 
