@@ -68,10 +68,8 @@ Public Class frmSpelling
         Else
             'replace the first word in  the text box
             Word = txtEdit.Text
-            L = Parse(Word, charc)
-            ' Replacing L within itself gives just the suggestion plus a space, and that becomes
-            ' the whole text. An empty L makes String.Replace throw.
-            txtEdit.Text = L.Replace(L, Sentence & Space(1))
+            L = Parse(Word, " ")
+            txtEdit.Text = Sentence & Space(1) & Word
             lstSuggestions.Items.Clear()
         End If
     End Sub

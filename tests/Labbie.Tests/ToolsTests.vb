@@ -538,4 +538,38 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Receive Cubes for the test client with the Weather text, and the Spelling form shown on it as
+    ''' Check Spelling Now shows it (here not modal), with cloudey -> cloudy in the dictionary.
+    ''' </summary>
+    Private Shared Function SpellingOnWeather(ByVal Weather As String, ByRef Cubes As frmCubeReceive) As frmSpelling
+        Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?)", "cloudy", "cloudey")
+        AddClientProjects()
+        Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+        Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
+        Cubes.WeatherTextBox.Text = Weather
+        Cubes.WeatherTextBox.Focus()
+        gTransfer = Cubes.Name
+        gAction = Cubes.ActiveControl.Name
+        Dim Spell = MyProject.Forms.frmSpelling
+        Spell.Show()
+        Return Spell
+    End Function
+
+    ' Job 43: Change with nothing selected in the Edit box replaces the first word and keeps the others.
+    <Fact>
+    Public Sub ChangeWithNothingSelectedReplacesOnlyTheFirstWord()
+        RunUi(Sub()
+                  Fresh()
+                  Dim Cubes As frmCubeReceive = Nothing
+                  Dim Spell = SpellingOnWeather("cloudey and dull", Cubes)
+                  Spell.lstSuggestions.SelectedIndex = 0
+                  Spell.txtEdit.Select(0, 0) ' a click into the box leaves nothing selected
+                  Spell.cmdChange.PerformClick()
+                  Assert.Equal("cloudy and dull", Spell.txtEdit.Text.Trim())
+                  Spell.Close()
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
