@@ -254,6 +254,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
 
             Text = Parse(Word, " ")
             L = Text
+            Sentence = "" ' only this word's rest after its punctuation: Contro leaves the field's whole text here
             For Each charc In Text
                 If Char.IsPunctuation(charc) Then
                     list = L.Replace(charc, " ")
@@ -262,7 +263,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
                     start = 0
                 End If
             Next
-            Text = Text & Space(1) & Sentence
+            Text = Trim(Text & Space(1) & Sentence)
             ' First pass: words already in hash are replaced with their dictionary Right value
             ' before suggestions are built.
             For I = 0 To hash.Count
