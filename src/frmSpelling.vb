@@ -267,12 +267,12 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
             ' First pass: words already in hash are replaced with their dictionary Right value
             ' before suggestions are built.
             For I = 0 To hash.Count
-                If Text = "" Then Exit Do 'exit the loop
+                If Text = "" Then Exit For 'on to the next word
                 If hash.Contains(Text) Then
                     SQL = "SELECT Right  FROM Dictionary WHERE Wrong ='" & Replace(Text, "'", "''") & "'"
                     SQL = LookupString(SQL)
                     If Text > "" Then
-                        txtEdit.Text = Text.Replace(Text, SQL & Space(1))
+                        txtEdit.Text = txtEdit.Text.Replace(Text, SQL)
                         Text = ""
 
                     End If

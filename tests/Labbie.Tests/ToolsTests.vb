@@ -572,4 +572,39 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ' Job 43: words changed with Change All are changed in the next field too, each of them, and
+    ' the field keeps its other words.
+    <Fact>
+    Public Sub ChangeAllIsAppliedToTheNextField()
+        RunUi(Sub()
+                  Fresh()
+                  Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?),(?,?)", "cloudy", "cloudey", "overcast", "overcsat")
+                  AddClientProjects()
+                  Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+                  Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
+                  Cubes.WeatherTextBox.Text = "cloudey overcsat"
+                  Cubes.PositionTextBox1.Text = "overcsat slab cloudey"
+                  Cubes.WeatherTextBox.Focus()
+                  ' Weather: each suggestion picked and Change All, then OK; Position then comes up already changed.
+                  Dim Checked As New List(Of String)
+                  Answering(Sub(f)
+                                Dim Spell = TryCast(f, frmSpelling)
+                                If Spell Is Nothing OrElse Checked.Count > 0 Then Exit Sub
+                                Checked.Add(Spell.txtEdit.Text)
+                                For Each Pick In {0, 1}
+                                    Spell.lstSuggestions.SelectedIndex = Pick
+                                    Spell.cmdChangeAll.PerformClick()
+                                Next
+                                Spell.cmdStart.PerformClick()
+                                If Not Shown("The spell check is complete") Then
+                                    Checked.Add(Spell.txtEdit.Text.Trim())
+                                    Spell.cmdStart.PerformClick()
+                                End If
+                            End Sub, Sub() MyProject.Forms.MDImain.mnuToolsSpellCheck.PerformClick())
+                  Assert.Equal("cloudey overcsat|overcast slab cloudy", String.Join("|", Checked))
+                  Assert.Equal("cloudy overcast/overcast slab cloudy", Cubes.WeatherTextBox.Text.Trim() & "/" & Cubes.PositionTextBox1.Text.Trim())
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
