@@ -122,7 +122,7 @@ Public Class frmSpelling
             ' means no row, and only then is the word inserted.
             SQL = "SELECT Right FROM Dictionary WHERE Wrong ='" & Replace(Word, "'", "''") & "'or Right ='" & Replace(Word, "'", "''") & "'"
             SQL = LookupString(SQL)
-            If SQL <> Word Then
+            If SQL = "" And Word > "" Then
                 ' Wrong is set to '.' so the row holds a value in that column. Lookups on Right
                 ' then find the new word and treat it as correct.
                 SQL = "INSERT INTO Dictionary ([Right],Wrong)"

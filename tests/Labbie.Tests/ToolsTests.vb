@@ -607,4 +607,23 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ' Job 43: Add stores the text's new word as right, and not the word the dictionary holds as a misspelling.
+    <Fact>
+    Public Sub AddStoresTheNewWordAndNotAKnownMisspelling()
+        RunUi(Sub()
+                  Fresh()
+                  Dim Cubes As frmCubeReceive = Nothing
+                  Dim Spell = SpellingOnWeather("cloudey slab", Cubes)
+                  Assert.Equal("slab", Spell.txtNotDictionary.Text)
+                  Assert.True(Spell.cmdAdd.Enabled)
+                  Spell.cmdAdd.PerformClick()
+                  Assert.True(Shown("The word slab is added to the dictionary"), String.Join(" | ", Messages))
+                  Assert.False(Shown("The word cloudey is added"), String.Join(" | ", Messages))
+                  Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM Dictionary WHERE [Right]='slab'")))
+                  Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM Dictionary WHERE [Right]='cloudey'")))
+                  Spell.Close()
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
