@@ -82,11 +82,13 @@ Public Class frmSpelling
         Sentence = lstSuggestions.SelectedItem
         Word = txtEdit.SelectedText
         Do
+            action = "" ' only this word's pieces: the suggestion's pick, Add and OK leave other text here
             Text = Parse(Word, " ")
             If Sentence > "" Then
                 L = Text
                 'separator seperates special characters and numbers from the word 
                 separator(Text)
+                If action > "" Then Word = Parse(action, " ") ' a word with punctuation: its first piece, as the suggestion's pick looked it up
                 For I = 0 To arrays.Count
                     If Not hash.Contains(Word) Then
                         hash.Add(Word, I)

@@ -626,4 +626,21 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ' Job 43: Change All on a misspelling joined to the next word by a hyphen changes it and ends.
+    <Fact>
+    Public Sub ChangeAllOnAHyphenedWordChangesItAndEnds()
+        RunUi(Sub()
+                  Fresh()
+                  Dim Cubes As frmCubeReceive = Nothing
+                  Dim Spell = SpellingOnWeather("cloudey-grey sky", Cubes)
+                  Spell.lstSuggestions.SelectedIndex = 0
+                  Spell.cmdChangeAll.PerformClick()
+                  Assert.StartsWith("cloudy", Spell.txtEdit.Text)
+                  Assert.DoesNotContain("cloudey", Spell.txtEdit.Text)
+                  Assert.False(Shown("invalid operation"), String.Join(" | ", Messages))
+                  Spell.Close()
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
