@@ -531,6 +531,7 @@ L1:     Hed = "Error in Sub " & "frmSpelling_FormClosing in " & Me.Name
     ''' text. A digit in the word clears Word, so numbers are never looked up.
     ''' </summary>
     Sub separator(Optional ByVal Words As String = "")
+        Dim list As String ' its own: the suggestion's pick walks the rest of the text in the form's list
         If Words > "" Then
             Word = Words
         End If

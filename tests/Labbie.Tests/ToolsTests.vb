@@ -643,4 +643,21 @@ Public Class ToolsTests
               End Sub)
     End Sub
 
+    ' Job 43: picking a suggestion selects its misspelling after a word with punctuation, and Change
+    ' replaces that word.
+    <Fact>
+    Public Sub PickingASuggestionSelectsTheMisspellingAfterAComma()
+        RunUi(Sub()
+                  Fresh()
+                  Dim Cubes As frmCubeReceive = Nothing
+                  Dim Spell = SpellingOnWeather("slab, cloudey", Cubes)
+                  Spell.lstSuggestions.SelectedIndex = 0
+                  Assert.Equal("cloudey", Spell.txtEdit.SelectedText.Trim())
+                  Spell.cmdChange.PerformClick()
+                  Assert.Equal("slab, cloudy", Spell.txtEdit.Text.Trim())
+                  Spell.Close()
+                  Cubes.Close()
+              End Sub)
+    End Sub
+
 End Class
