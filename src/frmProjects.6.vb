@@ -196,8 +196,12 @@ Err:
         ' The join queries run only when the project has at least one price with no Rate or a zero
         ' Rate.
         If nr <> 0 Then
-            ' SQ2 keeps its WHERE clause and gains the FROM and JOIN in front of it.
-            SQ2 = " FROM ProjectPrices INNER JOIN SampleTests ON ProjectPrices.PrIX = SampleTests.PrIX" & SQ2
+            ' SQ2 keeps its WHERE clause and gains the FROM and JOINs in front of it; the joins
+            ' through Samples and Jobs keep to this project's samples.
+            SQ2 = " FROM ((ProjectPrices INNER JOIN SampleTests ON ProjectPrices.PrIX = SampleTests.PrIX)" _
+                    & " INNER JOIN Samples ON SampleTests.SampleIX = Samples.SampleIX)" _
+                    & " INNER JOIN Jobs ON (Samples.JobID = Jobs.JobID AND Jobs.ClientIX = ProjectPrices.ClientIX" _
+                    & " AND Jobs.ProjectNo = ProjectPrices.ProjectNo)" & SQ2
             nr = LookupInt("SELECT Count(SampleTests.PrIX)" & SQ2, 0)
             SQL = "SELECT DISTINCT ProjectPrices.PrIX" & SQ2 & " ORDER BY ProjectPrices.PrIX"
             tsts = ListValues(SQL)

@@ -106,6 +106,35 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 10: Setup > Projects, Check Prices deletes the project's unpriced sample tests, not those of another client's sample
+    <Fact>
+    Public Sub CheckPricesDeletesOnlyThisProjectsUnpricedSampleTests()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Test, Rate) VALUES (?,?,?)", "01.01", "Sieve", 125.5)
+                  For Each P In {"BLU001 S1", "GRA001 S2"}
+                      Dim C = Split(P)
+                      Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", C(0), "Client " & C(0), True)
+                      Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", C(0), 1, "Road " & C(0), True)
+                      Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, JobNo, JobDate) VALUES (?,?,?,?,?)", C(0), 1, 2, 1, Today)
+                      Exec("INSERT INTO Samples (SampleIX, JobID, DateMade) VALUES (?,?,?)", C(1), Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), Today)
+                      Exec("INSERT INTO SampleTests (SampleIX, PrIX) VALUES (?,?)", C(1), "01.01")
+                  Next
+                  ' Only the first project, the one the form shows, has the test without a rate.
+                  Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES (?,?,?,?,?)", "BLU001", 1, "01.01", 0, "Sieve")
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  Assert.Equal("BLU001", frm.txtClientIX.Text)
+                  frm.tbProjects.SelectTab(frm.tbPgeBilling)
+                  Answers.Enqueue(DialogResult.OK)
+                  Answers.Enqueue(DialogResult.Yes)
+                  frm.cmdCheckDups.PerformClick()
+                  Assert.True(Shown("The Samples are: S1" & vbLf), String.Join(" | ", Messages))
+                  Assert.Equal("S2", Labbie.ListValues("SELECT SampleIX FROM SampleTests"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' Job 8: Setup > Price List
     <Fact>
     Public Sub TwoItemsAddedAreSavedAndALetterInTheRateGetsTheProgramsMessage()
