@@ -445,7 +445,8 @@ ErrorHandler:
         End If
     End Function
     ''' <summary>
-    ''' Writes only the Projects table; price grid changes are written by SaveAll.
+    ''' Writes only the Projects table; price grid changes are written by SaveAll. The form stays
+    ''' marked modified while anything is left unsaved, a failed update included.
     ''' </summary>
     Private Sub SaveProject()
         Dim ex As Exception
@@ -459,7 +460,7 @@ ErrorHandler:
             Msg = ex.Message + vbLf + "on " + ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "Update failed")
         End Try
-        DataIsDirty(False)
+        DataIsDirty(LabbieDataSet2.HasChanges)
     End Sub
 
     Private Sub SaveAll()

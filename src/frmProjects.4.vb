@@ -55,7 +55,7 @@ Partial Public Class frmProjects
                     ' this project row goes through SaveProject.
                     ProjectsBindingSource.RemoveCurrent()
                     SaveProject()
-                    DataIsDirty(False)
+                    DataIsDirty(LabbieDataSet2.HasChanges)
                 End If
             End If
         End If

@@ -332,10 +332,11 @@ Err_Handler:
         On Error Resume Next
         Ad.Execute(SQL)
         On Error GoTo Err_Handler
-        ' The source project row is removed and saved at once, then the form is marked clean.
+        ' The source project row is removed and saved at once; the form is marked clean only when
+        ' nothing is left unsaved.
         ProjectsBindingSource.RemoveCurrent()
         SaveProject()
-        DataIsDirty(False)
+        DataIsDirty(LabbieDataSet2.HasChanges)
 Add_Handler:
         Exit Sub
 

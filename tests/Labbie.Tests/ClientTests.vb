@@ -106,6 +106,35 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 10: Setup > Projects, a project deleted while another PC is writing to the database is still to be saved on closing
+    <Fact>
+    Public Sub AProjectDeleteThatCouldNotBeSavedIsSavedWhenClosingWithYes()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 2, "Quarry Access Road", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  Assert.Equal("Harbour Wall Repairs", frm.txtProject.Text)
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      ' Another PC is writing to the database while the project is deleted.
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Yes)
+                      frm.BindingNavigatorDeleteItem.PerformClick()
+                      Assert.True(Shown("Update failed"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  Answers.Enqueue(DialogResult.Yes)
+                  frm.Close()
+                  Assert.True(Shown("Save Modified Data before Closing the Form?"), String.Join(" | ", Messages))
+                  Assert.Equal("Quarry Access Road", Labbie.ListValues("SELECT Project FROM Projects"))
+              End Sub)
+    End Sub
+
     ' Job 10: Setup > Projects, Check Prices deletes the project's unpriced sample tests, not those of another client's sample
     <Fact>
     Public Sub CheckPricesDeletesOnlyThisProjectsUnpricedSampleTests()
