@@ -108,8 +108,8 @@ Public Class frmCheckHumidity
     End Function
 
     ''' <summary>
-    ''' Returns True only when the user picks Cancel; with no changes, or on Yes or No, it returns
-    ''' False.
+    ''' Returns True when the user picks Cancel, or picks Yes and the save fails while Cancel is
+    ''' offered; with no changes, on No, or on a Yes that saves, it returns False.
     ''' </summary>
     Function SaveAsk(ByVal [Event] As String, ByVal CanCancel As Boolean) As Boolean
         If Dirty Then

@@ -218,8 +218,9 @@ Public Class frmCheckPress
         e.Cancel = SaveAsk("Closing the Form", True)
     End Sub
     ''' <summary>
-    ''' Returns True only when the user picks Cancel. Yes saves and No discards, and both let the
-    ''' close go on. When nothing is modified, it returns False without asking.
+    ''' Returns True when the user picks Cancel, or picks Yes and the save fails while Cancel is
+    ''' offered. Otherwise Yes saves and No discards, and both let the close go on. When nothing
+    ''' is modified, it returns False without asking.
     ''' </summary>
     Function SaveAsk(ByVal [Event] As String, ByVal CanCancel As Boolean) As Boolean
         If Dirty Then 'ask to save
