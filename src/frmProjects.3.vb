@@ -394,7 +394,7 @@ ErrorHandler:
                 ProjectsBindingSource.EndEdit()
                 ProjectPricesBindingSource.EndEdit()
                 If LabbieDataSet2.HasChanges Then SaveAll()
-                DataIsDirty(False)
+                DataIsDirty(LabbieDataSet2.HasChanges)
             End If
         End If
 ErrorExit:

@@ -510,7 +510,9 @@ eSub:   MsgBox(ErrorToString(), MsgBoxStyle.Exclamation, "Error in Sub cboClient
         SaveWindowState(Me, "", 1)
         SaveColumnWidths(Name, dgvProjectPrice)
         If BindNavSaveItem.Enabled Then SaveAll()
-        ' The dirty flag is cleared after saving and before the form closes.
+        ' A save that failed keeps the form open with its changes; otherwise the dirty flag is
+        ' cleared after saving and before the form closes.
+        If BindNavSaveItem.Enabled AndAlso LabbieDataSet2.HasChanges Then Exit Sub
         DataIsDirty(False)
         Close()
         Dispose()

@@ -135,6 +135,60 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 10: Setup > Projects, Save while another PC is writing to the database, Abort, then OK once it is done
+    <Fact>
+    Public Sub AProjectThatCouldNotBeSavedIsSavedWithOKLater()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  frm.ContactNameTextBox.Text = "Sam Lee"
+                  frm.ContactNameTextBox.Modified = True
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Abort)
+                      frm.BindNavSaveItem.PerformClick()
+                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("Sam Lee", Labbie.ListValues("SELECT ContactName FROM Projects"))
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects, OK while another PC is writing to the database, Abort: the form stays open with the change
+    <Fact>
+    Public Sub OKWithASaveThatFailedKeepsTheProjectsFormOpen()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  frm.ContactNameTextBox.Text = "Sam Lee"
+                  frm.ContactNameTextBox.Modified = True
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Abort)
+                      frm.cmdOK.PerformClick()
+                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  Assert.False(frm.IsDisposed)
+                  frm.cmdOK.PerformClick()
+                  Assert.True(frm.IsDisposed)
+                  Assert.Equal("Sam Lee", Labbie.ListValues("SELECT ContactName FROM Projects"))
+              End Sub)
+    End Sub
+
     ' Job 10: Setup > Projects, Check Prices deletes the project's unpriced sample tests, not those of another client's sample
     <Fact>
     Public Sub CheckPricesDeletesOnlyThisProjectsUnpricedSampleTests()
