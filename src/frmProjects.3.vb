@@ -394,7 +394,7 @@ ErrorHandler:
                 ProjectsBindingSource.EndEdit()
                 ProjectPricesBindingSource.EndEdit()
                 If LabbieDataSet2.HasChanges Then SaveAll()
-                DataIsDirty(False)
+                DataIsDirty(LabbieDataSet2.HasChanges)
             End If
         End If
 ErrorExit:
@@ -445,7 +445,8 @@ ErrorHandler:
         End If
     End Function
     ''' <summary>
-    ''' Writes only the Projects table; price grid changes are written by SaveAll.
+    ''' Writes only the Projects table; price grid changes are written by SaveAll. The form stays
+    ''' marked modified while anything is left unsaved, a failed update included.
     ''' </summary>
     Private Sub SaveProject()
         Dim ex As Exception
@@ -459,7 +460,7 @@ ErrorHandler:
             Msg = ex.Message + vbLf + "on " + ex.Source
             MsgBox(Msg, MsgBoxStyle.Critical, "Update failed")
         End Try
-        DataIsDirty(False)
+        DataIsDirty(LabbieDataSet2.HasChanges)
     End Sub
 
     Private Sub SaveAll()

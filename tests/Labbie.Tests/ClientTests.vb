@@ -106,6 +106,118 @@ Public Class ClientTests
               End Sub)
     End Sub
 
+    ' Job 10: Setup > Projects, a project deleted while another PC is writing to the database is still to be saved on closing
+    <Fact>
+    Public Sub AProjectDeleteThatCouldNotBeSavedIsSavedWhenClosingWithYes()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 2, "Quarry Access Road", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  Assert.Equal("Harbour Wall Repairs", frm.txtProject.Text)
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      ' Another PC is writing to the database while the project is deleted.
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Yes)
+                      frm.BindingNavigatorDeleteItem.PerformClick()
+                      Assert.True(Shown("Update failed"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  Answers.Enqueue(DialogResult.Yes)
+                  frm.Close()
+                  Assert.True(Shown("Save Modified Data before Closing the Form?"), String.Join(" | ", Messages))
+                  Assert.Equal("Quarry Access Road", Labbie.ListValues("SELECT Project FROM Projects"))
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects, Save while another PC is writing to the database, Abort, then OK once it is done
+    <Fact>
+    Public Sub AProjectThatCouldNotBeSavedIsSavedWithOKLater()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  frm.ContactNameTextBox.Text = "Sam Lee"
+                  frm.ContactNameTextBox.Modified = True
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Abort)
+                      frm.BindNavSaveItem.PerformClick()
+                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  frm.cmdOK.PerformClick()
+                  Assert.Equal("Sam Lee", Labbie.ListValues("SELECT ContactName FROM Projects"))
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects, OK while another PC is writing to the database, Abort: the form stays open with the change
+    <Fact>
+    Public Sub OKWithASaveThatFailedKeepsTheProjectsFormOpen()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
+                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  frm.ContactNameTextBox.Text = "Sam Lee"
+                  frm.ContactNameTextBox.Modified = True
+                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+                      Cn.Open()
+                      Cmd.CommandText = "BEGIN IMMEDIATE"
+                      Cmd.ExecuteNonQuery()
+                      Answers.Enqueue(DialogResult.Abort)
+                      frm.cmdOK.PerformClick()
+                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                      Cmd.CommandText = "ROLLBACK"
+                      Cmd.ExecuteNonQuery()
+                  End Using
+                  Assert.False(frm.IsDisposed)
+                  frm.cmdOK.PerformClick()
+                  Assert.True(frm.IsDisposed)
+                  Assert.Equal("Sam Lee", Labbie.ListValues("SELECT ContactName FROM Projects"))
+              End Sub)
+    End Sub
+
+    ' Job 10: Setup > Projects, Check Prices deletes the project's unpriced sample tests, not those of another client's sample
+    <Fact>
+    Public Sub CheckPricesDeletesOnlyThisProjectsUnpricedSampleTests()
+        RunUi(Sub()
+                  NewDatabase()
+                  LogIn()
+                  Exec("INSERT INTO Prices (PrIX, Test, Rate) VALUES (?,?,?)", "01.01", "Sieve", 125.5)
+                  For Each P In {"BLU001 S1", "GRA001 S2"}
+                      Dim C = Split(P)
+                      Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", C(0), "Client " & C(0), True)
+                      Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", C(0), 1, "Road " & C(0), True)
+                      Exec("INSERT INTO Jobs (ClientIX, ProjectNo, JobType, JobNo, JobDate) VALUES (?,?,?,?,?)", C(0), 1, 2, 1, Today)
+                      Exec("INSERT INTO Samples (SampleIX, JobID, DateMade) VALUES (?,?,?)", C(1), Labbie.LookupInt("SELECT Max(JobID) FROM Jobs"), Today)
+                      Exec("INSERT INTO SampleTests (SampleIX, PrIX) VALUES (?,?)", C(1), "01.01")
+                  Next
+                  ' Only the first project, the one the form shows, has the test without a rate.
+                  Exec("INSERT INTO ProjectPrices (ClientIX, ProjectNo, PrIX, Rate, BillFor) VALUES (?,?,?,?,?)", "BLU001", 1, "01.01", 0, "Sieve")
+                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
+                  Assert.Equal("BLU001", frm.txtClientIX.Text)
+                  frm.tbProjects.SelectTab(frm.tbPgeBilling)
+                  Answers.Enqueue(DialogResult.OK)
+                  Answers.Enqueue(DialogResult.Yes)
+                  frm.cmdCheckDups.PerformClick()
+                  Assert.True(Shown("The Samples are: S1" & vbLf), String.Join(" | ", Messages))
+                  Assert.Equal("S2", Labbie.ListValues("SELECT SampleIX FROM SampleTests"))
+                  frm.Close()
+              End Sub)
+    End Sub
+
     ' Job 8: Setup > Price List
     <Fact>
     Public Sub TwoItemsAddedAreSavedAndALetterInTheRateGetsTheProgramsMessage()
