@@ -135,9 +135,10 @@ Public Class ClientTests
               End Sub)
     End Sub
 
-    ' Job 10: Setup > Projects, Save while another PC is writing to the database, Abort, then OK once it is done
+    ' Job 10: Setup > Projects, Save and then OK while another PC is writing to the database, Abort each time: the form
+    ' stays open with the change, and OK saves it once the other PC is done
     <Fact>
-    Public Sub AProjectThatCouldNotBeSavedIsSavedWithOKLater()
+    Public Sub ASaveThatFailedKeepsTheProjectsFormOpenAndIsSavedWithOKLater()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
@@ -153,29 +154,7 @@ Public Class ClientTests
                       Answers.Enqueue(DialogResult.Abort)
                       frm.BindNavSaveItem.PerformClick()
                       Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
-                      Cmd.CommandText = "ROLLBACK"
-                      Cmd.ExecuteNonQuery()
-                  End Using
-                  frm.cmdOK.PerformClick()
-                  Assert.Equal("Sam Lee", Labbie.ListValues("SELECT ContactName FROM Projects"))
-              End Sub)
-    End Sub
-
-    ' Job 10: Setup > Projects, OK while another PC is writing to the database, Abort: the form stays open with the change
-    <Fact>
-    Public Sub OKWithASaveThatFailedKeepsTheProjectsFormOpen()
-        RunUi(Sub()
-                  NewDatabase()
-                  LogIn()
-                  Exec("INSERT INTO Clients (ClientIX, Client, [Active?]) VALUES (?,?,?)", "BLU001", "Bluewater Civils", True)
-                  Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 1, "Harbour Wall Repairs", True)
-                  Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
-                  frm.ContactNameTextBox.Text = "Sam Lee"
-                  frm.ContactNameTextBox.Modified = True
-                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
-                      Cn.Open()
-                      Cmd.CommandText = "BEGIN IMMEDIATE"
-                      Cmd.ExecuteNonQuery()
+                      Messages.Clear()
                       Answers.Enqueue(DialogResult.Abort)
                       frm.cmdOK.PerformClick()
                       Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
