@@ -136,34 +136,11 @@ Public Class CubeTests
               End Sub)
     End Sub
 
-    ' Job 18: a batch approved in Approve Cube Results stays approved when the windows are closed
-    ' while a report opened after it is the active window.
-    <Fact>
-    Public Sub AnApprovalIsSavedWhenAnotherReportIsActiveAtTheClose()
-        RunUi(Sub()
-                  NewDatabase()
-                  LogIn()
-                  gUsrLvl = 3
-                  MyProject.Forms.MDImain.EnableMenus(True)
-                  AddBatchWithCube(Today)
-                  Dim Main = MyProject.Forms.MDImain
-                  If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
-                  Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
-                  Application.DoEvents()
-                  GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
-                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
-                  Application.DoEvents()
-                  Main.mnuWindCloseAll.PerformClick()
-                  Application.DoEvents()
-                  Assert.True(Approve.IsDisposed)
-                  Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
-              End Sub)
-    End Sub
-
     ' Job 18: after a report is opened beside Approve Cube Results, the approval window, active
-    ' again, approves its own batch with the toolbar's Approved?.
+    ' again, approves its own batch with the toolbar's Approved?, and the approval is saved when
+    ' the windows are closed while the report is the active window.
     <Fact>
-    Public Sub TheApprovalWindowActiveAgainApprovesItsBatch()
+    Public Sub TheApprovalWindowActiveAgainApprovesItsBatchAndSavesItAtTheClose()
         RunUi(Sub()
                   NewDatabase()
                   LogIn()
@@ -174,13 +151,17 @@ Public Class CubeTests
                   If Main.chkApproved.Parent Is Nothing Then Main.ToolStrip.Items.Insert(10, New ToolStripControlHost(Main.chkApproved))
                   Dim Approve = OpenChild(Of frmReports)(Main.mnuCubeApprove)
                   Application.DoEvents()
-                  Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
+                  Dim Report = Searched(Of frmReports)(Main.mnuReportCubeResNoLttrHead, "1")
                   Application.DoEvents()
                   Approve.Activate()
                   Application.DoEvents()
                   GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.chkApproved, {EventArgs.Empty})
                   Assert.Equal(gUserID, CInt(Labbie.LookupValue("SELECT ApprovingID FROM CubeBatches WHERE BatchID=1")))
-                  Approve.Close()
+                  Report.Activate()
+                  Application.DoEvents()
+                  Main.mnuWindCloseAll.PerformClick()
+                  Application.DoEvents()
+                  Assert.True(Approve.IsDisposed)
                   Assert.True(CBool(Labbie.LookupValue("SELECT [Approved?] FROM CubeBatches WHERE BatchID=1")), String.Join(" | ", Messages))
               End Sub)
     End Sub
