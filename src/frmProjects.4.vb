@@ -55,7 +55,6 @@ Partial Public Class frmProjects
                     ' this project row goes through SaveProject.
                     ProjectsBindingSource.RemoveCurrent()
                     SaveProject()
-                    DataIsDirty(LabbieDataSet2.HasChanges)
                 End If
             End If
         End If

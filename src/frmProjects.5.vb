@@ -332,11 +332,10 @@ Err_Handler:
         On Error Resume Next
         Ad.Execute(SQL)
         On Error GoTo Err_Handler
-        ' The source project row is removed and saved at once; the form is marked clean only when
-        ' nothing is left unsaved.
+        ' The source project row is removed and saved at once; SaveProject marks the form clean
+        ' only when nothing is left unsaved.
         ProjectsBindingSource.RemoveCurrent()
         SaveProject()
-        DataIsDirty(LabbieDataSet2.HasChanges)
 Add_Handler:
         Exit Sub
 
