@@ -117,17 +117,11 @@ Public Class ClientTests
                   Exec("INSERT INTO Projects (ClientIX, ProjectNo, Project, [Active?]) VALUES (?,?,?,?)", "BLU001", 2, "Quarry Access Road", True)
                   Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
                   Assert.Equal("Harbour Wall Repairs", frm.txtProject.Text)
-                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
-                      Cn.Open()
-                      ' Another PC is writing to the database while the project is deleted.
-                      Cmd.CommandText = "BEGIN IMMEDIATE"
-                      Cmd.ExecuteNonQuery()
-                      Answers.Enqueue(DialogResult.Yes)
-                      frm.BindingNavigatorDeleteItem.PerformClick()
-                      Assert.True(Shown("Update failed"), String.Join(" | ", Messages))
-                      Cmd.CommandText = "ROLLBACK"
-                      Cmd.ExecuteNonQuery()
-                  End Using
+                  WhileAnotherPCWrites(Sub()
+                                           Answers.Enqueue(DialogResult.Yes)
+                                           frm.BindingNavigatorDeleteItem.PerformClick()
+                                           Assert.True(Shown("Update failed"), String.Join(" | ", Messages))
+                                       End Sub)
                   Answers.Enqueue(DialogResult.Yes)
                   frm.Close()
                   Assert.True(Shown("Save Modified Data before Closing the Form?"), String.Join(" | ", Messages))
@@ -147,20 +141,15 @@ Public Class ClientTests
                   Dim frm = OpenChild(Of frmProjects)(MyProject.Forms.MDImain.mnuSetupProjects)
                   frm.ContactNameTextBox.Text = "Sam Lee"
                   frm.ContactNameTextBox.Modified = True
-                  Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
-                      Cn.Open()
-                      Cmd.CommandText = "BEGIN IMMEDIATE"
-                      Cmd.ExecuteNonQuery()
-                      Answers.Enqueue(DialogResult.Abort)
-                      frm.BindNavSaveItem.PerformClick()
-                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
-                      Messages.Clear()
-                      Answers.Enqueue(DialogResult.Abort)
-                      frm.cmdOK.PerformClick()
-                      Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
-                      Cmd.CommandText = "ROLLBACK"
-                      Cmd.ExecuteNonQuery()
-                  End Using
+                  WhileAnotherPCWrites(Sub()
+                                           Answers.Enqueue(DialogResult.Abort)
+                                           frm.BindNavSaveItem.PerformClick()
+                                           Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                                           Messages.Clear()
+                                           Answers.Enqueue(DialogResult.Abort)
+                                           frm.cmdOK.PerformClick()
+                                           Assert.True(Shown("Data cannot be Saved!"), String.Join(" | ", Messages))
+                                       End Sub)
                   Assert.False(frm.IsDisposed)
                   frm.cmdOK.PerformClick()
                   Assert.True(frm.IsDisposed)
@@ -285,4 +274,20 @@ Public Class ClientTests
                   Assert.False(Shown("Labbie Error"), String.Join(" | ", Messages))
               End Sub)
     End Sub
+
+    ''' <summary>
+    ''' Runs Work while another connection holds the database's write lock, as another PC writing
+    ''' to the database does; the lock is let go afterwards.
+    ''' </summary>
+    Private Shared Sub WhileAnotherPCWrites(ByVal Work As Action)
+        Using Cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Labbie.modDatabase.DBPathFile.Replace("\", "/")), Cmd = Cn.CreateCommand()
+            Cn.Open()
+            Cmd.CommandText = "BEGIN IMMEDIATE"
+            Cmd.ExecuteNonQuery()
+            Work()
+            Cmd.CommandText = "ROLLBACK"
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
 End Class

@@ -513,12 +513,7 @@ Public Class ToolsTests
         RunUi(Sub()
                   Fresh()
                   Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?),(?,?)", "cloudy", "cloudey", "overcast", "overcsat")
-                  AddClientProjects()
-                  Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
-                  Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
-                  Cubes.WeatherTextBox.Text = "cloudey"
-                  Cubes.PositionTextBox1.Text = "overcsat slab"
-                  Cubes.WeatherTextBox.Focus()
+                  Dim Cubes = ReceiveCubesWith("cloudey", "overcsat slab")
                   ' Each field as it comes up: the suggestion picked, Change, OK.
                   Dim Checked As New List(Of String)
                   Answering(Sub(f)
@@ -539,16 +534,25 @@ Public Class ToolsTests
     End Sub
 
     ''' <summary>
+    ''' Receive Cubes for the test client with the Weather and Position texts, Weather focused.
+    ''' </summary>
+    Private Shared Function ReceiveCubesWith(ByVal Weather As String, Optional ByVal Position As String = "") As frmCubeReceive
+        AddClientProjects()
+        Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
+        Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
+        Cubes.WeatherTextBox.Text = Weather
+        Cubes.PositionTextBox1.Text = Position
+        Cubes.WeatherTextBox.Focus()
+        Return Cubes
+    End Function
+
+    ''' <summary>
     ''' Receive Cubes for the test client with the Weather text, and the Spelling form shown on it as
     ''' Check Spelling Now shows it (here not modal), with cloudey -> cloudy in the dictionary.
     ''' </summary>
     Private Shared Function SpellingOnWeather(ByVal Weather As String, ByRef Cubes As frmCubeReceive) As frmSpelling
         Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?)", "cloudy", "cloudey")
-        AddClientProjects()
-        Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
-        Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
-        Cubes.WeatherTextBox.Text = Weather
-        Cubes.WeatherTextBox.Focus()
+        Cubes = ReceiveCubesWith(Weather)
         gTransfer = Cubes.Name
         gAction = Cubes.ActiveControl.Name
         Dim Spell = MyProject.Forms.frmSpelling
@@ -579,12 +583,7 @@ Public Class ToolsTests
         RunUi(Sub()
                   Fresh()
                   Exec("INSERT INTO Dictionary ([Right], Wrong) VALUES (?,?),(?,?)", "cloudy", "cloudey", "overcast", "overcsat")
-                  AddClientProjects()
-                  Dim Cubes = OpenChild(Of frmCubeReceive)(MyProject.Forms.MDImain.mnuCubeReceive)
-                  Cubes.cboClient.SelectedIndex = Cubes.cboClient.FindStringExact("Test Client")
-                  Cubes.WeatherTextBox.Text = "cloudey overcsat"
-                  Cubes.PositionTextBox1.Text = "overcsat slab cloudey"
-                  Cubes.WeatherTextBox.Focus()
+                  Dim Cubes = ReceiveCubesWith("cloudey overcsat", "overcsat slab cloudey")
                   ' Weather: each suggestion picked and Change All, then OK; Position then comes up already changed.
                   Dim Checked As New List(Of String)
                   Answering(Sub(f)
